@@ -1,0 +1,9 @@
+namespace DAExpressLib {
+    /// <summary>
+    /// The marker name arrives as a BSTR and is marshalled to a managed string before the handler
+    /// runs.
+    /// </summary>
+    [System.Runtime.InteropServices.ComVisibleAttribute(false)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
+    public delegate void ISpriteCtlEvents_onplaymarkerEventHandler([System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string MarkerName);
+}

@@ -1,0 +1,259 @@
+namespace HelpServiceTypeLib
+{
+    using System;
+    using System.Runtime.InteropServices;
+    using System.Collections;
+
+    // COM event source; implements DSAFCabinetEvents_Event
+    internal sealed class DSAFCabinetEvents_EventProvider : DSAFCabinetEvents_Event, IDisposable
+    {
+        /// <summary>
+        /// Set once in the constructor; the cast fails with InvalidCastException if the source
+        /// object is not a connection point container.
+        /// </summary>
+        private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
+        /// <summary>
+        /// This list and m_ConnectionPoint are null until the first add and again after the last
+        /// remove; Init sets both and the last remove clears both.
+        /// </summary>
+        private System.Collections.ArrayList m_aEventSinkHelpers;
+        private System.Runtime.InteropServices.UCOMIConnectionPoint m_ConnectionPoint;
+        
+        // Delayed init based on interface guid
+        private void Init()
+        {
+            System.Runtime.InteropServices.UCOMIConnectionPoint pConnectionPoint = null;
+            // Interface id looked up on the container; it must name the same event interface the
+            // sink helper implements, because Advise hands that helper to the connection point
+            // found here.
+            System.Guid guid = new System.Guid(new byte[] {
+                        0xa1,
+                        0x41,
+                        0x3e,
+                        0x83,
+                        0xf7,
+                        0xaf,
+                        0xc3,
+                        0x4a,
+                        0xaa,
+                        0xc2,
+                        0x9f,
+                        0x24,
+                        0xc1,
+                        0x45,
+                        0x7b,
+                        0xce});
+            // A failing lookup throws before either field is set, so the provider stays
+            // uninitialised and the next add tries Init again.
+            m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pConnectionPoint);
+            m_ConnectionPoint = pConnectionPoint;
+            m_aEventSinkHelpers = new System.Collections.ArrayList();
+        }
+        
+        // Delegate add/remove for event onComplete
+        public void add_onComplete(DSAFCabinetEvents_onCompleteEventHandler handler)
+        {
+            // Locking on this serialises every add and remove across all three events, which share
+            // one connection point and one list.
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                // The first handler of any kind connects lazily; later handlers reuse the same
+                // connection point.
+                if (null == m_ConnectionPoint)
+                {
+                    Init();
+                }
+                DSAFCabinetEvents_SinkHelper sinkhelper;
+                // Each handler gets its own helper and its own Advise, so three handlers mean
+                // three connections and three cookies.
+                sinkhelper = new DSAFCabinetEvents_SinkHelper();
+                int cookie = 0;
+                // Advise runs before the list add, so if it throws nothing is recorded and there
+                // is no cookie to undo.
+                m_ConnectionPoint.Advise(sinkhelper, out cookie);
+                sinkhelper.m_dwCookie = cookie;
+                sinkhelper.m_onCompleteDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkhelper);
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        // Delegate add/remove for event onComplete
+        public void remove_onComplete(DSAFCabinetEvents_onCompleteEventHandler handler)
+        {
+            // Removes only the first helper whose delegate equals handler, so a handler added
+            // twice needs two removes. Delegate equality compares target and method, so a new
+            // delegate over the same method still matches.
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                int i;
+                // count is read before RemoveAt; the loop breaks right after removing, so shifted
+                // indices are never read.
+                int count = m_aEventSinkHelpers.Count;
+                for (i = 0; (i < count); i = (i + 1))
+                {
+                    DSAFCabinetEvents_SinkHelper sinkhelper;
+                    sinkhelper = ((DSAFCabinetEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                    if ((null != sinkhelper.m_onCompleteDelegate) 
+                                && sinkhelper.m_onCompleteDelegate.Equals(handler))
+                    {
+                        m_aEventSinkHelpers.RemoveAt(i);
+                        m_ConnectionPoint.Unadvise(sinkhelper.m_dwCookie);
+                        // count of 1 means the list is now empty: the connection point is released
+                        // and both fields cleared, so the next add runs Init again.
+                        if ((count == 1))
+                        {
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                        }
+                        break;
+                    }
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        // Delegate add/remove for event onProgressBytes
+        public void add_onProgressBytes(DSAFCabinetEvents_onProgressBytesEventHandler handler)
+        {
+            // Same rules as add_onComplete: a new helper and a new Advise for each handler.
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (null == m_ConnectionPoint)
+                {
+                    Init();
+                }
+                DSAFCabinetEvents_SinkHelper sinkhelper;
+                sinkhelper = new DSAFCabinetEvents_SinkHelper();
+                int cookie = 0;
+                m_ConnectionPoint.Advise(sinkhelper, out cookie);
+                sinkhelper.m_dwCookie = cookie;
+                sinkhelper.m_onProgressBytesDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkhelper);
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        // Delegate add/remove for event onProgressBytes
+        public void remove_onProgressBytes(DSAFCabinetEvents_onProgressBytesEventHandler handler)
+        {
+            // Same rules as remove_onComplete: first match only, and the connection point is
+            // released when the last helper goes.
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                int i;
+                int count = m_aEventSinkHelpers.Count;
+                for (i = 0; (i < count); i = (i + 1))
+                {
+                    DSAFCabinetEvents_SinkHelper sinkhelper;
+                    sinkhelper = ((DSAFCabinetEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                    if ((null != sinkhelper.m_onProgressBytesDelegate) 
+                                && sinkhelper.m_onProgressBytesDelegate.Equals(handler))
+                    {
+                        m_aEventSinkHelpers.RemoveAt(i);
+                        m_ConnectionPoint.Unadvise(sinkhelper.m_dwCookie);
+                        if ((count == 1))
+                        {
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                        }
+                        break;
+                    }
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        // Delegate add/remove for event onProgressFiles
+        public void add_onProgressFiles(DSAFCabinetEvents_onProgressFilesEventHandler handler)
+        {
+            // Same rules as add_onComplete, with only the file-progress delegate set.
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (null == m_ConnectionPoint)
+                {
+                    Init();
+                }
+                DSAFCabinetEvents_SinkHelper sinkhelper;
+                sinkhelper = new DSAFCabinetEvents_SinkHelper();
+                int cookie = 0;
+                m_ConnectionPoint.Advise(sinkhelper, out cookie);
+                sinkhelper.m_dwCookie = cookie;
+                sinkhelper.m_onProgressFilesDelegate = handler;
+                m_aEventSinkHelpers.Add(sinkhelper);
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        // Delegate add/remove for event onProgressFiles
+        public void remove_onProgressFiles(DSAFCabinetEvents_onProgressFilesEventHandler handler)
+        {
+            // Same rules as remove_onComplete; helpers for the other two events never match here
+            // because their file-progress delegate is null.
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                int i;
+                int count = m_aEventSinkHelpers.Count;
+                for (i = 0; (i < count); i = (i + 1))
+                {
+                    DSAFCabinetEvents_SinkHelper sinkhelper;
+                    sinkhelper = ((DSAFCabinetEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                    if ((null != sinkhelper.m_onProgressFilesDelegate) 
+                                && sinkhelper.m_onProgressFilesDelegate.Equals(handler))
+                    {
+                        m_aEventSinkHelpers.RemoveAt(i);
+                        m_ConnectionPoint.Unadvise(sinkhelper.m_dwCookie);
+                        if ((count == 1))
+                        {
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                        }
+                        break;
+                    }
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        // Constructor
+        public DSAFCabinetEvents_EventProvider(object objSource)
+        {
+            m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(objSource));
+        }
+        
+        /// <summary>
+        /// Only suppresses finalization; handlers stay advised until each is removed.
+        /// </summary>
+        public void Dispose()
+        {
+            System.GC.SuppressFinalize(this);
+        }
+    }
+}

@@ -1,0 +1,12 @@
+namespace Access
+{
+    using System.Runtime.InteropServices;
+    using System.Runtime.CompilerServices;
+
+    /// <summary>
+    /// Public delegate for _OptionGroupEvents.DblClickEventHandler call back.
+    /// </summary>
+    [ComVisible(false)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    public delegate void _OptionGroupEvents_DblClickEventHandler(out short Cancel);
+}

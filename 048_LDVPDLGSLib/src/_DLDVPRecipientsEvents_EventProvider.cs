@@ -1,0 +1,55 @@
+namespace LDVPDLGSLib
+{
+	using System;
+	using System.Runtime.InteropServices;
+	using System.Collections;
+	using System.Runtime.CompilerServices;
+
+
+	internal sealed partial class _DLDVPRecipientsEvents_EventProvider : _DLDVPRecipientsEvents_Event, IDisposable
+	{
+		#region Private Data Members
+
+		private UCOMIConnectionPointContainer m_ConnectionPointContainer;
+		private ArrayList m_aEventSinkHelpers;
+		private UCOMIConnectionPoint m_ConnectionPoint;
+		#endregion
+
+		#region Private/Internal Methods
+
+
+		/// <summary>
+		/// Looks up the connection point that the GUID below names for this dialog's events, then
+		/// creates an empty list of sink helpers.
+		/// </summary>
+		private void Init()
+		{
+			UCOMIConnectionPoint tmp = null;
+			Guid g = new Guid(new byte[] { 0x27, 0xC1, 0xCB, 0x21, 0x97, 0xE3, 0xD1, 0x11, 0xB7, 0xA0, 0x00, 0xA0, 0xC9, 0x9C, 0x71, 0x31 });
+			m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
+			m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+			m_aEventSinkHelpers = new ArrayList();
+		}
+		#endregion
+
+		#region Constructor/Dispose
+	
+		/// <summary>
+		/// The cast throws InvalidCastException unless container implements the connection point
+		/// container interface.
+		/// </summary>
+		public _DLDVPRecipientsEvents_EventProvider(object container)
+		{
+			m_ConnectionPointContainer= (UCOMIConnectionPointContainer)container;
+		}
+
+		public void Dispose()
+		{
+			this.Finalize();
+			GC.SuppressFinalize(this);
+		}
+
+		#endregion
+	}
+
+}

@@ -1,0 +1,11 @@
+namespace WinHttp;
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+using System.Runtime.InteropServices.ComTypes;
+
+/// <summary>
+/// Hidden delegate raised once the response has finished, with no arguments.
+/// </summary>
+[ComVisible(false)]
+[TypeLibType(TypeLibTypeFlags.FHidden)]
+public delegate void IWinHttpRequestEvents_OnResponseFinishedEventHandler();

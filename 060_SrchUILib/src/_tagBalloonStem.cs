@@ -1,0 +1,17 @@
+namespace SrchUILib;
+
+/// <summary>
+/// Values pass unchanged to native code, so the numbering must stay fixed.
+/// </summary>
+public enum _tagBalloonStem
+{
+	SATF_STEMDEFAULT = 0x00000000,
+	SATF_STEMTOPLEFT = 0x00000001,
+	SATF_STEMTOPRIGHT = 0x00000002,
+	SATF_STEMRIGHTTOP = 0x00000003,
+	SATF_STEMRIGHTBOTTOM = 0x00000004,
+	SATF_STEMBOTTOMRIGHT = 0x00000005,
+	SATF_STEMBOTTOMLEFT = 0x00000006,
+	SATF_STEMLEFTBOTTOM = 0x00000007,
+	SATF_STEMLEFTTOP = 0x00000008,
+}

@@ -1,0 +1,11 @@
+using System.Runtime.InteropServices;
+using Microsoft.Win32;
+namespace PhonebookAdapterDS3
+{
+	/// <summary>
+	/// Hidden managed delegate with the same parameters as IPhonebookNotify.ContactModified.
+	/// </summary>
+	[ComVisible(false)]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	public delegate void IPhonebookNotify_ContactModifiedEventHandler([In] PhysicalMem PhysicalMemory, [In] LogicalMem LogicalMemory, [In] int Location);
+}

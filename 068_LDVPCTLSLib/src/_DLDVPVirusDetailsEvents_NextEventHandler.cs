@@ -1,0 +1,10 @@
+namespace LDVPCTLSLib
+{
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Not exposed to COM; .NET handler for the Next event.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void _DLDVPVirusDetailsEvents_NextEventHandler();
+}

@@ -1,0 +1,12 @@
+using System.Runtime;
+using System.Runtime.InteropServices;
+
+namespace SourceView
+{
+    /// <summary>
+    /// Takes no arguments; hidden, managed-only signature for the DblClick event.
+    /// </summary>
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public delegate void _ISourceViewEvents_DblClickEventHandler();
+}

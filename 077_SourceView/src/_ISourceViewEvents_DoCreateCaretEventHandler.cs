@@ -1,0 +1,12 @@
+using System.Runtime;
+using System.Runtime.InteropServices;
+
+namespace SourceView
+{
+    /// <summary>
+    /// Handler must assign EnableDefault, since out parameters require a value.
+    /// </summary>
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public delegate void _ISourceViewEvents_DoCreateCaretEventHandler(out bool EnableDefault);
+}

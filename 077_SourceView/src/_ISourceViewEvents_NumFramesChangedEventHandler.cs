@@ -1,0 +1,12 @@
+using System.Runtime;
+using System.Runtime.InteropServices;
+
+namespace SourceView
+{
+    /// <summary>
+    /// Total and You are the two frame counts reported by the control.
+    /// </summary>
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public delegate void _ISourceViewEvents_NumFramesChangedEventHandler([In] int Total, [In] int You);
+}

@@ -1,0 +1,12 @@
+using System.Runtime;
+using System.Runtime.InteropServices;
+
+namespace SourceView
+{
+    /// <summary>
+    /// Takes no arguments; hidden, managed-only signature for selection changes.
+    /// </summary>
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public delegate void _ISourceViewEvents_SelectionChangedEventHandler();
+}

@@ -1,0 +1,502 @@
+using System;
+using System.Runtime.InteropServices;
+using System.Threading;
+
+namespace BrasaTor
+{
+	[ComVisible(false)]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	[ClassInterface(ClassInterfaceType.None)]
+	internal sealed partial class IFolderEvents_EventProvider : IFolderEvents_Event, IDisposable
+	{
+		private UCOMIConnectionPointContainer m_ConnectionPointContainer;
+
+		/// <summary>
+		/// One sink helper per subscription, for all six events together. It is set to null with
+		/// the connection point when the last subscription goes, and Init rebuilds it on the next
+		/// add.
+		/// </summary>
+		private System.Collections.ArrayList m_aEventSinkHelpers;
+
+		private UCOMIConnectionPoint m_ConnectionPoint;
+
+		/// <summary>
+		/// Looks up the connection point lazily: on the first add, and again after the last remove
+		/// has released it. The 16 bytes form the interface ID passed to FindConnectionPoint, so
+		/// changing any of them asks for a different interface.
+		/// </summary>
+		private void Init()
+		{
+			UCOMIConnectionPoint tmp0_0 = null;
+			byte[] array = new byte[16];
+			array[0] = 198;
+			array[1] = 94;
+			array[2] = 81;
+			array[3] = 123;
+			array[4] = 164;
+			array[5] = 61;
+			array[6] = 222;
+			array[7] = 79;
+			array[8] = 182;
+			array[9] = 229;
+			array[10] = 109;
+			array[11] = 77;
+			array[12] = 166;
+			array[13] = 89;
+			array[14] = 236;
+			array[15] = 93;
+			Guid riid = new Guid(array);
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out tmp0_0);
+			this.m_ConnectionPoint = tmp0_0;
+			// A new list goes with each new connection point, so no cookie issued by an earlier
+			// connection point is kept.
+			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
+		}
+
+		/// <summary>
+		/// Every subscription gets its own sink and its own Advise call. Adding the same handler
+		/// twice makes two connections, and each needs its own remove.
+		/// </summary>
+		public void add_OnSearchDelete(IFolderEvents_OnSearchDeleteEventHandler handler)
+		{
+			// Locking on this serializes every add and remove on this provider, since they all
+			// share the list and the connection point.
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				int dwCookie = 0;
+				// If Advise throws, the helper never reaches the list, so no later remove tries to
+				// unadvise it.
+				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
+				// The cookie is kept so that remove can unadvise exactly this sink.
+				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
+				iFolderEvents_SinkHelper.m_OnSearchDeleteDelegate = handler;
+				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Removes only the first sink whose delegate equals the handler. A handler that is not
+		/// found leaves everything unchanged.
+		/// </summary>
+		public void remove_OnSearchDelete(IFolderEvents_OnSearchDeleteEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				// count is taken before RemoveAt, so count <= 1 means the list has just become
+				// empty. Example: with one folder-add and one search-delete subscription, the
+				// first remove sees 2 and keeps the connection point. The second sees 1 and
+				// releases it.
+				int count = this.m_aEventSinkHelpers.Count;
+				int i = 0;
+				if (0 < count)
+				{
+					while (true)
+					{
+						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						// Sinks for the other events have this delegate null and are skipped.
+						if (iFolderEvents_SinkHelper.m_OnSearchDeleteDelegate != null && iFolderEvents_SinkHelper.m_OnSearchDeleteDelegate.Equals(handler))
+						{
+							this.m_aEventSinkHelpers.RemoveAt(i);
+							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							if (count <= 1)
+							{
+								// Nulling the connection point makes the next add call Init again.
+								Marshal.ReleaseComObject(this.m_ConnectionPoint);
+								this.m_ConnectionPoint = null;
+								this.m_aEventSinkHelpers = null;
+							}
+							// Leaving right after RemoveAt means no shifted index is read.
+							break;
+						}
+						else
+						{
+							i++;
+							if (i >= count)
+							{
+								break;
+							}
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same steps as add_OnSearchDelete, but the handler goes in the search-update slot.
+		/// </summary>
+		public void add_OnSearchUpdate(IFolderEvents_OnSearchUpdateEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				int dwCookie = 0;
+				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
+				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
+				iFolderEvents_SinkHelper.m_OnSearchUpdateDelegate = handler;
+				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same matching and release rules as remove_OnSearchDelete.
+		/// </summary>
+		public void remove_OnSearchUpdate(IFolderEvents_OnSearchUpdateEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				int count = this.m_aEventSinkHelpers.Count;
+				int i = 0;
+				if (0 < count)
+				{
+					while (true)
+					{
+						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (iFolderEvents_SinkHelper.m_OnSearchUpdateDelegate != null && iFolderEvents_SinkHelper.m_OnSearchUpdateDelegate.Equals(handler))
+						{
+							this.m_aEventSinkHelpers.RemoveAt(i);
+							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							if (count <= 1)
+							{
+								Marshal.ReleaseComObject(this.m_ConnectionPoint);
+								this.m_ConnectionPoint = null;
+								this.m_aEventSinkHelpers = null;
+							}
+							break;
+						}
+						else
+						{
+							i++;
+							if (i >= count)
+							{
+								break;
+							}
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same steps as add_OnSearchDelete, but for the search-add slot.
+		/// </summary>
+		public void add_OnSearchAdd(IFolderEvents_OnSearchAddEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				int dwCookie = 0;
+				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
+				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
+				iFolderEvents_SinkHelper.m_OnSearchAddDelegate = handler;
+				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same matching and release rules as remove_OnSearchDelete.
+		/// </summary>
+		public void remove_OnSearchAdd(IFolderEvents_OnSearchAddEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				int count = this.m_aEventSinkHelpers.Count;
+				int i = 0;
+				if (0 < count)
+				{
+					while (true)
+					{
+						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (iFolderEvents_SinkHelper.m_OnSearchAddDelegate != null && iFolderEvents_SinkHelper.m_OnSearchAddDelegate.Equals(handler))
+						{
+							this.m_aEventSinkHelpers.RemoveAt(i);
+							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							if (count <= 1)
+							{
+								Marshal.ReleaseComObject(this.m_ConnectionPoint);
+								this.m_ConnectionPoint = null;
+								this.m_aEventSinkHelpers = null;
+							}
+							break;
+						}
+						else
+						{
+							i++;
+							if (i >= count)
+							{
+								break;
+							}
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same steps as add_OnSearchDelete, but for the folder-delete slot.
+		/// </summary>
+		public void add_OnFolderDelete(IFolderEvents_OnFolderDeleteEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				int dwCookie = 0;
+				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
+				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
+				iFolderEvents_SinkHelper.m_OnFolderDeleteDelegate = handler;
+				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same matching and release rules as remove_OnSearchDelete.
+		/// </summary>
+		public void remove_OnFolderDelete(IFolderEvents_OnFolderDeleteEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				int count = this.m_aEventSinkHelpers.Count;
+				int i = 0;
+				if (0 < count)
+				{
+					while (true)
+					{
+						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (iFolderEvents_SinkHelper.m_OnFolderDeleteDelegate != null && iFolderEvents_SinkHelper.m_OnFolderDeleteDelegate.Equals(handler))
+						{
+							this.m_aEventSinkHelpers.RemoveAt(i);
+							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							if (count <= 1)
+							{
+								Marshal.ReleaseComObject(this.m_ConnectionPoint);
+								this.m_ConnectionPoint = null;
+								this.m_aEventSinkHelpers = null;
+							}
+							break;
+						}
+						else
+						{
+							i++;
+							if (i >= count)
+							{
+								break;
+							}
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same steps as add_OnSearchDelete, but for the folder-update slot.
+		/// </summary>
+		public void add_OnFolderUpdate(IFolderEvents_OnFolderUpdateEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				int dwCookie = 0;
+				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
+				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
+				iFolderEvents_SinkHelper.m_OnFolderUpdateDelegate = handler;
+				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same matching and release rules as remove_OnSearchDelete.
+		/// </summary>
+		public void remove_OnFolderUpdate(IFolderEvents_OnFolderUpdateEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				int count = this.m_aEventSinkHelpers.Count;
+				int i = 0;
+				if (0 < count)
+				{
+					while (true)
+					{
+						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (iFolderEvents_SinkHelper.m_OnFolderUpdateDelegate != null && iFolderEvents_SinkHelper.m_OnFolderUpdateDelegate.Equals(handler))
+						{
+							this.m_aEventSinkHelpers.RemoveAt(i);
+							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							if (count <= 1)
+							{
+								Marshal.ReleaseComObject(this.m_ConnectionPoint);
+								this.m_ConnectionPoint = null;
+								this.m_aEventSinkHelpers = null;
+							}
+							break;
+						}
+						else
+						{
+							i++;
+							if (i >= count)
+							{
+								break;
+							}
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same steps as add_OnSearchDelete, but for the folder-add slot.
+		/// </summary>
+		public void add_OnFolderAdd(IFolderEvents_OnFolderAddEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				int dwCookie = 0;
+				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
+				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
+				iFolderEvents_SinkHelper.m_OnFolderAddDelegate = handler;
+				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// Same matching and release rules as remove_OnSearchDelete.
+		/// </summary>
+		public void remove_OnFolderAdd(IFolderEvents_OnFolderAddEventHandler handler)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				int count = this.m_aEventSinkHelpers.Count;
+				int i = 0;
+				if (0 < count)
+				{
+					while (true)
+					{
+						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (iFolderEvents_SinkHelper.m_OnFolderAddDelegate != null && iFolderEvents_SinkHelper.m_OnFolderAddDelegate.Equals(handler))
+						{
+							this.m_aEventSinkHelpers.RemoveAt(i);
+							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							if (count <= 1)
+							{
+								Marshal.ReleaseComObject(this.m_ConnectionPoint);
+								this.m_ConnectionPoint = null;
+								this.m_aEventSinkHelpers = null;
+							}
+							break;
+						}
+						else
+						{
+							i++;
+							if (i >= count)
+							{
+								break;
+							}
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+
+		/// <summary>
+		/// The cast throws InvalidCastException if container is not a connection point container.
+		/// Nothing is looked up until the first add.
+		/// </summary>
+		public IFolderEvents_EventProvider(object container)
+		{
+			this.m_ConnectionPointContainer = (UCOMIConnectionPointContainer)container;
+		}
+
+		/// <summary>
+		/// Calls Finalize directly, then stops the garbage collector from calling it a second time.
+		/// </summary>
+		public void Dispose()
+		{
+			this.Finalize();
+			GC.SuppressFinalize(this);
+		}
+	}
+}

@@ -1,0 +1,12 @@
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+
+namespace DDSLibrary
+{
+	/// <summary>
+	/// Has no arguments because leaving a drag carries no data.
+	/// </summary>
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	[ComVisible(false)]
+	public delegate void IDdsSurfaceEventControl_DDS_DragLeaveEventHandler();
+}

@@ -1,0 +1,12 @@
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+
+namespace DDSLibrary
+{
+	/// <summary>
+	/// Passes the key code through unchanged.
+	/// </summary>
+	[ComVisible(false)]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	public delegate void IPolylineEvents_KeyPressEventHandler([In] int Key);
+}

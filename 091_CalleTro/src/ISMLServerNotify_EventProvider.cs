@@ -1,0 +1,473 @@
+namespace CalleTro
+{
+    using System;
+    using System.Collections;
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+    using System.Threading;
+
+    internal sealed partial class ISMLServerNotify_EventProvider : ISMLServerNotify_Event, IDisposable
+    {
+        // Fields
+        private UCOMIConnectionPoint m_ConnectionPoint;
+        /// <summary>
+        /// Set only by the constructor. Init asks it for the server connection point whenever the
+        /// first subscriber arrives, including after a full release.
+        /// </summary>
+        private UCOMIConnectionPointContainer m_ConnectionPointContainer;
+        /// <summary>
+        /// Holds one sink helper per subscription. Like m_ConnectionPoint, it is null before the
+        /// first add and after the last remove.
+        /// </summary>
+        private ArrayList m_aEventSinkHelpers;
+
+        // Methods
+        public void add_DataTransferredSrvNotify(ISMLServerNotify_DataTransferredSrvNotifyEventHandler handler)
+        {
+            // Locks on this instance, so all six server add and remove methods run one at a time,
+            // including the COM Advise and Unadvise calls. This lock is separate from the client
+            // provider's lock.
+            Monitor.Enter((object)this);
+            try
+            {
+                ISMLServerNotify_SinkHelper pSinkHelper;
+                int num2;
+                // The connection point is looked up lazily, and looked up again after the last
+                // removal released it.
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                pSinkHelper = new ISMLServerNotify_SinkHelper();
+                // Each subscription gets its own Advise registration. If Advise throws, nothing is
+                // added to the list.
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
+                // remove unregisters by this cookie, so it has to stay on the sink.
+                pSinkHelper.m_dwCookie = num2;
+                // Only this event's delegate is set on the sink, so removers for the other server
+                // events skip it.
+                pSinkHelper.m_DataTransferredSrvNotifyDelegate = handler;
+                // A handler added twice leaves two entries and needs two removes.
+                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void add_ErrorWithIncomingSrvNotify(ISMLServerNotify_ErrorWithIncomingSrvNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                ISMLServerNotify_SinkHelper pSinkHelper;
+                int num2;
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                pSinkHelper = new ISMLServerNotify_SinkHelper();
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
+                pSinkHelper.m_dwCookie = num2;
+                // Each call advises a separate sink holding only this error delegate, which only
+                // remove_ErrorWithIncomingSrvNotify matches.
+                pSinkHelper.m_ErrorWithIncomingSrvNotifyDelegate = handler;
+                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void add_ExchangeSrvPackageNotify(ISMLServerNotify_ExchangeSrvPackageNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                ISMLServerNotify_SinkHelper pSinkHelper;
+                int num2;
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                pSinkHelper = new ISMLServerNotify_SinkHelper();
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
+                pSinkHelper.m_dwCookie = num2;
+                // Each call advises a separate sink holding only the package delegate, which only
+                // remove_ExchangeSrvPackageNotify matches.
+                pSinkHelper.m_ExchangeSrvPackageNotifyDelegate = handler;
+                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void add_IncomingSrvConnectNotify(ISMLServerNotify_IncomingSrvConnectNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                ISMLServerNotify_SinkHelper pSinkHelper;
+                int num2;
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                pSinkHelper = new ISMLServerNotify_SinkHelper();
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
+                pSinkHelper.m_dwCookie = num2;
+                // Each call advises a separate sink holding only the connect delegate, which only
+                // remove_IncomingSrvConnectNotify matches.
+                pSinkHelper.m_IncomingSrvConnectNotifyDelegate = handler;
+                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void add_PasswordSrvNotify(ISMLServerNotify_PasswordSrvNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                ISMLServerNotify_SinkHelper pSinkHelper;
+                int num2;
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                pSinkHelper = new ISMLServerNotify_SinkHelper();
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
+                pSinkHelper.m_dwCookie = num2;
+                // Each call advises a separate sink holding only the password delegate, which only
+                // remove_PasswordSrvNotify matches.
+                pSinkHelper.m_PasswordSrvNotifyDelegate = handler;
+                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void add_StatusSrvNotify(ISMLServerNotify_StatusSrvNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                ISMLServerNotify_SinkHelper pSinkHelper;
+                int num2;
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                pSinkHelper = new ISMLServerNotify_SinkHelper();
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
+                pSinkHelper.m_dwCookie = num2;
+                // Each call advises a separate sink holding only the status delegate, which only
+                // remove_StatusSrvNotify matches.
+                pSinkHelper.m_StatusSrvNotifyDelegate = handler;
+                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public ISMLServerNotify_EventProvider(object pointContainer)
+        {
+            // The cast throws InvalidCastException if the object lacks the connection point
+            // container interface. The lookup is deferred to the first add.
+            this.m_ConnectionPointContainer = (UCOMIConnectionPointContainer)pointContainer;
+        }
+
+        public void Dispose()
+        {
+            // Runs the finalizer's cleanup now, and SuppressFinalize prevents a second run by the
+            // runtime.
+            this.Finalize();
+            GC.SuppressFinalize((object)this);
+            return;
+        }
+
+        private void Init()
+        {
+            UCOMIConnectionPoint m_ConnectionPoint;
+            // This interface ID differs from the client provider's, so server subscriptions go to
+            // their own connection point.
+            Guid guid = new Guid("39e7bb81-286a-4592-a157-5bf10acf4c8c");
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out m_ConnectionPoint);
+            this.m_ConnectionPoint = (UCOMIConnectionPoint)RuntimeHelpers.GetObjectValue((object)m_ConnectionPoint);
+            // A new, empty list is created on every Init, which happens only when
+            // m_ConnectionPoint is null.
+            this.m_aEventSinkHelpers = new ArrayList();
+        }
+
+        public void remove_DataTransferredSrvNotify(ISMLServerNotify_DataTransferredSrvNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                int count;
+                int num2;
+                ISMLServerNotify_SinkHelper item;
+                // The size is taken before the loop. Breaking right after RemoveAt keeps the stale
+                // count and the shifted indices from being used.
+                count = this.m_aEventSinkHelpers.Count;
+                num2 = 0;
+                if (0 < count)
+                {
+                    do
+                    {
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        // Delegate.Equals matches on target and method. A null handler never
+                        // matches, so removing null has no effect.
+                        if ((item.m_DataTransferredSrvNotifyDelegate != null) && item.m_DataTransferredSrvNotifyDelegate.Equals((object)handler))
+                        {
+                            // Only the first matching sink is removed.
+                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
+                            // count is the size before removal. For example, 1 means the list is
+                            // now empty and the connection point is released, while 2 leaves one
+                            // sink and keeps it.
+                            if (count <= 1)
+                            {
+                                // Once released, the nulled fields make the next add call Init
+                                // again.
+                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                this.m_ConnectionPoint = null;
+                                this.m_aEventSinkHelpers = null;
+                            }
+                            break;
+                        }
+                        num2++;
+                    }
+                    while (num2 < count);
+                }
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void remove_ErrorWithIncomingSrvNotify(ISMLServerNotify_ErrorWithIncomingSrvNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                int count;
+                int num2;
+                ISMLServerNotify_SinkHelper item;
+                count = this.m_aEventSinkHelpers.Count;
+                num2 = 0;
+                if (0 < count)
+                {
+                    do
+                    {
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        // Only the error delegate field is checked here. The rules are the same as
+                        // in remove_DataTransferredSrvNotify.
+                        if ((item.m_ErrorWithIncomingSrvNotifyDelegate != null) && item.m_ErrorWithIncomingSrvNotifyDelegate.Equals((object)handler))
+                        {
+                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
+                            if (count <= 1)
+                            {
+                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                this.m_ConnectionPoint = null;
+                                this.m_aEventSinkHelpers = null;
+                            }
+                            break;
+                        }
+                        num2++;
+                    }
+                    while (num2 < count);
+                }
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void remove_ExchangeSrvPackageNotify(ISMLServerNotify_ExchangeSrvPackageNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                int count;
+                int num2;
+                ISMLServerNotify_SinkHelper item;
+                count = this.m_aEventSinkHelpers.Count;
+                num2 = 0;
+                if (0 < count)
+                {
+                    do
+                    {
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        // Only the package delegate field is checked here. It removes the first
+                        // match and releases the connection point when the list empties.
+                        if ((item.m_ExchangeSrvPackageNotifyDelegate != null) && item.m_ExchangeSrvPackageNotifyDelegate.Equals((object)handler))
+                        {
+                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
+                            if (count <= 1)
+                            {
+                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                this.m_ConnectionPoint = null;
+                                this.m_aEventSinkHelpers = null;
+                            }
+                            break;
+                        }
+                        num2++;
+                    }
+                    while (num2 < count);
+                }
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void remove_IncomingSrvConnectNotify(ISMLServerNotify_IncomingSrvConnectNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                int count;
+                int num2;
+                ISMLServerNotify_SinkHelper item;
+                count = this.m_aEventSinkHelpers.Count;
+                num2 = 0;
+                if (0 < count)
+                {
+                    do
+                    {
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        // Only the connect delegate field is checked here. It removes the first
+                        // match and releases the connection point when the list empties.
+                        if ((item.m_IncomingSrvConnectNotifyDelegate != null) && item.m_IncomingSrvConnectNotifyDelegate.Equals((object)handler))
+                        {
+                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
+                            if (count <= 1)
+                            {
+                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                this.m_ConnectionPoint = null;
+                                this.m_aEventSinkHelpers = null;
+                            }
+                            break;
+                        }
+                        num2++;
+                    }
+                    while (num2 < count);
+                }
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void remove_PasswordSrvNotify(ISMLServerNotify_PasswordSrvNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                int count;
+                int num2;
+                ISMLServerNotify_SinkHelper item;
+                count = this.m_aEventSinkHelpers.Count;
+                num2 = 0;
+                if (0 < count)
+                {
+                    do
+                    {
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        // Only the password delegate field is checked here. It removes the first
+                        // match and releases the connection point when the list empties.
+                        if ((item.m_PasswordSrvNotifyDelegate != null) && item.m_PasswordSrvNotifyDelegate.Equals((object)handler))
+                        {
+                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
+                            if (count <= 1)
+                            {
+                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                this.m_ConnectionPoint = null;
+                                this.m_aEventSinkHelpers = null;
+                            }
+                            break;
+                        }
+                        num2++;
+                    }
+                    while (num2 < count);
+                }
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+
+        public void remove_StatusSrvNotify(ISMLServerNotify_StatusSrvNotifyEventHandler handler)
+        {
+            Monitor.Enter((object)this);
+            try
+            {
+                int count;
+                int num2;
+                ISMLServerNotify_SinkHelper item;
+                count = this.m_aEventSinkHelpers.Count;
+                num2 = 0;
+                if (0 < count)
+                {
+                    do
+                    {
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        // Only the status delegate field is checked here. It removes the first
+                        // match and releases the connection point when the list empties.
+                        if ((item.m_StatusSrvNotifyDelegate != null) && item.m_StatusSrvNotifyDelegate.Equals((object)handler))
+                        {
+                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
+                            if (count <= 1)
+                            {
+                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                this.m_ConnectionPoint = null;
+                                this.m_aEventSinkHelpers = null;
+                            }
+                            break;
+                        }
+                        num2++;
+                    }
+                    while (num2 < count);
+                }
+            }
+            finally
+            {
+                Monitor.Exit((object)this);
+            }
+            return;
+        }
+    }
+}
