@@ -61,6 +61,11 @@ namespace VALLAVIKForm
 			[param: MarshalAs(UnmanagedType.Struct)]
 			set;
 		}
+		[DispId(-2147385328), TypeLibFunc((short) 0x54)]
+		extern void IControl.set_BoundValue([In, MarshalAs(UnmanagedType.Struct)] ref object BoundValue);
+		[DispId(-2147385328), TypeLibFunc((short) 0x54)]
+		[return: MarshalAs(UnmanagedType.Struct)]
+		extern object IControl.get_BoundValue();
 
 		[DispId(0x60020033)]
 		public virtual extern void _SetWidth([In] int Width);
@@ -138,17 +143,15 @@ namespace VALLAVIKForm
 	}
 
 	[ComVisible(false)]
-	[TypeLibType(0x10)]
 	public delegate void ControlEvents_AfterUpdateEventHandler();
 
-	[TypeLibType(0x10), ComVisible(false)]
+	[ComVisible(false)]
 	public delegate void ControlEvents_BeforeUpdateEventHandler([In, MarshalAs(UnmanagedType.Interface)]ReturnBoolean Cancel);
 
 	[ComVisible(false)]
-	[TypeLibType(16)]
 	public delegate void ControlEvents_EnterEventHandler();
 
-	[ComVisible(false), TypeLibType((short) 0x10)]
+	[ComVisible(false)]
 	public delegate void ControlEvents_ExitEventHandler([MarshalAs(UnmanagedType.Interface), In]ReturnBoolean Cancel);
 
 	[ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual), Guid("E205BEC7-692D-11D2-8D1B-006008319779")]
