@@ -17,7 +17,7 @@ namespace MSForms {
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("MSForms.MdcComboEvents\0\0")]
     [DefaultMember("Value")]
-    public class ComboBoxClass : IMdcCombo, ComboBox, MdcComboEvents_Event {
+    public partial class ComboBoxClass : IMdcCombo, ComboBox, MdcComboEvents_Event {
         
         [DispId(1610743816)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]

@@ -17,7 +17,7 @@ namespace MSForms {
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("MSForms.CommandButtonEvents\0\0")]
     [DefaultMember("Value")]
-    public class CommandButtonClass : ICommandButton, CommandButton, CommandButtonEvents_Event {
+    public partial class CommandButtonClass : ICommandButton, CommandButton, CommandButtonEvents_Event {
         
         [DispId(1610743816)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]

@@ -17,7 +17,7 @@ namespace MSForms {
     [ClassInterface(ClassInterfaceType.None)]
     [DefaultMember("Controls")]
     [ComImport()]
-    public class FrameClass : IOptionFrame, Frame, OptionFrameEvents_Event {
+    public partial class FrameClass : IOptionFrame, Frame, OptionFrameEvents_Event {
         
         [DispId(1610743816)]
         [MethodImpl(MethodImplOptions.InternalCall)]

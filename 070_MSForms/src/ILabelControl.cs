@@ -10,7 +10,7 @@ namespace MSForms;
 /// shifts every later slot, so calls would reach the wrong native function.
 /// </summary>
 [Guid("04598FC1-866C-11CF-AB7C-00AA00C08FCF")]
-[DefaultMember("Caption")]
+[System.Reflection.DefaultMember("Caption")]
 [ComImport]
 [TypeLibType((short)0x10C0)]
 public interface ILabelControl : IControl

@@ -10,7 +10,7 @@ namespace MSForms;
 /// can use the same id on either control.
 /// </summary>
 [Guid("8BD21D43-EC42-11CE-9E0D-00AA006002F3")]
-[DefaultMember("Value")]
+[System.Reflection.DefaultMember("Value")]
 [ComImport]
 [TypeLibType((short)0x10C0)]
 public interface IMdcCheckBox : IControl

@@ -285,7 +285,7 @@ namespace MSForms {
     [ClassInterface(ClassInterfaceType.None)]
     [TypeLibType(34)]
     [ComSourceInterfaces("MSForms.ImageEvents\0\0")]
-    public class ImageClass : IImage, Image, ImageEvents_Event {
+    public partial class ImageClass : IImage, Image, ImageEvents_Event {
         [DispId(1610743816)]
         public virtual extern void _SetHeight([In] int Height);
 

@@ -87,38 +87,29 @@ namespace MSForms {
     /// <summary>
     /// Each delegate copies its event method's signature and marshaling attributes, so the event
     /// helper can forward arguments unchanged. A change to one must be mirrored in the other.
-    /// ComVisible false keeps these out of any exported type library, and TypeLibType 16 marks them
-    /// hidden.
+    /// ComVisible false keeps these out of any exported type library.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ImageEvents_BeforeDragOverEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnBoolean Cancel, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] DataObject Data, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y, [System.Runtime.InteropServices.In()] fmDragState DragState, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnEffect Effect, [System.Runtime.InteropServices.In()] System.Int16 Shift);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ImageEvents_BeforeDropOrPasteEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnBoolean Cancel, [System.Runtime.InteropServices.In()] fmAction Action, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] DataObject Data, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnEffect Effect, [System.Runtime.InteropServices.In()] System.Int16 Shift);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ImageEvents_ClickEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ImageEvents_DblClickEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnBoolean Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ImageEvents_ErrorEventHandler([System.Runtime.InteropServices.In()] System.Int16 Number, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnString Description, [System.Runtime.InteropServices.In()] int SCode, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Source, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string HelpFile, [System.Runtime.InteropServices.In()] int HelpContext, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnBoolean CancelDisplay);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ImageEvents_MouseDownEventHandler([System.Runtime.InteropServices.In()] System.Int16 Button, [System.Runtime.InteropServices.In()] System.Int16 Shift, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ImageEvents_MouseMoveEventHandler([System.Runtime.InteropServices.In()] System.Int16 Button, [System.Runtime.InteropServices.In()] System.Int16 Shift, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ImageEvents_MouseUpEventHandler([System.Runtime.InteropServices.In()] System.Int16 Button, [System.Runtime.InteropServices.In()] System.Int16 Shift, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y);
     
@@ -133,7 +124,7 @@ namespace MSForms {
     [System.Runtime.InteropServices.GuidAttribute("978C9E23-D4B0-11CE-BF2D-00AA003F40D0")]
     [System.Runtime.InteropServices.ComImport()]
     [System.Reflection.DefaultMemberAttribute("Caption")]
-    public class LabelClass : ILabelControl, Label, LabelControlEvents_Event {
+    public partial class LabelClass : ILabelControl, Label, LabelControlEvents_Event {
         
         /// <summary>
         /// DispIds of this size belong to the interface's own members rather than standard ones.
@@ -345,35 +336,27 @@ namespace MSForms {
     /// These mirror the LabelControlEvents methods one for one. Their signatures must track that
     /// interface, or forwarding from the sink to the handler fails.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void LabelControlEvents_BeforeDragOverEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnBoolean Cancel, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] DataObject Data, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y, [System.Runtime.InteropServices.In()] fmDragState DragState, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnEffect Effect, [System.Runtime.InteropServices.In()] System.Int16 Shift);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void LabelControlEvents_BeforeDropOrPasteEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnBoolean Cancel, [System.Runtime.InteropServices.In()] fmAction Action, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] DataObject Data, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnEffect Effect, [System.Runtime.InteropServices.In()] System.Int16 Shift);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void LabelControlEvents_ClickEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void LabelControlEvents_DblClickEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnBoolean Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void LabelControlEvents_ErrorEventHandler([System.Runtime.InteropServices.In()] System.Int16 Number, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnString Description, [System.Runtime.InteropServices.In()] int SCode, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Source, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string HelpFile, [System.Runtime.InteropServices.In()] int HelpContext, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ReturnBoolean CancelDisplay);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void LabelControlEvents_MouseDownEventHandler([System.Runtime.InteropServices.In()] System.Int16 Button, [System.Runtime.InteropServices.In()] System.Int16 Shift, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void LabelControlEvents_MouseMoveEventHandler([System.Runtime.InteropServices.In()] System.Int16 Button, [System.Runtime.InteropServices.In()] System.Int16 Shift, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void LabelControlEvents_MouseUpEventHandler([System.Runtime.InteropServices.In()] System.Int16 Button, [System.Runtime.InteropServices.In()] System.Int16 Shift, [System.Runtime.InteropServices.In()] float X, [System.Runtime.InteropServices.In()] float Y);
 }

@@ -5,7 +5,7 @@ namespace MSForms
     /// sink helper and its own connection-point subscription. The connection point is opened on the
     /// first add and released when the last sink is removed.
     /// </summary>
-    internal sealed class ScrollbarEvents_EventProvider :
+    internal sealed partial class ScrollbarEvents_EventProvider :
         ScrollbarEvents_Event, System.IDisposable
     {
         /// <summary>

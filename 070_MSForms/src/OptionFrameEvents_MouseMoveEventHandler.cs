@@ -6,6 +6,5 @@ namespace MSForms
     /// Same signature as the mouse-down handler, raised while the pointer moves.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType((short) 16)]
     public delegate void OptionFrameEvents_MouseMoveEventHandler([In] short Button, [In] short Shift, [In] float X, [In] float Y);
 }

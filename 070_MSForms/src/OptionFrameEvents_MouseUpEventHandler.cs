@@ -5,7 +5,6 @@ namespace MSForms
     /// <summary>
     /// Same argument layout as the mouse-down handler, raised on release.
     /// </summary>
-    [TypeLibType((short) 16)]
     [ComVisible(false)]
     public delegate void OptionFrameEvents_MouseUpEventHandler([In] short Button, [In] short Shift, [In] float X, [In] float Y);
 }

@@ -6,6 +6,5 @@ namespace MSForms
     /// Receives the control being removed as a COM interface reference.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType((short) 16)]
     public delegate void OptionFrameEvents_RemoveControlEventHandler([In, MarshalAs(UnmanagedType.Interface)] Control Control);
 }

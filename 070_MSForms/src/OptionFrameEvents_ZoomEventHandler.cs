@@ -5,7 +5,6 @@ namespace MSForms
     /// <summary>
     /// Percent is passed by reference, so the handler can change the zoom that gets applied.
     /// </summary>
-    [TypeLibType((short) 16)]
     [ComVisible(false)]
     public delegate void OptionFrameEvents_ZoomEventHandler([In, Out] ref short Percent);
 }

@@ -10,7 +10,7 @@ namespace MSForms
     /// forwards to the native object, so no member here has a managed body.
     /// </summary>
     [TypeLibType((short)2)]
-    [DefaultMember("Controls")]
+    [System.Reflection.DefaultMember("Controls")]
     [ClassInterface((short)0)]
     [Guid("5CEF5610-713D-11CE-80C9-00AA00611080")]
     [ComImport]

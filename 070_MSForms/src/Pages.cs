@@ -10,7 +10,7 @@ namespace MSForms
     /// callers resolves to Item.
     /// </summary>
     [Guid("92E11A03-7358-11CE-80CB-00AA00611080")]
-    [DefaultMember("Item")]
+    [System.Reflection.DefaultMember("Item")]
     [ComImport]
     [TypeLibType((short) 4160)]
     public interface Pages : IEnumerable

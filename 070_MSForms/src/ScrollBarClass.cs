@@ -13,9 +13,9 @@ namespace MSForms
     [ClassInterface((short) 0)]
     [ComSourceInterfaces("MSForms.ScrollbarEvents\0\0")]
     [ComImport]
-    [DefaultMember("Value")]
+    [System.Reflection.DefaultMember("Value")]
     [TypeLibType((short) 32)]
-    public class ScrollBarClass : IScrollbar, ScrollBar, ScrollbarEvents_Event
+    public partial class ScrollBarClass : IScrollbar, ScrollBar, ScrollbarEvents_Event
     {
       [DispId(1610743816), MethodImpl(MethodImplOptions.InternalCall)]
       public virtual extern void _SetHeight([In] int Height);

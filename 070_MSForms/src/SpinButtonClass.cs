@@ -14,7 +14,7 @@ namespace MSForms
     /// generated event members.
     /// </summary>
     [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FControl), DefaultMember("Value"), Guid("79176FB0-B7F2-11CE-97EF-00AA006D2776"), ComSourceInterfaces("MSForms.SpinbuttonEvents\0\0")]
-    public class SpinButtonClass : ISpinbutton, SpinButton, SpinbuttonEvents_Event
+    public partial class SpinButtonClass : ISpinbutton, SpinButton, SpinbuttonEvents_Event
     {
         /// <summary>
         /// Every argument is an optional Variant; an argument left out is passed as a missing

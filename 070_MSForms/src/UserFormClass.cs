@@ -16,7 +16,7 @@ namespace MSForms {
     [Guid("C62A69F0-16DC-11CE-9E98-00AA00574A4F")]
     [ComImport()]
     [DefaultMember("Controls")]
-    public class UserFormClass : _UserForm, UserForm, FormEvents_Event {
+    public partial class UserFormClass : _UserForm, UserForm, FormEvents_Event {
         
         /// <summary>
         /// Height, Left, Top, Width and the other _Get/_Set pairs pass plain ints. Getters return

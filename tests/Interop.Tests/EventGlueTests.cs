@@ -19,6 +19,7 @@ namespace Interop.Tests
         [Theory]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(VALLAVIKForm.ControlEvents_Event))]
+        [InlineData(typeof(MSForms.CommandButtonEvents_Event), typeof(MSForms.FormEvents_Event), typeof(MSForms.ImageEvents_Event), typeof(MSForms.LabelControlEvents_Event), typeof(MSForms.MdcComboEvents_Event), typeof(MSForms.MdcOptionButtonEvents_Event), typeof(MSForms.MdcTextEvents_Event), typeof(MSForms.MdcToggleButtonEvents_Event), typeof(MSForms.MultiPageEvents_Event), typeof(MSForms.OptionFrameEvents_Event), typeof(MSForms.ScrollbarEvents_Event), typeof(MSForms.SpinbuttonEvents_Event), typeof(MSForms.TabStripEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
