@@ -12,7 +12,7 @@ namespace WMPCore {
     /// Advise cookie. The connection point is looked up on the first add and released when the last
     /// handler is removed, and the next add after that looks it up again.
     /// </summary>
-    internal sealed class _WMPCoreEvents_EventProvider : _WMPCoreEvents_Event, System.IDisposable
+    internal sealed partial class _WMPCoreEvents_EventProvider : _WMPCoreEvents_Event, System.IDisposable
     {
         //マネージ C# クラス内から未管理の IConnectionPoint をキャッシュするための変数を宣言します。
         private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
