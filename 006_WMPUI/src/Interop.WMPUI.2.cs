@@ -64,11 +64,10 @@ namespace WMPUI {
     }
     
     /// <summary>
-    /// This delegate matches the parameterless void signature of onclick. ComVisible(false) and the
-    /// hidden flag keep it out of COM and out of type-library browsing.
+    /// This delegate matches the parameterless void signature of onclick. ComVisible(false) keeps it
+    /// out of COM.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void IWMPButtonCtrlEvents_onclickEventHandler();
 
     /// <summary>
@@ -99,15 +98,12 @@ namespace WMPUI {
     /// to COM, like the button one.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void IWMPCustomSliderCtrlEvents_ondragbeginEventHandler();
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void IWMPCustomSliderCtrlEvents_ondragendEventHandler();
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void IWMPCustomSliderCtrlEvents_onpositionchangeEventHandler();
 
     /// <summary>

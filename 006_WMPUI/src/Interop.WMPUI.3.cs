@@ -302,7 +302,7 @@ namespace WMPUI
     /// The members carry no explicit values, so they take 0, 1 and 2 in declaration order;
     /// reordering or inserting a member changes the numbers passed to and from the native side.
     /// </summary>
-    public enum __MIDL___MIDL_itf_wmpui_0403_0001
+    public enum SPEAKER_SIZE
     {
 
         SS_HEADPHONE,
