@@ -11,7 +11,7 @@ namespace MSVidCtlLib {
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("MSVidCtlLib._IMSVidCtlEvents\0\0")]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(34)))]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(((short)(0)))]
-    public class MSVidCtlClass : IMSVidCtl, MSVidCtl, _IMSVidCtlEvents_Event, IMSVidGraphSegmentContainer {
+    public partial class MSVidCtlClass : IMSVidCtl, MSVidCtl, _IMSVidCtlEvents_Event, IMSVidGraphSegmentContainer {
 
         /// <summary>
         /// -550 is the standard OLE dispatch id for Refresh, so containers that call Refresh by

@@ -19,7 +19,7 @@ namespace MSVidCtlLib
     [ComSourceInterfaces("MSVidCtlLib.IMSVidVideoRendererEvent\0\0")]
     [ClassInterface(ClassInterfaceType.None)]
     [ComImport]
-    public class MSVidVideoRendererClass : IMSVidVideoRenderer2, MSVidVideoRenderer, IMSVidVideoRendererEvent_Event, IMSVidVideoRenderer, IMSVidGraphSegment
+    public partial class MSVidVideoRendererClass : IMSVidVideoRenderer2, MSVidVideoRenderer, IMSVidVideoRendererEvent_Event, IMSVidVideoRenderer, IMSVidGraphSegment
     {
         // Methods
         [MethodImpl(MethodImplOptions.InternalCall)]

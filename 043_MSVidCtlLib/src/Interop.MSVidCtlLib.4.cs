@@ -11,7 +11,7 @@ namespace MSVidCtlLib {
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("MSVidCtlLib.IMSVidWebDVDEvent\0\0")]
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
-    public class MSVidWebDVDClass : IMSVidWebDVD, MSVidWebDVD, IMSVidWebDVDEvent_Event, IMSVidGraphSegment {
+    public partial class MSVidWebDVDClass : IMSVidWebDVD, MSVidWebDVD, IMSVidWebDVDEvent_Event, IMSVidGraphSegment {
         
         /// <summary>
         /// DispId values must match the type library. A changed number makes late-bound calls reach

@@ -260,27 +260,23 @@ namespace MSVidCtlLib
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.Click
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComVisible(false)]
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	public  delegate void _IMSVidCtlEvents_ClickEventHandler();
 
 	/// <summary>
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.DblClick
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComVisible(false)]
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	public  delegate void _IMSVidCtlEvents_DblClickEventHandler();
 
 	/// <summary>
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.Error
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComVisible(false)]
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	public  delegate void _IMSVidCtlEvents_ErrorEventHandler(short Number, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string Description, int Scode, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string Source, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string HelpFile, int HelpContext, ref sbyte CancelDisplay);
 
 	/// <summary>
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.KeyDown
 	/// </summary>
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	[global::System.Runtime.InteropServices.ComVisible(false)]
 	public  delegate void _IMSVidCtlEvents_KeyDownEventHandler(ref short KeyCode, short Shift);
 
@@ -288,27 +284,23 @@ namespace MSVidCtlLib
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.KeyPress
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComVisible(false)]
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	public  delegate void _IMSVidCtlEvents_KeyPressEventHandler(ref short KeyAscii);
 
 	/// <summary>
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.KeyUp
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComVisible(false)]
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	public  delegate void _IMSVidCtlEvents_KeyUpEventHandler(ref short KeyCode, short Shift);
 
 	/// <summary>
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.MouseDown
 	/// </summary>
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	[global::System.Runtime.InteropServices.ComVisible(false)]
 	public  delegate void _IMSVidCtlEvents_MouseDownEventHandler(short Button, short Shift, [global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
 
 	/// <summary>
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.MouseMove
 	/// </summary>
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	[global::System.Runtime.InteropServices.ComVisible(false)]
 	public  delegate void _IMSVidCtlEvents_MouseMoveEventHandler(short Button, short Shift, [global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
 
@@ -316,14 +308,12 @@ namespace MSVidCtlLib
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.MouseUp
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComVisible(false)]
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	public  delegate void _IMSVidCtlEvents_MouseUpEventHandler(short Button, short Shift, [global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_XPOS_PIXELS")] int x, [global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_YPOS_PIXELS")] int y);
 
 	/// <summary>
 	/// Delegate MSVidCtlLib._IMSVidCtlEvents.StateChange
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComVisible(false)]
-	[global::System.Runtime.InteropServices.TypeLibType(((short)(16)))]
 	public  delegate void _IMSVidCtlEvents_StateChangeEventHandler([global::System.Runtime.InteropServices.ComAliasName("MSVidCtlLib.MSVidCtlStateList")] global::MSVidCtlLib.MSVidCtlStateList PrevState, [global::System.Runtime.InteropServices.ComAliasName("MSVidCtlLib.MSVidCtlStateList")] global::MSVidCtlLib.MSVidCtlStateList CurrState);
 	/// <summary>
 	/// Sequential layout with Pack = 4 must match the native media type record field for field.

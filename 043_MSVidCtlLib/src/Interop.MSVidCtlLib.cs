@@ -141,15 +141,12 @@ namespace MSVidCtlLib {
     /// handler type.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidPlaybackEvent_EndOfMediaEventHandler([In(), MarshalAs(UnmanagedType.Interface)] MSVidVideoPlaybackDevice lpd);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMSVidPlaybackEvent_EndOfMediaEventHandler_2([In(), MarshalAs(UnmanagedType.Interface)] MSVidVideoPlaybackDevice lpd);
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidPlaybackEvent_EndOfMediaEventHandler_3([In(), MarshalAs(UnmanagedType.Interface)] MSVidVideoPlaybackDevice lpd);
     
     /// <summary>
@@ -217,15 +214,12 @@ namespace MSVidCtlLib {
         void WriteFailure();
     }
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMSVidStreamBufferSinkEvent_CertificateFailureEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidStreamBufferSinkEvent_CertificateSuccessEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMSVidStreamBufferSinkEvent_WriteFailureEventHandler();
     
@@ -301,38 +295,29 @@ namespace MSVidCtlLib {
     }
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidStreamBufferSourceEvent_CertificateFailureEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidStreamBufferSourceEvent_CertificateSuccessEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidStreamBufferSourceEvent_ContentBecomingStaleEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidStreamBufferSourceEvent_RatingsBlockedEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidStreamBufferSourceEvent_RatingsChangedEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidStreamBufferSourceEvent_RatingsUnblockedEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMSVidStreamBufferSourceEvent_StaleDataReadEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMSVidStreamBufferSourceEvent_StaleFileDeletedEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMSVidStreamBufferSourceEvent_TimeHoleEventHandler([In()] int StreamOffsetMS, [In()] int SizeMS);
     
@@ -368,11 +353,9 @@ namespace MSVidCtlLib {
         void TuneChanged([In(), MarshalAs(UnmanagedType.Interface)] MSVidBDATunerDevice lpd);
     }
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMSVidTunerEvent_TuneChangedEventHandler([In(), MarshalAs(UnmanagedType.Interface)] MSVidBDATunerDevice lpd);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMSVidTunerEvent_TuneChangedEventHandler_2([In(), MarshalAs(UnmanagedType.Interface)] MSVidBDATunerDevice lpd);
     

@@ -10,7 +10,7 @@ namespace MSVidCtlLib
     /// </summary>
     [TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("A2E3074E-6C3D-11D3-B653-00C04F79498E"), ComSourceInterfaces("MSVidCtlLib.IMSVidTunerEvent\0\0")]
     [ClassInterface(ClassInterfaceType.None), ComImport, DefaultMember("Name")]
-    public class MSVidBDATunerDeviceClass : IMSVidTuner, MSVidBDATunerDevice, IMSVidTunerEvent_Event, IMSVidGraphSegment
+    public partial class MSVidBDATunerDeviceClass : IMSVidTuner, MSVidBDATunerDevice, IMSVidTunerEvent_Event, IMSVidGraphSegment
     {
         // Methods
         [DispId(0x90)]

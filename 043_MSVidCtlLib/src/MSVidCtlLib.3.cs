@@ -12,7 +12,7 @@ namespace MSVidCtlLib
     /// events arrive through the IMSVidFilePlaybackEvent source interface named here.
     /// </summary>
     [ComImport, Guid("37B0353C-A4C8-11D2-B634-00C04F79498E"), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("MSVidCtlLib.IMSVidFilePlaybackEvent\0\0"), TypeLibType(TypeLibTypeFlags.FCanCreate)]
-    public class MSVidFilePlaybackDeviceClass : IMSVidFilePlayback, MSVidFilePlaybackDevice, IMSVidFilePlaybackEvent_Event, IMSVidGraphSegment
+    public partial class MSVidFilePlaybackDeviceClass : IMSVidFilePlayback, MSVidFilePlaybackDevice, IMSVidFilePlaybackEvent_Event, IMSVidGraphSegment
     {
         /// <summary>
         /// Every extern member here is forwarded by the runtime to the COM object, so its

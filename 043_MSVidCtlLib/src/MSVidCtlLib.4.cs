@@ -15,7 +15,7 @@ namespace MSVidCtlLib
     [ComSourceInterfaces("MSVidCtlLib.IMSVidStreamBufferSinkEvent\0\0")]
     [ClassInterface(ClassInterfaceType.None)]
     [ComImport]
-    public class MSVidStreamBufferSinkClass : IMSVidStreamBufferSink, MSVidStreamBufferSink, IMSVidStreamBufferSinkEvent_Event, IMSVidGraphSegment
+    public partial class MSVidStreamBufferSinkClass : IMSVidStreamBufferSink, MSVidStreamBufferSink, IMSVidStreamBufferSinkEvent_Event, IMSVidGraphSegment
     {
         // Methods
         [return: MarshalAs(UnmanagedType.Interface)]
@@ -61,7 +61,7 @@ namespace MSVidCtlLib
     [TypeLibType(2)]
     [ClassInterface(ClassInterfaceType.None)]
     [ComImport]
-    public class MSVidStreamBufferSourceClass : IMSVidStreamBufferSource, MSVidStreamBufferSource, IMSVidStreamBufferSourceEvent_Event, IMSVidGraphSegment
+    public partial class MSVidStreamBufferSourceClass : IMSVidStreamBufferSource, MSVidStreamBufferSource, IMSVidStreamBufferSourceEvent_Event, IMSVidGraphSegment
     {
         // Methods
         [DispId(0xb6)]

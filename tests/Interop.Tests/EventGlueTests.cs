@@ -19,6 +19,7 @@ namespace Interop.Tests
         [Theory]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(WMPCore._WMPCoreEvents_Event))]
+        [InlineData(typeof(MSVidCtlLib._IMSVidCtlEvents_Event), typeof(MSVidCtlLib.IMSVidTunerEvent_Event), typeof(MSVidCtlLib.IMSVidWebDVDEvent_Event), typeof(MSVidCtlLib.IMSVidFilePlaybackEvent_Event), typeof(MSVidCtlLib.IMSVidVideoRendererEvent_Event), typeof(MSVidCtlLib.IMSVidStreamBufferSinkEvent_Event), typeof(MSVidCtlLib.IMSVidStreamBufferSourceEvent_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
