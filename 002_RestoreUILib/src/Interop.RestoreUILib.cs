@@ -7,7 +7,7 @@ namespace RestoreUILib
     /// <summary>
     /// Hidden from the type library. It exists only for managed event subscription.
     /// </summary>
-    [    TypeLibTypeAttribute(TypeLibTypeFlags.FHidden), 
+    [    
         ComVisibleAttribute(false)]
 
     public delegate void DRstrProgressEvents_oncreateEventHandler();

@@ -17,6 +17,7 @@ namespace Interop.Tests
     public class EventGlueTests
     {
         [Theory]
+        [InlineData(typeof(RestoreUILib.DRstrProgressEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
