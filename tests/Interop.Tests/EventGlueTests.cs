@@ -18,6 +18,7 @@ namespace Interop.Tests
     {
         [Theory]
         [InlineData(typeof(RestoreUILib.DRstrProgressEvents_Event))]
+        [InlineData(typeof(iPlotLibrary.IiPlotXEvents_Event), typeof(iPlotLibrary.IiXYPlotXEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
