@@ -82,6 +82,15 @@ namespace MSRTEDITLib
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall), DispId(-512)]
         public virtual extern void let_Font([In, MarshalAs(UnmanagedType.Interface), ComAliasName("stdole.IFontDisp")] stdole.IFontDisp ppFont);
+        public virtual extern event _IMSREditcontrolEvents_ClickEventHandler Click;
+        public virtual extern event _IMSREditcontrolEvents_DblClickEventHandler DblClick;
+        public virtual extern event _IMSREditcontrolEvents_KeyDownEventHandler KeyDown;
+        public virtual extern event _IMSREditcontrolEvents_KeyPressEventHandler KeyPress;
+        public virtual extern event _IMSREditcontrolEvents_KeyUpEventHandler KeyUp;
+        public virtual extern event _IMSREditcontrolEvents_MouseDownEventHandler MouseDown;
+        public virtual extern event _IMSREditcontrolEvents_MouseMoveEventHandler MouseMove;
+        public virtual extern event _IMSREditcontrolEvents_MouseUpEventHandler MouseUp;
+        public virtual extern event _IMSREditcontrolEvents_ChangeEventHandler Change;
     }
 
     /// <summary>

@@ -19,6 +19,8 @@ namespace Interop.Tests
         [Theory]
         [InlineData(typeof(RestoreUILib.DRstrProgressEvents_Event))]
         [InlineData(typeof(iPlotLibrary.IiPlotXEvents_Event), typeof(iPlotLibrary.IiXYPlotXEvents_Event))]
+        [InlineData(typeof(MSRTEDITLib._IMSREditcontrolEvents_Event))]
+        [InlineData(typeof(NetMeetingLib._INetMeetingEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
