@@ -64,6 +64,8 @@ namespace NetMeetingLib
 [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
 [DispId(104)]
         public virtual extern void LeaveConference();
+        public virtual extern event _INetMeetingEvents_ConferenceStartedEventHandler ConferenceStarted;
+        public virtual extern event _INetMeetingEvents_ConferenceEndedEventHandler ConferenceEnded;
     }
     [Guid("3E9BAF2C-7A79-11D2-9334-0000F875AE17")]
 [TypeLibType(TypeLibTypeFlags.FDispatchable)]
@@ -120,10 +122,8 @@ namespace NetMeetingLib
             this.m_ConferenceStartedDelegate = (_INetMeetingEvents_ConferenceStartedEventHandler) null;
         }
     }
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
 [ComVisible(false)]
     public delegate void _INetMeetingEvents_ConferenceEndedEventHandler();
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void _INetMeetingEvents_ConferenceStartedEventHandler();
 }
