@@ -21,6 +21,7 @@ namespace Interop.Tests
         [InlineData(typeof(iPlotLibrary.IiPlotXEvents_Event), typeof(iPlotLibrary.IiXYPlotXEvents_Event))]
         [InlineData(typeof(MSRTEDITLib._IMSREditcontrolEvents_Event))]
         [InlineData(typeof(NetMeetingLib._INetMeetingEvents_Event))]
+        [InlineData(typeof(LDDATETIMELib._DLDDateEvents_Event), typeof(LDDATETIMELib._DLDTimeEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {

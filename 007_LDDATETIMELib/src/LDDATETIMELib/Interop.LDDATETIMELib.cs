@@ -43,6 +43,9 @@ namespace LDDATETIMELib
 		[System.Runtime.InteropServices.DispIdAttribute(-552)]
 		[System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		public virtual extern void AboutBox();
+		public virtual extern event _DLDDateEvents_InvalidDateEventHandler InvalidDate;
+		public virtual extern event _DLDDateEvents_DateChangedEventHandler DateChanged;
+		public virtual extern event _DLDDateEvents_OutOfRangeEventHandler OutOfRange;
 	}
 	
 	
@@ -80,6 +83,8 @@ namespace LDDATETIMELib
 		[System.Runtime.InteropServices.DispIdAttribute(-552)]
 		[System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		public virtual extern void AboutBox();
+		public virtual extern event _DLDTimeEvents_InvalidTimeEventHandler InvalidTime;
+		public virtual extern event _DLDTimeEvents_TimeChangedEventHandler TimeChanged;
 	}
 	
 	
@@ -146,18 +151,15 @@ namespace LDDATETIMELib
 	/// Delegates are kept out of COM so that only the managed side can see them.
 	/// </summary>
 	[System.Runtime.InteropServices.ComVisible(false)]
-	[System.Runtime.InteropServices.TypeLibType(((short) (0x10)))]
 	public delegate void _DLDDateEvents_DateChangedEventHandler();
 	
 	
 	
-	[System.Runtime.InteropServices.TypeLibType(((short) (0x10)))]
 	[System.Runtime.InteropServices.ComVisible(false)]
 	public delegate void _DLDDateEvents_InvalidDateEventHandler();
 	
 	
 	[System.Runtime.InteropServices.ComVisible(false)]
-	[System.Runtime.InteropServices.TypeLibType(((short) (0x10)))]
 	public delegate void _DLDDateEvents_OutOfRangeEventHandler();
 	
 	
@@ -220,12 +222,10 @@ namespace LDDATETIMELib
 	
 	
 	[System.Runtime.InteropServices.ComVisible(false)]
-	[System.Runtime.InteropServices.TypeLibType(((short) (0x10)))]
 	public delegate void _DLDTimeEvents_InvalidTimeEventHandler();
 	
 	
 	
-	[System.Runtime.InteropServices.TypeLibType(((short) (0x10)))]
 	[System.Runtime.InteropServices.ComVisible(false)]
 	public delegate void _DLDTimeEvents_TimeChangedEventHandler();
 }
