@@ -8,7 +8,7 @@ namespace WEBVWLib {
     /// <summary>
     ///EventProvider for event DThumbCtlEvents.
     ///</summary>
-    internal sealed class DThumbCtlEvents_EventProvider : DThumbCtlEvents_Event, IDisposable {
+    internal sealed partial class DThumbCtlEvents_EventProvider : DThumbCtlEvents_Event, IDisposable {
         
         private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
         

@@ -8,7 +8,7 @@ namespace WEBVWLib {
     /// <summary>
     ///EventProvider for event DWebViewFolderIconEvents.
     ///</summary>
-    internal sealed class DWebViewFolderIconEvents_EventProvider : DWebViewFolderIconEvents_Event, IDisposable {
+    internal sealed partial class DWebViewFolderIconEvents_EventProvider : DWebViewFolderIconEvents_Event, IDisposable {
         
         private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
         

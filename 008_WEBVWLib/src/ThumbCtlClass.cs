@@ -23,5 +23,6 @@ namespace WEBVWLib {
         [DispId(2)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern bool haveThumbnail();
+        public virtual extern event DThumbCtlEvents_OnThumbnailReadyEventHandler OnThumbnailReady;
     }
 }

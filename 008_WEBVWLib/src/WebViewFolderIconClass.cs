@@ -18,5 +18,6 @@ namespace WEBVWLib {
         [DispId(5)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void setSlice([In] int index, [In, MarshalAs(UnmanagedType.Struct)] object varHiBytes, [In, MarshalAs(UnmanagedType.Struct)] object varLoBytes, [In, MarshalAs(UnmanagedType.Struct)] object varColorref);
+        public virtual extern event DWebViewFolderIconEvents_OnWebViewFolderIconThumbnailReadyEventHandler OnWebViewFolderIconThumbnailReady;
     }
 }

@@ -22,6 +22,7 @@ namespace Interop.Tests
         [InlineData(typeof(MSRTEDITLib._IMSREditcontrolEvents_Event))]
         [InlineData(typeof(NetMeetingLib._INetMeetingEvents_Event))]
         [InlineData(typeof(LDDATETIMELib._DLDDateEvents_Event), typeof(LDDATETIMELib._DLDTimeEvents_Event))]
+        [InlineData(typeof(WEBVWLib.DThumbCtlEvents_Event), typeof(WEBVWLib.DWebViewFolderIconEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
