@@ -85,11 +85,9 @@ namespace UPLOADMANAGERLib
     /// int.MaxValue bytes cannot be shown exactly. For example, currentSize 512 with totalSize 2048
     /// means one quarter sent.
     /// </summary>
-    [global::System.Runtime.InteropServices.TypeLibTypeAttribute((global::System.Int16)(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden))]
     [global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void DMPCUploadEvents_onProgressChangeEventHandler([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.MarshalAsAttribute((global::System.Runtime.InteropServices.UnmanagedType.Interface))] UPLOADMANAGERLib.MPCUploadJob mpcujJob, [global::System.Runtime.InteropServices.InAttribute()] int lCurrentSize, [global::System.Runtime.InteropServices.InAttribute()] int lTotalSize);
 
-    [global::System.Runtime.InteropServices.TypeLibTypeAttribute((global::System.Int16)(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden))]
     [global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void DMPCUploadEvents_onStatusChangeEventHandler([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.MarshalAsAttribute((global::System.Runtime.InteropServices.UnmanagedType.Interface))] UPLOADMANAGERLib.MPCUploadJob mpcujJob, [global::System.Runtime.InteropServices.InAttribute()] UPLOADMANAGERLib.tagUL_STATUS usStatus);
 
@@ -265,6 +263,8 @@ namespace UPLOADMANAGERLib
         [global::System.Runtime.InteropServices.DispIdAttribute(134283668)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute((global::System.Runtime.InteropServices.UnmanagedType.IUnknown))]
         public virtual extern object GetResponseAsStream();
+        public virtual extern event DMPCUploadEvents_onStatusChangeEventHandler onStatusChange;
+        public virtual extern event DMPCUploadEvents_onProgressChangeEventHandler onProgressChange;
     }
 
     /// <summary>

@@ -24,6 +24,7 @@ namespace Interop.Tests
         [InlineData(typeof(LDDATETIMELib._DLDDateEvents_Event), typeof(LDDATETIMELib._DLDTimeEvents_Event))]
         [InlineData(typeof(WEBVWLib.DThumbCtlEvents_Event), typeof(WEBVWLib.DWebViewFolderIconEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
+        [InlineData(typeof(UPLOADMANAGERLib.DMPCUploadEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
