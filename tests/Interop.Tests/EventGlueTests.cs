@@ -25,6 +25,7 @@ namespace Interop.Tests
         [InlineData(typeof(WEBVWLib.DThumbCtlEvents_Event), typeof(WEBVWLib.DWebViewFolderIconEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(UPLOADMANAGERLib.DMPCUploadEvents_Event))]
+        [InlineData(typeof(IEXTagLib.HTMLPersistEvents_Event), typeof(IEXTagLib.LayoutRectEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
