@@ -31,5 +31,7 @@ namespace HHCTRLLib
 
         [DispId(8)]
         public virtual extern void TextPopup([MarshalAs(UnmanagedType.BStr)] string pszText, [MarshalAs(UnmanagedType.BStr)] string pszFont, int horzMargins, int vertMargins, uint clrForeground, uint clrBackground);
+
+        public virtual extern event _HHCtrlEvents_ClickEventHandler _HHCtrlEvents_Event_Click;
     }
 }

@@ -26,6 +26,7 @@ namespace Interop.Tests
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(UPLOADMANAGERLib.DMPCUploadEvents_Event))]
         [InlineData(typeof(IEXTagLib.HTMLPersistEvents_Event), typeof(IEXTagLib.LayoutRectEvents_Event))]
+        [InlineData(typeof(HHCTRLLib._HHCtrlEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
