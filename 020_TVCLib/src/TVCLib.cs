@@ -671,5 +671,6 @@ namespace TVCLib {
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(-552)]
         public virtual extern void AboutBox();
+        public virtual extern event _DTvcEvents_ServiceRequestEventHandler ServiceRequest;
     }
 }

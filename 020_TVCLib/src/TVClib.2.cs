@@ -28,6 +28,5 @@ namespace TVCLib
     }
     
     [ComVisible(false)]
-    [TypeLibType(((short)16))]
     public delegate void _DTvcEvents_ServiceRequestEventHandler();
 }
