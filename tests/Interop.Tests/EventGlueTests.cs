@@ -17,11 +17,21 @@ namespace Interop.Tests
     public class EventGlueTests
     {
         [Theory]
+        [InlineData(typeof(RestoreUILib.DRstrProgressEvents_Event))]
+        [InlineData(typeof(iPlotLibrary.IiPlotXEvents_Event), typeof(iPlotLibrary.IiXYPlotXEvents_Event))]
+        [InlineData(typeof(MSRTEDITLib._IMSREditcontrolEvents_Event))]
+        [InlineData(typeof(NetMeetingLib._INetMeetingEvents_Event))]
+        [InlineData(typeof(LDDATETIMELib._DLDDateEvents_Event), typeof(LDDATETIMELib._DLDTimeEvents_Event))]
+        [InlineData(typeof(WEBVWLib.DThumbCtlEvents_Event), typeof(WEBVWLib.DWebViewFolderIconEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(VALLAVIKForm.ControlEvents_Event))]
         [InlineData(typeof(MSForms.CommandButtonEvents_Event), typeof(MSForms.FormEvents_Event), typeof(MSForms.ImageEvents_Event), typeof(MSForms.LabelControlEvents_Event), typeof(MSForms.MdcComboEvents_Event), typeof(MSForms.MdcOptionButtonEvents_Event), typeof(MSForms.MdcTextEvents_Event), typeof(MSForms.MdcToggleButtonEvents_Event), typeof(MSForms.MultiPageEvents_Event), typeof(MSForms.OptionFrameEvents_Event), typeof(MSForms.ScrollbarEvents_Event), typeof(MSForms.SpinbuttonEvents_Event), typeof(MSForms.TabStripEvents_Event))]
         [InlineData(typeof(WMPCore._WMPCoreEvents_Event))]
         [InlineData(typeof(MSVidCtlLib._IMSVidCtlEvents_Event), typeof(MSVidCtlLib.IMSVidTunerEvent_Event), typeof(MSVidCtlLib.IMSVidWebDVDEvent_Event), typeof(MSVidCtlLib.IMSVidFilePlaybackEvent_Event), typeof(MSVidCtlLib.IMSVidVideoRendererEvent_Event), typeof(MSVidCtlLib.IMSVidStreamBufferSinkEvent_Event), typeof(MSVidCtlLib.IMSVidStreamBufferSourceEvent_Event))]
+        [InlineData(typeof(UPLOADMANAGERLib.DMPCUploadEvents_Event))]
+        [InlineData(typeof(IEXTagLib.HTMLPersistEvents_Event), typeof(IEXTagLib.LayoutRectEvents_Event))]
+        [InlineData(typeof(HHCTRLLib._HHCtrlEvents_Event))]
+        [InlineData(typeof(TVCLib._DTvcEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
