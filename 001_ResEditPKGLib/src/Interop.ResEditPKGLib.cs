@@ -8,7 +8,7 @@ namespace ResEditPKGLib {
 /// Event source for one editor's _ICommonEvents_Event. It holds the editor as a COM
 /// connection-point container and finds the matching connection point only when Init runs.
 /// </summary>
-internal sealed class _ICommonEvents_EventProvider : _ICommonEvents_Event, IDisposable {
+internal sealed partial class _ICommonEvents_EventProvider : _ICommonEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     /// <summary>
@@ -56,7 +56,7 @@ internal sealed class _ICommonEvents_EventProvider : _ICommonEvents_Event, IDisp
 /// <summary>
 /// Same pattern as the common-events provider, bound to _ITabEditorEvents_Event.
 /// </summary>
-internal sealed class _ITabEditorEvents_EventProvider : _ITabEditorEvents_Event, IDisposable {
+internal sealed partial class _ITabEditorEvents_EventProvider : _ITabEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -83,7 +83,7 @@ internal sealed class _ITabEditorEvents_EventProvider : _ITabEditorEvents_Event,
 /// <summary>
 /// Same pattern, bound to _ICalEditorEvents_Event.
 /// </summary>
-internal sealed class _ICalEditorEvents_EventProvider : _ICalEditorEvents_Event, IDisposable {
+internal sealed partial class _ICalEditorEvents_EventProvider : _ICalEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -109,7 +109,7 @@ internal sealed class _ICalEditorEvents_EventProvider : _ICalEditorEvents_Event,
 /// <summary>
 /// Same pattern, bound to _IMenuEdEvents_Event.
 /// </summary>
-internal sealed class _IMenuEdEvents_EventProvider : _IMenuEdEvents_Event, IDisposable {
+internal sealed partial class _IMenuEdEvents_EventProvider : _IMenuEdEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -135,7 +135,7 @@ internal sealed class _IMenuEdEvents_EventProvider : _IMenuEdEvents_Event, IDisp
 /// <summary>
 /// Same pattern, bound to _ICTBEdEvents_Event.
 /// </summary>
-internal sealed class _ICTBEdEvents_EventProvider : _ICTBEdEvents_Event, IDisposable {
+internal sealed partial class _ICTBEdEvents_EventProvider : _ICTBEdEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -161,7 +161,7 @@ internal sealed class _ICTBEdEvents_EventProvider : _ICTBEdEvents_Event, IDispos
 /// <summary>
 /// Same pattern, bound to the dialog editor's _IDlgEditorEvents_Event.
 /// </summary>
-internal sealed class _IDlgEditorEvents_EventProvider : _IDlgEditorEvents_Event, IDisposable {
+internal sealed partial class _IDlgEditorEvents_EventProvider : _IDlgEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -187,7 +187,7 @@ internal sealed class _IDlgEditorEvents_EventProvider : _IDlgEditorEvents_Event,
 /// <summary>
 /// Same pattern, bound to _IVersionBlkEvents_Event.
 /// </summary>
-internal sealed class _IVersionBlkEvents_EventProvider : _IVersionBlkEvents_Event, IDisposable {
+internal sealed partial class _IVersionBlkEvents_EventProvider : _IVersionBlkEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -213,7 +213,7 @@ internal sealed class _IVersionBlkEvents_EventProvider : _IVersionBlkEvents_Even
 /// <summary>
 /// Same pattern, bound to _IBmpEdEvents_Event.
 /// </summary>
-internal sealed class _IBmpEdEvents_EventProvider : _IBmpEdEvents_Event, IDisposable {
+internal sealed partial class _IBmpEdEvents_EventProvider : _IBmpEdEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -239,7 +239,7 @@ internal sealed class _IBmpEdEvents_EventProvider : _IBmpEdEvents_Event, IDispos
 /// <summary>
 /// Same pattern, bound to _ILBEditorEvents_Event.
 /// </summary>
-internal sealed class _ILBEditorEvents_EventProvider : _ILBEditorEvents_Event, IDisposable {
+internal sealed partial class _ILBEditorEvents_EventProvider : _ILBEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -265,7 +265,7 @@ internal sealed class _ILBEditorEvents_EventProvider : _ILBEditorEvents_Event, I
 /// <summary>
 /// Same pattern, bound to _IStatEditorEvents_Event.
 /// </summary>
-internal sealed class _IStatEditorEvents_EventProvider : _IStatEditorEvents_Event, IDisposable {
+internal sealed partial class _IStatEditorEvents_EventProvider : _IStatEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -291,7 +291,7 @@ internal sealed class _IStatEditorEvents_EventProvider : _IStatEditorEvents_Even
 /// <summary>
 /// Same pattern, bound to _IAccelEdEvents_Event.
 /// </summary>
-internal sealed class _IAccelEdEvents_EventProvider : _IAccelEdEvents_Event, IDisposable {
+internal sealed partial class _IAccelEdEvents_EventProvider : _IAccelEdEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -318,7 +318,7 @@ internal sealed class _IAccelEdEvents_EventProvider : _IAccelEdEvents_Event, IDi
 /// Same pattern, bound to _ICustomEditorEvents_Event, which is separate from
 /// _ICustomResEvents_Event below.
 /// </summary>
-internal sealed class _ICustomEditorEvents_EventProvider : _ICustomEditorEvents_Event, IDisposable {
+internal sealed partial class _ICustomEditorEvents_EventProvider : _ICustomEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -344,7 +344,7 @@ internal sealed class _ICustomEditorEvents_EventProvider : _ICustomEditorEvents_
 /// <summary>
 /// Same pattern, bound to _ITBResEvents_Event.
 /// </summary>
-internal sealed class _ITBResEvents_EventProvider : _ITBResEvents_Event, IDisposable {
+internal sealed partial class _ITBResEvents_EventProvider : _ITBResEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -370,7 +370,7 @@ internal sealed class _ITBResEvents_EventProvider : _ITBResEvents_Event, IDispos
 /// <summary>
 /// Same pattern, bound to _IComboEditorEvents_Event.
 /// </summary>
-internal sealed class _IComboEditorEvents_EventProvider : _IComboEditorEvents_Event, IDisposable {
+internal sealed partial class _IComboEditorEvents_EventProvider : _IComboEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -396,7 +396,7 @@ internal sealed class _IComboEditorEvents_EventProvider : _IComboEditorEvents_Ev
 /// <summary>
 /// Same pattern, bound to _ICustomResEvents_Event.
 /// </summary>
-internal sealed class _ICustomResEvents_EventProvider : _ICustomResEvents_Event, IDisposable {
+internal sealed partial class _ICustomResEvents_EventProvider : _ICustomResEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -422,7 +422,7 @@ internal sealed class _ICustomResEvents_EventProvider : _ICustomResEvents_Event,
 /// <summary>
 /// Same pattern, bound to _IEdBoxEditorEvents_Event.
 /// </summary>
-internal sealed class _IEdBoxEditorEvents_EventProvider : _IEdBoxEditorEvents_Event, IDisposable {
+internal sealed partial class _IEdBoxEditorEvents_EventProvider : _IEdBoxEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
@@ -449,7 +449,7 @@ internal sealed class _IEdBoxEditorEvents_EventProvider : _IEdBoxEditorEvents_Ev
 /// Same pattern, bound to _IListEditorEvents_Event, which is separate from the list-box provider's
 /// _ILBEditorEvents_Event.
 /// </summary>
-internal sealed class _IListEditorEvents_EventProvider : _IListEditorEvents_Event, IDisposable {
+internal sealed partial class _IListEditorEvents_EventProvider : _IListEditorEvents_Event, IDisposable {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private System.Collections.ArrayList m_aEventSinkHelpers;
     private UCOMIConnectionPoint m_ConnectionPoint;
