@@ -8,7 +8,7 @@ namespace WEBSHELLLib
     /// Connects handlers for select, click and right-click events to the component, one advised
     /// sink per handler.
     /// </summary>
-    internal sealed class _Shelsel2Events_EventProvider : _Shelsel2Events_Event, System.IDisposable
+    internal sealed partial class _Shelsel2Events_EventProvider : _Shelsel2Events_Event, System.IDisposable
     {
         private UCOMIConnectionPointContainer m_ConnectionPointContainer;
         private ArrayList m_aEventSinkHelpers;
