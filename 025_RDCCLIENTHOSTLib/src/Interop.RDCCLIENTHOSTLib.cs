@@ -7,7 +7,7 @@ namespace RDCCLIENTHOSTLib {
     [System.Runtime.InteropServices.GuidAttribute("F137E241-0092-4575-976A-D3E33980BB26")]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute(typeof(_ISAFRemoteDesktopClientEvents))]
-    public class TSRDPRemoteDesktopClientClass : ISAFRemoteDesktopClient, TSRDPRemoteDesktopClient, _ISAFRemoteDesktopClientEvents_Event, ISAFRemoteDesktopTestExtension {
+    public partial class TSRDPRemoteDesktopClientClass : ISAFRemoteDesktopClient, TSRDPRemoteDesktopClient, _ISAFRemoteDesktopClientEvents_Event, ISAFRemoteDesktopTestExtension {
         /// <summary>
         /// Every member here is extern with InternalCall, so the call goes through the COM wrapper
         /// to the registered class. The DispId must equal the id in the type library, because a
@@ -143,26 +143,21 @@ namespace RDCCLIENTHOSTLib {
     /// mismatch breaks marshaling of the event arguments.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _ISAFRemoteDesktopClientEvents_BeginConnectEventHandler();
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _ISAFRemoteDesktopClientEvents_ConnectedEventHandler();
 
     /// <summary>
     /// The int parameter mirrors Disconnected(int reason) exactly.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _ISAFRemoteDesktopClientEvents_DisconnectedEventHandler([System.Runtime.InteropServices.In()] int reason);
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _ISAFRemoteDesktopClientEvents_ListenConnectEventHandler([System.Runtime.InteropServices.In()] int status);
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _ISAFRemoteDesktopClientEvents_RemoteControlRequestCompleteEventHandler([System.Runtime.InteropServices.In()] int status);
 
     /// <summary>
@@ -188,6 +183,5 @@ namespace RDCCLIENTHOSTLib {
     /// string.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _ISAFRemoteDesktopDataChannelEvents_ChannelDataReadyEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string channelName);
 }

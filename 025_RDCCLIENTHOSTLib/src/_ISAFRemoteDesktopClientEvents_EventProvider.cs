@@ -12,7 +12,7 @@ namespace RDCCLIENTHOSTLib
     /// Desktop Sharing Client Object Events -&gt; SAFRemoteDesktopClientEvents
     /// </summary>
     [ClassInterface(ClassInterfaceType.None)]
-    internal sealed class _ISAFRemoteDesktopClientEvents_EventProvider : _ISAFRemoteDesktopClientEvents_Event, IDisposable
+    internal sealed partial class _ISAFRemoteDesktopClientEvents_EventProvider : _ISAFRemoteDesktopClientEvents_Event, IDisposable
     {
 	
         /// <summary>

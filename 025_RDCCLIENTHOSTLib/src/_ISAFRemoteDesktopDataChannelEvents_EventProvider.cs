@@ -12,7 +12,7 @@ namespace RDCCLIENTHOSTLib
     /// Events interface for SAFRemoteDesktopDataChannel -&gt; _ISAFRemoteDesktopDataChannelEvents
     /// </summary>
     [ClassInterface(ClassInterfaceType.None)]
-    internal sealed class _ISAFRemoteDesktopDataChannelEvents_EventProvider : _ISAFRemoteDesktopDataChannelEvents_Event, IDisposable
+    internal sealed partial class _ISAFRemoteDesktopDataChannelEvents_EventProvider : _ISAFRemoteDesktopDataChannelEvents_Event, IDisposable
     {
 	
 	
