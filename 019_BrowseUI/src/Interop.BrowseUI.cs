@@ -35,22 +35,6 @@ namespace BrowseUI
     }
 
     /// <summary>
-    /// TypeLibType 16 marks these delegates as hidden. They take no arguments, so a handler must
-    /// query the player for the new state itself.
-    /// </summary>
-    [ComVisible(false)]
-    [TypeLibType(16)]
-    public delegate void _mbEvents_OnShowEventHandler();
-
-    [ComVisible(false)]
-    [TypeLibType(16)]
-    public delegate void _mbEvents_OnPlayStateChangeEventHandler();
-
-    [ComVisible(false)]
-    [TypeLibType(16)]
-    public delegate void _mbEvents_OnOpenStateChangeEventHandler();
-
-    /// <summary>
     ///  'Enum' mbOpenState
     /// </summary>
     public enum mbOpenState

@@ -489,7 +489,7 @@ namespace BrowseUI {
     /// created with new, which activates the coclass by its Guid.
     /// </summary>
     [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None), System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.ComSourceInterfacesAttribute("BrowseUI._mbEvents\u0000BrowseUI.IMediaHost\u0000\u0000"), System.Runtime.InteropServices.GuidAttribute("BB24BBFF-1EEC-422B-A397-EDBC31FB3A56")]
-    public class MediaBehaviorClass : IMediaBehavior, MediaBehavior, _mbEvents_Event, IContentProxy, IMediaHost_Event {
+    public partial class MediaBehaviorClass : IMediaBehavior, MediaBehavior, _mbEvents_Event, IContentProxy, IMediaHost_Event {
         /// <summary>
         /// The DispIds 1 to 3 repeat those on IMediaBehavior and must stay equal to them.
         /// </summary>
