@@ -93,7 +93,7 @@ namespace SystemMonitor
         uint BackColor { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-501)] [return: ComAliasName("stdole.OLE_COLOR")] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-501)] [param: In, ComAliasName("stdole.OLE_COLOR")] set; }
 
         [DispId(0)]
-        SystemMonitor.Counters Counters { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        global::SystemMonitor.Counters Counters { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0)] [return: MarshalAs(UnmanagedType.Interface)] get; }
 
         [DispId(-504)]
         int BorderStyle { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-504)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-504)] [param: In] set; }
@@ -128,18 +128,18 @@ namespace SystemMonitor
         /// parameter, not a return value.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x18), TypeLibFunc((short) 0x40)]
-        void Counter([In] int iIndex, [MarshalAs(UnmanagedType.Interface)] out SystemMonitor.ICounterItem ppICounter);
+        void Counter([In] int iIndex, [MarshalAs(UnmanagedType.Interface)] out global::SystemMonitor.ICounterItem ppICounter);
         /// <summary>
         /// bsPath is passed as a BSTR counter path; the new item is returned through ppICounter.
         /// </summary>
         [DispId(0x19), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), TypeLibFunc((short) 0x40)]
-        void AddCounter([In, MarshalAs(UnmanagedType.BStr)] string bsPath, [MarshalAs(UnmanagedType.Interface)] out SystemMonitor.ICounterItem ppICounter);
+        void AddCounter([In, MarshalAs(UnmanagedType.BStr)] string bsPath, [MarshalAs(UnmanagedType.Interface)] out global::SystemMonitor.ICounterItem ppICounter);
         /// <summary>
         /// The ids jump from 0x19 to 0x20 here, so 0x1A through 0x1F belong to no member of this
         /// interface; new members must not be given ids by counting on from the neighbours.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x20), TypeLibFunc((short) 0x40)]
-        void DeleteCounter([MarshalAs(UnmanagedType.Interface), In] SystemMonitor.ICounterItem pCtr);
+        void DeleteCounter([MarshalAs(UnmanagedType.Interface), In] global::SystemMonitor.ICounterItem pCtr);
         /// <summary>
         /// BackColorCtl has its own id, 0x21, apart from the stock BackColor at -501, so setting
         /// one does not write the other.
@@ -186,7 +186,7 @@ namespace SystemMonitor
         bool ReadOnly { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(50)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(50)] [param: In] set; }
 
         [DispId(0x33)]
-        SystemMonitor.ReportValueTypeConstants ReportValueType { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x33)] get; [DispId(0x33), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] [param: In] set; }
+        global::SystemMonitor.ReportValueTypeConstants ReportValueType { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x33)] get; [DispId(0x33), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)] [param: In] set; }
 
         [DispId(0x34)]
         bool MonitorDuplicateInstances { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x34)] get; [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x34)] [param: In] set; }
@@ -199,7 +199,7 @@ namespace SystemMonitor
         /// LogFileName sets a single file by name.
         /// </summary>
         [DispId(0x36)]
-        SystemMonitor.LogFiles LogFiles { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x36)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        global::SystemMonitor.LogFiles LogFiles { [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x36)] [return: MarshalAs(UnmanagedType.Interface)] get; }
 
         /// <summary>
         /// The -1 value in DataSourceTypeConstants (sysmonNullDataSource) is also a valid choice

@@ -58,7 +58,7 @@ namespace SystemMonitor
 	/// callers.
 	/// </summary>
 	[ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FControl), DefaultMember("Counters"), ComSourceInterfaces("SystemMonitor.DISystemMonitorEvents\0\0"), Guid("C4D2D8E0-D1DD-11CE-940F-008029004347"), ClassInterface(ClassInterfaceType.None)]
-	public class SystemMonitorClass : DISystemMonitor, SystemMonitor, DISystemMonitorEvents_Event, ISystemMonitor
+	public partial class SystemMonitorClass : DISystemMonitor, SystemMonitor, DISystemMonitorEvents_Event, ISystemMonitor
 	{
 		/// <summary>
 		/// PreserveSig on a void method means the returned HRESULT is dropped. A failure in this

@@ -78,32 +78,27 @@ namespace SystemMonitor{
 	/// <summary>
 	/// Occurs when a counter is added to the System Monitor control.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void DISystemMonitorEvents_OnCounterAddedEventHandler([In] int iIndex);
 	/// <summary>
 	/// Occurs when a counter is deleted from the System Monitor control.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void DISystemMonitorEvents_OnCounterDeletedEventHandler([In] int iIndex);
 	/// <summary>
 	/// Occurs when the user has selected counters with the mouse.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void DISystemMonitorEvents_OnCounterSelectedEventHandler([In] int iIndex);
 	/// <summary>
 	/// Occurs when the user double-clicks the left mouse button inside a System Monitor control.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void DISystemMonitorEvents_OnDblClickEventHandler([In] int index);
 	/// <summary>
 	/// Occurs when a sample performed, ie. GetValue must return new information.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void DISystemMonitorEvents_OnSampleCollectedEventHandler();
 
 }

@@ -19,6 +19,7 @@ namespace Interop.Tests
         [Theory]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(BrowseUI._mbEvents_Event), typeof(BrowseUI.IMediaHost_Event))]
+        [InlineData(typeof(SystemMonitor.DISystemMonitorEvents_Event))]
         [InlineData(typeof(RDCCLIENTHOSTLib._ISAFRemoteDesktopClientEvents_Event), typeof(RDCCLIENTHOSTLib._ISAFRemoteDesktopDataChannelEvents_Event))]
         [InlineData(typeof(WEBSHELLLib._Shelsel2Events_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
