@@ -10,7 +10,7 @@ namespace ComCtl3
 	[ClassInterface(ClassInterfaceType.None)]
 	[Guid("5522DAF8-06D6-11D2-8D70-00A0C98B28E2")]
 	[ComImport()]
-	public class BandClass : _Band, Band
+	public partial class BandClass : _Band, Band
 	{
 		/// <summary>
 		/// InternalCall with no body means the runtime routes the call to the COM object. Getter

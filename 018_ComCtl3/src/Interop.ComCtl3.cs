@@ -131,18 +131,14 @@ namespace ComCtl3
     }
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void __CoolBar_DblClickEventHandler();
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void __CoolBar_ClickEventHandler();
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void __CoolBar_ResizeEventHandler();
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void __CoolBar_HeightChangedEventHandler([In] float NewHeight);
 
@@ -150,7 +146,6 @@ namespace ComCtl3
     /// Effect comes back by reference, which lets the handler report or adjust the final drop
     /// result.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void __CoolBar_OLECompleteDragEventHandler([In, Out] ref int Effect);
 
@@ -158,7 +153,6 @@ namespace ComCtl3
     /// Setting DefaultCursors to false lets the handler supply its own cursor for the current
     /// Effect.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void __CoolBar_OLEGiveFeedbackEventHandler([In, Out] ref int Effect, [In, Out] ref bool DefaultCursors);
 
@@ -167,30 +161,24 @@ namespace ComCtl3
     /// narrow the permitted drop effects before the drag begins.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void __CoolBar_OLEStartDragEventHandler([In, Out, MarshalAs(UnmanagedType.Interface)] ref VBRUN.DataObject Data, [In, Out] ref int AllowedEffects);
 
     /// <summary>
     /// Button and Shift are 16-bit masks and x and y are single-precision container coordinates,
     /// following the automation signature of the stock mouse events.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void __CoolBar_MouseDownEventHandler([In] short button, [In] short Shift, [In] float x, [In] float y);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void __CoolBar_MouseMoveEventHandler([In] short button, [In] short Shift, [In] float x, [In] float y);
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void __CoolBar_MouseUpEventHandler([In] short button, [In] short Shift, [In] float x, [In] float y);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void __CoolBar_OLESetDataEventHandler([In, Out, MarshalAs(UnmanagedType.Interface)] ref VBRUN.DataObject Data, [In, Out] ref short DataFormat);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void __CoolBar_OLEDragDropEventHandler([In, Out, MarshalAs(UnmanagedType.Interface)] ref VBRUN.DataObject Data, [In, Out] ref int Effect, [In, Out] ref short button, [In, Out] ref short Shift, [In, Out] ref float x, [In, Out] ref float y);
 
@@ -198,7 +186,6 @@ namespace ComCtl3
     /// State is passed along with the drag position in each drag-over notification; all arguments
     /// are by reference, so the handler can write Effect back to the source.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void __CoolBar_OLEDragOverEventHandler([In, Out, MarshalAs(UnmanagedType.Interface)] ref VBRUN.DataObject Data, [In, Out] ref int Effect, [In, Out] ref short button, [In, Out] ref short Shift, [In, Out] ref float x, [In, Out] ref float y, [In, Out] ref short State);
 
@@ -277,82 +264,5 @@ namespace ComCtl3
         [DispId(8)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         void HeightChanged([In] float NewHeight);
-    }
-    
-    [ComImport]
-    [TypeLibType((TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable))]
-    [Guid("5522DAF7-06D6-11D2-8D70-00A0C98B28E2")]
-    public interface _Band
-    {
-
-        /// <summary>
-        /// The setter and getter share one DispId as the put and get halves of a single Picture
-        /// property; the setter takes a StdPicture, while the getter returns the value as a VARIANT
-        /// object.
-        /// </summary>
-        [DispId(0x68030020)]
-        [SpecialName]
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        void set_Picture([In, MarshalAs(UnmanagedType.Interface)] stdole.StdPicture p0);
-
-        [DispId(0x68030020)]
-        [SpecialName]
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        [return: MarshalAs(UnmanagedType.Struct)]
-        object get_Picture();
-
-        /// <summary>
-        /// Tag travels as a VARIANT by reference, so any automation-compatible value can be stored
-        /// and read back through get_Tag.
-        /// </summary>
-        [SpecialName]
-        [DispId(0x68030019)]
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        void set_Tag([In, Out, MarshalAs(UnmanagedType.Struct)] ref object p0);
-
-        [DispId(0x68030019)]
-        [SpecialName]
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        [return: MarshalAs(UnmanagedType.Struct)]
-        object get_Tag();
-    }
-    
-    [ComImport]
-    [TypeLibType((TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable))]
-    [Guid("5522DAF9-06D6-11D2-8D70-00A0C98B28E2")]
-    public interface _Bands : IEnumerable
-    {
-
-        /// <summary>
-        /// Optional parameters default to the values shown: Index -1, empty Key and Caption, Image
-        /// 0 and NewRow false. Child is passed as an IDispatch constant when omitted, and Visible
-        /// defaults to true.
-        /// </summary>
-        [DispId(0x6003000B)]
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        [return: MarshalAs(UnmanagedType.Interface)]
-        Band Add([In, Optional, DefaultParameterValue(-1)] int Index, [In, Optional, DefaultParameterValue(""), MarshalAs(UnmanagedType.BStr)] string Key, [In, Optional, DefaultParameterValue(""), MarshalAs(UnmanagedType.BStr)] string Caption, [In, Optional, DefaultParameterValue((short)0), MarshalAs(UnmanagedType.Struct)] object Image, [In, Optional, DefaultParameterValue(false)] bool NewRow, [In, Optional, MarshalAs(UnmanagedType.Struct), IDispatchConstant] object Child, [In] bool Visible = true);
-
-        /// <summary>
-        /// Index is marshalled as a VARIANT, so the caller can pass either a numeric position or a
-        /// string key.
-        /// </summary>
-        [DispId(0x6003000C)]
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        void Remove([In, MarshalAs(UnmanagedType.Struct)] object Index);
-        
-        [DispId(0x6003000D)]
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        void Clear();
-
-        /// <summary>
-        /// DispId -4 is the standard DISPID_NEWENUM; the custom marshaler wraps the returned
-        /// enumerator so a foreach over the collection walks the control's IEnumVARIANT.
-        /// </summary>
-        [DispId(-4)]
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
-        [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
-        IEnumerator GetEnumerator();
     }
 }

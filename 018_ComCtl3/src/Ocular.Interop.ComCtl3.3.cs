@@ -464,7 +464,7 @@ namespace ComCtl3 {
     [ComImport()]
     [ClassInterface(ClassInterfaceType.None)]
     [Guid("38911D90-E448-11D0-84A3-00DD01104159")]
-    public class BandsPageClass : _BandsPage, BandsPage 
+    public partial class BandsPageClass : _BandsPage, BandsPage 
     {
         /// <summary>Calls CoolBarProp::CoolbarPropertyChanged</summary>
         /// <param name="sPropertyName">Ref string parameter</param>

@@ -18,6 +18,7 @@ namespace Interop.Tests
     {
         [Theory]
         [InlineData(typeof(RDS.IADCEvents_Event))]
+        [InlineData(typeof(ComCtl3.__CoolBar_Event))]
         [InlineData(typeof(BrowseUI._mbEvents_Event), typeof(BrowseUI.IMediaHost_Event))]
         [InlineData(typeof(SystemMonitor.DISystemMonitorEvents_Event))]
         [InlineData(typeof(RDCCLIENTHOSTLib._ISAFRemoteDesktopClientEvents_Event), typeof(RDCCLIENTHOSTLib._ISAFRemoteDesktopDataChannelEvents_Event))]
