@@ -117,7 +117,7 @@ namespace LDVPTASKFSLib {
     [System.Runtime.InteropServices.GuidAttribute("64B4A5AE-0799-11D1-812A-00A0C95C0756")]
     [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComSourceInterfaces("LDVPTASKFSLib._DLDVPTaskFSEvents\0\0")]
-    public class LDVPTaskFSClass : _DLDVPTaskFS, LDVPTaskFS, _DLDVPTaskFSEvents_Event {
+    public partial class LDVPTaskFSClass : _DLDVPTaskFS, LDVPTaskFS, _DLDVPTaskFSEvents_Event {
         
         /// <summary>
         /// PreserveSig together with InternalCall leaves the call to the runtime's COM binding. The
@@ -259,34 +259,26 @@ namespace LDVPTASKFSLib {
     /// method in _DLDVPTaskFSEvents exactly.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _DLDVPTaskFSEvents_BeginRecordingEventHandler();
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _DLDVPTaskFSEvents_CreateGroupEventHandler([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string szGroup, bool bScanningTasks, int lImageID);
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _DLDVPTaskFSEvents_CreateTaskEventHandler([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string szGroupname, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string szTaskname, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string szTaskDescription, int dwTaskID, int dwImageID);
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _DLDVPTaskFSEvents_SaveScanEventHandler([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string szDescriptiveName, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string szDescription, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string szTaskname);
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _DLDVPTaskFSEvents_ScanEndingEventHandler();
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _DLDVPTaskFSEvents_ScanStartingEventHandler();
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _DLDVPTaskFSEvents_TaskEndingEventHandler();
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _DLDVPTaskFSEvents_TaskStartingEventHandler();
 }
