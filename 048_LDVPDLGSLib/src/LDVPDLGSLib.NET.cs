@@ -151,7 +151,7 @@ namespace LDVPDLGSLib
 	[System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate | System.Runtime.InteropServices.TypeLibTypeFlags.FLicensed | System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
-	public class LDVPListVirusesClass : _DLDVPListViruses, LDVPListViruses, _DLDVPListVirusesEvents_Event
+	public partial class LDVPListVirusesClass : _DLDVPListViruses, LDVPListViruses, _DLDVPListVirusesEvents_Event
 	{
 		/// <summary>
 		/// PreserveSig returns the native result as-is, so a failed call reports through the bool
@@ -207,7 +207,7 @@ namespace LDVPDLGSLib
 	[System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate | System.Runtime.InteropServices.TypeLibTypeFlags.FLicensed | System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
-	public class LDVPStorageViewClass : _DLDVPStorageView, LDVPStorageView, _DLDVPStorageViewEvents_Event
+	public partial class LDVPStorageViewClass : _DLDVPStorageView, LDVPStorageView, _DLDVPStorageViewEvents_Event
 	{
 		/// <summary>
 		/// Unlike the other ShowDialog methods, this one returns an int and takes the argument

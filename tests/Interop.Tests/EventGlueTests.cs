@@ -23,6 +23,7 @@ namespace Interop.Tests
         [InlineData(typeof(SystemMonitor.DISystemMonitorEvents_Event))]
         [InlineData(typeof(RDCCLIENTHOSTLib._ISAFRemoteDesktopClientEvents_Event), typeof(RDCCLIENTHOSTLib._ISAFRemoteDesktopDataChannelEvents_Event))]
         [InlineData(typeof(WEBSHELLLib._Shelsel2Events_Event))]
+        [InlineData(typeof(LDVPDLGSLib._DLDVPListVirusesEvents_Event), typeof(LDVPDLGSLib._DLDVPStorageViewEvents_Event))]
         [InlineData(typeof(LDVPTASKFSLib._DLDVPTaskFSEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
