@@ -32,6 +32,13 @@ namespace Interop.Tests
         [InlineData(typeof(IEXTagLib.HTMLPersistEvents_Event), typeof(IEXTagLib.LayoutRectEvents_Event))]
         [InlineData(typeof(HHCTRLLib._HHCtrlEvents_Event))]
         [InlineData(typeof(TVCLib._DTvcEvents_Event))]
+        [InlineData(typeof(ComCtl3.__CoolBar_Event))]
+        [InlineData(typeof(BrowseUI._mbEvents_Event), typeof(BrowseUI.IMediaHost_Event))]
+        [InlineData(typeof(SystemMonitor.DISystemMonitorEvents_Event))]
+        [InlineData(typeof(RDCCLIENTHOSTLib._ISAFRemoteDesktopClientEvents_Event), typeof(RDCCLIENTHOSTLib._ISAFRemoteDesktopDataChannelEvents_Event))]
+        [InlineData(typeof(WEBSHELLLib._Shelsel2Events_Event))]
+        [InlineData(typeof(LDVPDLGSLib._DLDVPListVirusesEvents_Event), typeof(LDVPDLGSLib._DLDVPStorageViewEvents_Event))]
+        [InlineData(typeof(LDVPTASKFSLib._DLDVPTaskFSEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
