@@ -80,7 +80,7 @@ namespace CRQUERYENGINE
     /// Implements the .NET events for _IQETableEvents by advising one sink per handler on the
     /// component's connection point and tracking those sinks in m_aEventSinkHelpers.
     /// </summary>
-    internal sealed class _IQETableEvents_EventProvider : _IQETableEvents_Event, System.IDisposable
+    internal sealed partial class _IQETableEvents_EventProvider : _IQETableEvents_Event, System.IDisposable
     {
         
         private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
@@ -463,7 +463,7 @@ namespace CRQUERYENGINE
     /// Uses the same scheme as _IQETableEvents_EventProvider, for connection start and end events,
     /// with its own interface identifier in Init.
     /// </summary>
-    internal sealed class _IQEConnectionEvents_EventProvider : _IQEConnectionEvents_Event, System.IDisposable
+    internal sealed partial class _IQEConnectionEvents_EventProvider : _IQEConnectionEvents_Event, System.IDisposable
     {
         
         private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;

@@ -11,7 +11,7 @@ namespace CRQUERYENGINE {
     [Guid("B7E86068-329E-11D4-AAA2-00902741F1FC")]
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("CRQUERYENGINE._IQEConnectionEvents\0\0")]
-    public class QEConnectionClass : IQEConnection, QEConnection, _IQEConnectionEvents_Event, IQEPersist {
+    public partial class QEConnectionClass : IQEConnection, QEConnection, _IQEConnectionEvents_Event, IQEPersist {
         
         /// <summary>
         /// Omitting connectOptions passes QEOpenConnection_Default.

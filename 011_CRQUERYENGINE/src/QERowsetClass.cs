@@ -12,7 +12,7 @@ namespace CRQUERYENGINE
 	[Guid("210D380F-32A9-11D4-AAA2-00902741F1FC")]
 	[ComImport]
 	[ComSourceInterfaces("CRQUERYENGINE._IQERowsetEvents\0\0")]
-	public class QERowsetClass : IQERowset, QERowset, _IQERowsetEvents_Event, IQERowsetHierarchy
+	public partial class QERowsetClass : IQERowset, QERowset, _IQERowsetEvents_Event, IQERowsetHierarchy
 	{
 		[DispId(1)]
 		[MethodImpl(MethodImplOptions.InternalCall)]

@@ -12,7 +12,7 @@ namespace CRQUERYENGINE
     [Guid("210D37FA-32A9-11D4-AAA2-00902741F1FC")]
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("CRQUERYENGINE._IQETableEvents\0\0")]
-    public class QETableClass : IQETable, QETable, _IQETableEvents_Event, IQEPersist
+    public partial class QETableClass : IQETable, QETable, _IQETableEvents_Event, IQEPersist
     {
         /// <summary>
         /// Every change kind is reported through its own out value, so a caller can tell which
@@ -184,7 +184,7 @@ namespace CRQUERYENGINE
         /// assign it.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void WillMove([In, MarshalAs(UnmanagedType.Interface)] QERowset pRowset, [In] QEMoveTypeEnum moveType, out bool pUseDefault);
+        void WillMove([In, MarshalAs(UnmanagedType.Interface)] QERowset pRowset, [In] QEMoveTypeEnum moveType, ref bool pUseDefault);
         [MethodImpl(MethodImplOptions.InternalCall)]
         void MoveComplete([In, MarshalAs(UnmanagedType.Interface)] QERowset pRowset, [In] QEMoveTypeEnum moveType, [In] QEEventStatusEnum status);
     }
@@ -231,7 +231,7 @@ namespace CRQUERYENGINE
         /// The handler sets pUseDefault to choose whether the default connect behaviour still runs.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void WillConnect([In, MarshalAs(UnmanagedType.Interface)] QEConnection pConnection, out bool pUseDefault);
+        void WillConnect([In, MarshalAs(UnmanagedType.Interface)] QEConnection pConnection, ref bool pUseDefault);
         [MethodImpl(MethodImplOptions.InternalCall)]
         void ConnectComplete([In, MarshalAs(UnmanagedType.Interface)] QEConnection pConnection, [In] QEEventStatusEnum status);
         [MethodImpl(MethodImplOptions.InternalCall)]

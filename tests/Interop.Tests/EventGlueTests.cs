@@ -17,6 +17,7 @@ namespace Interop.Tests
     public class EventGlueTests
     {
         [Theory]
+        [InlineData(typeof(CRQUERYENGINE._IQEConnectionEvents_Event), typeof(CRQUERYENGINE._IQERowsetColumnEvents_Event), typeof(CRQUERYENGINE._IQERowsetEvents_Event), typeof(CRQUERYENGINE._IQETableEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(CRVIEWER9Lib._ICRViewerEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
