@@ -49,7 +49,8 @@ namespace CRQUERYENGINE
     {
     }
 
-    // Coclass interfaces: each carries its default interface's Guid and names its class.
+    // Coclass interfaces: each carries its default interface's Guid and names its class (where
+    // the code gives that Guid).
     [ComImport]
     [Guid("B7E86067-329E-11D4-AAA2-00902741F1FC")]
     [CoClass(typeof(QEConnectionClass))]
@@ -134,7 +135,6 @@ namespace CRQUERYENGINE
     {
     }
 
-    [CoClass(typeof(QELinkClass))]
     public interface QELink : IQELink
     {
     }
@@ -160,7 +160,6 @@ namespace CRQUERYENGINE
     {
     }
 
-    [CoClass(typeof(QEParameterValueClass))]
     public interface QEParameterValue : IQEParameterValue
     {
     }
@@ -186,7 +185,6 @@ namespace CRQUERYENGINE
     {
     }
 
-    [CoClass(typeof(QEPropertyClass))]
     public interface QEProperty : IQEProperty
     {
     }
@@ -198,12 +196,10 @@ namespace CRQUERYENGINE
     {
     }
 
-    [CoClass(typeof(QEQueryModificationsClass))]
     public interface QEQueryModifications : IQEQueryModifications
     {
     }
 
-    [CoClass(typeof(QEQueryOptionsClass))]
     public interface QEQueryOptions : IQEQueryOptions
     {
     }
@@ -292,7 +288,6 @@ namespace CRQUERYENGINE
     {
     }
 
-    [CoClass(typeof(QESortFieldClass))]
     public interface QESortField : IQESortField
     {
     }
@@ -304,7 +299,6 @@ namespace CRQUERYENGINE
     {
     }
 
-    [CoClass(typeof(QESummaryFieldClass))]
     public interface QESummaryField : IQESummaryField
     {
     }

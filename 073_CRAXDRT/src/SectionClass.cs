@@ -9,7 +9,7 @@ namespace CRAXDRT
     /// can attach. Positions passed to the Add methods are plain ints in the engine's own units.
     /// </summary>
     [ComImport, Guid("AF3768D4-6120-4E28-96DD-63FD2DC27B7A"), ClassInterface((short) 0), ComSourceInterfaces("CRAXDRT.ISectionEvent\0\0")]
-    public class SectionClass : ISection, Section, ISectionEvent_Event
+    public partial class SectionClass : ISection, Section, ISectionEvent_Event
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x1ce)] [return: MarshalAs(UnmanagedType.Interface)]
         public virtual extern FieldObject AddFieldObject([MarshalAs(UnmanagedType.Struct), In] object Field, [In] int Left, [In] int Top);
