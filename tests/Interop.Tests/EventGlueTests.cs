@@ -21,6 +21,7 @@ namespace Interop.Tests
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(CRVIEWER9Lib._ICRViewerEvents_Event))]
         [InlineData(typeof(CRAXDRT.ICrystalReportExportEvents_Event), typeof(CRAXDRT.ICrystalReportSourceEvents_Event), typeof(CRAXDRT.IReportEvent_Event), typeof(CRAXDRT.ISectionEvent_Event))]
+        [InlineData(typeof(DBNamespaceLib.IDBNamespaceEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
