@@ -13,7 +13,7 @@ namespace IEScriptObjectModel {
     [ComSourceInterfacesAttribute("IEScriptObjectModel.IOmWindowEvents\0\0")]
     [TypeLibTypeAttribute(((short)(2)))]
     [ClassInterfaceAttribute(ClassInterfaceType.None)]
-    public class IOmWindow_classClass : IOmWindow, IOmWindow_class, IOmWindowEvents_Event {
+    public partial class IOmWindow_classClass : IOmWindow, IOmWindow_class, IOmWindowEvents_Event {
 
         /// <summary>
         /// The language argument is passed by ref as a VARIANT because it is optional; callers must

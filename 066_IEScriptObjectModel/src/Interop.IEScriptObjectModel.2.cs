@@ -18,7 +18,7 @@ namespace IEScriptObjectModel
     [ClassInterface(ClassInterfaceType.None)]
     [Guid("0D04D285-6BEC-11CF-8B97-00AA00476DA6")]
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
-    public class IOmForm_ClassClass : IOmForm, IOmForm_Class, IOmFormEvents_Event
+    public partial class IOmForm_ClassClass : IOmForm, IOmForm_Class, IOmFormEvents_Event
     {
         /// <summary>
         /// DispId 0 plus DefaultMember("elementItem") make this the default member, so late-bound
@@ -198,15 +198,12 @@ namespace IEScriptObjectModel
     /// event source, and are never exposed to COM.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IOmLinkEvents_MouseMoveEventHandler(short button, short shift, int x, int y);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IOmLinkEvents_onClickEventHandler();
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IOmLinkEvents_onMouseOverEventHandler();
 
     /// <summary>
@@ -456,15 +453,12 @@ namespace IEScriptObjectModel
         void onUnload();
     }
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IOmWindowEvents_onLoadEventHandler();
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IOmWindowEvents_onParseCompleteEventHandler();
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IOmWindowEvents_onUnloadEventHandler();
 }

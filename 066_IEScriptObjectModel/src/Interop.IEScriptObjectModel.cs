@@ -367,10 +367,8 @@ namespace IEScriptObjectModel
     }
 
     /// <summary>
-    /// ComVisible false keeps the delegate out of any exported type library; TypeLibType flag 16
-    /// marks it hidden.
+    /// ComVisible false keeps the delegate out of any exported type library.
     /// </summary>
     [global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void IOmFormEvents_onSubmitEventHandler();
 }
