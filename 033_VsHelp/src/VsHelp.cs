@@ -55,7 +55,7 @@ namespace VsHelp
     /// events surface through IVsHelpEvents_Event.
     /// </summary>
     [ComImport, TypeLibType(TypeLibTypeFlags.FAppObject | TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FPreDeclId | TypeLibTypeFlags.FHidden), Guid("4A79114D-19E4-11D3-B86B-00C04F79F802"), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("VsHelp.IVsHelpEvents\0\0")]
-    public class DExploreAppObjClass : Help, DExploreAppObj, IVsHelpEvents_Event
+    public partial class DExploreAppObjClass : Help, DExploreAppObj, IVsHelpEvents_Event
     {
         /// <summary>
         /// Extern members have no body; each call goes through COM using the DispId given.

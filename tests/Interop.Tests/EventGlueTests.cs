@@ -18,6 +18,7 @@ namespace Interop.Tests
     {
         [Theory]
         [InlineData(typeof(RDS.IADCEvents_Event))]
+        [InlineData(typeof(VsHelp.IVsHelpEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
