@@ -36,16 +36,13 @@ namespace HelpServiceTypeLib
     
     // Event interface HelpServiceTypeLib.DSAFCabinetEvents
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void DSAFCabinetEvents_onCompleteEventHandler([MarshalAs(UnmanagedType.Interface)] SAFCabinet hcpcb, [MarshalAs(UnmanagedType.Error)] int hrRes);
     
     // Event interface HelpServiceTypeLib.DSAFCabinetEvents
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void DSAFCabinetEvents_onProgressBytesEventHandler([MarshalAs(UnmanagedType.Interface)] SAFCabinet hcpcb, int lDone, int lTotal);
     
     // Event interface HelpServiceTypeLib.DSAFCabinetEvents
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void DSAFCabinetEvents_onProgressFilesEventHandler([MarshalAs(UnmanagedType.Interface)] SAFCabinet hcpcb, [MarshalAs(UnmanagedType.BStr)] string bstrFile, int lDone, int lTotal);
 }

@@ -5,7 +5,7 @@ namespace HelpServiceTypeLib
     using System.Collections;
 
     // COM event source; implements DSAFCabinetEvents_Event
-    internal sealed class DSAFCabinetEvents_EventProvider : DSAFCabinetEvents_Event, IDisposable
+    internal sealed partial class DSAFCabinetEvents_EventProvider : DSAFCabinetEvents_Event, IDisposable
     {
         /// <summary>
         /// Set once in the constructor; the cast fails with InvalidCastException if the source

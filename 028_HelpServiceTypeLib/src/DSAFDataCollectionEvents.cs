@@ -35,16 +35,13 @@ namespace HelpServiceTypeLib
     
     // Event interface HelpServiceTypeLib.DSAFDataCollectionEvents
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void DSAFDataCollectionEvents_onCompleteEventHandler([MarshalAs(UnmanagedType.Interface)] SAFDataCollection pchdc, [MarshalAs(UnmanagedType.Error)] int hrRes);
     
     // Event interface HelpServiceTypeLib.DSAFDataCollectionEvents
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void DSAFDataCollectionEvents_onProgressEventHandler([MarshalAs(UnmanagedType.Interface)] SAFDataCollection pchdc, int lDone, int lTotal);
     
     // Event interface HelpServiceTypeLib.DSAFDataCollectionEvents
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void DSAFDataCollectionEvents_onStatusChangeEventHandler([MarshalAs(UnmanagedType.Interface)] SAFDataCollection pchdc, int lStatus);
 }

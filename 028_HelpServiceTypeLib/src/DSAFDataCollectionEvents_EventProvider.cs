@@ -5,7 +5,7 @@ namespace HelpServiceTypeLib
     using System.Collections;
 
     // COM event source; implements DSAFDataCollectionEvents_Event
-    internal sealed class DSAFDataCollectionEvents_EventProvider : DSAFDataCollectionEvents_Event, IDisposable
+    internal sealed partial class DSAFDataCollectionEvents_EventProvider : DSAFDataCollectionEvents_Event, IDisposable
     {
         /// <summary>
         /// Set once in the constructor; the cast fails with InvalidCastException if the source

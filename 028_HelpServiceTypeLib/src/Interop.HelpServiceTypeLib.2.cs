@@ -214,7 +214,7 @@ namespace HelpServiceTypeLib {
     [Guid("833E4020-AFF7-4AC3-AAC2-9F24C1457BCE")]
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("HelpServiceTypeLib.DSAFDataCollectionEvents\0\0")]
-    public class SAFDataCollectionClass : ISAFDataCollection, SAFDataCollection, DSAFDataCollectionEvents_Event {
+    public partial class SAFDataCollectionClass : ISAFDataCollection, SAFDataCollection, DSAFDataCollectionEvents_Event {
         
         [DispId(134349872)]
         public virtual extern void CompareSnapshots([In()] [MarshalAs(UnmanagedType.BStr)] string bstrFilenameT0, [In()] [MarshalAs(UnmanagedType.BStr)] string bstrFilenameT1, [In()] [MarshalAs(UnmanagedType.BStr)] string bstrFilenameDiff);
@@ -253,7 +253,7 @@ namespace HelpServiceTypeLib {
     [Guid("833E4021-AFF7-4AC3-AAC2-9F24C1457BCE")]
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("HelpServiceTypeLib.DSAFCabinetEvents\0\0")]
-    public class SAFCabinetClass : ISAFCabinet, SAFCabinet, DSAFCabinetEvents_Event {
+    public partial class SAFCabinetClass : ISAFCabinet, SAFCabinet, DSAFCabinetEvents_Event {
         
         /// <summary>
         /// vFileName is an optional VARIANT. When it is omitted, nothing is passed for the name
