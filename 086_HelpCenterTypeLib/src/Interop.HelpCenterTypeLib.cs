@@ -114,11 +114,9 @@ namespace HelpCenterTypeLib {
     /// Hidden from the type library and not visible to COM. It exists only so managed code can
     /// attach handlers, and its parameters mirror DPCHConnectionCheckEvents.onCheckDone exactly.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void DPCHConnectionCheckEvents_onCheckDoneEventHandler([MarshalAs(UnmanagedType.Interface)] PCHConnectionCheck obj, tagCN_URL_STATUS lStatus, [MarshalAs(UnmanagedType.Error)] int hr, [MarshalAs(UnmanagedType.BStr)] string bstrURL, [MarshalAs(UnmanagedType.Struct)] object vCtx);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void DPCHConnectionCheckEvents_onStatusChangeEventHandler([MarshalAs(UnmanagedType.Interface)] PCHConnectionCheck obj, tagCN_STATUS lStatus);
     
@@ -153,7 +151,6 @@ namespace HelpCenterTypeLib {
         void onCommand([MarshalAs(UnmanagedType.Interface)] PCHToolBar tb, [MarshalAs(UnmanagedType.BStr)] string bstrID);
     }
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void DPCHToolBarEvents_onCommandEventHandler([MarshalAs(UnmanagedType.Interface)] PCHToolBar tb, [MarshalAs(UnmanagedType.BStr)] string bstrID);
     

@@ -9,7 +9,7 @@ namespace HelpCenterTypeLib
     /// as the attribute's string format requires.
     /// </summary>
     [ComImport, Guid("FC7D9E07-3F9E-11d3-93C0-00C04F72DAF7"), ComSourceInterfaces("HelpCenterTypeLib.DPCHConnectionCheckEvents\0\0"), ClassInterface(ClassInterfaceType.None)]
-    public class PCHConnectionCheckClass : IPCHConnectionCheck, PCHConnectionCheck, DPCHConnectionCheckEvents_Event
+    public partial class PCHConnectionCheckClass : IPCHConnectionCheck, PCHConnectionCheck, DPCHConnectionCheckEvents_Event
     {
         /// <summary>
         /// vCtx is marshalled as a VARIANT and handed over with the check.

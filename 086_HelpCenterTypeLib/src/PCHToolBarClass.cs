@@ -8,7 +8,7 @@ namespace HelpCenterTypeLib
     /// Creatable toolbar class. The double-null terminated source string wires its event interface.
     /// </summary>
     [ComImport, ClassInterface(ClassInterfaceType.None), Guid("FC7D9E08-3F9E-11d3-93C0-00C04F72DAF7"), TypeLibType(TypeLibTypeFlags.FCanCreate), ComSourceInterfaces("HelpCenterTypeLib.DPCHToolBarEvents\0\0")]
-    public class PCHToolBarClass : IPCHToolBar, PCHToolBar, DPCHToolBarEvents_Event
+    public partial class PCHToolBarClass : IPCHToolBar, PCHToolBar, DPCHToolBarEvents_Event
     {
         /// <summary>
         /// Buttons are identified by their text as a BSTR. The bool is marshalled by the default
