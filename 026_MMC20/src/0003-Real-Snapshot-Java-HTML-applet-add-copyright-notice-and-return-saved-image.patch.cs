@@ -274,7 +274,7 @@ namespace MMC20
         void ExportList([In][MarshalAs(UnmanagedType.BStr)] string File, [In] ExportListOptions exportoptions = ExportListOptions.ExportListOptions_Default);
 
         [DispId(83)]
-        ListViewMode ListViewMode
+        _ListViewMode ListViewMode
         {
             [DispId(83)]
             [MethodImpl(MethodImplOptions.InternalCall)]

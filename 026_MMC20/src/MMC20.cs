@@ -78,7 +78,7 @@ namespace MMC20
     [ClassInterfaceAttribute(ClassInterfaceType.None)]
     [ComSourceInterfacesAttribute("MMC20.AppEvents\0\0")]
     [TypeLibTypeAttribute(TypeLibTypeFlags.FCanCreate)]
-    public class ApplicationClass : _Application, Application, AppEvents_Event
+    public partial class ApplicationClass : _Application, Application, AppEvents_Event
     {
         
         [DispIdAttribute(2)]
@@ -120,7 +120,7 @@ namespace MMC20
     [TypeLibTypeAttribute(TypeLibTypeFlags.FCanCreate)]
     [ClassInterfaceAttribute(ClassInterfaceType.None)]
     [ComSourceInterfacesAttribute("MMC20.AppEvents\0\0")]
-    public class AppEventsDHTMLConnectorClass : _EventConnector, AppEventsDHTMLConnector, AppEvents_Event
+    public partial class AppEventsDHTMLConnectorClass : _EventConnector, AppEventsDHTMLConnector, AppEvents_Event
     {
         
         [DispIdAttribute(1)]
@@ -137,51 +137,39 @@ namespace MMC20
     /// marshaling included, mirrors the AppEvents method of the same name and must stay in step
     /// with it.
     /// </summary>
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnContextMenuExecutedEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] MenuItem MenuItem);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnDocumentCloseEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] Document Document);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnDocumentOpenEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] Document Document, [InAttribute()] int New);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnListUpdatedEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] View View);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnNewViewEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] View View);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnQuitEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] Application Application);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnSelectionChangeEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] View View, [InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] Nodes NewNodes);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnSnapInAddedEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] Document Document, [InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] SnapIn SnapIn);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnSnapInRemovedEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] Document Document, [InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] SnapIn SnapIn);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnToolbarButtonClickedEventHandler();
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnViewChangeEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] View View, [InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] Node NewOwnerNode);
     
-    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComVisibleAttribute(false)]
     public delegate void AppEvents_OnViewCloseEventHandler([InAttribute()] [MarshalAsAttribute(UnmanagedType.Interface)] View View);
     
