@@ -10,7 +10,7 @@ namespace Messenger
     /// compile time.
     /// </summary>
     [ComImport, Guid("F3A614DC-ABE0-11D2-A441-00C04F795683"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("Messenger.DMsgrObjectEvents\0\0")]
-    public class MsgrObjectClass : IMsgrObject2, MsgrObject, DMsgrObjectEvents_Event, IMsgrObject
+    public partial class MsgrObjectClass : IMsgrObject2, MsgrObject, DMsgrObjectEvents_Event, IMsgrObject
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(100)][return: MarshalAs(UnmanagedType.Interface)]
         public virtual extern IMsgrUser CreateUser([In, MarshalAs(UnmanagedType.BStr)] string bstrLogonName, [In, MarshalAs(UnmanagedType.Interface)] IMsgrService pService);

@@ -20,6 +20,7 @@ namespace Interop.Tests
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(MMC20.AppEvents_Event))]
         [InlineData(typeof(HelpServiceTypeLib.DSAFCabinetEvents_Event), typeof(HelpServiceTypeLib.DSAFDataCollectionEvents_Event))]
+        [InlineData(typeof(Messenger.DMsgrObjectEvents_Event))]
         [InlineData(typeof(VsHelp.IVsHelpEvents_Event))]
         [InlineData(typeof(HelpCenterTypeLib.DPCHConnectionCheckEvents_Event), typeof(HelpCenterTypeLib.DPCHToolBarEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
