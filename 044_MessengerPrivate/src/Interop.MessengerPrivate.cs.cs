@@ -857,22 +857,18 @@ namespace MessengerPrivate
     /// DMessengerPrivateEvents, so a handler's parameters line up one-to-one with the interface
     /// methods. They are hidden from the type library and not exposed to COM.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void DMessengerPrivateEvents_OnLockEnableEventHandler([In] bool fEnable);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void DMessengerPrivateEvents_OnAlertReceivedEventHandler([In, MarshalAs(UnmanagedType.BStr)] string bstrAlert, [In, Out] ref bool pBoolfEnableDefault);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void DMessengerPrivateEvents_OnLockChallengeEventHandler([In] int lCookie, [In, MarshalAs(UnmanagedType.BStr)] string bstrChallenge);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void DMessengerPrivateEvents_OnLockResultEventHandler([In] int lCookie, [In] bool fSucceed);
     
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void DMessengerPrivateEvents_OnContactListAddEventHandler([In] int hr, [In, MarshalAs(UnmanagedType.IDispatch)] object pMContact);
 }

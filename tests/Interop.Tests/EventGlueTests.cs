@@ -22,6 +22,7 @@ namespace Interop.Tests
         [InlineData(typeof(HelpServiceTypeLib.DSAFCabinetEvents_Event), typeof(HelpServiceTypeLib.DSAFDataCollectionEvents_Event))]
         [InlineData(typeof(Messenger.DMsgrObjectEvents_Event))]
         [InlineData(typeof(VsHelp.IVsHelpEvents_Event))]
+        [InlineData(typeof(MessengerPrivate.DMessengerPrivateEvents_Event), typeof(MessengerPrivate.DMsgrSessionEvents_Event), typeof(MessengerPrivate.DMsgrSessionManagerEvents_Event))]
         [InlineData(typeof(HelpCenterTypeLib.DPCHConnectionCheckEvents_Event), typeof(HelpCenterTypeLib.DPCHToolBarEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
