@@ -45,6 +45,12 @@ namespace Interop.Tests
         [InlineData(typeof(IEScriptObjectModel.IOmFormEvents_Event), typeof(IEScriptObjectModel.IOmLinkEvents_Event), typeof(IEScriptObjectModel.IOmWindowEvents_Event))]
         [InlineData(typeof(CRAXDRT.ICrystalReportExportEvents_Event), typeof(CRAXDRT.ICrystalReportSourceEvents_Event), typeof(CRAXDRT.IReportEvent_Event), typeof(CRAXDRT.ISectionEvent_Event))]
         [InlineData(typeof(DBNamespaceLib.IDBNamespaceEvents_Event))]
+        [InlineData(typeof(MMC20.AppEvents_Event))]
+        [InlineData(typeof(HelpServiceTypeLib.DSAFCabinetEvents_Event), typeof(HelpServiceTypeLib.DSAFDataCollectionEvents_Event))]
+        [InlineData(typeof(Messenger.DMsgrObjectEvents_Event))]
+        [InlineData(typeof(VsHelp.IVsHelpEvents_Event))]
+        [InlineData(typeof(MessengerPrivate.DMessengerPrivateEvents_Event), typeof(MessengerPrivate.DMsgrSessionEvents_Event), typeof(MessengerPrivate.DMsgrSessionManagerEvents_Event))]
+        [InlineData(typeof(HelpCenterTypeLib.DPCHConnectionCheckEvents_Event), typeof(HelpCenterTypeLib.DPCHToolBarEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
