@@ -23,7 +23,6 @@ namespace STTNGS3A_SLib
     /// Hidden from COM, so only managed code sees this delegate type.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IAOCNotify_IntervalSetEventHandler([In] short sSegments);
 
     /// <summary>

@@ -18,6 +18,7 @@ namespace Interop.Tests
     {
         [Theory]
         [InlineData(typeof(RDS.IADCEvents_Event))]
+        [InlineData(typeof(STTNGS3A_SLib.IAOCNotify_Event), typeof(STTNGS3A_SLib.INetworkNotify_Event), typeof(STTNGS3A_SLib.IPhoneInfoNotify_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
