@@ -10,7 +10,7 @@ namespace DraraTra
   /// helper and cookie per subscriber.
   /// </summary>
   [ClassInterface(ClassInterfaceType.None)]
-  internal sealed class IGarbageNotify_EventProvider : IGarbageNotify_Event, IDisposable
+  internal sealed partial class IGarbageNotify_EventProvider : IGarbageNotify_Event, IDisposable
   {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private ArrayList m_aEventSinkHelpers;

@@ -10,7 +10,7 @@ namespace DraraTra
   /// single connection point, so subscribing to any of them keeps it alive.
   /// </summary>
   [ClassInterface(ClassInterfaceType.None)]
-  internal sealed class INetwork4Notify_EventProvider : INetwork4Notify_Event, IDisposable
+  internal sealed partial class INetwork4Notify_EventProvider : INetwork4Notify_Event, IDisposable
   {
     /// <summary>
     /// A null m_ConnectionPoint means no lookup has been done yet, or the last subscriber has left.

@@ -10,7 +10,7 @@ namespace DraraTra
   /// Helpers for all four share one list and one connection point.
   /// </summary>
   [ClassInterface(ClassInterfaceType.None)]
-  internal sealed class IPhoneInfo4Notify_EventProvider : IPhoneInfo4Notify_Event, IDisposable
+  internal sealed partial class IPhoneInfo4Notify_EventProvider : IPhoneInfo4Notify_Event, IDisposable
   {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private ArrayList m_aEventSinkHelpers;

@@ -10,7 +10,7 @@ namespace DraraTra
   /// own sink helper and its own advise cookie.
   /// </summary>
   [ClassInterface(ClassInterfaceType.None)]
-  internal sealed class IProfilesNotify_EventProvider : IProfilesNotify_Event, IDisposable
+  internal sealed partial class IProfilesNotify_EventProvider : IProfilesNotify_Event, IDisposable
   {
     private UCOMIConnectionPointContainer m_ConnectionPointContainer;
     private ArrayList m_aEventSinkHelpers;

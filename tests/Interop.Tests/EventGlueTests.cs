@@ -17,8 +17,9 @@ namespace Interop.Tests
     public class EventGlueTests
     {
         [Theory]
-        [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(STTNGS3A_SLib.IAOCNotify_Event), typeof(STTNGS3A_SLib.INetworkNotify_Event), typeof(STTNGS3A_SLib.IPhoneInfoNotify_Event))]
+        [InlineData(typeof(RDS.IADCEvents_Event))]
+        [InlineData(typeof(DraraTra.IGarbageNotify_Event), typeof(DraraTra.INetwork4Notify_Event), typeof(DraraTra.IPhoneInfo4Notify_Event), typeof(DraraTra.IProfilesNotify_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
