@@ -55,7 +55,7 @@ set;
     /// Removing the trailing nulls breaks how the runtime splits the list.
     /// </summary>
     [System.Runtime.InteropServices.ComImport(), System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.GuidAttribute("4C6C8998-830E-4944-8BE1-8EA43CD42C27"), System.Runtime.InteropServices.ComSourceInterfacesAttribute("CALADAPTERLib.IPhoneCalendarNotify2\0\0"), System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
-    public class CalendarItemServ2Class : ICalendarItemServ2, CalendarItemServ2, IPhoneCalendarNotify2_Event {
+    public partial class CalendarItemServ2Class : ICalendarItemServ2, CalendarItemServ2, IPhoneCalendarNotify2_Event {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern  CalendarItemAttrEx CreateCalendarItem();
 
@@ -98,7 +98,7 @@ set;
     /// events. The string list ends with a double null, as in CalendarItemServ2Class.
     /// </summary>
     [System.Runtime.InteropServices.ComImport(), System.Runtime.InteropServices.ComSourceInterfacesAttribute("CALADAPTERLib.IPhoneCalendarNotify\0\0"), System.Runtime.InteropServices.GuidAttribute("D615B580-E13C-11D2-B1FE-006097B1EBDB"), System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None), System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
-    public class CalendarItemServClass : ICalendarItemServ, CalendarItemServ, IPhoneCalendarNotify_Event, IHWState {
+    public partial class CalendarItemServClass : ICalendarItemServ, CalendarItemServ, IPhoneCalendarNotify_Event, IHWState {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispId(1)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)]

@@ -1,0 +1,171 @@
+// The part's own copy of the component's error codes, as 062_PhonebookAdapterDS3 holds them.
+using System;
+using System.Runtime.InteropServices;
+namespace CALADAPTERLib
+{
+	/// <summary>
+	/// Codes are grouped in blocks of 256: calendar from 5377, call 5633, cb 5889, phonebook 6145,
+	/// data and ss 6401, sms 6657, db 6913, general 7681.
+	/// </summary>
+	[Guid("60CC5E00-D3A2-11D1-99A0-0060979AC1B6")]
+	public enum EltenorAdapterError
+	{
+		errCalendarNotSupported = 5377,
+		errCalendarUnknownNoteType = 5378,
+		errCalendarUnknownItemType = 5379,
+		errCalendarComponentCreation = 5380,
+		errCalendarItemRead = 5381,
+		errCalendarItemWrite = 5382,
+		errCalendarItemDelete = 5383,
+		errCalendarCallEmpty = 5384,
+		errCallNoActiveCall = 5633,
+		/// <summary>
+		/// Unassigned members count up from the previous one, so errCallNoDualModeCall is 5634.
+		/// </summary>
+		errCallNoDualModeCall,
+		errCallAlreadyActive,
+		errCallSignallingFailure,
+		errCallInvalidMode,
+		errCbSettingSetFailed = 5889,
+		errCbInvalidLanguage,
+		errCbInvalidTopic,
+		errCbToomanyLang,
+		errCbToomanyTopic,
+		/// <summary>
+		/// errPnNotFound ends this run at 6145 + 12 = 6157.
+		/// </summary>
+		errPnInvalidMemory = 6145,
+		errPnNumberTooLong,
+		errPnNameTooLong,
+		errPnInvalidCharacters,
+		errPnMemoryFull,
+		errPnNotAvail,
+		errPnTimestampNotavail,
+		errPnCallergroupsNotsupported,
+		errPnInvalidIconFormat,
+		errPnEntryLocked,
+		errPnSpeedkeyNotassigned,
+		errPnEmpty,
+		errPnNotFound,
+		/// <summary>
+		/// This long run is implicit from 6401; inserting a member renumbers everything after it up
+		/// to errProtocolError.
+		/// </summary>
+		errDataNotAvail = 6401,
+		errSsUnknownSubscriber,
+		errSsBearerServNotProvision,
+		errSsTeleServNotProvision,
+		errSsCUGReject,
+		errSsIllegalSsOperation,
+		errSsErrorStatus,
+		errSsNotAvailable,
+		errSsSubscriptionViolation,
+		errSsIncompatibility,
+		errSsSpecificError,
+		errSsSystemFailure,
+		errSsDataMissing,
+		errSsUnexpectedDataValue,
+		errSsPasswordRegisFailure,
+		errSsNegativePasswordCheck,
+		errSsFacilityNotSupported,
+		errSsResourcesNotAvailable,
+		errSsMaxnumOfMptyPartExceed,
+		errSsCallBarred,
+		errSsMaxnumOfPwAttViolation,
+		errSsAbsentSubscriber,
+		errSsUSSDBusy,
+		errSsUnknownAlphabet,
+		errWrongPassword,
+		errPasswordNotRequired,
+		errUpdateImpossible,
+		errNetCallActive,
+		errNetNoMsgToQuit,
+		errNetUnableToQuit,
+		errNetAccessDenied,
+		errSsMMError,
+		errSsMsgError,
+		errSsMMRelease,
+		errSsActivationDataLost,
+		errSsServiceBusy,
+		errSsDataError,
+		errSsTimerExpired,
+		errSsPWErrorEnterPassword,
+		errSsPWErrorEnterNewPassword,
+		errSsPWErrorEnterNewPasswordAgain,
+		errSsPWErrorBadPassword,
+		errSsPWErrorBadPasswordFormat,
+		errSsPReturnErrorProblem,
+		errSsPUnrecognizedComp,
+		errSsPMistypedComp,
+		errSsPBadlyStructuredComp,
+		errSsPDuplicateInvokeID,
+		errSsPUnrecognizedOperation,
+		errSsPMistypedInvParameter,
+		errSsPResourceLimitation,
+		errSsPInitiatingRelease,
+		errSsPUnrecognizedLinkedID,
+		errSsPLinkedRespUnexpected,
+		errSsPUnexpectedLinkedOper,
+		errSsPUnrecognizedInvokeID,
+		errSsPReturnResultUnexpected,
+		errSsPMistypedResParameter,
+		errSsPReturnErrorUnexpected,
+		errSsPUnrecognizedError,
+		errSsPUnexpectedError,
+		errSsPMistypedErrParameter,
+		errSmsCreateFailed = 6657,
+		errSmsCannotSendMTMessages,
+		errSmsInvalidType,
+		errSmsInvalidDataCodingScheme,
+		errSmsInvalidUserDataLength,
+		errSmsInvalidUserDataFormat,
+		errSmsInvalidUserData,
+		errSmsInvalidUserDataHeaderLength,
+		errSmsInvalidSCTimeStamp,
+		errSmsTooLongSCAddress,
+		errSmsInvalidValidityPeriod,
+		errSmsTooLongOtherEndAddress,
+		errSmsInvalidParameterSetIndex,
+		errSmsTypeMOUndefined,
+		errSmsTypeMTUndefined,
+		errSmsTypeCommand,
+		errSmsNoSCAddress,
+		errSmsDefaultSetNameUsed,
+		errProtocolError,
+		errDbXXXX = 6913,
+		/// <summary>
+		/// Zero is the success value and is declared out of numeric order.
+		/// </summary>
+		errNoError = 0,
+		/// <summary>
+		/// errUnknown is 7935, the last value of the 7681 block.
+		/// </summary>
+		errUnknown = 7935,
+		/// <summary>
+		/// The general errors run upward from 7681, so errSIMRejected ends up at 7681 + 22 = 7703.
+		/// </summary>
+		errInvalidLocation = 7681,
+		errInvalidParameter,
+		errReserved,
+		errMemoryFull,
+		errEmptyLocation,
+		errInvalidNumber,
+		errCallCostLimitReached,
+		errRLP,
+		errCommunicationError,
+		errNotSupported,
+		errMpApiNotAvail,
+		errDeviceFailure,
+		errNoSim,
+		errTerminalNotReady,
+		errSignallingFailure,
+		errPhoneNotConnected,
+		errPinRequired,
+		errPukRequired,
+		errPin2Required,
+		errPuk2Required,
+		errSecurityCodeRequired,
+		errBarred,
+		errSIMRejected
+	}
+}
