@@ -173,20 +173,17 @@ namespace SMS3ASuiteLib
     }
     
     /// <summary>
-    /// ComVisible(false) keeps these delegate types out of COM, and 16 is TypeLibTypeFlags.FHidden.
+    /// ComVisible(false) keeps these delegate types out of COM.
     /// Their parameters match ISMSReceiveNotify one for one, so the sink forwards its arguments
     /// unchanged.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(((System.Int16)(16)))]
     public delegate void ISMSReceiveNotify_SMSMemoryFullEventHandler([In] SMS3ASuiteLib.SMS_MEMORY_LOCATION SMSMemory);
     
     [ComVisible(false)]
-    [TypeLibType(((System.Int16)(16)))]
     public delegate void ISMSReceiveNotify_ShortMsgReceivedEventHandler([In] SMS3ASuiteLib.SMS_MEMORY_LOCATION SMSMemory, [In] int index, [In, MarshalAs(UnmanagedType.Interface)] SMS3ASuiteLib.ShortMessage pSMS);
     
     [ComVisible(false)]
-    [TypeLibType(((System.Int16)(16)))]
     public delegate void ISMSReceiveNotify_ShortMsgSentEventHandler([In, MarshalAs(UnmanagedType.Interface)] SMS3ASuiteLib.ShortMessage pSMS);
     
     /// <summary>

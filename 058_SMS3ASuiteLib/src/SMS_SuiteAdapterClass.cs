@@ -14,7 +14,7 @@ namespace SMS3ASuiteLib
     [ClassInterface(ClassInterfaceType.None)]
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     [ComImport]
-    public class SMS_SuiteAdapterClass : ISMSSend, SMS_SuiteAdapter, ISMSReceiveNotify_Event, ISMSMemory, ISMSSettings, IGraphicalMS
+    public partial class SMS_SuiteAdapterClass : ISMSSend, SMS_SuiteAdapter, ISMSReceiveNotify_Event, ISMSMemory, ISMSSettings, IGraphicalMS
     {
         [return: MarshalAs(UnmanagedType.Interface)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
