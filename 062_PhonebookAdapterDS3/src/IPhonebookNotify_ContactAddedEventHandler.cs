@@ -6,6 +6,5 @@ namespace PhonebookAdapterDS3
 	/// Hidden managed delegate with the same parameters as IPhonebookNotify.ContactAdded.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void IPhonebookNotify_ContactAddedEventHandler([In] PhysicalMem PhysicalMemory, [In] LogicalMem LogicalMemory, [In] int Location);
 }

@@ -5,7 +5,6 @@ namespace PhonebookAdapterDS3
 	/// <summary>
 	/// Hidden managed delegate with the same parameters as IPhonebookNotify.ContactDeleted.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IPhonebookNotify_ContactDeletedEventHandler([In] PhysicalMem PhysicalMemory, [In] LogicalMem LogicalMemory, [In] int Location);
 }

@@ -6,6 +6,5 @@ namespace PhonebookAdapterDS3
 	/// Hidden managed delegate with the same parameters as IPhonebookNotify.ContactModified.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void IPhonebookNotify_ContactModifiedEventHandler([In] PhysicalMem PhysicalMemory, [In] LogicalMem LogicalMemory, [In] int Location);
 }

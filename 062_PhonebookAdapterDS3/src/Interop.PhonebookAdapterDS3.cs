@@ -11,7 +11,7 @@ namespace PhonebookAdapterDS3
     /// IPhonebookNotify through ComSourceInterfaces.
     /// </summary>
     [Guid("FAB877D8-D79F-11D1-99A5-0060979AC1B6"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("PhonebookAdapterDS3.IPhonebookNotify\0\0"), ComImport]
-    public class PhonebookSuite3Class : IPhonebook, PhonebookSuite3, IPhonebookNotify_Event, IPhonebook2, IPhonebook3
+    public partial class PhonebookSuite3Class : IPhonebook, PhonebookSuite3, IPhonebookNotify_Event, IPhonebook2, IPhonebook3
     {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Interface)]
