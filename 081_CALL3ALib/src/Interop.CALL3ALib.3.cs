@@ -54,7 +54,7 @@ namespace CALL3ALib {
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("CALL3ALib.ICallNotify\0\0")]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.GuidAttribute("3CC36E50-E683-11D1-B1FD-006097838405")]
-    public class CallAdapterClass : ICallBasic, CallAdapter, ICallNotify_Event, ICallSupplementary, ICallDTMF {
+    public partial class CallAdapterClass : ICallBasic, CallAdapter, ICallNotify_Event, ICallSupplementary, ICallDTMF {
         
         /// <summary>
         /// The runtime supplies the body of each InternalCall extern member and forwards it to the
@@ -377,20 +377,17 @@ namespace CALL3ALib {
     }
     
     /// <summary>
-    /// Each delegate has ComVisible(false) and FHidden so that it stays out of what the type
+    /// Each delegate has ComVisible(false) so that it stays out of what the type
     /// library shows to COM clients. It exists only so managed code can subscribe to the matching
     /// ICallNotify method.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_RemoteAlertingEventHandler([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ICallAttr CallItem);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_CallComingEventHandler([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ICallAttr CallItem);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_EstablishedEventHandler([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ICallAttr CallItem);
     
     /// <summary>
@@ -398,15 +395,12 @@ namespace CALL3ALib {
     /// outside this layer.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_ReleasedEventHandler([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ICallAttr CallItem, [System.Runtime.InteropServices.In] int lCause);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_HeldEventHandler([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ICallAttr CallItem);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_RetrievedEventHandler([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ICallAttr CallItem);
     
     /// <summary>
@@ -414,19 +408,15 @@ namespace CALL3ALib {
     /// to bool would break the match with the sink.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_JoinedEventHandler([System.Runtime.InteropServices.In] int CallId, [System.Runtime.InteropServices.In] int succeed);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_SplitEventHandler([System.Runtime.InteropServices.In] int CallId, [System.Runtime.InteropServices.In] int succeed);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_ModeSwitchedEventHandler([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ICallAttr CallItem);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_HeadsetStatusChangedEventHandler([System.Runtime.InteropServices.In] int HeadsetConnected);
     
     /// <summary>
@@ -434,15 +424,12 @@ namespace CALL3ALib {
     /// has to stay the same on both.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_SSNotifyEventHandler([System.Runtime.InteropServices.In] int Mask, [System.Runtime.InteropServices.In, System.Runtime.InteropServices.ComAliasName("CALL3ALib.MPAPI3_SERVICE_CODE")] MPAPI3_SERVICE_CODE ssCode, [System.Runtime.InteropServices.In] int nStatus, [System.Runtime.InteropServices.In] int nSSNotification, [System.Runtime.InteropServices.In] int bCallWaitingIdicator, [System.Runtime.InteropServices.In] int bCallHoldIndicator, [System.Runtime.InteropServices.In] int bConferenceIndicator, [System.Runtime.InteropServices.In] int nCUGIndex, [System.Runtime.InteropServices.In] int bSuppressionRejected, [System.Runtime.InteropServices.In] int bCompMask, [System.Runtime.InteropServices.In] int bCallState, [System.Runtime.InteropServices.In] int bChoice, [System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string wszRemoteAddress);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_HSCSDServiceChangedEventHandler([System.Runtime.InteropServices.In] int RXSlots, [System.Runtime.InteropServices.In] int TXSlots, [System.Runtime.InteropServices.In] int ChannelCoding);
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_CreatingCallEventHandler([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ICallAttr CallItem);
     
     /// <summary>
@@ -450,10 +437,8 @@ namespace CALL3ALib {
     /// happened.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_RemoteOperEventHandler();
     
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_DTMFStringSentEventHandler();
 }

@@ -74,7 +74,6 @@ namespace CALL3ALib
     /// parameters exactly.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_SwappedEventHandler([System.Runtime.InteropServices.In()] int CallId);
     
     /// <summary>
@@ -82,7 +81,6 @@ namespace CALL3ALib
     /// handler.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_USSDStringReceivedEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string USSDString);
     
     /// <summary>
@@ -90,7 +88,6 @@ namespace CALL3ALib
     /// call was transferred.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ICallNotify_TransferredEventHandler();
     
     /// <summary>

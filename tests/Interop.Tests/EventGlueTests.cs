@@ -24,6 +24,7 @@ namespace Interop.Tests
         [InlineData(typeof(SMS3ASuiteLib.ISMSReceiveNotify_Event))]
         [InlineData(typeof(PhonebookAdapterDS3.IPhonebookNotify_Event))]
         [InlineData(typeof(QuabeVo.ICalendarNotify_Event))]
+        [InlineData(typeof(CALL3ALib.ICallNotify_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
