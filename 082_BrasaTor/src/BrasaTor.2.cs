@@ -33,18 +33,15 @@ namespace BrasaTor
     }
 
     /// <summary>
-    /// TypeLibType 16 marks the delegate hidden, and ComVisible(false) keeps it out of any exported
+    /// ComVisible(false) keeps the delegate out of any exported
     /// type library. It exists only for the managed event wiring.
     /// </summary>
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void DApplicationEvents_OnApplicationCloseEventHandler();
 
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void DApplicationEvents_OnApplicationProgressChangeEventHandler([global::System.Runtime.InteropServices.In] int Value);
 
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void DApplicationEvents_OnApplicationStatusChangeEventHandler([global::System.Runtime.InteropServices.In] ApplicationStatusEnum Status);
 
@@ -75,7 +72,7 @@ namespace BrasaTor
     [global::System.Runtime.InteropServices.TypeLibType((short)2)]
     [global::System.Runtime.InteropServices.ClassInterface((short)0)]
     [global::System.Runtime.InteropServices.ComSourceInterfaces("BrasaTor.DFolderEvents\0BrasaTor.IFolderEvents\0\0")]
-    public class FolderClass : IFolder, Folder, DFolderEvents_Event, IFolderEvents_Event
+    public partial class FolderClass : IFolder, Folder, DFolderEvents_Event, IFolderEvents_Event
     {
         /// <summary>
         /// extern with InternalCall means there is no managed body, and the runtime forwards the
@@ -238,27 +235,21 @@ namespace BrasaTor
     /// There are two delegate sets, with and without "_2". They let each source interface have its
     /// own event types while the signatures stay the same.
     /// </summary>
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void IApplicationEvents_OnApplicationCloseEventHandler();
 
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void IApplicationEvents_OnApplicationCloseEventHandler_2();
 
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void IApplicationEvents_OnApplicationProgressChangeEventHandler([global::System.Runtime.InteropServices.In] int Value);
 
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void IApplicationEvents_OnApplicationProgressChangeEventHandler_2([global::System.Runtime.InteropServices.In] int Value);
 
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void IApplicationEvents_OnApplicationStatusChangeEventHandler([global::System.Runtime.InteropServices.In] ApplicationStatusEnum Status);
 
-    [global::System.Runtime.InteropServices.TypeLibType((short)16)]
     [global::System.Runtime.InteropServices.ComVisible(false)]
     public delegate void IApplicationEvents_OnApplicationStatusChangeEventHandler_2([global::System.Runtime.InteropServices.In] ApplicationStatusEnum Status);
 

@@ -25,7 +25,7 @@ namespace BrasaTor {
     [ComSourceInterfacesAttribute("BrasaTor.DSearchEvents\0BrasaTor.ISearchEvents\0\0")]
     [GuidAttribute("3786D0D2-1943-46CA-B15B-E02019FF1459")]
     [ClassInterfaceAttribute(ClassInterfaceType.None)]
-    public class SearchClass : ISearch, Search, DSearchEvents_Event, ISearchEvents_Event {
+    public partial class SearchClass : ISearch, Search, DSearchEvents_Event, ISearchEvents_Event {
         
         /// <summary>
         /// InternalCall with extern means there is no managed body; every call is forwarded to the

@@ -66,6 +66,10 @@ namespace BrasaTor
         stDetectingConnection = 6,
     }
 
+    // Another version of these five interfaces, under other Guids than the ones that the part's
+    // event providers and sink helpers join (those stand in BrasaTor.2.cs and ISearchEngineEvents.cs):
+    // kept, and left out of the build.
+#if BRASATOR_OTHER_VERSION
     /// <summary>
     /// EventInterface declaration
     /// </summary>
@@ -187,12 +191,15 @@ namespace BrasaTor
         [DispId(1)]
         void OnStatusChanged([MarshalAs(UnmanagedType.BStr)] string Status);
     }
+#endif
 
     /// <summary>
     /// EventInterface declaration
     /// </summary>
     [ComImport()]
-    [Guid("3EBCC3C7-8086-41BA-B1A3-93BE2DA690FE")]
+    // The Guid that DFolderEvents_EventProvider asks for, as every other provider of the part asks
+    // for its interface's; 3EBCC3C7-8086-41BA-B1A3-93BE2DA690FE stood here, of the other version.
+    [Guid("84FA9361-FB98-4434-9764-F002244FB9EC")]
     [TypeLibType(4160)]
     [InterfaceType(2)]
     public interface DFolderEvents
@@ -228,7 +235,7 @@ namespace BrasaTor
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("BrasaTor.DApplicationEvents\0BrasaTor.IApplicationEvents\0BrasaTor.DSearchEngineEvents\0BrasaTor.ISearchEngineEvents\0\0")]
     [TypeLibType(2)]
-    public class ApplicationClass : IApplication, Application, DApplicationEvents_Event, IApplicationEvents_Event, DSearchEngineEvents_Event, ISearchEngineEvents_Event
+    public partial class ApplicationClass : IApplication, Application, DApplicationEvents_Event, IApplicationEvents_Event, DSearchEngineEvents_Event, ISearchEngineEvents_Event
     {
         /// <summary>
         /// InternalCall with extern routes each call through the runtime's COM interop to the
@@ -341,7 +348,7 @@ namespace BrasaTor
     [ComImport()]
     [Guid("1058F018-05C3-4381-88AD-572553BFD57D")]
     [TypeLibType(4160)]
-    public interface DApplicationEvents_Event
+    public partial interface DApplicationEvents_Event
     {
     }
 
@@ -351,23 +358,23 @@ namespace BrasaTor
     [ComImport()]
     [Guid("1F3E1975-74D7-4E6B-BCD1-6F810BAE72F5")]
     [TypeLibType(4160)]
-    public interface DFolderEvents_Event
+    public partial interface DFolderEvents_Event
     {
         /// <summary>
-        /// This event interface has no DispId attributes; the members are matched by their position
-        /// in the vtable, so their order must not change.
+        /// One event per DFolderEvents method, each added and removed through
+        /// DFolderEvents_EventProvider.
         /// </summary>
-        void OnSearchDelete([In, MarshalAs(UnmanagedType.BStr)] string ID);
+        event DFolderEvents_OnSearchDeleteEventHandler OnSearchDelete;
 
-        void OnSearchUpdate([In, MarshalAs(UnmanagedType.BStr)] string ID, [In, MarshalAs(UnmanagedType.BStr)] string Location);
+        event DFolderEvents_OnSearchUpdateEventHandler OnSearchUpdate;
 
-        void OnSearchAdd([In, MarshalAs(UnmanagedType.BStr)] string ID, [In, MarshalAs(UnmanagedType.BStr)] string Location);
+        event DFolderEvents_OnSearchAddEventHandler OnSearchAdd;
 
-        void OnFolderDelete([In, MarshalAs(UnmanagedType.BStr)] string ID);
+        event DFolderEvents_OnFolderDeleteEventHandler OnFolderDelete;
 
-        void OnFolderUpdate([In, MarshalAs(UnmanagedType.BStr)] string ID, [In, MarshalAs(UnmanagedType.BStr)] string Location);
+        event DFolderEvents_OnFolderUpdateEventHandler OnFolderUpdate;
 
-        void OnFolderAdd([In, MarshalAs(UnmanagedType.BStr)] string Location);
+        event DFolderEvents_OnFolderAddEventHandler OnFolderAdd;
     }
 
     /// <summary>
@@ -376,7 +383,7 @@ namespace BrasaTor
     [ComImport()]
     [Guid("9705EC9B-BCC3-4A75-9BF0-47FDA4C2B311")]
     [TypeLibType(4160)]
-    public interface IApplicationEvents_Event
+    public partial interface IApplicationEvents_Event
     {
     }
 
@@ -386,7 +393,7 @@ namespace BrasaTor
     [ComImport()]
     [Guid("5F298D40-9C92-4C02-95EB-67FFC4585437")]
     [TypeLibType(4160)]
-    public interface ISearchEngineEvents_Event
+    public partial interface ISearchEngineEvents_Event
     {
     }
 
@@ -417,7 +424,7 @@ namespace BrasaTor
     [ComImport()]
     [Guid("8EB69EC9-6520-44D9-B3CE-7182BE45931A")]
     [TypeLibType(4160)]
-    public interface DSearchEngineEvents_Event
+    public partial interface DSearchEngineEvents_Event
     {
     }
 
