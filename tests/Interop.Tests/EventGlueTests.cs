@@ -51,6 +51,15 @@ namespace Interop.Tests
         [InlineData(typeof(VsHelp.IVsHelpEvents_Event))]
         [InlineData(typeof(MessengerPrivate.DMessengerPrivateEvents_Event), typeof(MessengerPrivate.DMsgrSessionEvents_Event), typeof(MessengerPrivate.DMsgrSessionManagerEvents_Event))]
         [InlineData(typeof(HelpCenterTypeLib.DPCHConnectionCheckEvents_Event), typeof(HelpCenterTypeLib.DPCHToolBarEvents_Event))]
+        [InlineData(typeof(STTNGS3A_SLib.IAOCNotify_Event), typeof(STTNGS3A_SLib.INetworkNotify_Event), typeof(STTNGS3A_SLib.IPhoneInfoNotify_Event))]
+        [InlineData(typeof(RDS.IADCEvents_Event))]
+        [InlineData(typeof(DraraTra.IGarbageNotify_Event), typeof(DraraTra.INetwork4Notify_Event), typeof(DraraTra.IPhoneInfo4Notify_Event), typeof(DraraTra.IProfilesNotify_Event))]
+        [InlineData(typeof(CALADAPTERLib.IPhoneCalendarNotify_Event), typeof(CALADAPTERLib.IPhoneCalendarNotify2_Event))]
+        [InlineData(typeof(SMS3ASuiteLib.ISMSReceiveNotify_Event))]
+        [InlineData(typeof(PhonebookAdapterDS3.IPhonebookNotify_Event))]
+        [InlineData(typeof(QuabeVo.ICalendarNotify_Event))]
+        [InlineData(typeof(CALL3ALib.ICallNotify_Event))]
+        [InlineData(typeof(BrasaTor.DApplicationEvents_Event), typeof(BrasaTor.DFolderEvents_Event), typeof(BrasaTor.DSearchEngineEvents_Event), typeof(BrasaTor.DSearchEvents_Event), typeof(BrasaTor.IApplicationEvents_Event), typeof(BrasaTor.IFolderEvents_Event), typeof(BrasaTor.ISearchEngineEvents_Event), typeof(BrasaTor.ISearchEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
