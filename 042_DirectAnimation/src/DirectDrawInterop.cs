@@ -256,7 +256,7 @@ namespace DirectAnimation
     /// </summary>
     [ComImport(), TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("B6FFC24C-7E13-11D0-9B47-00C04FC2F51D"), ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("DirectAnimation._IDAViewerControlEvents\0\0")]
-    public class DAViewerControlClass : IDA3ViewerControl, DAViewerControl, _IDAViewerControlEvents_Event
+    public partial class DAViewerControlClass : IDA3ViewerControl, DAViewerControl, _IDAViewerControlEvents_Event
     {
 
         // Methods:
@@ -298,7 +298,7 @@ namespace DirectAnimation
     /// serve both controls.
     /// </summary>
     [ComImport(), TypeLibType(TypeLibTypeFlags.FCanCreate), ComSourceInterfaces("DirectAnimation._IDAViewerControlEvents\0\0"), Guid("69AD90EF-1C20-11D1-8801-00C04FC29D46"), ClassInterface(ClassInterfaceType.None)]
-    public class DAViewerControlWindowedClass : IDA3ViewerControlWindowed, DAViewerControlWindowed, _IDAViewerControlEvents_Event
+    public partial class DAViewerControlWindowedClass : IDA3ViewerControlWindowed, DAViewerControlWindowed, _IDAViewerControlEvents_Event
     {
 
         // Methods:

@@ -17,11 +17,13 @@ namespace Interop.Tests
     public class EventGlueTests
     {
         [Theory]
+        [InlineData(typeof(DAExpressLib.IMMSeqEvents_Event), typeof(DAExpressLib.IMMSeqMgrEvents_Event), typeof(DAExpressLib.IPathCtlEvents_Event), typeof(DAExpressLib.ISGrfxCtlEvents_Event), typeof(DAExpressLib.ISpriteCtlEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(MMC20.AppEvents_Event))]
         [InlineData(typeof(HelpServiceTypeLib.DSAFCabinetEvents_Event), typeof(HelpServiceTypeLib.DSAFDataCollectionEvents_Event))]
         [InlineData(typeof(Messenger.DMsgrObjectEvents_Event))]
         [InlineData(typeof(VsHelp.IVsHelpEvents_Event))]
+        [InlineData(typeof(DirectAnimation._IDAViewerControlEvents_Event))]
         [InlineData(typeof(MessengerPrivate.DMessengerPrivateEvents_Event), typeof(MessengerPrivate.DMsgrSessionEvents_Event), typeof(MessengerPrivate.DMsgrSessionManagerEvents_Event))]
         [InlineData(typeof(HelpCenterTypeLib.DPCHConnectionCheckEvents_Event), typeof(HelpCenterTypeLib.DPCHToolBarEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
