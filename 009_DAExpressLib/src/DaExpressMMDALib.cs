@@ -7,19 +7,15 @@ namespace DAExpressLib
     using System;
     
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMMSeqEvents_onpauseEventHandler(int lCookie);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMMSeqEvents_onplayEventHandler(int lCookie);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMMSeqEvents_onseekEventHandler(int lCookie, double dblSeekTime);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMMSeqEvents_onstopEventHandler(int lCookie);
     
@@ -102,23 +98,18 @@ namespace DAExpressLib
     /// lists and marshaling must stay identical to the matching interface methods, or binding a
     /// handler to the event will fail.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMMSeqMgrEvents_oninitEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMMSeqMgrEvents_onpauseEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string bstrTimeline);
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IMMSeqMgrEvents_onplayEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string bstrTimeline);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMMSeqMgrEvents_onseekEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string bstrTimeline, [In()] double dblSeekTime);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMMSeqMgrEvents_onstopEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string bstrTimeline);
     
@@ -243,28 +234,22 @@ namespace DAExpressLib
         void onmarker([MarshalAs(UnmanagedType.BStr)] string name);
     }
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IPathCtlEvents_onmarkerEventHandler([MarshalAs(UnmanagedType.BStr)] string name);
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IPathCtlEvents_onpauseEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IPathCtlEvents_onplayEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IPathCtlEvents_onplaymarkerEventHandler([MarshalAs(UnmanagedType.BStr)] string name);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IPathCtlEvents_onseekEventHandler(double dblTime);
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IPathCtlEvents_onstopEventHandler();
     
     /// <summary>
@@ -354,31 +339,24 @@ namespace DAExpressLib
     }
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ISGrfxCtlEvents_onclickEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void ISGrfxCtlEvents_ondblclickEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ISGrfxCtlEvents_onmousedownEventHandler(int Button, int Shift, int X, int Y);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void ISGrfxCtlEvents_onmousemoveEventHandler(int Button, int Shift, int X, int Y);
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ISGrfxCtlEvents_onmouseoutEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void ISGrfxCtlEvents_onmouseoverEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ISGrfxCtlEvents_onmouseupEventHandler(int Button, int Shift, int X, int Y);
     
     /// <summary>
@@ -508,28 +486,22 @@ namespace DAExpressLib
     /// These delegates mirror the ISpriteCtlEvents methods. Each signature must match its event
     /// exactly, including the unsigned Frame and the BStr marshaling.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void ISpriteCtlEvents_onclickEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void ISpriteCtlEvents_ondblclickEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ISpriteCtlEvents_onframeseekEventHandler(uint Frame);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void ISpriteCtlEvents_onmarkerEventHandler([MarshalAs(UnmanagedType.BStr)] string MarkerName);
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ISpriteCtlEvents_onmedialoadedEventHandler([MarshalAs(UnmanagedType.BStr)] string URL);
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ISpriteCtlEvents_onmousedownEventHandler(int Button, int Shift, int X, int Y);
 }
 #pragma warning restore 1591

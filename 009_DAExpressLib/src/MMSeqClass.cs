@@ -12,7 +12,7 @@ namespace DAExpressLib
 	[System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FControl | System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
 	[System.Runtime.InteropServices.GuidAttribute("4F241DB1-EE9F-11D0-9824-006097C99E51")]
-	public class MMSeqClass : IMMSeq, MMSeq, IMMSeqEvents_Event
+	public partial class MMSeqClass : IMMSeq, MMSeq, IMMSeqEvents_Event
 	{
 		
 		/// <summary>

@@ -11,7 +11,7 @@ namespace DAExpressLib
 	[System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FControl | System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
 	[System.Runtime.InteropServices.GuidAttribute("D7A7D7C3-D47F-11D0-89D3-00A0C90833E6")]
-	public class PathControlClass : IPathCtl, PathControl, IPathCtlEvents_Event
+	public partial class PathControlClass : IPathCtl, PathControl, IPathCtlEvents_Event
 	{
 		/// <summary>
 		/// Dispatch ids here are not in declaration order; Seek uses 24 while the shapes use 17 to

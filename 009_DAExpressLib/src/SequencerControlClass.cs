@@ -12,7 +12,7 @@ namespace DAExpressLib
 	[System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FControl | System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
 	[System.Runtime.InteropServices.GuidAttribute("B0A6BAE2-AAF0-11D0-A152-00A0C908DB96")]
-	public class SequencerControlClass : IMMSeqMgr, SequencerControl, IMMSeqMgrEvents_Event, IEnumerable
+	public partial class SequencerControlClass : IMMSeqMgr, SequencerControl, IMMSeqMgrEvents_Event, IEnumerable
 	{
 		/// <summary>
 		/// Id -4 is the standard enumerator id. The custom marshaler wraps the COM IEnumVARIANT as

@@ -11,7 +11,7 @@ namespace DAExpressLib
 	[System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FControl | System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
 	[System.Runtime.InteropServices.GuidAttribute("FD179533-D86E-11D0-89D6-00A0C90833E6")]
-	public class SpriteControlClass : ISpriteCtl, SpriteControl, ISpriteCtlEvents_Event
+	public partial class SpriteControlClass : ISpriteCtl, SpriteControl, ISpriteCtlEvents_Event
 	{
 		
 		/// <summary>

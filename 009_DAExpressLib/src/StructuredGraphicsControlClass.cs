@@ -10,7 +10,7 @@ namespace DAExpressLib
 	[System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FControl | System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
 	[System.Runtime.InteropServices.GuidAttribute("369303C2-D7AC-11D0-89D5-00A0C90833E6")]
-	public class StructuredGraphicsControlClass : ISGrfxCtl, StructuredGraphicsControl, ISGrfxCtlEvents_Event
+	public partial class StructuredGraphicsControlClass : ISGrfxCtl, StructuredGraphicsControl, ISGrfxCtlEvents_Event
 	{
 		
 		[System.Runtime.InteropServices.DispIdAttribute(21)]

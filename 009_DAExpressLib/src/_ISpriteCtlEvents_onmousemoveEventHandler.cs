@@ -5,6 +5,5 @@ namespace DAExpressLib {
     /// Hidden, not COM-visible event delegate. Button and Shift come from the event as plain ints.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ISpriteCtlEvents_onmousemoveEventHandler(int Button, int Shift, int X, int Y);
 }

@@ -4,6 +4,5 @@ namespace DAExpressLib {
     /// Same signature as onmousemove, so one handler method can serve both.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void ISpriteCtlEvents_onmouseupEventHandler(int Button, int Shift, int X, int Y);
 }
