@@ -199,7 +199,7 @@ Public Class remplacerrepertoire2
                 ' the two buttons were disabled above, so they cannot start this handler again.
                 Do
                     Application.DoEvents()
-                    respt1 = DateDiff(DateInterval.Second, heure, System.Now)
+                    respt1 = DateDiff(DateInterval.Second, heure, Now)
                     resultat3 &= MenuGeneralpartie2.MSComm1.Input
                 Loop Until InStr(resultat3, vbCr) Or (respt1 > 10)
 
@@ -237,7 +237,7 @@ Public Class remplacerrepertoire2
                     ' 10 whole seconds.
                     Do
                         Application.DoEvents()
-                        respt = DateDiff(DateInterval.Second, heure1, System.Now)
+                        respt = DateDiff(DateInterval.Second, heure1, Now)
                         resultat7 &= MenuGeneralpartie2.MSComm1.Input
 
                     Loop Until InStr(resultat7, vbCr) Or (respt > 10)
@@ -267,7 +267,7 @@ Public Class remplacerrepertoire2
                         Dim heure2 As Object = Now
                         Do
                             Application.DoEvents()
-                            respt2 = DateDiff(DateInterval.Second, heure2, System.Now)
+                            respt2 = DateDiff(DateInterval.Second, heure2, Now)
                             resultat4 &= MenuGeneralpartie2.MSComm1.Input
 
                         Loop Until InStr(resultat4, vbCr) Or (respt2 > 10)
@@ -318,7 +318,7 @@ Public Class remplacerrepertoire2
                 Dim heure3 As Object = Now
                 Do
                     Application.DoEvents()
-                    respt3 = DateDiff(DateInterval.Second, heure3, System.Now)
+                    respt3 = DateDiff(DateInterval.Second, heure3, Now)
                     resultat5 &= MenuGeneralpartie2.MSComm1.Input
 
                 Loop Until InStr(resultat5, vbCr) Or (respt3 > 10)
@@ -353,7 +353,7 @@ Public Class remplacerrepertoire2
                 Dim heure4 As Object = Now
                 Do
                     Application.DoEvents()
-                    respt4 = DateDiff(DateInterval.Second, heure4, System.Now)
+                    respt4 = DateDiff(DateInterval.Second, heure4, Now)
                     resultat6 &= MenuGeneralpartie2.MSComm1.Input
 
                 Loop Until InStr(resultat6, vbCr) Or (respt4 > 10)
@@ -390,7 +390,7 @@ Public Class remplacerrepertoire2
                 Dim heure6 As Object = Now
                 Do
                     Application.DoEvents()
-                    respt6 = DateDiff(DateInterval.Second, heure6, System.Now)
+                    respt6 = DateDiff(DateInterval.Second, heure6, Now)
                     resultat9 &= MenuGeneralpartie2.MSComm1.Input
 
                 Loop Until InStr(resultat9, vbCr) Or (respt6 > 10)
@@ -428,7 +428,7 @@ Public Class remplacerrepertoire2
                 Dim heure5 As Object = Now
                 Do
                     Application.DoEvents()
-                    respt5 = DateDiff(DateInterval.Second, heure5, System.Now)
+                    respt5 = DateDiff(DateInterval.Second, heure5, Now)
                     resultat8 &= MenuGeneralpartie2.MSComm1.Input
 
                 Loop Until InStr(resultat8, vbCr) Or (respt5 > 10)
@@ -465,7 +465,7 @@ Public Class remplacerrepertoire2
                 Dim heure7 As Object = Now
                 Do
                     Application.DoEvents()
-                    respt7 = DateDiff(DateInterval.Second, heure7, System.Now)
+                    respt7 = DateDiff(DateInterval.Second, heure7, Now)
                     resultat10 &= MenuGeneralpartie2.MSComm1.Input
 
                 Loop Until InStr(resultat10, vbCr) Or (respt7 > 10)
@@ -500,7 +500,7 @@ Public Class remplacerrepertoire2
                 Dim heure8 As Object = Now
                 Do
                     Application.DoEvents()
-                    respt8 = DateDiff(DateInterval.Second, heure8, System.Now)
+                    respt8 = DateDiff(DateInterval.Second, heure8, Now)
                     resultat11 &= MenuGeneralpartie2.MSComm1.Input
 
                 Loop Until InStr(resultat11, vbCr) Or (respt8 > 10)
@@ -535,7 +535,7 @@ Public Class remplacerrepertoire2
                 Dim heure9 As Object = Now
                 Do
                     Application.DoEvents()
-                    respt9 = DateDiff(DateInterval.Second, heure9, System.Now)
+                    respt9 = DateDiff(DateInterval.Second, heure9, Now)
                     resultat12 &= MenuGeneralpartie2.MSComm1.Input
 
                 Loop Until InStr(resultat12, vbCr) Or (respt9 > 10)
@@ -566,7 +566,7 @@ Public Class remplacerrepertoire2
                 Dim heure10 As Object = Now
                 Do
                     Application.DoEvents()
-                    respt10 = DateDiff(DateInterval.Second, heure10, System.Now)
+                    respt10 = DateDiff(DateInterval.Second, heure10, Now)
                     resultatfin &= MenuGeneralpartie2.MSComm1.Input
 
                 Loop Until InStr(resultatfin, vbCr) Or (respt10 > 10)
