@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Starts the program after the build: lays out its install folder under the folder that drive C:
+# maps to (RV_DRIVE_C, by default ~/.rvparameter/C), keeping files already there, then runs it with
+# the C: mapping (stubs/DriveC) preloaded.
+set -euo pipefail
+bin="$(cd "$(dirname "$0")/src/bin/Debug/net48" && pwd)"
+export RV_DRIVE_C="${RV_DRIVE_C:-$HOME/.rvparameter/C}"
+mkdir -p "$RV_DRIVE_C/Program Files/MELBENOR"
+cp -rn "$bin/RVConfigurator" "$RV_DRIVE_C/Program Files/MELBENOR/"
+LD_PRELOAD="$bin/libdrivec.so" exec mono "$bin/RVparameter.exe" "$@"
