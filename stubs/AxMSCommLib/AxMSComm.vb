@@ -45,10 +45,10 @@ Namespace AxMSCommLib
             End Set
         End Property
 
-        ' Text received and not yet read; reading it empties the buffer.
+        ' Text received and not yet read ("" when nothing is waiting); reading it empties the buffer.
         Public ReadOnly Property Input As Object
             Get
-                Return ligne.ReadExisting()
+                Return If(ligne.BytesToRead = 0, "", ligne.ReadExisting())
             End Get
         End Property
 

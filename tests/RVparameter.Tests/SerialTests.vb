@@ -36,6 +36,42 @@ Public Class SerialTests
         Next
     End Sub
 
+    ''' <summary>Answers the next InputBox with the text given, as the user types it and clicks OK.</summary>
+    Private Shared Sub Repondre(ByVal texte As String)
+        Dim minuteur As New Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+        AddHandler minuteur.Tick, Sub()
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If f.GetType() Is GetType(Form) AndAlso f.Visible Then
+                                              f.Controls.OfType(Of TextBox).Single().Text = texte
+                                              f.Controls.OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK).PerformClick()
+                                              minuteur.Dispose()
+                                          End If
+                                      Next
+                                  End Sub
+    End Sub
+
+    ''' <summary>Slots and the pictures put in them (slot 21 is a text slot, Texte21.bmp).</summary>
+    Private Shared Function Remplir() As Dictionary(Of Integer, Bitmap)
+        Dim images As New Dictionary(Of Integer, Bitmap) From {{1, Motif(7)}, {2, Motif(11)}, {21, Motif(13)}, {22, Motif(17)}}
+        For Each slot In images
+            slot.Value.Save(Local(Essai & If(slot.Key = 21, "\Texte21.bmp", "\" & slot.Key & ".bmp")), ImageFormat.Bmp)
+        Next
+        Return images
+    End Function
+
+    ''' <summary>Checks that a configuration folder holds the pictures given, slot by slot.</summary>
+    Private Shared Sub MemesSlots(ByVal images As Dictionary(Of Integer, Bitmap), ByVal dossier As String)
+        For Each slot In images
+            Using lue As New Bitmap(Local(dossier & "\" & slot.Key & ".bmp"))
+                For x As Integer = 0 To 127
+                    For y As Integer = 0 To 63
+                        Assert.Equal(slot.Value.GetPixel(x, y).ToArgb(), lue.GetPixel(x, y).ToArgb())
+                    Next
+                Next
+            End Using
+        Next
+    End Sub
+
     <Fact>
     Sub ASlotSentAndReadBackShowsTheSamePicture()
         RunUi(Sub()
@@ -52,6 +88,150 @@ Public Class SerialTests
                       MemeImage(image, fenetre.ImagePrincipale.Image)
                       Assert.Equal({"Previsualisation sur l'Afficheur", "Traitement terminé", "Traitement terminé"}, Messages)
                   End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Sub SlotsSentAllAndReadAllIntoANewFolderComeBackTheSame()
+        RunUi(Sub()
+                  Using ligne As New LigneSerie
+                      Dim images = Remplir()
+                      Dim fenetre As Menu_General = Ouvrir()
+
+                      fenetre.downloadbutontot.PerformClick()
+                      Assert.Equal(Enumerable.Range(1, 22).Select(Function(k) $"trame__{k:00}w80"), ligne.Lignes().Where(Function(l) l Like "trame__##w80 *").Select(Function(l) l.Substring(0, 12)))
+                      Repondre("copie")
+                      fenetre.uploadbutontot.PerformClick()
+
+                      MemesSlots(images, Racine & "copie")
+                      Assert.Equal({"Traitement terminé", "Veuillez patienter pendant la création du dossier SVP", "Dossier de configuration créé", "Traitement terminé"}, Messages)
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Sub ASlotSentAndReadBackFromTheMenuShowsTheSamePicture()
+        RunUi(Sub()
+                  Using ligne As New LigneSerie
+                      Dim image As Bitmap = Motif(11)
+                      image.Save(Local(Essai & "\1.bmp"), ImageFormat.Bmp)
+                      Dim fenetre As Menu_General = Ouvrir()
+
+                      fenetre.MenuItem10.PerformClick()
+                      fenetre.ImagePrincipale.Image = Nothing
+                      fenetre.MenuItem5.PerformClick()
+
+                      MemeImage(image, fenetre.ImagePrincipale.Image)
+                      Assert.Equal({"Previsualisation sur l'Afficheur", "Traitement terminé", "Traitement terminé"}, Messages)
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Sub SlotsSentAllFromTheMenuAndReadAllIntoAnExistingFolderComeBackTheSame()
+        RunUi(Sub()
+                  Using ligne As New LigneSerie
+                      Dim images = Remplir()
+                      Directory.CreateDirectory(Local(Racine & "ancienne"))
+                      File.Copy(Local(Essai & "\0.bmp"), Local(Racine & "ancienne\0.bmp"))
+                      Dim fenetre As Menu_General = Ouvrir()
+
+                      fenetre.MenuItem4.PerformClick()
+                      Repondre("ancienne")
+                      fenetre.uploadbutontot.PerformClick()
+                      Dim remplacer = Shown(Of remplacerrepertoire2)()
+                      remplacer.OkButton.PerformClick()
+
+                      ' This form puts New's slot 1 back in the folder after the read; the other slots are the display's.
+                      images.Remove(1)
+                      MemesSlots(images, Racine & "ancienne")
+                      Assert.Equal(Racine & "ancienne", Shown(Of Menu_General)().chemindossier.Text)
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Sub SettingsReachTheDisplayAsTheDigitsBuiltFromTheForm()
+        RunUi(Sub()
+                  Using ligne As New LigneSerie
+                      Ouvrir().MenuItem11.PerformClick()
+                      Dim reglages = Shown(Of paramètres)()
+                      reglages.Com2.Checked = True
+                      reglages.OKCOM.PerformClick()
+                      Assert.Contains("port=COM2", File.ReadAllText(Local(Essai & "\RVConfigurator.ini")))
+                      Assert.Empty(ligne.Lignes().Skip(1))
+
+                      reglages.Com1.Checked = True
+                      reglages.contraste.Text = "30"
+                      reglages.backlight.Text = "7"
+                      reglages.checkreverse.Checked = True
+                      reglages.tempoenc.Text = "12"
+                      reglages.tempoalt.Text = "5"
+                      reglages.tempopass.Text = "25"
+                      reglages.tempoaffpass.Text = "10"
+                      reglages.tempovitdef.Text = "5"
+                      Dim options = {reglages.opt1, reglages.opt2, reglages.opt3, reglages.opt4, reglages.opt5, reglages.opt6, reglages.opt7, reglages.opt8, reglages.opt9, reglages.opt10, reglages.opt11, reglages.opt12}
+                      For k As Integer = 0 To 11
+                          options(k).Text = CStr(20 * k)
+                      Next
+                      reglages.OKPORT.PerformClick()
+
+                      Assert.Equal({"connect", "control00w00 030007001012005025010005000020040060080100120140160180200220"}, ligne.Lignes().Skip(1))
+                      Assert.Equal({"Paramètres enregistrés dans l'afficheur LCD"}, Messages)
+                      Assert.False(reglages.Visible)
+                  End Using
+              End Sub)
+    End Sub
+
+    Private Const Timeout As String = "problème de timeout : vérifiez que l'afficheur LCD est bien branché"
+    Private Const PortIndisponible As String = "Veuillez vérifier que le port sélectionné est disponible"
+
+    <Fact>
+    Sub SendingASlotToALineWithNoDisplayTimesOut()
+        RunUi(Sub()
+                  Using ligne As New LigneSerie(avecAfficheur:=False)
+                      Dim fenetre As Menu_General = Ouvrir()
+                      fenetre.downloadbuton.PerformClick()
+                      Assert.Equal({Timeout, "Traitement terminé"}, Messages)
+                      Assert.False(fenetre.MSComm1.PortOpen)
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Sub ReadingAllFromALineWithNoDisplayTimesOutAndStillMakesTheFolder()
+        RunUi(Sub()
+                  Using ligne As New LigneSerie(avecAfficheur:=False)
+                      Dim fenetre As Menu_General = Ouvrir()
+                      Repondre("copie")
+                      fenetre.uploadbutontot.PerformClick()
+                      Assert.Equal({"Veuillez patienter pendant la création du dossier SVP", Timeout, "Dossier de configuration créé", "Traitement terminé"}, Messages)
+                      Assert.True(File.Exists(Local(Racine & "copie\RVConfigurator.ini")))
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Sub SerialJobsOnAPortThatCannotOpenShowThePortMessage()
+        RunUi(Sub()
+                  Environment.SetEnvironmentVariable("RV_COM1", Path.Combine(Path.GetTempPath(), "rv-no-such-port"))
+                  Dim fenetre As Menu_General = Ouvrir()
+                  fenetre.uploadbuton.PerformClick()
+                  Assert.Equal({PortIndisponible, "Traitement terminé"}, Messages)
+                  Messages.Clear()
+                  fenetre.downloadbutontot.PerformClick()
+                  Assert.Equal({PortIndisponible, "Traitement terminé"}, Messages.Distinct())
+
+                  fenetre.MenuItem11.PerformClick()
+                  Dim reglages = Shown(Of paramètres)()
+                  For Each option_ In {reglages.opt1, reglages.opt2, reglages.opt3, reglages.opt4, reglages.opt5, reglages.opt6, reglages.opt7, reglages.opt8, reglages.opt9, reglages.opt10, reglages.opt11, reglages.opt12}
+                      option_.Text = "0"
+                  Next
+                  Messages.Clear()
+                  reglages.OKPORT.PerformClick()
+                  Assert.Equal({PortIndisponible}, Messages)
+                  Assert.True(reglages.Visible)
+                  Environment.SetEnvironmentVariable("RV_COM1", Nothing)
               End Sub)
     End Sub
 
