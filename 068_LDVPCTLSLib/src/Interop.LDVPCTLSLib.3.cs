@@ -39,7 +39,7 @@ namespace LDVPCTLSLib
     /// factory withholds a license. The other flags match the non-licensed controls.
     /// </summary>
     [ComImport, ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("LDVPCTLSLib._DLDVPResultsEvents\0\0"), Guid("8F6F6788-4009-11D1-8184-00A0C95C0756"), TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl)]
-    public class LDVPResultsClass : _DLDVPResults, LDVPResults, _DLDVPResultsEvents_Event
+    public partial class LDVPResultsClass : _DLDVPResults, LDVPResults, _DLDVPResultsEvents_Event
     {
         [DispId(-552), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern void AboutBox();
@@ -128,7 +128,7 @@ namespace LDVPCTLSLib
     /// the attribute list, but attribute order does not matter.
     /// </summary>
     [ComImport, ClassInterface(ClassInterfaceType.None), Guid("FC894628-B91D-11D1-8254-00A0C95C0756"), TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl), ComSourceInterfaces("LDVPCTLSLib._DLDVPVirusDetailsEvents\0\0")]
-    public class LDVPVirusDetailsClass : _DLDVPVirusDetails, LDVPVirusDetails, _DLDVPVirusDetailsEvents_Event
+    public partial class LDVPVirusDetailsClass : _DLDVPVirusDetails, LDVPVirusDetails, _DLDVPVirusDetailsEvents_Event
     {
         [DispId(-552), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern void AboutBox();

@@ -8,7 +8,7 @@ namespace LDVPCTLSLib {
     /// added handler gets its own sink helper and Advise cookie. All sinks share one connection
     /// point, which is found on the first add and released when the last sink is removed.
     /// </summary>
-    internal sealed class _DLDVPResultsEvents_EventProvider : LDVPCTLSLib._DLDVPResultsEvents_Event, System.IDisposable {
+    internal sealed partial class _DLDVPResultsEvents_EventProvider : LDVPCTLSLib._DLDVPResultsEvents_Event, System.IDisposable {
         private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
         private System.Collections.ArrayList m_aEventSinkHelpers;
         private System.Runtime.InteropServices.UCOMIConnectionPoint m_ConnectionPoint;
