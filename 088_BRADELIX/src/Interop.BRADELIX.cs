@@ -36,25 +36,27 @@ namespace BRADELIX {
         }
         
         /// <summary>
-        /// The ref parameter is passed to the handler as out, so an attached handler must assign c.
-        /// With no handler, c keeps the caller's value.
+        /// The out parameter is passed on to the handler, so an attached handler must assign c.
+        /// With no handler, c comes back null.
         /// </summary>
-        public void QueryValidAttachPoints(IDdsLayoutObject a, IDdsLayoutObject b, ref IDdsPoints c) {
+        public void QueryValidAttachPoints(IDdsLayoutObject a, IDdsLayoutObject b, out IDdsPoints c) {
             if ((this.m_QueryValidAttachPointsDelegate != null)) {
                 this.m_QueryValidAttachPointsDelegate(a, b, out c);
                 return;
             }
+            c = null;
         }
         
         /// <summary>
         /// Same rule as QueryValidAttachPoints: the handler must assign b through out, and b is
-        /// untouched when no handler is attached.
+        /// null when no handler is attached.
         /// </summary>
-        public void UpdateAttachPoints(IDdsLayoutObject a, ref IDdsPoints b) {
+        public void UpdateAttachPoints(IDdsLayoutObject a, out IDdsPoints b) {
             if ((this.m_UpdateAttachPointsDelegate != null)) {
                 this.m_UpdateAttachPointsDelegate(a, out b);
                 return;
             }
+            b = null;
         }
         
         /// <summary>
@@ -166,7 +168,7 @@ namespace BRADELIX {
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("BRADELIX._IDdsLayoutManagerEvents\0\0")]
     [System.Runtime.InteropServices.GuidAttribute("5F847507-3E17-11D3-BABB-00C04F72FB4E")]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
-    public class DdsLayoutManagerClass : IDdsLayoutManager, DdsLayoutManager, _IDdsLayoutManagerEvents_Event {
+    public partial class DdsLayoutManagerClass : IDdsLayoutManager, DdsLayoutManager, _IDdsLayoutManagerEvents_Event {
         
         /// <summary>
         /// Every member here is extern InternalCall. The runtime forwards each call to the native
