@@ -15,7 +15,7 @@ namespace VALLAVIK
     [Guid("4FAAB301-CEF6-477C-9F58-F601039E9B78")]
     [ComSourceInterfaces("VALLAVIK._IDdsGenericEvents\0\0")]
     [ComImport()]
-    public class DDSGenericClass : IDdsGeneric, DDSGeneric, _IDdsGenericEvents_Event
+    public partial class DDSGenericClass : IDdsGeneric, DDSGeneric, _IDdsGenericEvents_Event
     {
         /// <summary>
         /// The dispatch id must match the component's, or late-bound calls go to the wrong member.

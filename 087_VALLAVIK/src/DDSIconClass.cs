@@ -18,7 +18,7 @@ namespace VALLAVIK
     [ComSourceInterfaces("VALLAVIK._IDdsIconEvents\0\0")]
     [ComImport()]
     [DefaultMember("Caption")]
-    public class DDSIconClass : IDdsIcon, DDSIcon, _IDdsIconEvents_Event
+    public partial class DDSIconClass : IDdsIcon, DDSIcon, _IDdsIconEvents_Event
     {
         /// <summary>
         /// When Index is left out the default -1 is passed through to the component.

@@ -45,7 +45,6 @@ namespace VALLAVIK
     // Parameters:
     //   t:
     //     Parameter t of the event
-    [System.Runtime.InteropServices.TypeLibType((short)0x0010)]
     [System.Runtime.InteropServices.ComVisible(false)]
     public delegate void _IDdsTextEvents_JustificationChangedEventHandler(DdsTextJustificationType t);
 
@@ -61,7 +60,6 @@ namespace VALLAVIK
     //
     //   Y:
     //     Parameter Y of the event
-    [System.Runtime.InteropServices.TypeLibType((short)0x0010)]
     [System.Runtime.InteropServices.ComVisible(false)]
     public delegate void _IDdsTextEvents_OnRightClickEventHandler([System.Runtime.InteropServices.In] int X, [System.Runtime.InteropServices.In] int Y);
 
@@ -70,7 +68,6 @@ namespace VALLAVIK
     // Summary:
     //     Represents the method that will handle the TextChangedByUser event of a VALLAVIK._IDdsTextEvents
     //     interface
-    [System.Runtime.InteropServices.TypeLibType((short)0x0010)]
     [System.Runtime.InteropServices.ComVisible(false)]
     public delegate void _IDdsTextEvents_TextChangedByUserEventHandler();
 

@@ -364,27 +364,23 @@ namespace VALLAVIK
     /// Delegate declaration for Click
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _IDdsDiagramEvents_ClickEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] IDdsDiagramObject DiagramObject, [System.Runtime.InteropServices.In()] DdsMouseButton Button, [System.Runtime.InteropServices.In()] int KeyState, [System.Runtime.InteropServices.In()] int X, [System.Runtime.InteropServices.In()] int Y);
     
     /// <summary>
     /// Delegate declaration for ConnectorChangingAttachmentObject
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _IDdsDiagramEvents_ConnectorChangingAttachmentObjectEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] IDdsDiagramConnector DiagramConnector, [System.Runtime.InteropServices.In()] DdsConnectorSide SideChanging, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] IDdsDiagramObject NewObject, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref bool Allow);
     
     /// <summary>
     /// Delegate declaration for ConnectorRouted
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _IDdsDiagramEvents_ConnectorRoutedEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] IDdsDiagramConnector Connector);
     
     /// <summary>
     /// Delegate declaration for CreateVirtualConnector
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     public delegate void _IDdsDiagramEvents_CreateVirtualConnectorEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] IDdsDiagramConnector Connector, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string ProgID);
 }
