@@ -26,7 +26,7 @@ namespace DDSLibrary
     [ComSourceInterfaces("DDSLibrary.ICombEvents\0\0")]
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     [ClassInterface(ClassInterfaceType.None)]
-    public class CombClass : IComb, Comb, ICombEvents_Event
+    public partial class CombClass : IComb, Comb, ICombEvents_Event
     {
         /// <summary>
         /// DispIds on the class must equal the ones on IComb (6 and 7). A mismatch sends late-bound
@@ -58,7 +58,7 @@ namespace DDSLibrary
     [ComSourceInterfaces("DDSLibrary.IDDSIconEvents\0\0")]
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     [ClassInterface(ClassInterfaceType.None)]
-    public class DDSIconClass : IDDSIcon, DDSIcon, IDDSIconEvents_Event
+    public partial class DDSIconClass : IDDSIcon, DDSIcon, IDDSIconEvents_Event
     {
         /// <summary>
         /// Class members mirror IDDSIcon one for one, and calls dispatch through that interface.
@@ -97,7 +97,7 @@ namespace DDSLibrary
     [ComSourceInterfaces("DDSLibrary.IDDSLabelEvents\0\0")]
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     [ClassInterface(ClassInterfaceType.None)]
-    public class DDSLabelClass : IDDSLabel, DDSLabel, IDDSLabelEvents_Event
+    public partial class DDSLabelClass : IDDSLabel, DDSLabel, IDDSLabelEvents_Event
     {
         /// <summary>
         /// Must stay in step with IDDSLabel.
@@ -277,19 +277,15 @@ namespace DDSLibrary
     /// source interface.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ICombEvents_ClickEventHandler();
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ICombEvents_DblClickEventHandler();
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ICombEvents_KeyPressEventHandler([In] int Key);
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void ICombEvents_QueryStartDragEventHandler();
 
     /// <summary>
@@ -354,7 +350,6 @@ namespace DDSLibrary
     /// Parameters match IDDSIconEvents.Click one for one.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IDDSIconEvents_ClickEventHandler([In] int lMouseX, [In] int lMouseY);
 
     [TypeLibType(TypeLibTypeFlags.FDispatchable)]
@@ -391,11 +386,9 @@ namespace DDSLibrary
     /// Parameter order (ix, iy) must match IDDSLabelEvents.OnRightClick.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IDDSLabelEvents_OnRightClickEventHandler([In] int ix, [In] int iy);
 
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IDDSLabelEvents_TextChangedByUserEventHandler();
 
     /// <summary>

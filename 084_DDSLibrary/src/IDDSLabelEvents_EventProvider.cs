@@ -3,7 +3,7 @@ namespace DDSLibrary
   using System;
   using System.Runtime.InteropServices;
 
-  internal sealed class IDDSLabelEvents_EventProvider : IDDSLabelEvents_Event, IDisposable
+  internal sealed partial class IDDSLabelEvents_EventProvider : IDDSLabelEvents_Event, IDisposable
   {
     UCOMIConnectionPointContainer m_ConnectionPointContainer;
     System.Collections.ArrayList m_aEventSinkHelpers;

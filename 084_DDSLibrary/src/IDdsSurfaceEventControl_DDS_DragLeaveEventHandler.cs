@@ -6,7 +6,6 @@ namespace DDSLibrary
 	/// <summary>
 	/// Has no arguments because leaving a drag carries no data.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IDdsSurfaceEventControl_DDS_DragLeaveEventHandler();
 }

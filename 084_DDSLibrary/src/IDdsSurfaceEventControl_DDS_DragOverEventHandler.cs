@@ -6,7 +6,6 @@ namespace DDSLibrary
 	/// <summary>
 	/// Unlike DragEnter, no data object is passed; only keys and position.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IDdsSurfaceEventControl_DDS_DragOverEventHandler([In] int grfKeyState, [In] int x, [In] int y, out int pdwEffect);
 }

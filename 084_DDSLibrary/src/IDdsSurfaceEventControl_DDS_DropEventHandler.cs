@@ -6,7 +6,6 @@ namespace DDSLibrary
 	/// <summary>
 	/// The signature must match DDS_Drop exactly, including the out effect.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IDdsSurfaceEventControl_DDS_DropEventHandler([In][MarshalAs(UnmanagedType.IUnknown)] object pDataObject, [In] int grfKeyState, [In] int x, [In] int y, out int pdwEffect);
 }

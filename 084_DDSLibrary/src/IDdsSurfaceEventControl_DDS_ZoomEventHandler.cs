@@ -7,6 +7,5 @@ namespace DDSLibrary
 	/// ref short lets the event handler rewrite the zoom value.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void IDdsSurfaceEventControl_DDS_ZoomEventHandler([In][Out] ref short pNewZoom, [In] short Zoom);
 }

@@ -7,6 +7,5 @@ namespace DDSLibrary
 	/// Only the group id reaches the handler, not the object.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void IDdsSurfaceEventControl_NotifyGroupDeletedEventHandler([In] int dwGroupID);
 }

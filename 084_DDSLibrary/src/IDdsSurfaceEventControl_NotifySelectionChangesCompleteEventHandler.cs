@@ -6,7 +6,6 @@ namespace DDSLibrary
 	/// <summary>
 	/// Marks the end of a batch of selection changes.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IDdsSurfaceEventControl_NotifySelectionChangesCompleteEventHandler();
 }

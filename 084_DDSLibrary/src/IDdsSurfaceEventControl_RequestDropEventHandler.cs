@@ -6,7 +6,6 @@ namespace DDSLibrary
 	/// <summary>
 	/// fRequest carries the handler's decision back to the caller.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IDdsSurfaceEventControl_RequestDropEventHandler([In] int dropEffect, out bool fRequest);
 }

@@ -6,7 +6,6 @@ namespace DDSLibrary
 	/// <summary>
 	/// Raised once layout has finished.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IDdsSurfaceEventLayout_NotifyLayoutCompletedEventHandler();
 }

@@ -7,6 +7,5 @@ namespace DDSLibrary
 	/// The return value feeds straight back into RequestContinueLayout.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate bool IDdsSurfaceEventLayout_RequestContinueLayoutEventHandler();
 }

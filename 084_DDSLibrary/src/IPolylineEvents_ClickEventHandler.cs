@@ -6,7 +6,6 @@ namespace DDSLibrary
 	/// <summary>
 	/// Bound to the stock Click event of IPolylineEvents.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IPolylineEvents_ClickEventHandler();
 }

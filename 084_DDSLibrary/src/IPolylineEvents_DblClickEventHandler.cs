@@ -6,7 +6,6 @@ namespace DDSLibrary
 	/// <summary>
 	/// Bound to the stock DblClick event.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void IPolylineEvents_DblClickEventHandler();
 }

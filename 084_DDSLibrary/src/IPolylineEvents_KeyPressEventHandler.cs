@@ -7,6 +7,5 @@ namespace DDSLibrary
 	/// Passes the key code through unchanged.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void IPolylineEvents_KeyPressEventHandler([In] int Key);
 }

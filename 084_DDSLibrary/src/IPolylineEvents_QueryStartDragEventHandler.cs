@@ -7,6 +7,5 @@ namespace DDSLibrary
 	/// Takes no arguments and returns no answer.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void IPolylineEvents_QueryStartDragEventHandler();
 }

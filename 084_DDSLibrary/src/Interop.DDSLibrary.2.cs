@@ -117,18 +117,23 @@ namespace DDSLibrary {
         }
         
         /// <summary>
-        /// The ref parameters that the surface passes in become out arguments for the handler. The
+        /// The out parameters that the surface passes in are out arguments for the handler too. The
         /// handler must assign every one of them, and the incoming values of dataObject,
         /// dropSource, allowedEffects, offsetX and offsetY never reach it. When no handler is
-        /// attached, all of them go back to the caller unchanged.
+        /// attached, they go back to the caller as null and 0.
         /// </summary>
-        public void DDS_OverrideControlDrag(ref object control, int x, int y, ref object dataObject, ref object dropSource, System.IntPtr window, ref int allowedEffects, ref int offsetX, ref int offsetY) {
+        public void DDS_OverrideControlDrag(ref object control, int x, int y, out object dataObject, out object dropSource, System.IntPtr window, out int allowedEffects, out int offsetX, out int offsetY) {
             if ((this.m_DDS_OverrideControlDragDelegate != null)) {
                 // Only control is passed by ref, so it is the one value the handler can both read
                 // and replace.
                 this.m_DDS_OverrideControlDragDelegate(ref control, x, y, out dataObject, out dropSource, window, out allowedEffects, out offsetX, out offsetY);
                 return;
             }
+            dataObject = null;
+            dropSource = null;
+            allowedEffects = 0;
+            offsetX = 0;
+            offsetY = 0;
         }
         
         public void FormDoubleClick(object control, int x, int y) {
@@ -154,13 +159,14 @@ namespace DDSLibrary {
         
         /// <summary>
         /// effect reaches the handler as out, so the handler must set it and cannot see the value
-        /// the surface supplied. With no handler, effect is returned as it came in.
+        /// the surface supplied. With no handler, effect is returned as 0.
         /// </summary>
-        public void DDS_Drop(object dataObject, int keyState, int x, int y, ref int effect) {
+        public void DDS_Drop(object dataObject, int keyState, int x, int y, out int effect) {
             if ((this.m_DDS_DropDelegate != null)) {
                 this.m_DDS_DropDelegate(dataObject, keyState, x, y, out effect);
                 return;
             }
+            effect = 0;
         }
         
         public void DDS_DragLeave() {
@@ -171,55 +177,59 @@ namespace DDSLibrary {
         }
         
         /// <summary>
-        /// Same pattern as DDS_Drop: the handler must assign effect, and the caller's own value
-        /// survives only when no handler is attached.
+        /// Same pattern as DDS_Drop: the handler must assign effect, which is 0 when no handler is
+        /// attached.
         /// </summary>
-        public void DDS_DragOver(int keyState, int x, int y, ref int effect) {
+        public void DDS_DragOver(int keyState, int x, int y, out int effect) {
             if ((this.m_DDS_DragOverDelegate != null)) {
                 this.m_DDS_DragOverDelegate(keyState, x, y, out effect);
                 return;
             }
+            effect = 0;
         }
         
-        public void DDS_DragEnter(object dataObject, int keyState, int x, int y, ref int effect) {
+        public void DDS_DragEnter(object dataObject, int keyState, int x, int y, out int effect) {
             if ((this.m_DDS_DragEnterDelegate != null)) {
                 this.m_DDS_DragEnterDelegate(dataObject, keyState, x, y, out effect);
                 return;
             }
+            effect = 0;
         }
         
         /// <summary>
         /// The Request* methods let the handler veto an operation through cancel. The handler must
-        /// assign cancel as out. When no handler is attached, cancel keeps whatever the surface
-        /// passed, so the default decision lies with the caller.
+        /// assign cancel as out. When no handler is attached, cancel comes back false.
         /// </summary>
-        public void RequestControlMove(object control, ref bool cancel) {
+        public void RequestControlMove(object control, out bool cancel) {
             if ((this.m_RequestControlMoveDelegate != null)) {
                 this.m_RequestControlMoveDelegate(control, out cancel);
                 return;
             }
+            cancel = false;
         }
         
         /// <summary>
         /// format is passed through as an int without any check; its meaning is defined by the
         /// surface.
         /// </summary>
-        public void RequestDrop(int format, ref bool cancel) {
+        public void RequestDrop(int format, out bool cancel) {
             if ((this.m_RequestDropDelegate != null)) {
                 this.m_RequestDropDelegate(format, out cancel);
                 return;
             }
+            cancel = false;
         }
         
         /// <summary>
         /// Both the numeric id and the group object are forwarded, so the handler can decide before
         /// the deletion happens. NotifyGroupDeleted later delivers only the id.
         /// </summary>
-        public void RequestGroupDeleted(int groupId, object group, ref bool cancel) {
+        public void RequestGroupDeleted(int groupId, object group, out bool cancel) {
             if ((this.m_RequestGroupDeletedDelegate != null)) {
                 this.m_RequestGroupDeletedDelegate(groupId, group, out cancel);
                 return;
             }
+            cancel = false;
         }
         
         public void NotifyGroupDeleted(int groupId) {
@@ -236,11 +246,12 @@ namespace DDSLibrary {
             }
         }
         
-        public void RequestControlDeleted(object control, ref bool cancel) {
+        public void RequestControlDeleted(object control, out bool cancel) {
             if ((this.m_RequestControlDeletedDelegate != null)) {
                 this.m_RequestControlDeletedDelegate(control, out cancel);
                 return;
             }
+            cancel = false;
         }
         
         public void NotifyControlCreated(object control) {

@@ -249,7 +249,7 @@ namespace DDSLibrary {
     [ClassInterface(ClassInterfaceType.None)]
     [TypeLibType(2)]
     [ComSourceInterfaces("DDSLibrary.IDdsSurfaceEventControl\0DDSLibrary.IDdsSurfaceEventLayout\0\0")]
-    public class IDdsSurfaceClass : IDdsMethods, IDdsSurface, 
+    public partial class IDdsSurfaceClass : IDdsMethods, IDdsSurface, 
         IDdsSurfaceEventControl_Event, IDdsProperties, IDdsSurfaceEventLayout_Event {
         /// <summary>
         /// The signatures must stay identical to IDdsMethods, including the MarshalAs attributes.

@@ -178,14 +178,18 @@ namespace DDSLibrary
         }
 
         /// <summary>
-        /// When no handler is attached, b is left exactly as the caller passed it in; the handler's
-        /// out parameter is only written through to b when a delegate is invoked.
+        /// When no handler is attached, b comes back false; the handler's out parameter is only
+        /// written through to b when a delegate is invoked.
         /// </summary>
-        public void RequestLayout(object a, ref bool b)
+        public void RequestLayout(object a, out bool b)
         {
             if (m_RequestLayoutDelegate != null)
             {
                 m_RequestLayoutDelegate.Invoke(a, out b);
+            }
+            else
+            {
+                b = false;
             }
         }
 

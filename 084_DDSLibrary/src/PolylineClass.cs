@@ -12,7 +12,7 @@ namespace DDSLibrary
 	[ComSourceInterfaces("DDSLibrary.IPolylineEvents\0\0")]
 	[Guid("D24D4453-1F01-11D1-8E63-006097D2DF48")]
 	[ComImport]
-	public class PolylineClass : IPolyline, Polyline, IPolylineEvents_Event
+	public partial class PolylineClass : IPolyline, Polyline, IPolylineEvents_Event
 	{
 		/// <summary>
 		/// The DispIds here must stay equal to those declared on IPolyline, or dispatch calls

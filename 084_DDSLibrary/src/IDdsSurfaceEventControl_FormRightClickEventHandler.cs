@@ -1,0 +1,7 @@
+using System.Runtime.InteropServices;
+
+namespace DDSLibrary
+{
+	[ComVisible(false)]
+	public delegate void IDdsSurfaceEventControl_FormRightClickEventHandler([In][MarshalAs(UnmanagedType.IUnknown)] object pDiagObject, [In] int x, [In] int y);
+}
