@@ -59,24 +59,31 @@ namespace DeploymentLib
             }
         }
 
-        public void OnBuildStatus(DeploymentLib.IVsdBuildManager buildManager, object source, int status, string message, ref bool cancel)
+        public void OnBuildStatus(DeploymentLib.IVsdBuildManager buildManager, object source, int status, string message, out bool cancel)
         {
             if (m_OnBuildStatusDelegate != null)
             {
-                // The COM side passes cancel by reference but the handler takes it as out, so a
-                // handler must assign it; when no handler is registered the caller's value is
-                // returned unchanged.
+                // The COM side passes cancel as out and the handler takes it as out, so a
+                // handler must assign it; when no handler is registered cancel comes back false.
                 m_OnBuildStatusDelegate(buildManager, source, status, message, out cancel);
+            }
+            else
+            {
+                cancel = false;
             }
         }
 
-        public void OnBuildError(DeploymentLib.IVsdBuildManager buildManager, object source, int errorCode, int category, DeploymentLib.VSTASKPRIORITY priority, string message, int line, ref bool cancel)
+        public void OnBuildError(DeploymentLib.IVsdBuildManager buildManager, object source, int errorCode, int category, DeploymentLib.VSTASKPRIORITY priority, string message, int line, out bool cancel)
         {
             if (m_OnBuildErrorDelegate != null)
             {
-                // As with OnBuildStatus, the handler must set cancel, and with no handler the
-                // incoming value passes back untouched.
+                // As with OnBuildStatus, the handler must set cancel, and with no handler it comes
+                // back false.
                 m_OnBuildErrorDelegate(buildManager, source, errorCode, category, priority, message, line, out cancel);
+            }
+            else
+            {
+                cancel = false;
             }
         }
 

@@ -54,7 +54,6 @@ namespace DeploymentLib
     /// TypeLibType 16 marks the delegate as hidden. It adapts the OnAddObject event for managed
     /// subscribers.
     /// </summary>
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void IVsdManagedCollectionEvent_OnAddObjectEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string Key, [In()] [MarshalAs(UnmanagedType.IDispatch)] object EventObject, [In()] [Out()] ref bool Reserved);
     
@@ -62,11 +61,9 @@ namespace DeploymentLib
     /// Continue is in/out, so a handler can clear it to ask the collection to stop the
     /// modification.
     /// </summary>
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void IVsdManagedCollectionEvent_OnModifyObjectEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string Key, [In()] [MarshalAs(UnmanagedType.IDispatch)] object EventObject, [In()] int ID, [In()] [Out()] ref bool Continue);
     
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void IVsdManagedCollectionEvent_OnRemoveObjectEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string Key, [In()] [MarshalAs(UnmanagedType.IDispatch)] object EventObject, [In()] [Out()] ref bool Reserved);
     

@@ -146,7 +146,7 @@ namespace DeploymentLib {
     [TypeLibTypeAttribute(TypeLibTypeFlags.FCanCreate)]
     [ComImportAttribute()]
     [ComSourceInterfacesAttribute("DeploymentLib.IVsdManagedCollectionEvent\0\0")]
-    public class VsdManagedCollectionClass : IVsdManagedCollection, VsdManagedCollection, IVsdManagedCollectionEvent_Event, IVsdPersistProperties, System.Collections.IEnumerable {
+    public partial class VsdManagedCollectionClass : IVsdManagedCollection, VsdManagedCollection, IVsdManagedCollectionEvent_Event, IVsdPersistProperties, System.Collections.IEnumerable {
         
         /// <summary>
         /// Same DISPID -4 enumerator hookup as the plain collection. Keep the marshaler type string

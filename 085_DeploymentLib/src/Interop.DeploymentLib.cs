@@ -44,13 +44,17 @@ namespace DeploymentLib
       }
     }
     
-    public void OnValidateError(DeploymentLib.IVsdValidationManager a, object b, int c, int d, VSTASKPRIORITY e, string f, int g, ref bool h)
+    public void OnValidateError(DeploymentLib.IVsdValidationManager a, object b, int c, int d, VSTASKPRIORITY e, string f, int g, out bool h)
     {
       if (m_OnValidateErrorDelegate != null)
       {
         // Passed as out, so the handler must assign h and the value the caller supplied is never
         // seen by it; that assignment replaces what the caller gets back.
         m_OnValidateErrorDelegate(a, b, c, d, e, f, g, out h);
+      }
+      else
+      {
+        h = false;
       }
     }
     
@@ -94,22 +98,30 @@ namespace DeploymentLib
       }
     }
     
-    public void OnDeployStatus(DeploymentLib.IVsdDeploymentManager a, object b, int c, string d, ref bool e)
+    public void OnDeployStatus(DeploymentLib.IVsdDeploymentManager a, object b, int c, string d, out bool e)
     {
-      // With no handler set, e is returned exactly as the caller passed it.
+      // With no handler set, e comes back false.
       if (m_OnDeployStatusDelegate != null)
       {
         // As with the error events, e is passed as out, so the handler cannot read the caller's
         // value and must set a new one.
         m_OnDeployStatusDelegate(a, b, c, d, out e);
       }
+      else
+      {
+        e = false;
+      }
     }
     
-    public void OnDeployError(DeploymentLib.IVsdDeploymentManager a, object b, int c, int d, VSTASKPRIORITY e, string f, int g, ref bool h)
+    public void OnDeployError(DeploymentLib.IVsdDeploymentManager a, object b, int c, int d, VSTASKPRIORITY e, string f, int g, out bool h)
     {
       if (m_OnDeployErrorDelegate != null)
       {
         m_OnDeployErrorDelegate(a, b, c, d, e, f, g, out h);
+      }
+      else
+      {
+        h = false;
       }
     }
     
@@ -147,12 +159,16 @@ namespace DeploymentLib
       }
     }
     
-    public void OnBeforeObjectChange(object a, int b, bool c, ref bool d)
+    public void OnBeforeObjectChange(object a, int b, bool c, out bool d)
     {
       if (m_OnBeforeObjectChangeDelegate != null)
       {
         // d goes out, so the handler must set it even when it only reads a, b and c.
         m_OnBeforeObjectChangeDelegate(a, b, c, out d);
+      }
+      else
+      {
+        d = false;
       }
     }
   }

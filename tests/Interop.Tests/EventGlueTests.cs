@@ -27,6 +27,7 @@ namespace Interop.Tests
         [InlineData(typeof(LDVPTASKFSLib._DLDVPTaskFSEvents_Event))]
         [InlineData(typeof(LDVPCTLSLib._DLDVPResultsEvents_Event), typeof(LDVPCTLSLib._DLDVPVirusDetailsEvents_Event))]
         [InlineData(typeof(DDSLibrary.ICombEvents_Event), typeof(DDSLibrary.IDDSIconEvents_Event), typeof(DDSLibrary.IDDSLabelEvents_Event), typeof(DDSLibrary.IDdsSurfaceEventControl_Event), typeof(DDSLibrary.IDdsSurfaceEventLayout_Event), typeof(DDSLibrary.IPolylineEvents_Event))]
+        [InlineData(typeof(DeploymentLib.IVsdDeployableBuildEvent_Event), typeof(DeploymentLib.IVsdDeployableDeployEvent_Event), typeof(DeploymentLib.IVsdDeployableValidateEvent_Event), typeof(DeploymentLib.IVsdManagedCollectionEvent_Event), typeof(DeploymentLib.IVsdObjectChangeEvent_Event))]
         [InlineData(typeof(VALLAVIK._IDdsGenericEvents_Event), typeof(VALLAVIK._IDdsIconEvents_Event), typeof(VALLAVIK._IDdsTextEvents_Event))]
         [InlineData(typeof(BRADELIX._IDdsLayoutManagerEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
