@@ -60,6 +60,11 @@ namespace Interop.Tests
         [InlineData(typeof(QuabeVo.ICalendarNotify_Event))]
         [InlineData(typeof(CALL3ALib.ICallNotify_Event))]
         [InlineData(typeof(BrasaTor.DApplicationEvents_Event), typeof(BrasaTor.DFolderEvents_Event), typeof(BrasaTor.DSearchEngineEvents_Event), typeof(BrasaTor.DSearchEvents_Event), typeof(BrasaTor.IApplicationEvents_Event), typeof(BrasaTor.IFolderEvents_Event), typeof(BrasaTor.ISearchEngineEvents_Event), typeof(BrasaTor.ISearchEvents_Event))]
+        [InlineData(typeof(LDVPCTLSLib._DLDVPResultsEvents_Event), typeof(LDVPCTLSLib._DLDVPVirusDetailsEvents_Event))]
+        [InlineData(typeof(DDSLibrary.ICombEvents_Event), typeof(DDSLibrary.IDDSIconEvents_Event), typeof(DDSLibrary.IDDSLabelEvents_Event), typeof(DDSLibrary.IDdsSurfaceEventControl_Event), typeof(DDSLibrary.IDdsSurfaceEventLayout_Event), typeof(DDSLibrary.IPolylineEvents_Event))]
+        [InlineData(typeof(DeploymentLib.IVsdDeployableBuildEvent_Event), typeof(DeploymentLib.IVsdDeployableDeployEvent_Event), typeof(DeploymentLib.IVsdDeployableValidateEvent_Event), typeof(DeploymentLib.IVsdManagedCollectionEvent_Event), typeof(DeploymentLib.IVsdObjectChangeEvent_Event))]
+        [InlineData(typeof(VALLAVIK._IDdsGenericEvents_Event), typeof(VALLAVIK._IDdsIconEvents_Event), typeof(VALLAVIK._IDdsTextEvents_Event))]
+        [InlineData(typeof(BRADELIX._IDdsLayoutManagerEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
