@@ -210,5 +210,13 @@ namespace Oxygen {
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(59)]
         public virtual extern bool ResetColorStartupLogo();
+        public virtual extern event IMobileEvents_OnSMSMessageReceivedEventHandler OnSMSMessageReceived;
+        public virtual extern event IMobileEvents_OnSMSReportReceivedEventHandler OnSMSReportReceived;
+        public virtual extern event IMobileEvents_OnOpenEventHandler OnOpen;
+        public virtual extern event IMobileEvents_OnConnectionErrorEventHandler OnConnectionError;
+        public virtual extern event IMobileEvents_OnCloseEventHandler OnClose;
+        public virtual extern event IMobileEvents_OnSMSMessageSendEventHandler OnSMSMessageSend;
+        public virtual extern event IMobileEvents_OnFileUploadEventHandler OnFileUpload;
+        public virtual extern event IMobileEvents_OnFileDownloadEventHandler OnFileDownload;
     }
 }

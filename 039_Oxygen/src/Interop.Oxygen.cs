@@ -241,35 +241,27 @@ namespace Oxygen
     /// can subscribe to the matching IMobileEvents callbacks, and their parameter lists must stay
     /// identical to those methods.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMobileEvents_OnSMSMessageReceivedEventHandler([In()] int Index, [In()] double Time, [In()] [MarshalAs(UnmanagedType.BStr)] string Text, [In()] [MarshalAs(UnmanagedType.BStr)] string PhoneNumber, [In()] bool HasPicture);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMobileEvents_OnSMSReportReceivedEventHandler([In()] int Index, [In()] double Time, [In()] [MarshalAs(UnmanagedType.BStr)] string PhoneNumber, [In()] int Delivery, [In()] int DeliveryExt);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMobileEvents_OnOpenEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string PhoneIMEI, [In()] double ConnectTime);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMobileEvents_OnConnectionErrorEventHandler([In()] int Device, [In()] int ErrorCode);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMobileEvents_OnCloseEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string PhoneIMEI, [In()] double DisconnectTime);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMobileEvents_OnSMSMessageSendEventHandler([In()] int Total, [In()] int Part, [In()] int Attempt);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMobileEvents_OnFileUploadEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string FileName, [In()] int FileType, [In()] int PartNo, [In()] int PartsTotal);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IMobileEvents_OnFileDownloadEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string FileName, [In()] int FileType, [In()] int PartNo, [In()] int PartsTotal);
 }

@@ -28,6 +28,7 @@ namespace Interop.Tests
         [InlineData(typeof(IEXTagLib.HTMLPersistEvents_Event), typeof(IEXTagLib.LayoutRectEvents_Event))]
         [InlineData(typeof(HHCTRLLib._HHCtrlEvents_Event))]
         [InlineData(typeof(TVCLib._DTvcEvents_Event))]
+        [InlineData(typeof(Oxygen.IMobileEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
