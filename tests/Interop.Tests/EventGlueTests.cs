@@ -29,6 +29,7 @@ namespace Interop.Tests
         [InlineData(typeof(HHCTRLLib._HHCtrlEvents_Event))]
         [InlineData(typeof(TVCLib._DTvcEvents_Event))]
         [InlineData(typeof(Oxygen.IMobileEvents_Event))]
+        [InlineData(typeof(TSHOOTLib._ITSHOOTCtrlEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
