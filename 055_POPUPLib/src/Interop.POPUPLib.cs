@@ -3,7 +3,6 @@ namespace POPUPLib {
     /// Kept hidden from COM because only .NET handlers use this delegate.
     /// </summary>
     [System.Runtime.InteropServices.ComVisible(false)]
-    [System.Runtime.InteropServices.TypeLibType(16)]
     public delegate void _DPopupEvents_ClickEventHandler();
 
     [System.Runtime.InteropServices.ComImport()]
@@ -81,5 +80,6 @@ namespace POPUPLib {
         [System.Runtime.InteropServices.DispIdAttribute(-552)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig|System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void AboutBox();
+        public virtual extern event _DPopupEvents_ClickEventHandler Click;
     }
 }

@@ -30,6 +30,7 @@ namespace Interop.Tests
         [InlineData(typeof(TVCLib._DTvcEvents_Event))]
         [InlineData(typeof(Oxygen.IMobileEvents_Event))]
         [InlineData(typeof(TSHOOTLib._ITSHOOTCtrlEvents_Event))]
+        [InlineData(typeof(POPUPLib._DPopupEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
