@@ -31,6 +31,7 @@ namespace Interop.Tests
         [InlineData(typeof(Oxygen.IMobileEvents_Event))]
         [InlineData(typeof(TSHOOTLib._ITSHOOTCtrlEvents_Event))]
         [InlineData(typeof(POPUPLib._DPopupEvents_Event))]
+        [InlineData(typeof(DFRGUILib.IDfrgEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
