@@ -32,6 +32,7 @@ namespace Interop.Tests
         [InlineData(typeof(TSHOOTLib._ITSHOOTCtrlEvents_Event))]
         [InlineData(typeof(POPUPLib._DPopupEvents_Event))]
         [InlineData(typeof(DFRGUILib.IDfrgEvents_Event))]
+        [InlineData(typeof(ASControls.DInstallEngineCtlEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
