@@ -33,6 +33,7 @@ namespace Interop.Tests
         [InlineData(typeof(POPUPLib._DPopupEvents_Event))]
         [InlineData(typeof(DFRGUILib.IDfrgEvents_Event))]
         [InlineData(typeof(ASControls.DInstallEngineCtlEvents_Event))]
+        [InlineData(typeof(NUSRMGRLib.DToolbarEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
