@@ -264,7 +264,7 @@ namespace SrchUILib {
         }
     }
 
-    internal sealed class _ISrchAsstTipServiceEvents_EventProvider : _ISrchAsstTipServiceEvents_Event, System.IDisposable {
+    internal sealed partial class _ISrchAsstTipServiceEvents_EventProvider : _ISrchAsstTipServiceEvents_Event, System.IDisposable {
         private UCOMIConnectionPointContainer m_ConnectionPointContainer;
         private System.Collections.ArrayList m_aEventSinkHelpers;
         private UCOMIConnectionPoint m_ConnectionPoint;
@@ -307,7 +307,7 @@ namespace SrchUILib {
         }
     }
 
-    internal sealed class _ISearchAssistantEvents_EventProvider : _ISearchAssistantEvents_Event, System.IDisposable {
+    internal sealed partial class _ISearchAssistantEvents_EventProvider : _ISearchAssistantEvents_Event, System.IDisposable {
         private UCOMIConnectionPointContainer m_ConnectionPointContainer;
         private System.Collections.ArrayList m_aEventSinkHelpers;
         private UCOMIConnectionPoint m_ConnectionPoint;
