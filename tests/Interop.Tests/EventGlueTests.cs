@@ -34,6 +34,7 @@ namespace Interop.Tests
         [InlineData(typeof(DFRGUILib.IDfrgEvents_Event))]
         [InlineData(typeof(ASControls.DInstallEngineCtlEvents_Event))]
         [InlineData(typeof(NUSRMGRLib.DToolbarEvents_Event))]
+        [InlineData(typeof(X3Formula.__X3Formule_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
