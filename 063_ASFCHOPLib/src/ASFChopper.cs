@@ -69,6 +69,9 @@ namespace ASFCHOPLib
         /// </summary>
         [SpecialName, MethodImpl(MethodImplOptions.InternalCall), DispId(13)]
         public virtual extern void set_CommandEntry([In] int mstime, [In, MarshalAs(UnmanagedType.BStr)] string type, [In, MarshalAs(UnmanagedType.BStr)] string p2);
+        public virtual extern event IASFChopperEvent_FinishedEventHandler Finished;
+        public virtual extern event IASFChopperEvent_InfoEventHandler Info;
+        public virtual extern event IASFChopperEvent_ProgressEventHandler Progress;
     }
 
     [ComImport, Guid("4D671820-9A5A-11D3-8EDC-00C04F6109CF"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
