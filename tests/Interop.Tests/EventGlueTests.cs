@@ -65,6 +65,14 @@ namespace Interop.Tests
         [InlineData(typeof(DeploymentLib.IVsdDeployableBuildEvent_Event), typeof(DeploymentLib.IVsdDeployableDeployEvent_Event), typeof(DeploymentLib.IVsdDeployableValidateEvent_Event), typeof(DeploymentLib.IVsdManagedCollectionEvent_Event), typeof(DeploymentLib.IVsdObjectChangeEvent_Event))]
         [InlineData(typeof(VALLAVIK._IDdsGenericEvents_Event), typeof(VALLAVIK._IDdsIconEvents_Event), typeof(VALLAVIK._IDdsTextEvents_Event))]
         [InlineData(typeof(BRADELIX._IDdsLayoutManagerEvents_Event))]
+        [InlineData(typeof(Oxygen.IMobileEvents_Event))]
+        [InlineData(typeof(TSHOOTLib._ITSHOOTCtrlEvents_Event))]
+        [InlineData(typeof(POPUPLib._DPopupEvents_Event))]
+        [InlineData(typeof(DFRGUILib.IDfrgEvents_Event))]
+        [InlineData(typeof(ASControls.DInstallEngineCtlEvents_Event))]
+        [InlineData(typeof(NUSRMGRLib.DToolbarEvents_Event))]
+        [InlineData(typeof(X3Formula.__X3Formule_Event))]
+        [InlineData(typeof(ASFCHOPLib.IASFChopperEvent_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
