@@ -1,0 +1,9 @@
+namespace VtChartLib
+{
+	/// <summary>
+	/// The code gives no value of this enumeration.
+	/// </summary>
+	public enum VtPictureMapType
+	{
+	}
+}
