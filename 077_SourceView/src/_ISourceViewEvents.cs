@@ -61,7 +61,7 @@ namespace SourceView
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         [DispId(1)]
-        void DoCreateCaret(out bool EnableDefault);
+        void DoCreateCaret(ref bool EnableDefault);
 
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         [DispId(2)]
@@ -77,7 +77,7 @@ namespace SourceView
 
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         [DispId(4)]
-        void DoTextNotFound(out bool EnableDefault);
+        void DoTextNotFound(ref bool EnableDefault);
 
         /// <summary>
         /// Setting Cancel to true stops the scroll the control is asking to perform.

@@ -4,9 +4,8 @@ using System.Runtime.InteropServices;
 namespace SourceView
 {
     /// <summary>
-    /// Takes no arguments; hidden, managed-only signature for the Click event.
+    /// Takes no arguments; managed-only signature for the Click event.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_ClickEventHandler();
 }

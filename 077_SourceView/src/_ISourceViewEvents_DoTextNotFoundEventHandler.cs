@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// Handler must assign EnableDefault, since out parameters require a value.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_DoTextNotFoundEventHandler(out bool EnableDefault);
 }

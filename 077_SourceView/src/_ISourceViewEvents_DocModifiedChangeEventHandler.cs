@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// Carries the document's new modified state as a single flag.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_DocModifiedChangeEventHandler([In] bool Modified);
 }

@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// Path arrives marshalled from a COM BSTR into a managed string.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_DocPathChangeEventHandler([In][MarshalAs(UnmanagedType.BStr)] string Path);
 }

@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// Command is by reference so the handler can substitute another command.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_ExecuteCommandEventHandler([In][Out] ref int Command);
 }

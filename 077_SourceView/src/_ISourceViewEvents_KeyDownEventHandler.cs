@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// KeyCode is writable; Shift carries the modifier state as an int.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_KeyDownEventHandler([In][Out] ref short KeyCode, [In] int Shift);
 }

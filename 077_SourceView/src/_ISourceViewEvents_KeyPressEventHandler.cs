@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// KeyCode is writable so a handler can alter the character sent.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_KeyPressEventHandler([In][Out] ref short KeyCode);
 }

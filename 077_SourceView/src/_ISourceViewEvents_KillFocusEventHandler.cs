@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// Hwnd is a 32-bit int here, matching the interface's declared window handle.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_KillFocusEventHandler([In] int Hwnd);
 }

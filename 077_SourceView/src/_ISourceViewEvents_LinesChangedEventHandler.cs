@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// StartIndex and EndIndex bound the range of lines the control reports changed.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_LinesChangedEventHandler([In] int StartIndex, [In] int EndIndex);
 }

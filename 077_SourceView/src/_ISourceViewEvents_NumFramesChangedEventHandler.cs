@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// Total and You are the two frame counts reported by the control.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_NumFramesChangedEventHandler([In] int Total, [In] int You);
 }

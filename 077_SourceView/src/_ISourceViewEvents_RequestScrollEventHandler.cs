@@ -6,7 +6,6 @@ namespace SourceView
     /// <summary>
     /// Handler sets Cancel true to stop the requested scroll to X, Y.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _ISourceViewEvents_RequestScrollEventHandler([In] int X, [In] int Y, [In][Out] ref bool Cancel);
 }

@@ -22,6 +22,7 @@ namespace Interop.Tests
         [InlineData(typeof(CRVIEWER9Lib._ICRViewerEvents_Event))]
         [InlineData(typeof(IEScriptObjectModel.IOmFormEvents_Event), typeof(IEScriptObjectModel.IOmLinkEvents_Event), typeof(IEScriptObjectModel.IOmWindowEvents_Event))]
         [InlineData(typeof(CRAXDRT.ICrystalReportExportEvents_Event), typeof(CRAXDRT.ICrystalReportSourceEvents_Event), typeof(CRAXDRT.IReportEvent_Event), typeof(CRAXDRT.ISectionEvent_Event))]
+        [InlineData(typeof(SourceView._ISourceViewEvents_Event))]
         [InlineData(typeof(DBNamespaceLib.IDBNamespaceEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
