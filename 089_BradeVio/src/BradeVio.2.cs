@@ -152,7 +152,6 @@ namespace BradeVio
 	/// must stay identical to that member, or arguments are passed wrongly when the event is
 	/// raised.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallAlertingEventHandler();
 
@@ -160,101 +159,78 @@ namespace BradeVio
 	/// The call ID is a single byte, so it holds only 0 to 255.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_CallAnsweredEventHandler([In] byte byCallID);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallControlIndEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_CallCreatingEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_CallDTMFStatusIndEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
 	/// <summary>
 	/// Keep the BStr marshalling in step with CallDTMFToneInd.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_CallDTMFToneIndEventHandler([In] byte byCallID, [In] [MarshalAs(UnmanagedType.BStr)] string BSTRTone);
 
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_CallGSMNotificationIndEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallInComingEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallModeSetEventHandler([In] TDMAChannelsMode CMode);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallModeSwitchedEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallMtAlertingEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallPrivacyModeChangedEventHandler([In] PrivacyMode PrivMode);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallPrivacyModeRequestedEventHandler([In] PrivacyMode PrivMode);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallReleasedEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallServerStatusIndEventHandler([In] CallServerStatus ServStatus, [In] CelSystemType CelSystem);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallStatusIndEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_CallTerminatedIndEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
 	/// <summary>
 	/// The attribute order differs from the interface member, but attribute order does not change
 	/// marshalling; only the attribute set must match.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallUIAlertingEventHandler([In] bool bNetSignal, [In] PitchValue MPPitch, [In] Cadence MPCadence, [In] byte byDuration, [MarshalAs(UnmanagedType.BStr)] [In] string BSTRDisplay);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_CallWaitingIndEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_DTMFDigitIndEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_DTMFSendingStartedEventHandler();
 
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_FlashCallCreatingEventHandler();
 
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void ICallNotifyEx_FlashCallInComingEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void ICallNotifyEx_RemoteAlertingEventHandler([In] [MarshalAs(UnmanagedType.Interface)] CallItem pICallItem);
 }
