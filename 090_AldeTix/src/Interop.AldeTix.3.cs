@@ -51,6 +51,8 @@ namespace AldeTix
         SLConn_Server_New4 = 4,
     }
     
+    // A repeat of the enums FTOPERMODE and FTPATH in interop.aldetix.cs: kept, and left out of the build.
+#if ALDETIX_REPEAT
     /// <summary>
     /// Numbering starts at 1, so the default value 0 is not a named mode.
     /// </summary>
@@ -73,6 +75,7 @@ namespace AldeTix
         
         SUB = 3,
     }
+#endif
     
     /// <summary>
     /// Like the other operation enums, this has no member for 0, so an unset field of this type
@@ -132,6 +135,9 @@ namespace AldeTix
         FT_PCD_CONVERSION = 17,
     }
     
+    // A repeat of the enums FT_DATA_ITEM_TYPE and FT_CONNECT_SERVICE in interop.aldetix.cs: kept,
+    // and left out of the build.
+#if ALDETIX_REPEAT
     public enum FT_DATA_ITEM_TYPE : int
     {
         
@@ -149,6 +155,7 @@ namespace AldeTix
         
         FT_NOT_CONNECT = 3,
     }
+#endif
     
     /// <summary>
     /// These two values are not contiguous with 0 or 1; they must be kept exactly as declared.

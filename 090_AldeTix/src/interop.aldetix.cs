@@ -101,7 +101,7 @@ namespace AldeTix
 	[ClassInterface(ClassInterfaceType.None)]
 	[ComSourceInterfaces("AldeTix.IFTNotify\0\0")]
 	[ComImport]
-	public class FTServiceClass : IFTService, FTService, IFTNotify_Event, IFTAuthenticate, IFTPCD
+	public partial class FTServiceClass : IFTService, FTService, IFTNotify_Event, IFTAuthenticate, IFTPCD
 	{
 		// Methods
 		[MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc((short) 0x40)]
@@ -200,14 +200,13 @@ namespace AldeTix
 	}
 
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void IFTNotify_PasswordQueryEventHandler([MarshalAs(UnmanagedType.BStr), In, Out] ref string password);
 
 	/// <summary>
 	/// ComVisible(false) keeps these delegates out of any exported type library; they exist only
 	/// for managed event wiring.
 	/// </summary>
-	[ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+	[ComVisible(false)]
 	public delegate void IFTNotify_TransferStatusEventHandler([ComAliasName("AldeTix.FTOPERATION"), In] FTOPERATION TypeOfOperation, [In] uint dwTransferredBytes, [In] uint dwAllBytes, [ComAliasName("AldeTix.FTSTATUSINFO"), In] FTSTATUSINFO OperationStatus, [In] uint Result, [In, MarshalAs(UnmanagedType.IUnknown)] object pUnk);
 
 	[Guid("1B56168D-8453-4826-8D57-5B13D378B78D"), TypeLibType(TypeLibTypeFlags.FOleAutomation), InterfaceType(ComInterfaceType.InterfaceIsIUnknown), ComImport]
