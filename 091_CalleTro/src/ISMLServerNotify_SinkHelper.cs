@@ -65,7 +65,7 @@ namespace CalleTro
 		}
 
 
-		public void ExchangeSrvPackageNotify(ref System.Array a,ref System.Array b)
+		public void ExchangeSrvPackageNotify(ref System.Array a,out System.Array b)
 		{
 			if(m_ExchangeSrvPackageNotifyDelegate!=null)
 			{
@@ -75,18 +75,20 @@ namespace CalleTro
 				m_ExchangeSrvPackageNotifyDelegate(ref a,out b);
 				return;
 			}
+			b = null;
 		}
 
 
-		public void IncomingSrvConnectNotify(int a,string b,CalleTro.SMLMediaType c,string d,ref bool e)
+		public void IncomingSrvConnectNotify(int a,string b,CalleTro.SMLMediaType c,string d,out bool e)
 		{
 			if(m_IncomingSrvConnectNotifyDelegate!=null)
 			{
 				// The last argument goes to the handler as out, so the handler must set it without
-				// seeing its incoming value. With no handler set, it is returned unchanged.
+				// seeing its incoming value. With no handler set, it is returned false.
 				m_IncomingSrvConnectNotifyDelegate(a,b,c,d,out e);
 				return;
 			}
+			e = false;
 		}
 
 

@@ -6,18 +6,14 @@ namespace CalleTro
     /// exported type library.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void ISMLNotify_DataTransferredNotifyEventHandler([System.Runtime.InteropServices.InAttribute()] SMLOperation SMLWOper, [System.Runtime.InteropServices.InAttribute()] int ulSoFar, [System.Runtime.InteropServices.InAttribute()] int ulAll);
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void ISMLNotify_ErrorInSMLProcessNotifyEventHandler([System.Runtime.InteropServices.InAttribute()] SMLProcessPhase Phace, [System.Runtime.InteropServices.InAttribute()] SMLProcessError ErrType, [System.Runtime.InteropServices.InAttribute()] SMLCommandType CommType);
 
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ISMLNotify_IncomingPackageNotifyEventHandler([System.Runtime.InteropServices.InAttribute()] ref System.Array pPackageData);
 
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ISMLNotify_StatusNotifyEventHandler([System.Runtime.InteropServices.InAttribute()] SMLOperation SmlOper, [System.Runtime.InteropServices.InAttribute()] SMLState SMLStat);
 
@@ -77,24 +73,20 @@ namespace CalleTro
         void PasswordSrvNotify([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string psUserName, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string psPassword);
     }
 
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ISMLServerNotify_DataTransferredSrvNotifyEventHandler([System.Runtime.InteropServices.InAttribute()] SMLOperation SMLWOper, [System.Runtime.InteropServices.InAttribute()] int ulSoFar, [System.Runtime.InteropServices.InAttribute()] int ulAll);
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void ISMLServerNotify_ErrorWithIncomingSrvNotifyEventHandler([System.Runtime.InteropServices.InAttribute()] SMLProcessError ErrType, [System.Runtime.InteropServices.InAttribute()] SMLCommandType CommType);
 
     /// <summary>
     /// Delegate form of ExchangeSrvPackageNotify. As an out parameter, pPackageDataOut must be
     /// assigned by every handler before it returns.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void ISMLServerNotify_ExchangeSrvPackageNotifyEventHandler([System.Runtime.InteropServices.InAttribute()] ref System.Array pPackageDataIn, out System.Array pPackageDataOut);
 
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void ISMLServerNotify_StatusSrvNotifyEventHandler([System.Runtime.InteropServices.InAttribute()] SMLOperation SmlOper, [System.Runtime.InteropServices.InAttribute()] SMLState SMLStat);
 
     /// <summary>

@@ -131,7 +131,7 @@ namespace CalleTro
     /// for ISMLNotify or ISMLServerNotify would never attach.
     /// </summary>
     [ComImport, Guid("5DB72D92-D066-4D93-884B-59900B89F335"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("CalleTro.ISMLNotify\0CalleTro.ISMLServerNotify\0\0")]
-    public class SMLMainClass : ISMLMain, SMLMain, ISMLNotify_Event, ISLConnection, ISMLToolkit, ISMLServerNotify_Event
+    public partial class SMLMainClass : ISMLMain, SMLMain, ISMLNotify_Event, ISLConnection, ISMLToolkit, ISMLServerNotify_Event
     {
         
         // methods

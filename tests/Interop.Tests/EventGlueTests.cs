@@ -28,6 +28,7 @@ namespace Interop.Tests
         [InlineData(typeof(BrasaTor.DApplicationEvents_Event), typeof(BrasaTor.DFolderEvents_Event), typeof(BrasaTor.DSearchEngineEvents_Event), typeof(BrasaTor.DSearchEvents_Event), typeof(BrasaTor.IApplicationEvents_Event), typeof(BrasaTor.IFolderEvents_Event), typeof(BrasaTor.ISearchEngineEvents_Event), typeof(BrasaTor.ISearchEvents_Event))]
         [InlineData(typeof(BradeVio.ICallNotifyEx_Event))]
         [InlineData(typeof(AldeTix.IFTNotify_Event))]
+        [InlineData(typeof(CalleTro.ISMLNotify_Event), typeof(CalleTro.ISMLServerNotify_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
