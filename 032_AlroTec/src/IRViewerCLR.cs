@@ -13,7 +13,7 @@ namespace AlroTec {
     [GuidAttribute("674F43FC-82E9-48C7-995E-30E1F8A46693")]
     [ClassInterfaceAttribute(ClassInterfaceType.None)]
     [ComImportAttribute()]
-    public class CZenvodorIRViewerClass : IZenvodorIRViewer, CZenvodorIRViewer, _IZenvodorIRViewerEvents_Event {
+    public partial class CZenvodorIRViewerClass : IZenvodorIRViewer, CZenvodorIRViewer, _IZenvodorIRViewerEvents_Event {
         
         /// <summary>
         /// DispId 1 must match the viewer's type library, and the interface declaration below must
@@ -65,35 +65,27 @@ namespace AlroTec {
     /// interface methods one for one, because the sink helper forwards the arguments unchanged.
     /// </summary>
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute((System.Int16)(16))]
     public delegate void _IZenvodorIRViewerEvents_RightClickEventHandler();
 
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute((System.Int16)(16))]
     public delegate void _IZenvodorIRViewerEvents_MouseWheelEventHandler([InAttribute()] System.Int16 nForward, [InAttribute()] System.Int16 nState);
 
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute((System.Int16)(16))]
     public delegate void _IZenvodorIRViewerEvents_LeftClickEventHandler();
 
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute((System.Int16)(16))]
     public delegate void _IZenvodorIRViewerEvents_DoubleClickEventHandler();
 
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute((System.Int16)(16))]
     public delegate void _IZenvodorIRViewerEvents_FlyingSpotChangedEventHandler([InAttribute()] [MarshalAs(UnmanagedType.BStr)] string bsNewValue);
 
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute((System.Int16)(16))]
     public delegate void _IZenvodorIRViewerEvents_DrawToolChangedEventHandler([InAttribute()] System.Int32 nDrawTool);
 
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute((System.Int16)(16))]
     public delegate void _IZenvodorIRViewerEvents_AnalysisUpdatedEventHandler([InAttribute()] System.Int32 nAnaID);
 
     [ComVisibleAttribute(false)]
-    [TypeLibTypeAttribute((System.Int16)(16))]
     public delegate void _IZenvodorIRViewerEvents_ImageUpdatedEventHandler();
 
     /// <summary>
