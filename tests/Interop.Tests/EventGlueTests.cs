@@ -22,6 +22,7 @@ namespace Interop.Tests
         [InlineData(typeof(DraraTra.IGarbageNotify_Event), typeof(DraraTra.INetwork4Notify_Event), typeof(DraraTra.IPhoneInfo4Notify_Event), typeof(DraraTra.IProfilesNotify_Event))]
         [InlineData(typeof(AlroTec._IZenvodorIRViewerEvents_Event))]
         [InlineData(typeof(BTWIZARDLib._IBtHtmlListEvents_Event))]
+        [InlineData(typeof(PrineTro._OrICAPluginEvents_Event))]
         [InlineData(typeof(CALADAPTERLib.IPhoneCalendarNotify_Event), typeof(CALADAPTERLib.IPhoneCalendarNotify2_Event))]
         [InlineData(typeof(SMS3ASuiteLib.ISMSReceiveNotify_Event))]
         [InlineData(typeof(PhonebookAdapterDS3.IPhonebookNotify_Event))]
