@@ -106,7 +106,7 @@ namespace APCONCTLLib
     /// double-null terminated as the attribute's list format requires.
     /// </summary>
     [ComImport, Guid("FA6C3B4A-5D78-11D3-AEAE-0004ACCF1791"), TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FControl), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("APCONCTLLib._DApConCtlEvents\0\0")]
-    public class ApConCtlClass : _DApConCtl, ApConCtl, _DApConCtlEvents_Event
+    public partial class ApConCtlClass : _DApConCtl, ApConCtl, _DApConCtlEvents_Event
     {
         [DispId(1)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
