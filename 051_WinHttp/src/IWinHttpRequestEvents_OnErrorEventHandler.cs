@@ -8,5 +8,4 @@ using System.Runtime.InteropServices.ComTypes;
 /// IWinHttpRequestEvents.OnError.
 /// </summary>
 [ComVisible(false)]
-[TypeLibType(TypeLibTypeFlags.FHidden)]
 public delegate void IWinHttpRequestEvents_OnErrorEventHandler([In] int ErrorNumber, [In][MarshalAs(UnmanagedType.BStr)] string ErrorDescription);

@@ -9,5 +9,4 @@ using System.Runtime.InteropServices.ComTypes;
 /// through.
 /// </summary>
 [ComVisible(false)]
-[TypeLibType(TypeLibTypeFlags.FHidden)]
 public delegate void IWinHttpRequestEvents_OnResponseDataAvailableEventHandler([In] ref Array Data);

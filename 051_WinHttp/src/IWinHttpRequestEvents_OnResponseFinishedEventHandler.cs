@@ -7,5 +7,4 @@ using System.Runtime.InteropServices.ComTypes;
 /// Hidden delegate raised once the response has finished, with no arguments.
 /// </summary>
 [ComVisible(false)]
-[TypeLibType(TypeLibTypeFlags.FHidden)]
 public delegate void IWinHttpRequestEvents_OnResponseFinishedEventHandler();

@@ -7,5 +7,4 @@ using System.Runtime.InteropServices.ComTypes;
 /// Hidden delegate for response start. It receives the status code and content type.
 /// </summary>
 [ComVisible(false)]
-[TypeLibType(TypeLibTypeFlags.FHidden)]
 public delegate void IWinHttpRequestEvents_OnResponseStartEventHandler([In] int Status, [In][MarshalAs(UnmanagedType.BStr)] string ContentType);

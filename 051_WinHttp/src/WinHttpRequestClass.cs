@@ -12,7 +12,7 @@ using System.Runtime.InteropServices;
 [ClassInterface(ClassInterfaceType.None)]
 [TypeLibType(TypeLibTypeFlags.FCanCreate)]
 [ComImport]
-public class WinHttpRequestClass : IWinHttpRequest, WinHttpRequest, IWinHttpRequestEvents_Event
+public partial class WinHttpRequestClass : IWinHttpRequest, WinHttpRequest, IWinHttpRequestEvents_Event
 {
 	/// <summary>
 	/// These members mirror IWinHttpRequest exactly. The DispIds and marshaling must stay identical

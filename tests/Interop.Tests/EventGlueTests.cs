@@ -24,6 +24,7 @@ namespace Interop.Tests
         [InlineData(typeof(BTWIZARDLib._IBtHtmlListEvents_Event))]
         [InlineData(typeof(PrineTro._OrICAPluginEvents_Event))]
         [InlineData(typeof(APCONCTLLib._DApConCtlEvents_Event))]
+        [InlineData(typeof(WinHttp.IWinHttpRequestEvents_Event))]
         [InlineData(typeof(CALADAPTERLib.IPhoneCalendarNotify_Event), typeof(CALADAPTERLib.IPhoneCalendarNotify2_Event))]
         [InlineData(typeof(SMS3ASuiteLib.ISMSReceiveNotify_Event))]
         [InlineData(typeof(PhonebookAdapterDS3.IPhonebookNotify_Event))]
