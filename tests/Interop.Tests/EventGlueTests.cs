@@ -55,6 +55,11 @@ namespace Interop.Tests
         [InlineData(typeof(HelpCenterTypeLib.DPCHConnectionCheckEvents_Event), typeof(HelpCenterTypeLib.DPCHToolBarEvents_Event))]
         [InlineData(typeof(STTNGS3A_SLib.IAOCNotify_Event), typeof(STTNGS3A_SLib.INetworkNotify_Event), typeof(STTNGS3A_SLib.IPhoneInfoNotify_Event))]
         [InlineData(typeof(DraraTra.IGarbageNotify_Event), typeof(DraraTra.INetwork4Notify_Event), typeof(DraraTra.IPhoneInfo4Notify_Event), typeof(DraraTra.IProfilesNotify_Event))]
+        [InlineData(typeof(AlroTec._IZenvodorIRViewerEvents_Event))]
+        [InlineData(typeof(BTWIZARDLib._IBtHtmlListEvents_Event))]
+        [InlineData(typeof(PrineTro._OrICAPluginEvents_Event))]
+        [InlineData(typeof(APCONCTLLib._DApConCtlEvents_Event))]
+        [InlineData(typeof(WinHttp.IWinHttpRequestEvents_Event))]
         [InlineData(typeof(CALADAPTERLib.IPhoneCalendarNotify_Event), typeof(CALADAPTERLib.IPhoneCalendarNotify2_Event))]
         [InlineData(typeof(SMS3ASuiteLib.ISMSReceiveNotify_Event))]
         [InlineData(typeof(PhonebookAdapterDS3.IPhonebookNotify_Event))]
@@ -74,6 +79,9 @@ namespace Interop.Tests
         [InlineData(typeof(NUSRMGRLib.DToolbarEvents_Event))]
         [InlineData(typeof(X3Formula.__X3Formule_Event))]
         [InlineData(typeof(ASFCHOPLib.IASFChopperEvent_Event))]
+        [InlineData(typeof(BradeVio.ICallNotifyEx_Event))]
+        [InlineData(typeof(AldeTix.IFTNotify_Event))]
+        [InlineData(typeof(CalleTro.ISMLNotify_Event), typeof(CalleTro.ISMLServerNotify_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
