@@ -49,6 +49,29 @@ Module Ui
         Return driveC & windowsPath.Substring(2).Replace("\", "/")
     End Function
 
+    ''' <summary>Opens the configuration "essai" as the configuration window does; gives the main window.</summary>
+    Function OpenEssai() As Menu_General
+        Dim choix As New configuration
+        choix.Show()
+        choix.config.Text = choix.config.Items.Cast(Of String).Single(Function(d) d.EndsWith("essai"))
+        choix.OKbuton.PerformClick()
+        Return Shown(Of Menu_General)()
+    End Function
+
+    ''' <summary>The value of a key in the RVConfigurator.ini of a folder.</summary>
+    Function Ini(ByVal dossier As String, ByVal section As String, ByVal cle As String) As String
+        Dim lignes = File.ReadAllLines(Local(dossier & "\RVConfigurator.ini"))
+        Dim debut = Array.FindIndex(lignes, Function(l) l = "[" & section & "]")
+        Return lignes.Skip(debut + 1).TakeWhile(Function(l) Not l.StartsWith("[")).Single(Function(l) l.StartsWith(cle & "=")).Substring(cle.Length + 1)
+    End Function
+
+    ''' <summary>The size of a picture file.</summary>
+    Function Taille(ByVal fichier As String) As Size
+        Using b As New Bitmap(Local(fichier))
+            Return b.Size
+        End Using
+    End Function
+
     ''' <summary>The last shown window of type T.</summary>
     Function Shown(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).Last(Function(f) f.Visible)
