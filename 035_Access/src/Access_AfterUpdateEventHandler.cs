@@ -6,7 +6,6 @@ namespace Access
     /// <summary>
     /// Public delegate for _OptionGroupEvents.AfterUpdateEventHandler call back.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _OptionGroupEvents_AfterUpdateEventHandler();
 }

@@ -7,6 +7,5 @@ namespace Access
     /// Public delegate for _OptionGroupEvents.DblClickEventHandler call back.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void _OptionGroupEvents_DblClickEventHandler(out short Cancel);
 }

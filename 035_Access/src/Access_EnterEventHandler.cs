@@ -6,7 +6,6 @@ namespace Access
     /// <summary>
     /// Public delegate for _OptionGroupEvents.EnterEventHandler call back.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _OptionGroupEvents_EnterEventHandler();
 }

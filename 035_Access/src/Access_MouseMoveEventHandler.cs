@@ -6,7 +6,6 @@ namespace Access
     /// <summary>
     /// Public delegate for _OptionGroupEvents.MouseMoveEventHandler call back.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void _OptionGroupEvents_MouseMoveEventHandler([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
 }

@@ -10,7 +10,7 @@ namespace Access
     /// </summary>
     [ComImport, TypeLibType((short)0x22), Guid("3B06E94F-E47C-11CD-8701-00AA003F0F07"), ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("Access._CommandButtonEvents\0\0")]
-    public class CommandButtonClass : _CommandButton, CommandButton, _CommandButtonEvents_Event
+    public partial class CommandButtonClass : _CommandButton, CommandButton, _CommandButtonEvents_Event
     {
         /// <summary>
         /// Accessibility members use the standard dispatch ids -5003 to -5018, hidden and

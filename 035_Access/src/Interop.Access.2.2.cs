@@ -123,82 +123,63 @@ namespace Access
     /// including ref and out modifiers, must match its event method. Otherwise the event glue
     /// cannot forward the arguments.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_LoadEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_CurrentEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_BeforeInsertEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_AfterInsertEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_BeforeUpdateEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_AfterUpdateEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_DeleteEventHandler(out short Cancel);
     
     /// <summary>
     /// Mirrors BeforeDelConfirm: a handler must assign both out values, or it will not compile.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_BeforeDelConfirmEventHandler(out short Cancel, out short Response);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_AfterDelConfirmEventHandler([System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Status);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_OpenEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_ResizeEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_UnloadEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_CloseEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_ActivateEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_DeactivateEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_GotFocusEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_LostFocusEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_ClickEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_DblClickEventHandler(out short Cancel);
     
@@ -206,53 +187,42 @@ namespace Access
     /// ref/in-out parameters here mirror MouseDown. Values a subscriber writes are passed on after
     /// the handler returns.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_MouseDownEventHandler([System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Button, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Shift, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref float X, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_MouseMoveEventHandler([System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Button, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Shift, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref float X, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_MouseUpEventHandler([System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Button, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Shift, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref float X, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_KeyDownEventHandler([System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short KeyCode, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Shift);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_KeyPressEventHandler([System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short KeyAscii);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_KeyUpEventHandler([System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short KeyCode, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short Shift);
     
     /// <summary>
     /// DataErr is read and may be rewritten; Response must be set by every subscriber.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_ErrorEventHandler([System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short DataErr, out short Response);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_TimerEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_FilterEventHandler(out short Cancel, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short FilterType);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_ApplyFilterEventHandler(out short Cancel, [System.Runtime.InteropServices.InAttribute(), System.Runtime.InteropServices.OutAttribute()] ref short ApplyType);
     
     /// <summary>
     /// Last delegate in the list, mirroring Dirty. Cancel must be assigned in every handler.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _FormEvents_DirtyEventHandler(out short Cancel);
 }

@@ -47,23 +47,18 @@ namespace Access
     /// subscribers a signature per event, and each one must match the matching interface method
     /// exactly, including ref and out.
     /// </summary>
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void _CustomControlEvents_EnterEventHandler();
 
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void _CustomControlEvents_ExitEventHandler(out short Cancel);
 
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void _CustomControlEvents_GotFocusEventHandler();
 
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void _CustomControlEvents_LostFocusEventHandler();
 
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void _CustomControlEvents_UpdatedEventHandler([In(), Out()] ref short Code);
 
@@ -259,11 +254,9 @@ namespace Access
         void Terminate();
     }
 
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void _DummyEvents_InitializeEventHandler();
 
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void _DummyEvents_TerminateEventHandler();
 

@@ -3,7 +3,6 @@ namespace Access {
     /// The four ref arguments mirror the section mouse events, so a handler may write back button,
     /// shift state or coordinates.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _RectangleEvents_MouseUpEventHandler([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref short Button, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref short Shift, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref float X, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref float Y);
     
@@ -96,12 +95,9 @@ namespace Access {
     /// ComVisible(false) keeps these delegates out of any type library exported from this assembly;
     /// they exist only to hook managed handlers to the events.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
-    [System.Reflection.DefaultMemberAttribute("Invoke")]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _References_Events_ItemAddedEventHandler([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] Reference Reference);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _References_Events_ItemRemovedEventHandler([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] Reference Reference);
     
@@ -240,34 +236,27 @@ namespace Access {
         void Page();
     }
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ReportEvents_ActivateEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ReportEvents_CloseEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ReportEvents_DeactivateEventHandler();
     
     /// <summary>
     /// Same contract as _ReportEvents.Error: Response must always be assigned before returning.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ReportEvents_ErrorEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short DataErr, out short Response);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ReportEvents_NoDataEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ReportEvents_OpenEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ReportEvents_PageEventHandler();
     
@@ -305,23 +294,18 @@ namespace Access {
         void MouseUp([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short Button, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short Shift, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref float X, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref float Y);
     }
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _SectionEvents_ClickEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _SectionEvents_DblClickEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _SectionEvents_MouseDownEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short Button, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short Shift, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref float X, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _SectionEvents_MouseMoveEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short Button, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short Shift, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref float X, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _SectionEvents_MouseUpEventHandler([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short Button, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short Shift, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref float X, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref float Y);
     
@@ -357,15 +341,12 @@ namespace Access {
     /// The delegate shapes must match the sink methods exactly, including ref versus out, or
     /// hooking the event fails.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _SectionInReportEvents_FormatEventHandler(out short Cancel, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short FormatCount);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _SectionInReportEvents_PrintEventHandler(out short Cancel, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref short PrintCount);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _SectionInReportEvents_RetreatEventHandler();
 }

@@ -284,7 +284,6 @@ namespace Access {
     /// must match its _ToggleButtonEvents method exactly, including ref and out modifiers, or the
     /// event sink cannot forward calls.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_ClickEventHandler();
     
@@ -292,15 +291,12 @@ namespace Access {
     /// The delegate mirrors the out Cancel parameter, so every subscribed handler must assign it.
     /// With several subscribers, the last assignment is the one returned.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_BeforeUpdateEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_AfterUpdateEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_EnterEventHandler();
     
@@ -308,22 +304,18 @@ namespace Access {
     /// The same out Cancel rule as BeforeUpdate applies. With multiple handlers, the last one's
     /// value wins.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_ExitEventHandler(out short Cancel);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_GotFocusEventHandler();
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_LostFocusEventHandler();
     
     /// <summary>
     /// The same out Cancel rule applies. With multiple handlers, the last one's value wins.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_DblClickEventHandler(out short Cancel);
     
@@ -331,15 +323,12 @@ namespace Access {
     /// The parameters are ref to match the event method. With multiple handlers, each one sees the
     /// values left by the previous handler.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_MouseDownEventHandler(ref short Button, ref short Shift, ref float X, ref float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_MouseMoveEventHandler(ref short Button, ref short Shift, ref float X, ref float Y);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_MouseUpEventHandler(ref short Button, ref short Shift, ref float X, ref float Y);
     
@@ -347,7 +336,6 @@ namespace Access {
     /// The ref KeyCode is shared across handlers in subscription order. A zero set by an earlier
     /// handler is visible to later ones.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_KeyDownEventHandler(ref short KeyCode, ref short Shift);
     
@@ -355,11 +343,9 @@ namespace Access {
     /// The ref KeyAscii is shared across handlers in subscription order. Any handler can replace or
     /// clear the character.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_KeyPressEventHandler(ref short KeyAscii);
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _ToggleButtonEvents_KeyUpEventHandler(ref short KeyCode, ref short Shift);
 }

@@ -87,13 +87,11 @@ namespace Access {
     /// <summary>
     /// Handler type for the Click event. It takes no arguments and returns nothing, matching
     /// _CommandButtonEvents.Click. ComVisible(false) keeps this delegate out of what COM sees from
-    /// the assembly, so it is only usable from .NET code. FRestricted marks it as hidden from
-    /// type-library browsing, as on the event interface. Keep the parameter list identical to the
+    /// the assembly, so it is only usable from .NET code. Keep the parameter list identical to the
     /// interface method, because each delegate here is meant to stand for exactly one member of
     /// _CommandButtonEvents.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_ClickEventHandler();
     
     /// <summary>
@@ -101,7 +99,6 @@ namespace Access {
     /// from the handler.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_EnterEventHandler();
     
     /// <summary>
@@ -111,21 +108,18 @@ namespace Access {
     /// a 16-bit short, so any value assigned must fit that range.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_ExitEventHandler(out short Cancel);
     
     /// <summary>
     /// Handler type for GotFocus. It has no parameters, as in the interface member it mirrors.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_GotFocusEventHandler();
     
     /// <summary>
     /// Handler type for LostFocus. It has no parameters, as in the interface member it mirrors.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_LostFocusEventHandler();
     
     /// <summary>
@@ -134,7 +128,6 @@ namespace Access {
     /// in step with _CommandButtonEvents.DblClick.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_DblClickEventHandler(out short Cancel);
     
     /// <summary>
@@ -146,7 +139,6 @@ namespace Access {
     /// position.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_MouseDownEventHandler([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short Button, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short Shift, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref float X, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref float Y);
     
     /// <summary>
@@ -156,7 +148,6 @@ namespace Access {
     /// delegate types differ even though the signatures are equal.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_MouseMoveEventHandler([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short Button, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short Shift, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref float X, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref float Y);
     
     /// <summary>
@@ -164,7 +155,6 @@ namespace Access {
     /// same in/out rule applies to all four arguments.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_MouseUpEventHandler([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short Button, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short Shift, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref float X, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref float Y);
     
     /// <summary>
@@ -173,7 +163,6 @@ namespace Access {
     /// Shift, as in _CommandButtonEvents.KeyDown.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_KeyDownEventHandler([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short KeyCode, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short Shift);
     
     /// <summary>
@@ -182,7 +171,6 @@ namespace Access {
     /// argument.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_KeyPressEventHandler([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short KeyAscii);
     
     /// <summary>
@@ -190,7 +178,6 @@ namespace Access {
     /// shorts in that order, and both must keep matching _CommandButtonEvents.KeyUp.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FRestricted)]
     public delegate void _CommandButtonEvents_KeyUpEventHandler([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short KeyCode, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref short Shift);
     
     /// <summary>

@@ -20,6 +20,7 @@ namespace Interop.Tests
         [InlineData(typeof(CRQUERYENGINE._IQEConnectionEvents_Event), typeof(CRQUERYENGINE._IQERowsetColumnEvents_Event), typeof(CRQUERYENGINE._IQERowsetEvents_Event), typeof(CRQUERYENGINE._IQETableEvents_Event))]
         [InlineData(typeof(RDS.IADCEvents_Event))]
         [InlineData(typeof(CRVIEWER9Lib._ICRViewerEvents_Event))]
+        [InlineData(typeof(Access._CommandButtonEvents_Event))]
         [InlineData(typeof(IEScriptObjectModel.IOmFormEvents_Event), typeof(IEScriptObjectModel.IOmLinkEvents_Event), typeof(IEScriptObjectModel.IOmWindowEvents_Event))]
         [InlineData(typeof(CRAXDRT.ICrystalReportExportEvents_Event), typeof(CRAXDRT.ICrystalReportSourceEvents_Event), typeof(CRAXDRT.IReportEvent_Event), typeof(CRAXDRT.ISectionEvent_Event))]
         [InlineData(typeof(SourceView._ISourceViewEvents_Event))]
