@@ -13,7 +13,7 @@ namespace BTSTACKSERVERLib {
     [TypeLibType(((short)(2)))]
     [Guid("BDE3C238-9E6E-48AD-976A-150EEA183A21")]
     [ClassInterface(((short)(0)))]
-    public class BTDUNApiClass : IBTDUNApi, BTDUNApi, _IBTDUNApiEvents_Event {
+    public partial class BTDUNApiClass : IBTDUNApi, BTDUNApi, _IBTDUNApiEvents_Event {
         
         /// <summary>
         /// The bda and guid arguments are passed as VARIANTs. IsServer is an int flag and not a

@@ -13,7 +13,7 @@ namespace BTSTACKSERVERLib {
     [ComSourceInterfaces("BTSTACKSERVERLib._IBTFTPApiEvents\0\0")]
     [ClassInterface(((short)(0)))]
     [TypeLibType(((short)(2)))]
-    public class BTFTPApiClass : IBTFTPApi, BTFTPApi, _IBTFTPApiEvents_Event {
+    public partial class BTFTPApiClass : IBTFTPApi, BTFTPApi, _IBTFTPApiEvents_Event {
         
         /// <summary>
         /// The handle written to pHandle is the lHandle that every other FTP_ client call on this

@@ -13,7 +13,7 @@ namespace BTSTACKSERVERLib {
     [Guid("DC50A422-BA41-11D4-9026-0080BD080808")]
     [ClassInterface(((short)(0)))]
     [TypeLibType(((short)(2)))]
-    public class BTFaxApiClass : IBTFaxApi, BTFaxApi, _IBTFaxApiEvents_Event {
+    public partial class BTFaxApiClass : IBTFaxApi, BTFaxApi, _IBTFaxApiEvents_Event {
         
         /// <summary>
         /// The signature matches DUNCreateConnection: bda and guid are passed as VARIANTs, and

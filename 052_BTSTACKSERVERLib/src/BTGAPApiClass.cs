@@ -13,7 +13,7 @@ namespace BTSTACKSERVERLib {
     [ClassInterface(((short)(0)))]
     [TypeLibType(((short)(2)))]
     [Guid("B405D36C-76B3-43F0-98FD-4193F41B7A10")]
-    public class BTGAPApiClass : IBTGAPApi, BTGAPApi, _IBTGAPEvents_Event {
+    public partial class BTGAPApiClass : IBTGAPApi, BTGAPApi, _IBTGAPEvents_Event {
         
         /// <summary>
         /// pin_code_len is passed separately from the pin_code VARIANT, so the two must agree.

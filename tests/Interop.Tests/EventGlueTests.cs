@@ -25,6 +25,7 @@ namespace Interop.Tests
         [InlineData(typeof(PrineTro._OrICAPluginEvents_Event))]
         [InlineData(typeof(APCONCTLLib._DApConCtlEvents_Event))]
         [InlineData(typeof(WinHttp.IWinHttpRequestEvents_Event))]
+        [InlineData(typeof(BTSTACKSERVERLib._IBTDUNApiEvents_Event), typeof(BTSTACKSERVERLib._IBTFTPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTFaxApiEvents_Event), typeof(BTSTACKSERVERLib._IBTGAPEvents_Event), typeof(BTSTACKSERVERLib._IBTGNWApiEvents_Event), typeof(BTSTACKSERVERLib._IBTHAGApiEvents_Event), typeof(BTSTACKSERVERLib._IBTHSPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTHidApiEvents_Event), typeof(BTSTACKSERVERLib._IBTLAPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTMApiEvents_Event), typeof(BTSTACKSERVERLib._IBTOPPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTOPPDataCallbackEvents_Event), typeof(BTSTACKSERVERLib._IBTSPPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTSYNCApiEvents_Event), typeof(BTSTACKSERVERLib._IBTSYNCDataCallbackEvents_Event), typeof(BTSTACKSERVERLib._IBTSecurityCallbackEvents_Event))]
         [InlineData(typeof(CALADAPTERLib.IPhoneCalendarNotify_Event), typeof(CALADAPTERLib.IPhoneCalendarNotify2_Event))]
         [InlineData(typeof(SMS3ASuiteLib.ISMSReceiveNotify_Event))]
         [InlineData(typeof(PhonebookAdapterDS3.IPhonebookNotify_Event))]
