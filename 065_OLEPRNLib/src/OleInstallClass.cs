@@ -16,5 +16,7 @@ namespace OLEPRNLib
         public virtual extern void InstallPrinter([MarshalAs(UnmanagedType.BStr)] string pbstrUncName, [MarshalAs(UnmanagedType.BStr)] string pbstrUrl);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(5)]
         public virtual extern void OpenPrintersFolder();
+        public virtual extern event _InstallEvent_OnProgressEventHandler OnProgress;
+        public virtual extern event _InstallEvent_InstallErrorEventHandler InstallError;
     }
 }
