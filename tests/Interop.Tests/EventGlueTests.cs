@@ -37,6 +37,7 @@ namespace Interop.Tests
         [InlineData(typeof(X3Formula.__X3Formule_Event))]
         [InlineData(typeof(ASFCHOPLib.IASFChopperEvent_Event))]
         [InlineData(typeof(OLEPRNLib._InstallEvent_Event))]
+        [InlineData(typeof(DGLOGSLib._IDglogsComEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
