@@ -29,27 +29,21 @@ namespace SnapshotViewerControl {
         snapZoom10Percent = 8,
     }
     
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void DSnapshotViewerEvents_ReadyStateChangeEventHandler(int ReadyState);
     
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void DSnapshotViewerEvents_ProgressEventHandler(int Amount);
     
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void DSnapshotViewerEvents_LastPageEventHandler();
     
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void DSnapshotViewerEvents_NextPageEventHandler();
     
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void DSnapshotViewerEvents_PrevPageEventHandler();
     
-    [TypeLibType(((short)(16)))]
     [ComVisible(false)]
     public delegate void DSnapshotViewerEvents_FirstPageEventHandler();
     
@@ -211,6 +205,13 @@ namespace SnapshotViewerControl {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(207)]
         public virtual extern  void PrintSnapshotDirect([In, MarshalAs(UnmanagedType.BStr)] string bstrDriverName, [In, MarshalAs(UnmanagedType.BStr)] string bstrPrinterName, [In, MarshalAs(UnmanagedType.BStr)] string bstrPortName);
+
+        public virtual extern event DSnapshotViewerEvents_ReadyStateChangeEventHandler ReadyStateChange;
+        public virtual extern event DSnapshotViewerEvents_ProgressEventHandler Progress;
+        public virtual extern event DSnapshotViewerEvents_LastPageEventHandler DSnapshotViewerEvents_Event_LastPage;
+        public virtual extern event DSnapshotViewerEvents_NextPageEventHandler DSnapshotViewerEvents_Event_NextPage;
+        public virtual extern event DSnapshotViewerEvents_PrevPageEventHandler PrevPage;
+        public virtual extern event DSnapshotViewerEvents_FirstPageEventHandler DSnapshotViewerEvents_Event_FirstPage;
     }
     
     /// <summary>

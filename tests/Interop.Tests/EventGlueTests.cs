@@ -38,6 +38,7 @@ namespace Interop.Tests
         [InlineData(typeof(ASFCHOPLib.IASFChopperEvent_Event))]
         [InlineData(typeof(OLEPRNLib._InstallEvent_Event))]
         [InlineData(typeof(DGLOGSLib._IDglogsComEvents_Event))]
+        [InlineData(typeof(SnapshotViewerControl.DSnapshotViewerEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
