@@ -5,7 +5,6 @@ namespace SERVICELAYERLib {
     /// event.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void ISLDeviceListNotify_DeviceListChangedEventHandler();
     
     /// <summary>

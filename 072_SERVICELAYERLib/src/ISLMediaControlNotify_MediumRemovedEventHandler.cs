@@ -4,6 +4,5 @@ namespace SERVICELAYERLib {
     /// Managed handler for MediumRemoved; receives the medium that was removed.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void ISLMediaControlNotify_MediumRemovedEventHandler([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.ComAliasNameAttribute("SERVICELAYERLib.SL_MediaType")] SL_MediaType eMedium);
 }

@@ -19,5 +19,6 @@ namespace SERVICELAYERLib {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: System.Runtime.InteropServices.MarshalAs(UnmanagedType.Struct)]
         public virtual extern object GetDeviceList();
+        public virtual extern event ISLDeviceListNotify_DeviceListChangedEventHandler DeviceListChanged;
     }
 }

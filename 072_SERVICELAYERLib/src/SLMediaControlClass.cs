@@ -43,5 +43,7 @@ namespace SERVICELAYERLib {
         /// </summary>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void GetMediaInfo([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.ComAliasNameAttribute("SERVICELAYERLib.SL_MediaType")] SL_MediaType eMedium, out bool pfIsUsed, out int plCurrentVal);
+        public virtual extern event ISLMediaControlNotify_MediumRemovedEventHandler MediumRemoved;
+        public virtual extern event ISLMediaControlNotify_MediumAddedEventHandler MediumAdded;
     }
 }

@@ -39,6 +39,7 @@ namespace Interop.Tests
         [InlineData(typeof(OLEPRNLib._InstallEvent_Event))]
         [InlineData(typeof(DGLOGSLib._IDglogsComEvents_Event))]
         [InlineData(typeof(SnapshotViewerControl.DSnapshotViewerEvents_Event))]
+        [InlineData(typeof(SERVICELAYERLib.ISLDeviceListNotify_Event), typeof(SERVICELAYERLib.ISLMediaControlNotify_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
