@@ -40,6 +40,7 @@ namespace Interop.Tests
         [InlineData(typeof(DGLOGSLib._IDglogsComEvents_Event))]
         [InlineData(typeof(SnapshotViewerControl.DSnapshotViewerEvents_Event))]
         [InlineData(typeof(SERVICELAYERLib.ISLDeviceListNotify_Event), typeof(SERVICELAYERLib.ISLMediaControlNotify_Event))]
+        [InlineData(typeof(COMPATUILib._IProgViewEvents_Event), typeof(COMPATUILib._ISelectFileEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
