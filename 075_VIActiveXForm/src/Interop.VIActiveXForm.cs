@@ -80,34 +80,26 @@ namespace VIActiveXForm {
     }
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IVIFormEvents_OnPaintEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IVIFormEvents_OnKeyPressEventHandler([In()] [Out()] ref short Key);
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IVIFormEvents_OnDeactivateEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IVIFormEvents_OnDestroyEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IVIFormEvents_OnDblClickEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IVIFormEvents_OnCreateEventHandler();
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void IVIFormEvents_OnClickEventHandler();
     
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public delegate void IVIFormEvents_OnActivateEventHandler();
     
@@ -287,5 +279,13 @@ namespace VIActiveXForm {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [SpecialName()]
         public virtual extern void set_Font([In()] [MarshalAs(UnmanagedType.Interface)] [ComAliasName("stdole.IFontDisp")] ref stdole.IFontDisp Value);
+        public virtual extern event IVIFormEvents_OnActivateEventHandler OnActivate;
+        public virtual extern event IVIFormEvents_OnClickEventHandler OnClick;
+        public virtual extern event IVIFormEvents_OnCreateEventHandler OnCreate;
+        public virtual extern event IVIFormEvents_OnDblClickEventHandler OnDblClick;
+        public virtual extern event IVIFormEvents_OnDestroyEventHandler OnDestroy;
+        public virtual extern event IVIFormEvents_OnDeactivateEventHandler OnDeactivate;
+        public virtual extern event IVIFormEvents_OnKeyPressEventHandler OnKeyPress;
+        public virtual extern event IVIFormEvents_OnPaintEventHandler OnPaint;
     }
 }

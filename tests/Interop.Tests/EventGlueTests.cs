@@ -41,6 +41,7 @@ namespace Interop.Tests
         [InlineData(typeof(SnapshotViewerControl.DSnapshotViewerEvents_Event))]
         [InlineData(typeof(SERVICELAYERLib.ISLDeviceListNotify_Event), typeof(SERVICELAYERLib.ISLMediaControlNotify_Event))]
         [InlineData(typeof(COMPATUILib._IProgViewEvents_Event), typeof(COMPATUILib._ISelectFileEvents_Event))]
+        [InlineData(typeof(VIActiveXForm.IVIFormEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
