@@ -206,7 +206,8 @@ namespace mce
         StatusCode EditCube([In, Out, MarshalAs(UnmanagedType.BStr), Optional, DefaultParameterValue("")] ref string DCubeConnectionString, [In, Out, MarshalAs(UnmanagedType.BStr), Optional, DefaultParameterValue("")] ref string CubeName, [In, Out, MarshalAs(UnmanagedType.BStr), Optional, DefaultParameterValue("")] ref string RDBConnection, [In, Out, MarshalAs(UnmanagedType.BStr), Optional, DefaultParameterValue("")] ref string RDBCommand, [In, Out, Optional, DefaultParameterValue(0)] ref int InitialStep);
     }
 
-    [CoClass(typeof(MiniCubeEditorClass))]
+    // MiniCubeEditorClass's coclass interface; with no Guid it cannot be ComImport, and so takes no
+    // CoClass attribute either.
     public interface MiniCubeEditor : _MiniCubeEditor, __MiniCubeEditor_Event
     {
     }
