@@ -84,6 +84,12 @@ namespace Interop.Tests
         [InlineData(typeof(BradeVio.ICallNotifyEx_Event))]
         [InlineData(typeof(AldeTix.IFTNotify_Event))]
         [InlineData(typeof(CalleTro.ISMLNotify_Event), typeof(CalleTro.ISMLServerNotify_Event))]
+        [InlineData(typeof(OLEPRNLib._InstallEvent_Event))]
+        [InlineData(typeof(DGLOGSLib._IDglogsComEvents_Event))]
+        [InlineData(typeof(SnapshotViewerControl.DSnapshotViewerEvents_Event))]
+        [InlineData(typeof(SERVICELAYERLib.ISLDeviceListNotify_Event), typeof(SERVICELAYERLib.ISLMediaControlNotify_Event))]
+        [InlineData(typeof(COMPATUILib._IProgViewEvents_Event), typeof(COMPATUILib._ISelectFileEvents_Event))]
+        [InlineData(typeof(VIActiveXForm.IVIFormEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
