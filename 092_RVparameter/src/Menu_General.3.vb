@@ -14,7 +14,7 @@ Partial Public Class Menu_General
     ''' prefixed with "Texte". The button stays disabled until the end, so a second click cannot
     ''' start while files are being deleted and rewritten.
     ''' </summary>
-    Public Sub editsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editsave.Click
+    Public Sub editsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editsave.Click, MenuItem15.Click
         editsave.Enabled = False
         Dim chemin1, chemin2, chemin3, chemin4 As String 'temp1, temp2
         Dim imagecapture As Bitmap 'declaration de l'image 

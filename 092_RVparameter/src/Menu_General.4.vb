@@ -280,7 +280,7 @@ Partial Public Class Menu_General
     End Sub
 
 
-    Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
+    Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click, settingsbuton.Click
         ' The settings window receives the working folder and port through its own controls before
         ' it is shown.
         Dim nouv As New paramètres

@@ -10,9 +10,10 @@ Partial Public Class Menu_General
 
     ''' <summary>
     ''' Runs whenever Checked changes, including when it is set from code, and each run rewrites the
-    ''' slot's ImageType in RVConfigurator.ini.
+    ''' slot's ImageType in RVConfigurator.ini. Annuler runs it too: the slot's pictures are shown
+    ''' again from its files, which drops what was drawn and not saved.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged, annuler.Click
         Dim imagechemin As String
         Dim imageselect0 As String = chemindossier.Text & "\0.bmp" 'import de l'image 0 
         Dim imagetexte As String
