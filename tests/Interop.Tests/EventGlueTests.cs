@@ -42,6 +42,7 @@ namespace Interop.Tests
         [InlineData(typeof(LDVPTASKFSLib._DLDVPTaskFSEvents_Event))]
         [InlineData(typeof(CRQUERYENGINE._IQEConnectionEvents_Event), typeof(CRQUERYENGINE._IQERowsetColumnEvents_Event), typeof(CRQUERYENGINE._IQERowsetEvents_Event), typeof(CRQUERYENGINE._IQETableEvents_Event))]
         [InlineData(typeof(CRVIEWER9Lib._ICRViewerEvents_Event))]
+        [InlineData(typeof(Access._CommandButtonEvents_Event))]
         [InlineData(typeof(IEScriptObjectModel.IOmFormEvents_Event), typeof(IEScriptObjectModel.IOmLinkEvents_Event), typeof(IEScriptObjectModel.IOmWindowEvents_Event))]
         [InlineData(typeof(CRAXDRT.ICrystalReportExportEvents_Event), typeof(CRAXDRT.ICrystalReportSourceEvents_Event), typeof(CRAXDRT.IReportEvent_Event), typeof(CRAXDRT.ISectionEvent_Event))]
         [InlineData(typeof(SourceView._ISourceViewEvents_Event))]
@@ -60,6 +61,7 @@ namespace Interop.Tests
         [InlineData(typeof(PrineTro._OrICAPluginEvents_Event))]
         [InlineData(typeof(APCONCTLLib._DApConCtlEvents_Event))]
         [InlineData(typeof(WinHttp.IWinHttpRequestEvents_Event))]
+        [InlineData(typeof(BTSTACKSERVERLib._IBTDUNApiEvents_Event), typeof(BTSTACKSERVERLib._IBTFTPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTFaxApiEvents_Event), typeof(BTSTACKSERVERLib._IBTGAPEvents_Event), typeof(BTSTACKSERVERLib._IBTGNWApiEvents_Event), typeof(BTSTACKSERVERLib._IBTHAGApiEvents_Event), typeof(BTSTACKSERVERLib._IBTHSPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTHidApiEvents_Event), typeof(BTSTACKSERVERLib._IBTLAPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTMApiEvents_Event), typeof(BTSTACKSERVERLib._IBTOPPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTOPPDataCallbackEvents_Event), typeof(BTSTACKSERVERLib._IBTSPPApiEvents_Event), typeof(BTSTACKSERVERLib._IBTSYNCApiEvents_Event), typeof(BTSTACKSERVERLib._IBTSYNCDataCallbackEvents_Event), typeof(BTSTACKSERVERLib._IBTSecurityCallbackEvents_Event))]
         [InlineData(typeof(CALADAPTERLib.IPhoneCalendarNotify_Event), typeof(CALADAPTERLib.IPhoneCalendarNotify2_Event))]
         [InlineData(typeof(SMS3ASuiteLib.ISMSReceiveNotify_Event))]
         [InlineData(typeof(PhonebookAdapterDS3.IPhonebookNotify_Event))]
@@ -82,6 +84,12 @@ namespace Interop.Tests
         [InlineData(typeof(BradeVio.ICallNotifyEx_Event))]
         [InlineData(typeof(AldeTix.IFTNotify_Event))]
         [InlineData(typeof(CalleTro.ISMLNotify_Event), typeof(CalleTro.ISMLServerNotify_Event))]
+        [InlineData(typeof(OLEPRNLib._InstallEvent_Event))]
+        [InlineData(typeof(DGLOGSLib._IDglogsComEvents_Event))]
+        [InlineData(typeof(SnapshotViewerControl.DSnapshotViewerEvents_Event))]
+        [InlineData(typeof(SERVICELAYERLib.ISLDeviceListNotify_Event), typeof(SERVICELAYERLib.ISLMediaControlNotify_Event))]
+        [InlineData(typeof(COMPATUILib._IProgViewEvents_Event), typeof(COMPATUILib._ISelectFileEvents_Event))]
+        [InlineData(typeof(VIActiveXForm.IVIFormEvents_Event))]
         public void HandlersAddedThroughTheEventInterfaceReceiveTheSourceInterfaceEvents(params Type[] eventInterfaces)
         {
             foreach (Type eventInterface in eventInterfaces)
