@@ -5,15 +5,6 @@ Imports System.IO
 ''' </summary>
 Public Class MainWindowEventsTests
 
-    ''' <summary>The main window that the configuration form's OK fills with "essai".</summary>
-    Private Function OpenEssai() As Menu_General
-        Dim choix As New configuration
-        choix.Show()
-        choix.config.Text = choix.config.Items.Cast(Of String).Single(Function(d) d.EndsWith("essai"))
-        choix.OKbuton.PerformClick()
-        Return Shown(Of Menu_General)()
-    End Function
-
     ''' <summary>Pumps the window's messages so that what it shows is on the screen.</summary>
     Private Sub Settle()
         For i = 1 To 10
