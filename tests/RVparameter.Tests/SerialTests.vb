@@ -6,15 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class SerialTests
 
-    ''' <summary>Opens the configuration "essai" from the configuration form, as the user does.</summary>
-    Private Shared Function Ouvrir() As Menu_General
-        Dim choix As New configuration
-        choix.Show()
-        choix.config.Text = choix.config.Items.Cast(Of String).Single(Function(d) d.EndsWith("essai"))
-        choix.OKbuton.PerformClick()
-        Return Shown(Of Menu_General)()
-    End Function
-
     ''' <summary>A 128 x 64 picture whose black pixels fall in every band, column and bit.</summary>
     Private Shared Function Motif(ByVal graine As Integer) As Bitmap
         Dim b As New Bitmap(128, 64)
@@ -78,7 +69,7 @@ Public Class SerialTests
                   Using ligne As New LigneSerie
                       Dim image As Bitmap = Motif(7)
                       image.Save(Local(Essai & "\1.bmp"), ImageFormat.Bmp)
-                      Dim fenetre As Menu_General = Ouvrir()
+                      Dim fenetre As Menu_General = OpenEssai()
 
                       fenetre.downloadbuton.PerformClick()
                       Assert.Equal(9, ligne.Lignes().Where(Function(l) l.StartsWith("trame__01w")).Count())
@@ -96,7 +87,7 @@ Public Class SerialTests
         RunUi(Sub()
                   Using ligne As New LigneSerie
                       Dim images = Remplir()
-                      Dim fenetre As Menu_General = Ouvrir()
+                      Dim fenetre As Menu_General = OpenEssai()
 
                       fenetre.downloadbutontot.PerformClick()
                       Assert.Equal(Enumerable.Range(1, 22).Select(Function(k) $"trame__{k:00}w80"), ligne.Lignes().Where(Function(l) l Like "trame__##w80 *").Select(Function(l) l.Substring(0, 12)))
@@ -115,7 +106,7 @@ Public Class SerialTests
                   Using ligne As New LigneSerie
                       Dim image As Bitmap = Motif(11)
                       image.Save(Local(Essai & "\1.bmp"), ImageFormat.Bmp)
-                      Dim fenetre As Menu_General = Ouvrir()
+                      Dim fenetre As Menu_General = OpenEssai()
 
                       fenetre.MenuItem10.PerformClick()
                       fenetre.ImagePrincipale.Image = Nothing
@@ -134,7 +125,7 @@ Public Class SerialTests
                       Dim images = Remplir()
                       Directory.CreateDirectory(Local(Racine & "ancienne"))
                       File.Copy(Local(Essai & "\0.bmp"), Local(Racine & "ancienne\0.bmp"))
-                      Dim fenetre As Menu_General = Ouvrir()
+                      Dim fenetre As Menu_General = OpenEssai()
 
                       fenetre.MenuItem4.PerformClick()
                       Repondre("ancienne")
@@ -154,11 +145,11 @@ Public Class SerialTests
     Sub SettingsReachTheDisplayAsTheDigitsBuiltFromTheForm()
         RunUi(Sub()
                   Using ligne As New LigneSerie
-                      Ouvrir().MenuItem11.PerformClick()
+                      OpenEssai().MenuItem11.PerformClick()
                       Dim reglages = Shown(Of paramètres)()
                       reglages.Com2.Checked = True
                       reglages.OKCOM.PerformClick()
-                      Assert.Contains("port=COM2", File.ReadAllText(Local(Essai & "\RVConfigurator.ini")))
+                      Assert.Equal("COM2", Ini(Essai, "communication", "port"))
                       Assert.Empty(ligne.Lignes().Skip(1))
 
                       reglages.Com1.Checked = True
@@ -190,7 +181,7 @@ Public Class SerialTests
     Sub SendingASlotToALineWithNoDisplayTimesOut()
         RunUi(Sub()
                   Using ligne As New LigneSerie(avecAfficheur:=False)
-                      Dim fenetre As Menu_General = Ouvrir()
+                      Dim fenetre As Menu_General = OpenEssai()
                       fenetre.downloadbuton.PerformClick()
                       Assert.Equal({Timeout, "Traitement terminé"}, Messages)
                       Assert.False(fenetre.MSComm1.PortOpen)
@@ -202,7 +193,7 @@ Public Class SerialTests
     Sub ReadingAllFromALineWithNoDisplayTimesOutAndStillMakesTheFolder()
         RunUi(Sub()
                   Using ligne As New LigneSerie(avecAfficheur:=False)
-                      Dim fenetre As Menu_General = Ouvrir()
+                      Dim fenetre As Menu_General = OpenEssai()
                       Repondre("copie")
                       fenetre.uploadbutontot.PerformClick()
                       Assert.Equal({"Veuillez patienter pendant la création du dossier SVP", Timeout, "Dossier de configuration créé", "Traitement terminé"}, Messages)
@@ -215,7 +206,7 @@ Public Class SerialTests
     Sub SerialJobsOnAPortThatCannotOpenShowThePortMessage()
         RunUi(Sub()
                   Environment.SetEnvironmentVariable("RV_COM1", Path.Combine(Path.GetTempPath(), "rv-no-such-port"))
-                  Dim fenetre As Menu_General = Ouvrir()
+                  Dim fenetre As Menu_General = OpenEssai()
                   fenetre.uploadbuton.PerformClick()
                   Assert.Equal({PortIndisponible, "Traitement terminé"}, Messages)
                   Messages.Clear()
