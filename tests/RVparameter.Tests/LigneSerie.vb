@@ -4,7 +4,8 @@ Imports System.Threading
 ''' <summary>
 ''' A serial line for a test: a pty pair made by socat, COM1 (RV_COM1) pointed at its near end and,
 ''' unless told otherwise, the stand-in display (stubs/DisplayStandIn) on its far end. Journal holds
-''' what the display handled, one frame a line. Every wait is bounded.
+''' what the display handled, one frame a line. Every wait is bounded, and neither process holds the
+''' test run's own output open.
 ''' </summary>
 Class LigneSerie
     Implements IDisposable
@@ -15,12 +16,12 @@ Class LigneSerie
 
     Sub New(Optional ByVal avecAfficheur As Boolean = True)
         Directory.CreateDirectory(dossier)
-        socat = Process.Start(New ProcessStartInfo("socat", $"pty,raw,echo=0,link={dossier}/afficheur pty,raw,echo=0,link={dossier}/com1") With {.UseShellExecute = False})
+        socat = Process.Start(New ProcessStartInfo("socat", $"pty,raw,echo=0,link={dossier}/afficheur pty,raw,echo=0,link={dossier}/com1") With {.UseShellExecute = False, .RedirectStandardError = True})
         Attendre(Function() File.Exists(dossier & "/afficheur") AndAlso File.Exists(dossier & "/com1"))
         Environment.SetEnvironmentVariable("RV_COM1", dossier & "/com1")
         If Not avecAfficheur Then Return
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DisplayStandIn.exe")
-        afficheur = Process.Start(New ProcessStartInfo("mono", $"""{exe}"" {dossier}/afficheur") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        afficheur = Process.Start(New ProcessStartInfo("mono", $"""{exe}"" {dossier}/afficheur") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
         AddHandler afficheur.OutputDataReceived, Sub(s, e)
                                                       SyncLock Journal
                                                           If e.Data IsNot Nothing Then Journal.Add(e.Data)
