@@ -52,8 +52,7 @@ Public Class ConfigurationTests
     Sub FontIsWrittenByOkAndNotByAnnuler()
         RunUi(Sub()
                   Dim fenetre = OpenEssai()
-                  ' The designer hides the font button (and the text entry): the test shows it to click it.
-                  fenetre.policebutton.Visible = True
+                  fenetre.editbuton.PerformClick()
                   fenetre.policebutton.PerformClick()
                   Dim police = Shown(Of Policeform)()
                   Assert.Equal("131", police.taillenormale.Text)
@@ -64,7 +63,7 @@ Public Class ConfigurationTests
                   Assert.Equal("80", Ini(Essai, "Font", "taille2tiers"))
 
                   Dim suivante = Shown(Of Menu_General)()
-                  suivante.policebutton.Visible = True
+                  suivante.editbuton.PerformClick()
                   suivante.policebutton.PerformClick()
                   Dim annule = Shown(Of Policeform)()
                   Assert.Equal("120", annule.taillenormale.Text)

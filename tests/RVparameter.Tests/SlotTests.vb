@@ -36,8 +36,7 @@ Public Class SlotTests
                       etroite.Save(Local(Essai & "\1.bmp"))
                   End Using
                   Dim fenetre = OpenEssai()
-                  ' The edit button, which has no handler yet, is what shows the save button.
-                  fenetre.editsave.Visible = True
+                  fenetre.editbuton.PerformClick()
                   For Each etape In {1, 2}
                       fenetre.editsave.Enabled = True
                       fenetre.Refresh()
@@ -67,9 +66,7 @@ Public Class SlotTests
                   Dim fenetre = OpenEssai()
                   fenetre.CheckBox1.Checked = True
                   Assert.Equal("T", Ini(Essai, "Image1", "ImageType"))
-                  ' The designer hides the text entry and its >> button: the test shows them.
-                  fenetre.Texte.Visible = True
-                  fenetre.envoitext.Visible = True
+                  fenetre.editbuton.PerformClick()
                   fenetre.envoitext.PerformClick()
                   Assert.Equal({"Veuillez saisir du Texte SVP"}, Messages)
                   fenetre.Texte.Text = "12"
