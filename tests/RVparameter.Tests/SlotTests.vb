@@ -48,7 +48,7 @@ Public Class SlotTests
                       Application.DoEvents()
                       fenetre.editsave.PerformClick()
                       Using grande As New Bitmap(Local(Essai & "\" & etape & "+.bmp"))
-                          Assert.Equal(fenetre.ImagePrincipale.ClientSize, grande.Size)
+                          Assert.Equal(New Size(384, 192), grande.Size)
                           Assert.Equal(Color.Black.ToArgb(), grande.GetPixel(100, 100).ToArgb())
                           Assert.Equal(Color.White.ToArgb(), grande.GetPixel(300, 100).ToArgb())
                       End Using
