@@ -87,9 +87,10 @@ Public Class remplacerrepertoire2
         Dim chemin2 As String
         Dim chemin2etage2 As String
         Dim chemin2pixel As String
-        ' The serial link uses this new Menu_General's port text and MSComm1. It is also the form
-        ' shown at the end.
+        ' The serial link uses this new Menu_General's port text, that of the open configuration,
+        ' and MSComm1. It is also the form shown at the end.
         Dim MenuGeneralpartie2 As New Menu_General
+        Get_Private_Profile_String("communication", "port", "COM1", MenuGeneralpartie2.port.Text, nomconfig3.Text & "\RVConfigurator.ini")
         OkButton.Enabled = False
         Cancelbutton2.Enabled = False
         '*********************************************************************************

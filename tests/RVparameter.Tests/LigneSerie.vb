@@ -2,10 +2,10 @@ Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' A serial line for a test: a pty pair made by socat, COM1 (RV_COM1) pointed at its near end and,
-''' unless told otherwise, the stand-in display (stubs/DisplayStandIn) on its far end. Journal holds
-''' what the display handled, one frame a line. Every wait is bounded, and neither process holds the
-''' test run's own output open.
+''' A serial line for a test: a pty pair made by socat, COMn (RV_COMn, COM1 unless told otherwise)
+''' pointed at its near end and, unless told otherwise, the stand-in display (stubs/DisplayStandIn) on
+''' its far end. Journal holds what the display handled, one frame a line. Every wait is bounded, and
+''' neither process holds the test run's own output open.
 ''' </summary>
 Class LigneSerie
     Implements IDisposable
@@ -13,12 +13,14 @@ Class LigneSerie
     Public ReadOnly Journal As New List(Of String)
     Private ReadOnly dossier As String = Path.Combine(Path.GetTempPath(), "rvserie-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly socat, afficheur As Process
+    Private ReadOnly reglage As String
 
-    Sub New(Optional ByVal avecAfficheur As Boolean = True)
+    Sub New(Optional ByVal avecAfficheur As Boolean = True, Optional ByVal com As Integer = 1)
+        reglage = "RV_COM" & com
         Directory.CreateDirectory(dossier)
         socat = Process.Start(New ProcessStartInfo("socat", $"pty,raw,echo=0,link={dossier}/afficheur pty,raw,echo=0,link={dossier}/com1") With {.UseShellExecute = False, .RedirectStandardError = True})
         Attendre(Function() File.Exists(dossier & "/afficheur") AndAlso File.Exists(dossier & "/com1"))
-        Environment.SetEnvironmentVariable("RV_COM1", dossier & "/com1")
+        Environment.SetEnvironmentVariable(reglage, dossier & "/com1")
         If Not avecAfficheur Then Return
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DisplayStandIn.exe")
         afficheur = Process.Start(New ProcessStartInfo("mono", $"""{exe}"" {dossier}/afficheur") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
@@ -49,7 +51,7 @@ Class LigneSerie
         For Each p As Process In {afficheur, socat}
             If p IsNot Nothing AndAlso Not p.HasExited Then p.Kill() : p.WaitForExit(5000)
         Next
-        Environment.SetEnvironmentVariable("RV_COM1", Nothing)
+        Environment.SetEnvironmentVariable(reglage, Nothing)
         Directory.Delete(dossier, True)
     End Sub
 

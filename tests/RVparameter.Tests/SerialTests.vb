@@ -121,7 +121,9 @@ Public Class SerialTests
     <Fact>
     Sub SlotsSentAllFromTheMenuAndReadAllIntoAnExistingFolderComeBackTheSame()
         RunUi(Sub()
-                  Using ligne As New LigneSerie
+                  ' On COM2: the replacing form reads through a main window of its own.
+                  Put_Private_Profile_String("communication", "port", "COM2", Essai & "\RVConfigurator.ini")
+                  Using ligne As New LigneSerie(com:=2)
                       Dim images = Remplir()
                       Directory.CreateDirectory(Local(Racine & "ancienne"))
                       File.Copy(Local(Essai & "\0.bmp"), Local(Racine & "ancienne\0.bmp"))
