@@ -265,4 +265,85 @@ namespace ComCtl3
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         void HeightChanged([In] float NewHeight);
     }
+
+#if COMCTL3_OTHER_VERSION
+    // Another version of _Band and _Bands under other Guids; the build takes the fuller copies in
+    // Ocular.Interop.ComCtl3.3.cs.
+    [ComImport]
+    [TypeLibType((TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable))]
+    [Guid("5522DAF7-06D6-11D2-8D70-00A0C98B28E2")]
+    public interface _Band
+    {
+
+        /// <summary>
+        /// The setter and getter share one DispId as the put and get halves of a single Picture
+        /// property; the setter takes a StdPicture, while the getter returns the value as a VARIANT
+        /// object.
+        /// </summary>
+        [DispId(0x68030020)]
+        [SpecialName]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        void set_Picture([In, MarshalAs(UnmanagedType.Interface)] stdole.StdPicture p0);
+
+        [DispId(0x68030020)]
+        [SpecialName]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [return: MarshalAs(UnmanagedType.Struct)]
+        object get_Picture();
+
+        /// <summary>
+        /// Tag travels as a VARIANT by reference, so any automation-compatible value can be stored
+        /// and read back through get_Tag.
+        /// </summary>
+        [SpecialName]
+        [DispId(0x68030019)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        void set_Tag([In, Out, MarshalAs(UnmanagedType.Struct)] ref object p0);
+
+        [DispId(0x68030019)]
+        [SpecialName]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [return: MarshalAs(UnmanagedType.Struct)]
+        object get_Tag();
+    }
+    
+    [ComImport]
+    [TypeLibType((TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable))]
+    [Guid("5522DAF9-06D6-11D2-8D70-00A0C98B28E2")]
+    public interface _Bands : IEnumerable
+    {
+
+        /// <summary>
+        /// Optional parameters default to the values shown: Index -1, empty Key and Caption, Image
+        /// 0 and NewRow false. Child is passed as an IDispatch constant when omitted, and Visible
+        /// defaults to true.
+        /// </summary>
+        [DispId(0x6003000B)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [return: MarshalAs(UnmanagedType.Interface)]
+        Band Add([In, Optional, DefaultParameterValue(-1)] int Index, [In, Optional, DefaultParameterValue(""), MarshalAs(UnmanagedType.BStr)] string Key, [In, Optional, DefaultParameterValue(""), MarshalAs(UnmanagedType.BStr)] string Caption, [In, Optional, DefaultParameterValue((short)0), MarshalAs(UnmanagedType.Struct)] object Image, [In, Optional, DefaultParameterValue(false)] bool NewRow, [In, Optional, MarshalAs(UnmanagedType.Struct), IDispatchConstant] object Child, [In] bool Visible = true);
+
+        /// <summary>
+        /// Index is marshalled as a VARIANT, so the caller can pass either a numeric position or a
+        /// string key.
+        /// </summary>
+        [DispId(0x6003000C)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        void Remove([In, MarshalAs(UnmanagedType.Struct)] object Index);
+        
+        [DispId(0x6003000D)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        void Clear();
+
+        /// <summary>
+        /// DispId -4 is the standard DISPID_NEWENUM; the custom marshaler wraps the returned
+        /// enumerator so a foreach over the collection walks the control's IEnumVARIANT.
+        /// </summary>
+        [DispId(-4)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
+        [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
+        IEnumerator GetEnumerator();
+    }
+#endif
 }
