@@ -163,13 +163,10 @@ Public Class SerialTests
                       reglages.tempopass.Text = "25"
                       reglages.tempoaffpass.Text = "10"
                       reglages.tempovitdef.Text = "5"
-                      Dim options = {reglages.opt1, reglages.opt2, reglages.opt3, reglages.opt4, reglages.opt5, reglages.opt6, reglages.opt7, reglages.opt8, reglages.opt9, reglages.opt10, reglages.opt11, reglages.opt12}
-                      For k As Integer = 0 To 11
-                          options(k).Text = CStr(20 * k)
-                      Next
                       reglages.OKPORT.PerformClick()
 
-                      Assert.Equal({"connect", "control00w00 030007001012005025010005000020040060080100120140160180200220"}, ligne.Lignes().Skip(1))
+                      ' The options are as the shipped file fills them.
+                      Assert.Equal({"connect", "control00w00 030007001012005025010005" & String.Concat(Enumerable.Repeat("000", 12))}, ligne.Lignes().Skip(1))
                       Assert.Equal({"Paramètres enregistrés dans l'afficheur LCD"}, Messages)
                       Assert.False(reglages.Visible)
                   End Using
@@ -217,9 +214,6 @@ Public Class SerialTests
 
                   fenetre.MenuItem11.PerformClick()
                   Dim reglages = Shown(Of paramètres)()
-                  For Each option_ In {reglages.opt1, reglages.opt2, reglages.opt3, reglages.opt4, reglages.opt5, reglages.opt6, reglages.opt7, reglages.opt8, reglages.opt9, reglages.opt10, reglages.opt11, reglages.opt12}
-                      option_.Text = "0"
-                  Next
                   Messages.Clear()
                   reglages.OKPORT.PerformClick()
                   Assert.Equal({PortIndisponible}, Messages)

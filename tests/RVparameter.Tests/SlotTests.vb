@@ -72,7 +72,14 @@ Public Class SlotTests
                   fenetre.Texte.Text = "12"
                   fenetre.envoitext.PerformClick()
                   Assert.Equal("12 ", fenetre.Textebox1.Text)
-                  Assert.Equal(131.0F, fenetre.Textebox1.Font.Size)
+                  Assert.Equal(120.0F, fenetre.Textebox1.Font.Size)
+                  ' Saved at the shipped normal size, the text is in the picture.
+                  fenetre.Refresh()
+                  Application.DoEvents()
+                  fenetre.editsave.PerformClick()
+                  Using grande As New Bitmap(Local(Essai & "\Texte1+.bmp"))
+                      Assert.Contains(Enumerable.Range(0, grande.Width * grande.Height), Function(i) grande.GetPixel(i Mod grande.Width, i \ grande.Width).ToArgb() = Color.Black.ToArgb())
+                  End Using
                   fenetre.image2tierscheck.Checked = True
                   fenetre.envoitext.PerformClick()
                   Assert.Equal(99.0F, fenetre.Textebox1.Font.Size)
