@@ -55,21 +55,21 @@ Public Class ConfigurationTests
                   fenetre.editbuton.PerformClick()
                   fenetre.policebutton.PerformClick()
                   Dim police = Shown(Of Policeform)()
-                  Assert.Equal("131", police.taillenormale.Text)
-                  police.taillenormale.Text = "120"
+                  Assert.Equal("120", police.taillenormale.Text)
+                  police.taillenormale.Text = "110"
                   police.taille2tiers.Text = "80"
                   police.Okbutton.PerformClick()
-                  Assert.Equal("120", Ini(Essai, "Font", "taillenormale"))
+                  Assert.Equal("110", Ini(Essai, "Font", "taillenormale"))
                   Assert.Equal("80", Ini(Essai, "Font", "taille2tiers"))
 
                   Dim suivante = Shown(Of Menu_General)()
                   suivante.editbuton.PerformClick()
                   suivante.policebutton.PerformClick()
                   Dim annule = Shown(Of Policeform)()
-                  Assert.Equal("120", annule.taillenormale.Text)
+                  Assert.Equal("110", annule.taillenormale.Text)
                   annule.taillenormale.Text = "60"
                   annule.annulbutton.PerformClick()
-                  Assert.Equal("120", Ini(Essai, "Font", "taillenormale"))
+                  Assert.Equal("110", Ini(Essai, "Font", "taillenormale"))
                   Assert.EndsWith("essai", Shown(Of Menu_General)().chemindossier.Text)
               End Sub)
     End Sub
