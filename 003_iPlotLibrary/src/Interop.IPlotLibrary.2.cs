@@ -340,11 +340,11 @@ namespace iPlotLibrary
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0xa1)]
         string GetYValueText([In] double Value);
         /// <summary>
-        /// Empty and Null are [In, Out] refs, so the results come back through them. Pass
+        /// X, Y, Empty and Null are [In, Out] refs, so the results come back through them. Pass
         /// initialised variables, because their entry values cross into the call too.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0xa2)]
-        void GetXYEmptyNull([In] int Index, [In] double X, [In] double Y, [In, Out] ref bool Empty, [In, Out] ref bool Null);
+        void GetXYEmptyNull([In] int Index, [In, Out] ref double X, [In, Out] ref double Y, [In, Out] ref bool Empty, [In, Out] ref bool Null);
         [DispId(0xa3)]
         string OPCGroupName { [return: MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.InternalCall), DispId(0xa3)] get; [param: In, MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.InternalCall), DispId(0xa3)] set; }
         /// <summary>
