@@ -484,8 +484,8 @@ namespace iPlotLibrary
             double Value);
         
         /// <summary>
-        /// X and Y are passed by value as inputs. Only Empty and Null are In/Out, so their current
-        /// values go in and the native results are copied back into the caller's variables.
+        /// X, Y, Empty and Null are all In/Out, so their current values go in and the native
+        /// results are copied back into the caller's variables.
         /// </summary>
         [DispIdAttribute(162)]
         [MethodImplAttribute(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -494,11 +494,13 @@ namespace iPlotLibrary
             [MarshalAsAttribute(UnmanagedType.I4)]
             int Index, 
             [In()]
+            [Out()]
             [MarshalAsAttribute(UnmanagedType.R8)]
-            double X, 
+            ref double X, 
             [In()]
+            [Out()]
             [MarshalAsAttribute(UnmanagedType.R8)]
-            double Y, 
+            ref double Y, 
             [In()]
             [Out()]
             [MarshalAsAttribute(UnmanagedType.VariantBool)]
