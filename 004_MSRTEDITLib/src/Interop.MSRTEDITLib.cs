@@ -79,8 +79,8 @@ namespace MSRTEDITLib
                     int i = 0;
                     int count;
                     // Count is taken before any removal. Here it is the number of helpers for all
-                    // events together, not just Change.
-                    count = m_aEventSinkHelpers.Count;
+                    // events together, not just Change. With no list, nothing is removed.
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -163,7 +163,7 @@ namespace MSRTEDITLib
                 {
                     int i = 0;
                     int count;
-                    count = m_aEventSinkHelpers.Count;
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -234,7 +234,7 @@ namespace MSRTEDITLib
                 {
                     int i = 0;
                     int count;
-                    count = m_aEventSinkHelpers.Count;
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -304,7 +304,7 @@ namespace MSRTEDITLib
                 {
                     int i = 0;
                     int count;
-                    count = m_aEventSinkHelpers.Count;
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -374,7 +374,7 @@ namespace MSRTEDITLib
                 {
                     int i = 0;
                     int count;
-                    count = m_aEventSinkHelpers.Count;
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -444,7 +444,7 @@ namespace MSRTEDITLib
                 {
                     int i = 0;
                     int count;
-                    count = m_aEventSinkHelpers.Count;
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -514,7 +514,7 @@ namespace MSRTEDITLib
                 {
                     int i = 0;
                     int count;
-                    count = m_aEventSinkHelpers.Count;
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -584,7 +584,7 @@ namespace MSRTEDITLib
                 {
                     int i = 0;
                     int count;
-                    count = m_aEventSinkHelpers.Count;
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -654,7 +654,7 @@ namespace MSRTEDITLib
                 {
                     int i = 0;
                     int count;
-                    count = m_aEventSinkHelpers.Count;
+                    count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (
                     ; (i < count); 
                     i = (i + 1))
@@ -699,6 +699,27 @@ namespace MSRTEDITLib
 
         public void Dispose()
         {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if ((m_ConnectionPoint != null))
+                {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1))
+                    {
+                        MSRTEDITLib._IMSREditcontrolEvents_SinkHelper sinkHelper;
+                        sinkHelper = ((MSRTEDITLib._IMSREditcontrolEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
         }
     }
 }
