@@ -167,7 +167,7 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = m_aEventSinkHelpers.Count;
+                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
                 if ((0 < n))
                 {
@@ -236,7 +236,7 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = m_aEventSinkHelpers.Count;
+                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
                 if ((0 < n))
                 {
@@ -292,7 +292,7 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = m_aEventSinkHelpers.Count;
+                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
                 if ((0 < n))
                 {
@@ -348,7 +348,7 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = m_aEventSinkHelpers.Count;
+                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
                 if ((0 < n))
                 {
@@ -526,7 +526,7 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = m_aEventSinkHelpers.Count;
+                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
                 if ((0 < n))
                 {
@@ -582,7 +582,7 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = m_aEventSinkHelpers.Count;
+                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
                 if ((0 < n))
                 {
@@ -638,7 +638,7 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = m_aEventSinkHelpers.Count;
+                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
                 if ((0 < n))
                 {
@@ -694,7 +694,7 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = m_aEventSinkHelpers.Count;
+                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
                 if ((0 < n))
                 {
