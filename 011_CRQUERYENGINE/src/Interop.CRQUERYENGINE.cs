@@ -77,7 +77,7 @@ namespace CRQUERYENGINE
                 {
                     // The count is read once. The loop stops at the first match, so it never
                     // indexes past the shortened list.
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < count; i++)
                     {
                         _IQERowsetEvents_SinkHelper helper = (_IQERowsetEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -144,7 +144,7 @@ namespace CRQUERYENGINE
             {
                 lock (this)
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < count; i++)
                     {
                         _IQERowsetEvents_SinkHelper helper = (_IQERowsetEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -187,7 +187,7 @@ namespace CRQUERYENGINE
             {
                 lock (this)
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < count; i++)
                     {
                         _IQERowsetEvents_SinkHelper helper = (_IQERowsetEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -230,7 +230,7 @@ namespace CRQUERYENGINE
             {
                 lock (this)
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < count; i++)
                     {
                         _IQERowsetEvents_SinkHelper helper = (_IQERowsetEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -273,7 +273,7 @@ namespace CRQUERYENGINE
             {
                 lock (this)
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < count; i++)
                     {
                         _IQERowsetEvents_SinkHelper helper = (_IQERowsetEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -316,7 +316,7 @@ namespace CRQUERYENGINE
             {
                 lock (this)
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < count; i++)
                     {
                         _IQERowsetEvents_SinkHelper helper = (_IQERowsetEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -359,7 +359,7 @@ namespace CRQUERYENGINE
             {
                 lock (this)
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < count; i++)
                     {
                         _IQERowsetEvents_SinkHelper helper = (_IQERowsetEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -473,7 +473,7 @@ namespace CRQUERYENGINE
             {
                 lock (this)
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < count; i++)
                     {
                         _IQERowsetColumnEvents_SinkHelper helper = (_IQERowsetColumnEvents_SinkHelper)m_aEventSinkHelpers[i];
