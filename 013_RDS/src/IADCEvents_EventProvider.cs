@@ -88,6 +88,10 @@ namespace RDS
             try
             {
                 IADCEvents_SinkHelper helper;
+                if (this.m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
                 int count = this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
@@ -131,6 +135,10 @@ namespace RDS
             try
             {
                 IADCEvents_SinkHelper helper;
+                if (this.m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
                 int count = this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
