@@ -88,7 +88,7 @@ namespace UPLOADMANAGERLib {
         public void remove_onProgressChange(DMPCUploadEvents_onProgressChangeEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < count); i = (i + 1)) {
                     DMPCUploadEvents_SinkHelper tmpSinkHelper = ((DMPCUploadEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                     // Each sink carries one delegate kind, so the null check skips sinks that
@@ -144,7 +144,7 @@ namespace UPLOADMANAGERLib {
         public void remove_onStatusChange(DMPCUploadEvents_onStatusChangeEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < count); i = (i + 1)) {
                     DMPCUploadEvents_SinkHelper tmpSinkHelper = ((DMPCUploadEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                     if (((tmpSinkHelper.m_onStatusChangeDelegate != null) 
