@@ -66,6 +66,9 @@ namespace HHCTRLLib {
         public void remove_Click(_HHCtrlEvents_ClickEventHandler handler) {
             System.Threading.Monitor.Enter(this);
             try {
+                if ((m_aEventSinkHelpers == null)) {
+                    return;
+                }
                 int count = m_aEventSinkHelpers.Count;
                 for (int index = 0; (index < count); index = (index + 1)) {
                     _HHCtrlEvents_SinkHelper _sinkHelper = ((_HHCtrlEvents_SinkHelper)(m_aEventSinkHelpers[index]));
