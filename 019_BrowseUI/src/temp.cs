@@ -89,7 +89,7 @@ namespace BrowseUI {
                 // Delegate Equals compares target and method, so a separately built delegate for
                 // the same method and target still matches. A handler that is not in the list
                 // changes nothing.
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     _mbEvents_SinkHelper sinkHelper = (_mbEvents_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_OnHideDelegate != null && sinkHelper.m_OnHideDelegate.Equals(handler)) {
@@ -127,7 +127,7 @@ namespace BrowseUI {
         }
         public void remove_OnShow(_mbEvents_OnShowEventHandler handler) {
             lock (this) {
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     _mbEvents_SinkHelper sinkHelper = (_mbEvents_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_OnShowDelegate != null && sinkHelper.m_OnShowDelegate.Equals(handler)) {
@@ -158,7 +158,7 @@ namespace BrowseUI {
         }
         public void remove_OnPlayStateChange(_mbEvents_OnPlayStateChangeEventHandler handler) {
             lock (this) {
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     _mbEvents_SinkHelper sinkHelper = (_mbEvents_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_OnPlayStateChangeDelegate != null && sinkHelper.m_OnPlayStateChangeDelegate.Equals(handler)) {
@@ -189,7 +189,7 @@ namespace BrowseUI {
         }
         public void remove_OnOpenStateChange(_mbEvents_OnOpenStateChangeEventHandler handler) {
             lock (this) {
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     _mbEvents_SinkHelper sinkHelper = (_mbEvents_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_OnOpenStateChangeDelegate != null && sinkHelper.m_OnOpenStateChangeDelegate.Equals(handler)) {
@@ -289,7 +289,7 @@ namespace BrowseUI {
         }
         public void remove_removeProxy(IMediaHost_removeProxyEventHandler handler) {
             lock (this) {
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     IMediaHost_SinkHelper sinkHelper = (IMediaHost_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_removeProxyDelegate != null && sinkHelper.m_removeProxyDelegate.Equals(handler)) {
@@ -320,7 +320,7 @@ namespace BrowseUI {
         }
         public void remove_addProxy(IMediaHost_addProxyEventHandler handler) {
             lock (this) {
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     IMediaHost_SinkHelper sinkHelper = (IMediaHost_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_addProxyDelegate != null && sinkHelper.m_addProxyDelegate.Equals(handler)) {
@@ -351,7 +351,7 @@ namespace BrowseUI {
         }
         public void remove_playURL(IMediaHost_playURLEventHandler handler) {
             lock (this) {
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     IMediaHost_SinkHelper sinkHelper = (IMediaHost_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_playURLDelegate != null && sinkHelper.m_playURLDelegate.Equals(handler)) {
@@ -382,7 +382,7 @@ namespace BrowseUI {
         }
         public void remove_getMediaPlayer(IMediaHost_getMediaPlayerEventHandler handler) {
             lock (this) {
-                int count = m_aEventSinkHelpers.Count;
+                int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     IMediaHost_SinkHelper sinkHelper = (IMediaHost_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_getMediaPlayerDelegate != null && sinkHelper.m_getMediaPlayerDelegate.Equals(handler)) {
