@@ -155,6 +155,8 @@ namespace SystemMonitor
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if ( m_aEventSinkHelpers == null )
+					return;
 				//Search for the eventhelper object with the delegate
 				int nCount = m_aEventSinkHelpers.Count;
 				// The bound is captured before any removal; this is sound because the loop exits
@@ -225,6 +227,8 @@ namespace SystemMonitor
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if ( m_aEventSinkHelpers == null )
+					return;
 				//Search for the eventhelper object with the delegate
 				int nCount = m_aEventSinkHelpers.Count;
 				for ( int i = 0; i < nCount; i++ )
@@ -285,6 +289,8 @@ namespace SystemMonitor
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if ( m_aEventSinkHelpers == null )
+					return;
 				//Search for the eventhelper object with the delegate
 				int nCount = m_aEventSinkHelpers.Count;
 				for ( int i = 0; i < nCount; i++ )
@@ -345,6 +351,8 @@ namespace SystemMonitor
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if ( m_aEventSinkHelpers == null )
+					return;
 				//Search for the eventhelper object with the delegate
 				int nCount = m_aEventSinkHelpers.Count;
 				for ( int i = 0; i < nCount; i++ )
@@ -405,6 +413,8 @@ namespace SystemMonitor
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if ( m_aEventSinkHelpers == null )
+					return;
 				//Search for the eventhelper object with the delegate
 				int nCount = m_aEventSinkHelpers.Count;
 				for ( int i = 0; i < nCount; i++ )
