@@ -52,6 +52,10 @@ namespace DraraTra
       {
         lock (this)
         {
+          if (this.m_aEventSinkHelpers == null)
+          {
+            return;
+          }
           Int32 numCookies = this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
