@@ -51,7 +51,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
