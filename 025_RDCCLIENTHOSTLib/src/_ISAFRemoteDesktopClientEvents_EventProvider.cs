@@ -122,7 +122,7 @@ namespace RDCCLIENTHOSTLib
                 int index = 0;
                 // The count is read before any removal. The loop breaks right after removing, so
                 // the stale count is never used to index.
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 			
                 while (index < count) 
                 {
@@ -210,7 +210,7 @@ namespace RDCCLIENTHOSTLib
                     return;
 
                 int index = 0;
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 			
                 while (index < count) 
                 {
@@ -289,7 +289,7 @@ namespace RDCCLIENTHOSTLib
                     return;
 
                 int index = 0;
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 			
                 while (index < count) 
                 {
@@ -370,7 +370,7 @@ namespace RDCCLIENTHOSTLib
                     return;
 
                 int index = 0;
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 			
                 while (index < count) 
                 {
@@ -449,7 +449,7 @@ namespace RDCCLIENTHOSTLib
                     return;
 
                 int index = 0;
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 			
                 while (index < count) 
                 {
@@ -494,6 +494,19 @@ namespace RDCCLIENTHOSTLib
         public void Dispose()
         {
 		
+            lock (this)
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    foreach (_ISAFRemoteDesktopClientEvents_SinkHelper sinkhelper in m_aEventSinkHelpers)
+                    {
+                        m_ConnectionPoint.Unadvise(sinkhelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
             GC.SuppressFinalize(this);
         }
 
