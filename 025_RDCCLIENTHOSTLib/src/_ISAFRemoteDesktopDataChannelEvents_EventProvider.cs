@@ -111,7 +111,7 @@ namespace RDCCLIENTHOSTLib
                     return;
 
                 int index = 0;
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 			
                 while (index < count) 
                 {
@@ -156,7 +156,21 @@ namespace RDCCLIENTHOSTLib
         /// </summary>
         public void Dispose()
         {
-		
+            lock (this)
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    int count = m_aEventSinkHelpers.Count;
+                    for (int index = 0; index < count; index++)
+                    {
+                        _ISAFRemoteDesktopDataChannelEvents_SinkHelper sinkhelper = (_ISAFRemoteDesktopDataChannelEvents_SinkHelper)m_aEventSinkHelpers[index];
+                        m_ConnectionPoint.Unadvise(sinkhelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
             GC.SuppressFinalize(this);
         }
 
