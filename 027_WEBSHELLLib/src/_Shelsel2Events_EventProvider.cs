@@ -68,7 +68,7 @@ namespace WEBSHELLLib
             {
                 // The count is read before RemoveAt. This is only sound because the loop breaks
                 // right after removing an entry.
-                int intCount = m_aEventSinkHelpers.Count;
+                int intCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < intCount; index++)
                 {
                     _Shelsel2Events_SinkHelper tmpEventSinkHelper = (_Shelsel2Events_SinkHelper) m_aEventSinkHelpers[index];
@@ -125,7 +125,7 @@ namespace WEBSHELLLib
             System.Threading.Monitor.Enter(this);
             try
             {
-                int intCount = m_aEventSinkHelpers.Count;
+                int intCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < intCount; index++)
                 {
                     _Shelsel2Events_SinkHelper tmpEventSinkHelper = (_Shelsel2Events_SinkHelper) m_aEventSinkHelpers[index];
@@ -177,7 +177,7 @@ namespace WEBSHELLLib
             System.Threading.Monitor.Enter(this);
             try
             {
-                int intCount = m_aEventSinkHelpers.Count;
+                int intCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < intCount; index++)
                 {
                     _Shelsel2Events_SinkHelper tmpEventSinkHelper = (_Shelsel2Events_SinkHelper) m_aEventSinkHelpers[index];
@@ -212,6 +212,24 @@ namespace WEBSHELLLib
 
         public void Dispose()
         {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    foreach (_Shelsel2Events_SinkHelper tmpEventSinkHelper in m_aEventSinkHelpers)
+                    {
+                        m_ConnectionPoint.Unadvise(tmpEventSinkHelper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
             System.GC.SuppressFinalize(this);
         }
     }
