@@ -49,13 +49,13 @@ namespace AlroTec {
     }
 
     /// <summary>
-    /// Same GUID as the class. The CoClass attribute lets `new CZenvodorIRViewer()` create a
+    /// Same GUID as the default interface. The CoClass attribute lets `new CZenvodorIRViewer()` create a
     /// CZenvodorIRViewerClass instance.
     /// </summary>
     [ComImportAttribute()]
     [TypeLibTypeAttribute((System.Int16)(4160))]
     [ComConversionLossAttribute()]
-    [GuidAttribute("674F43FC-82E9-48C7-995E-30E1F8A46693")]
+    [GuidAttribute("06FADF38-DCF7-4033-BB31-BF444C5E5016")]
     [CoClassAttribute(typeof(CZenvodorIRViewerClass))]
     public interface CZenvodorIRViewer : IZenvodorIRViewer {
     }
