@@ -68,7 +68,7 @@ namespace AlroTec
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < count; i++)
 				{
 					_IZenvodorIRViewerEvents_SinkHelper sinkHelper = (_IZenvodorIRViewerEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -102,7 +102,7 @@ namespace AlroTec
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < count; i++)
 				{
 					_IZenvodorIRViewerEvents_SinkHelper sinkHelper = (_IZenvodorIRViewerEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -129,7 +129,7 @@ namespace AlroTec
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < count; i++)
 				{
 					_IZenvodorIRViewerEvents_SinkHelper sinkHelper = (_IZenvodorIRViewerEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -156,7 +156,7 @@ namespace AlroTec
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < count; i++)
 				{
 					_IZenvodorIRViewerEvents_SinkHelper sinkHelper = (_IZenvodorIRViewerEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -183,7 +183,7 @@ namespace AlroTec
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < count; i++)
 				{
 					_IZenvodorIRViewerEvents_SinkHelper sinkHelper = (_IZenvodorIRViewerEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -210,7 +210,7 @@ namespace AlroTec
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < count; i++)
 				{
 					_IZenvodorIRViewerEvents_SinkHelper sinkHelper = (_IZenvodorIRViewerEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -237,7 +237,7 @@ namespace AlroTec
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < count; i++)
 				{
 					_IZenvodorIRViewerEvents_SinkHelper sinkHelper = (_IZenvodorIRViewerEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -264,7 +264,7 @@ namespace AlroTec
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < count; i++)
 				{
 					_IZenvodorIRViewerEvents_SinkHelper sinkHelper = (_IZenvodorIRViewerEvents_SinkHelper)m_aEventSinkHelpers[i];
