@@ -113,7 +113,7 @@ namespace WMPCore {
             System.Threading.Monitor.Enter(this);
             // This is the count before any removal. The release check below relies on it being the
             // old value.
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             // iCookie is only an index into the list. The Advise cookie passed to Unadvise is
             // pSink.m_dwCookie. The loop stops at the first match, so the count taken before the
             // loop is never used to index past the shortened list.
@@ -194,7 +194,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -256,7 +256,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -318,7 +318,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -381,7 +381,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -444,7 +444,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -507,7 +507,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -570,7 +570,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -633,7 +633,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -696,7 +696,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -759,7 +759,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -822,7 +822,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -884,7 +884,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -947,7 +947,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1010,7 +1010,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1073,7 +1073,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1135,7 +1135,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1197,7 +1197,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1259,7 +1259,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1321,7 +1321,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1383,7 +1383,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1445,7 +1445,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1507,7 +1507,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1569,7 +1569,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1631,7 +1631,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1693,7 +1693,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1755,7 +1755,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1817,7 +1817,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1879,7 +1879,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -1941,7 +1941,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -2003,7 +2003,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -2065,7 +2065,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -2127,7 +2127,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -2189,7 +2189,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -2251,7 +2251,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -2313,7 +2313,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -2375,7 +2375,7 @@ namespace WMPCore {
           try
           {
             System.Threading.Monitor.Enter(this);
-            int nCount = m_aEventSinkHelpers.Count;
+            int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
             for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
             {
               WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
@@ -2412,12 +2412,48 @@ namespace WMPCore {
         }
         
         /// <summary>
-        /// This only suppresses finalization. Advisory connections end through the remove methods,
-        /// and the connection point is released only when the last handler is removed.
+        /// Ends every advisory connection that is still listed, releases the connection point and
+        /// suppresses finalization.
         /// </summary>
         public void Dispose()
         {
+            Cleanup();
             System.GC.SuppressFinalize(this);
+        }
+        
+        ~_WMPCoreEvents_EventProvider()
+        {
+            try
+            {
+                Cleanup();
+            }
+            catch (System.Exception)
+            {
+            }
+        }
+        
+        private void Cleanup()
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (null != m_ConnectionPoint)
+                {
+                    int nCount = m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < nCount; i++)
+                    {
+                        WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
         }
     }
 }
