@@ -91,7 +91,7 @@ namespace TSHOOTLib
             Monitor.Enter(this);
             try
             {
-                int count = ((ICollection) this.m_aEventSinkHelpers).Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : ((ICollection) this.m_aEventSinkHelpers).Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -134,7 +134,7 @@ namespace TSHOOTLib
             Monitor.Enter(this);
             try
             {
-                int count = ((ICollection) this.m_aEventSinkHelpers).Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : ((ICollection) this.m_aEventSinkHelpers).Count;
                 int index = 0;
                 if (0 < count)
                 {
