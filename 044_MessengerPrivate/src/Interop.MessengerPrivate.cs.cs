@@ -238,7 +238,7 @@ namespace MessengerPrivate
                 {
                     // count is read before any removal. The loop breaks right after RemoveAt, so
                     // the shifted indices are never visited.
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -305,7 +305,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -364,7 +364,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -422,7 +422,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -480,7 +480,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -538,7 +538,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -596,7 +596,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -654,7 +654,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -712,7 +712,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -770,7 +770,7 @@ namespace MessengerPrivate
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int i = 0; (i < count); i = (i + 1))
                     {
                         DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
@@ -808,11 +808,31 @@ namespace MessengerPrivate
         }
         
         /// <summary>
-        /// Only suppresses finalization. Sinks remain advised until each handler is removed through
-        /// its event.
+        /// Unadvises every sink still attached, releases the connection point and suppresses
+        /// finalization.
         /// </summary>
         public void Dispose()
         {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if ((this.m_ConnectionPoint != null))
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < count); i = (i + 1))
+                    {
+                        DMsgrSessionEvents_SinkHelper sinkHelper = ((DMsgrSessionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
             System.GC.SuppressFinalize(this);
         }
     }
