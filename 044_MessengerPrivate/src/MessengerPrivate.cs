@@ -169,6 +169,10 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if (this.m_aEventSinkHelpers == null)
+				{
+					return;
+				}
 				// count is read before RemoveAt. The loop always breaks right after a removal, so
 				// the stale bound never indexes past the shrunken list.
 				int count = this.m_aEventSinkHelpers.Count;
@@ -229,6 +233,10 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if (this.m_aEventSinkHelpers == null)
+				{
+					return;
+				}
 				int count = this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
@@ -280,6 +288,10 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if (this.m_aEventSinkHelpers == null)
+				{
+					return;
+				}
 				int count = this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
@@ -331,6 +343,10 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if (this.m_aEventSinkHelpers == null)
+				{
+					return;
+				}
 				int count = this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
@@ -382,6 +398,10 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
+				if (this.m_aEventSinkHelpers == null)
+				{
+					return;
+				}
 				int count = this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
