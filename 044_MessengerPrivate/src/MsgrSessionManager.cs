@@ -199,7 +199,7 @@ namespace MessengerPrivate
 			{
 				// The count taken here goes stale after RemoveAt. That is harmless only because
 				// the loop breaks at once after removing.
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
 					DMsgrSessionManagerEvents_SinkHelper sinkHelper = ((DMsgrSessionManagerEvents_SinkHelper) (this.m_aEventSinkHelpers[index]));
@@ -260,7 +260,7 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
 					DMsgrSessionManagerEvents_SinkHelper sinkHelper = ((DMsgrSessionManagerEvents_SinkHelper) (this.m_aEventSinkHelpers[index]));
@@ -311,7 +311,7 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
 					DMsgrSessionManagerEvents_SinkHelper sinkHelper = ((DMsgrSessionManagerEvents_SinkHelper) (this.m_aEventSinkHelpers[index]));
@@ -362,7 +362,7 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
 					DMsgrSessionManagerEvents_SinkHelper sinkHelper = ((DMsgrSessionManagerEvents_SinkHelper) (this.m_aEventSinkHelpers[index]));
@@ -413,7 +413,7 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
 					DMsgrSessionManagerEvents_SinkHelper sinkHelper = ((DMsgrSessionManagerEvents_SinkHelper) (this.m_aEventSinkHelpers[index]));
@@ -464,7 +464,7 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
 					DMsgrSessionManagerEvents_SinkHelper sinkHelper = ((DMsgrSessionManagerEvents_SinkHelper) (this.m_aEventSinkHelpers[index]));
@@ -515,7 +515,7 @@ namespace MessengerPrivate
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index = (index + 1))
 				{
 					DMsgrSessionManagerEvents_SinkHelper sinkHelper = ((DMsgrSessionManagerEvents_SinkHelper) (this.m_aEventSinkHelpers[index]));
