@@ -123,7 +123,7 @@ namespace PrineTro
                 lock (this) 
                 { 
                     // Find the matching event helper.
-                    int iSinkCount = m_aEventSinkHelpers.Count;
+                    int iSinkCount = null == m_aEventSinkHelpers ? 0 : m_aEventSinkHelpers.Count;
                     // The loop breaks right after RemoveAt, so the count it read before the
                     // removal is never used on the shorter list. Only the first match is removed,
                     // so a handler added twice needs two removals.
@@ -197,7 +197,7 @@ namespace PrineTro
                 lock (this) 
                 { 
                     // Find the matching event helper.
-                    int iSinkCount = m_aEventSinkHelpers.Count;
+                    int iSinkCount = null == m_aEventSinkHelpers ? 0 : m_aEventSinkHelpers.Count;
                     for ( int i = 0 ; i < iSinkCount ; i ++ ) 
                     { 
                         _OrICAPluginEvents_SinkHelper pEventSinkHelper = (_OrICAPluginEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -259,7 +259,7 @@ namespace PrineTro
                 lock (this) 
                 { 
                     // Find the matching event helper.
-                    int iSinkCount = m_aEventSinkHelpers.Count;
+                    int iSinkCount = null == m_aEventSinkHelpers ? 0 : m_aEventSinkHelpers.Count;
                     for ( int i = 0 ; i < iSinkCount ; i ++ ) 
                     { 
                         _OrICAPluginEvents_SinkHelper pEventSinkHelper = (_OrICAPluginEvents_SinkHelper)m_aEventSinkHelpers[i];
