@@ -59,6 +59,8 @@ namespace LDVPDLGSLib
 		{
 			lock(this)
 			{
+				if(m_aEventSinkHelpers == null)
+					return;
 				int count = m_aEventSinkHelpers.Count;
 
 				int index = 0;
