@@ -59,7 +59,7 @@ namespace APCONCTLLib
             Monitor.Enter(this);
             try
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DApConCtlEvents_SinkHelper helper = (_DApConCtlEvents_SinkHelper) m_aEventSinkHelpers[i];
@@ -117,7 +117,7 @@ namespace APCONCTLLib
             Monitor.Enter(this);
             try
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DApConCtlEvents_SinkHelper helper = (_DApConCtlEvents_SinkHelper) m_aEventSinkHelpers[i];
@@ -168,7 +168,7 @@ namespace APCONCTLLib
             Monitor.Enter(this);
             try
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _DApConCtlEvents_SinkHelper helper = (_DApConCtlEvents_SinkHelper) m_aEventSinkHelpers[i];
