@@ -71,6 +71,8 @@ namespace BTSTACKSERVERLib
 		{
 			lock (this)
 			{
+				if (m_aEventSinkHelpers == null)
+					return;
 				// Read once before the loop; the break right after RemoveAt keeps the shrunken
 				// list from being indexed with a stale bound.
 				int count = m_aEventSinkHelpers.Count;
@@ -99,9 +101,9 @@ namespace BTSTACKSERVERLib
 							// fresh connection point.
 							Marshal.ReleaseComObject (m_ConnectionPoint);
 							m_ConnectionPoint = null;
-							// After this the list is null, so a remove_ call made before any add_
-							// (or after the last sink went) would dereference null at the Count
-							// read; callers must pair each remove_ with an earlier add_.
+							// After this the list is null, so a remove_OnAbort call made before any
+							// add_ (or after the last sink went) finds no list and returns without
+							// doing anything.
 							m_aEventSinkHelpers = null;
 						}
 						// Stops after the first match, so a handler added twice needs two remove_
@@ -133,7 +135,7 @@ namespace BTSTACKSERVERLib
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					_IBTOPPApiEvents_SinkHelper tmp_EventSinkHelper = (_IBTOPPApiEvents_SinkHelper) (m_aEventSinkHelpers [index]);
@@ -180,7 +182,7 @@ namespace BTSTACKSERVERLib
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					_IBTOPPApiEvents_SinkHelper tmp_EventSinkHelper = (_IBTOPPApiEvents_SinkHelper) (m_aEventSinkHelpers [index]);
@@ -227,7 +229,7 @@ namespace BTSTACKSERVERLib
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					_IBTOPPApiEvents_SinkHelper tmp_EventSinkHelper = (_IBTOPPApiEvents_SinkHelper) (m_aEventSinkHelpers [index]);
@@ -274,7 +276,7 @@ namespace BTSTACKSERVERLib
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					_IBTOPPApiEvents_SinkHelper tmp_EventSinkHelper = (_IBTOPPApiEvents_SinkHelper) (m_aEventSinkHelpers [index]);
@@ -399,7 +401,7 @@ namespace BTSTACKSERVERLib
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					_IBTHidApiEvents_SinkHelper tmp_EventSinkHelper = (_IBTHidApiEvents_SinkHelper) (m_aEventSinkHelpers [index]);
@@ -517,7 +519,7 @@ namespace BTSTACKSERVERLib
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					_IBTSPPApiEvents_SinkHelper tmp_EventSinkHelper = (_IBTSPPApiEvents_SinkHelper) (m_aEventSinkHelpers [index]);
@@ -633,7 +635,7 @@ namespace BTSTACKSERVERLib
 		{
 			lock (this)
 			{
-				int count = m_aEventSinkHelpers.Count;
+				int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					_IBTGNWApiEvents_SinkHelper tmp_EventSinkHelper = (_IBTGNWApiEvents_SinkHelper) (m_aEventSinkHelpers [index]);
