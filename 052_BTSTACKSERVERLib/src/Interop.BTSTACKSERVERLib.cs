@@ -74,11 +74,11 @@ namespace BTSTACKSERVERLib
     public void remove_ConnectRequest(_IBTHAGApiEvents_ConnectRequestEventHandler handler)
     {
       // Scans from index 0 and stops at the first sink whose delegate equals the handler, so a
-      // handler added twice needs two removals. If the provider has never had a handler added,
-      // m_aEventSinkHelpers is null and reading Count throws.
+      // handler added twice needs two removals. If the provider has no handler added,
+      // m_aEventSinkHelpers is null and the removal does nothing.
       lock (this)
       {
-        int nCount = m_aEventSinkHelpers.Count;
+        int nCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
         for (int i = 0; i < nCount; i++)
         {
           _IBTHAGApiEvents_SinkHelper helper = (_IBTHAGApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -133,7 +133,7 @@ namespace BTSTACKSERVERLib
     {
       lock (this)
       {
-        int nCount = m_aEventSinkHelpers.Count;
+        int nCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
         for (int i = 0; i < nCount; i++)
         {
           _IBTHAGApiEvents_SinkHelper helper = (_IBTHAGApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -267,8 +267,8 @@ namespace BTSTACKSERVERLib
       lock (this)
       {
         // This follows the same removal rules as the other provider: the first match only,
-        // teardown after the last sink, and a throw if nothing was ever added.
-        int nCount = m_aEventSinkHelpers.Count;
+        // teardown after the last sink, and nothing done if no handler is added.
+        int nCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
         for (int i = 0; i < nCount; i++)
         {
           _IBTMApiEvents_SinkHelper helper = (_IBTMApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -318,7 +318,7 @@ namespace BTSTACKSERVERLib
     {
       lock (this)
       {
-        int nCount = m_aEventSinkHelpers.Count;
+        int nCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
         for (int i = 0; i < nCount; i++)
         {
           _IBTMApiEvents_SinkHelper helper = (_IBTMApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -366,7 +366,7 @@ namespace BTSTACKSERVERLib
     {
       lock (this)
       {
-        int nCount = m_aEventSinkHelpers.Count;
+        int nCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
         for (int i = 0; i < nCount; i++)
         {
           _IBTMApiEvents_SinkHelper helper = (_IBTMApiEvents_SinkHelper)m_aEventSinkHelpers[i];
