@@ -79,7 +79,7 @@ namespace BTSTACKSERVERLib {
                 try {
 					// The count is taken before any removal, so a count of 1 means the list
 					// becomes empty after this removal.
-					int helperCount = m_aEventSinkHelpers.Count;
+					int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 					int helperIndex = 0;
 					
 					// An empty list skips the loop entirely. The do-while would otherwise index
@@ -104,8 +104,7 @@ namespace BTSTACKSERVERLib {
 								System.Runtime.InteropServices.Marshal.ReleaseComObject( m_ConnectionPoint );
 								m_ConnectionPoint = null;
 								// After this the list is null. A remove that arrives before the
-								// next add then throws on Count, because no null check precedes
-								// it.
+								// next add then sees a count of zero and is ignored.
 								this.m_aEventSinkHelpers = null;
 							}
 							// The loop stops after one match, so duplicate subscriptions need one
@@ -146,7 +145,7 @@ namespace BTSTACKSERVERLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-					int helperCount = m_aEventSinkHelpers.Count;
+					int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 					int helperIndex = 0;
 					
 					if( helperIndex < helperCount ) {
@@ -200,7 +199,7 @@ namespace BTSTACKSERVERLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-					int helperCount = m_aEventSinkHelpers.Count;
+					int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 					int helperIndex = 0;
 					
 					if( helperIndex < helperCount ) {
@@ -254,7 +253,7 @@ namespace BTSTACKSERVERLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-					int helperCount = m_aEventSinkHelpers.Count;
+					int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 					int helperIndex = 0;
 					
 					if( helperIndex < helperCount ) {
@@ -308,7 +307,7 @@ namespace BTSTACKSERVERLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-					int helperCount = m_aEventSinkHelpers.Count;
+					int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 					int helperIndex = 0;
 					
 					if( helperIndex < helperCount ) {
@@ -362,7 +361,7 @@ namespace BTSTACKSERVERLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-					int helperCount = m_aEventSinkHelpers.Count;
+					int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 					int helperIndex = 0;
 					
 					if( helperIndex < helperCount ) {
