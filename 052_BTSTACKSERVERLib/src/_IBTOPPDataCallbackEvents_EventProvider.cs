@@ -85,6 +85,9 @@ namespace BTSTACKSERVERLib {
                 int index = 0;
                 // Captured before RemoveAt, so a count of 1 means the list is about to become
                 // empty.
+                if ((m_aEventSinkHelpers == null)) {
+                    return;
+                }
                 count = m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
