@@ -101,7 +101,7 @@ namespace BTSTACKSERVERLib {
                 int index = 0;
                 // The count is taken before the removal, so a value of 1 below means this removal
                 // empties the list.
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
@@ -157,7 +157,7 @@ namespace BTSTACKSERVERLib {
             lock(this) {
                 int count = 0;
                 int index = 0;
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
@@ -203,7 +203,7 @@ namespace BTSTACKSERVERLib {
             lock(this) {
                 int count = 0;
                 int index = 0;
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
@@ -249,7 +249,7 @@ namespace BTSTACKSERVERLib {
             lock(this) {
                 int count = 0;
                 int index = 0;
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
@@ -295,7 +295,7 @@ namespace BTSTACKSERVERLib {
             lock(this) {
                 int count = 0;
                 int index = 0;
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
@@ -341,7 +341,7 @@ namespace BTSTACKSERVERLib {
             lock(this) {
                 int count = 0;
                 int index = 0;
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
@@ -387,7 +387,7 @@ namespace BTSTACKSERVERLib {
             lock(this) {
                 int count = 0;
                 int index = 0;
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
@@ -434,7 +434,7 @@ namespace BTSTACKSERVERLib {
             lock(this) {
                 int count = 0;
                 int index = 0;
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
@@ -481,7 +481,7 @@ namespace BTSTACKSERVERLib {
             lock(this) {
                 int count = 0;
                 int index = 0;
-                count = m_aEventSinkHelpers.Count;
+                count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 if ((index < count)) {
                     do {
                         _IBTSecurityCallbackEvents_SinkHelper helper = ((_IBTSecurityCallbackEvents_SinkHelper)(m_aEventSinkHelpers[index]));
