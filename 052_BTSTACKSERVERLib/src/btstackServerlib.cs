@@ -99,7 +99,7 @@ namespace BTSTACKSERVERLib
 	  // The count is taken before any removal, so it still counts the sink being removed. With two
 	  // sinks, removing one leaves one and keeps the connection point; with one sink, removing it
 	  // releases the point.
-	  int nLen = m_aEventSinkHelpers.Count;
+	  int nLen = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 	    for (int i = 0; i < nLen; i++)
 	      {
 		_IBTLAPApiEvents_SinkHelper sinkHelper = (_IBTLAPApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -239,7 +239,7 @@ namespace BTSTACKSERVERLib
 	{
 	  // The count includes sinks of both event types, so the connection point is released only
 	  // when no sink of either type remains.
-	  int nLen = m_aEventSinkHelpers.Count;
+	  int nLen = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 	    for (int i = 0; i < nLen; i++)
 	      {
 		_IBTHSPApiEvents_SinkHelper sinkHelper = (_IBTHSPApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -293,7 +293,7 @@ namespace BTSTACKSERVERLib
       System.Threading.Monitor.Enter(this);
       try
 	{
-	  int nLen = m_aEventSinkHelpers.Count;
+	  int nLen = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 	    for (int i = 0; i < nLen; i++)
 	      {
 		_IBTHSPApiEvents_SinkHelper sinkHelper = (_IBTHSPApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -420,7 +420,7 @@ namespace BTSTACKSERVERLib
 	{
 	  // The count covers all three sink kinds, so the release only happens once the last sink of
 	  // any kind is gone.
-	  int nLen = m_aEventSinkHelpers.Count;
+	  int nLen = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 	    for (int i = 0; i < nLen; i++)
 	      {
 		_IBTSYNCApiEvents_SinkHelper sinkHelper = (_IBTSYNCApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -472,7 +472,7 @@ namespace BTSTACKSERVERLib
       try
 	{
 	  // Matches only on the OnProgress delegate; sinks for the other two events stay advised.
-	  int nLen = m_aEventSinkHelpers.Count;
+	  int nLen = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 	    for (int i = 0; i < nLen; i++)
 	      {
 		_IBTSYNCApiEvents_SinkHelper sinkHelper = (_IBTSYNCApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -524,7 +524,7 @@ namespace BTSTACKSERVERLib
       try
 	{
 	  // Matches only on the OnSynchronize delegate; sinks for the other two events stay advised.
-	  int nLen = m_aEventSinkHelpers.Count;
+	  int nLen = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 	    for (int i = 0; i < nLen; i++)
 	      {
 		_IBTSYNCApiEvents_SinkHelper sinkHelper = (_IBTSYNCApiEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -627,7 +627,7 @@ namespace BTSTACKSERVERLib
       System.Threading.Monitor.Enter(this);
       try
 	{
-	  int nLen = m_aEventSinkHelpers.Count;
+	  int nLen = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 	    for (int i = 0; i < nLen; i++)
 	      {
 		_IBTSYNCDataCallbackEvents_SinkHelper sinkHelper = (_IBTSYNCDataCallbackEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -732,7 +732,7 @@ namespace BTSTACKSERVERLib
       try
 	{
 	  // The count is taken before removal; a count of one means this was the last dial-up sink.
-	  int nLen = m_aEventSinkHelpers.Count;
+	  int nLen = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 	    for (int i = 0; i < nLen; i++)
 	      {
 		_IBTDUNApiEvents_SinkHelper sinkHelper = (_IBTDUNApiEvents_SinkHelper)m_aEventSinkHelpers[i];
