@@ -55,7 +55,7 @@ namespace CALADAPTERLib
             Monitor.Enter(this);
             try
             {
-                int num = this.m_aEventSinkHelpers.Count;
+                int num = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < num)
                 {
@@ -152,7 +152,7 @@ namespace CALADAPTERLib
             Monitor.Enter(this);
             try
             {
-                int num = this.m_aEventSinkHelpers.Count;
+                int num = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < num)
                 {
@@ -212,7 +212,7 @@ namespace CALADAPTERLib
             Monitor.Enter(this);
             try
             {
-                int num = this.m_aEventSinkHelpers.Count;
+                int num = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < num)
                 {
