@@ -48,7 +48,7 @@ namespace POPUPLib
         {
             lock (this)
             {
-                int tmp_nEventSinkCount = m_aEventSinkHelpers.Count;
+                int tmp_nEventSinkCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 
                 for (int i = 0; i < tmp_nEventSinkCount; i++)
                 {
