@@ -22,12 +22,12 @@ namespace POPUPLib
 
         #region _DPopupEvents Members
 
-        void _DPopupEvents.Click(string label, int clickID)
+        void _DPopupEvents.Click()
         {
             // The delegate is set after Advise, so a click arriving before that finds it null and
             // is dropped.
             if (m_ClickDelegate != null)
-                m_ClickDelegate(label, clickID);
+                m_ClickDelegate();
         }
 
         #endregion
