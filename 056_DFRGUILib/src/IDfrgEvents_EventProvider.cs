@@ -27,6 +27,8 @@ namespace DFRGUILib {
         }
         public void remove_IsOkToRun(IDfrgEvents_IsOkToRunEventHandler eventSink) {
             lock(this) {
+                if(m_aEventSinkHelpers==null)
+                    return;
                 int count=m_aEventSinkHelpers.Count;
                 for (int index = 0;index < count;index++) {
                     IDfrgEvents_SinkHelper eventSinkHelper;
@@ -67,6 +69,8 @@ namespace DFRGUILib {
         }
         public void remove_StatusChanged(IDfrgEvents_StatusChangedEventHandler eventSink) {
             lock(this) {
+                if(m_aEventSinkHelpers==null)
+                    return;
                 int count=m_aEventSinkHelpers.Count;
                 for (int index = 0;index < count;index++) {
                     IDfrgEvents_SinkHelper eventSinkHelper;
