@@ -59,7 +59,7 @@ namespace X3Formula
                 {
                     // The count is read before RemoveAt, so num1 <= 1 below means the sink being
                     // removed is the only one left.
-                    int num1 = this.m_aEventSinkHelpers.Count;
+                    int num1 = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int num2 = 0;
                     if (0 >= num1)
                     {
@@ -123,7 +123,7 @@ namespace X3Formula
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int num1 = this.m_aEventSinkHelpers.Count;
+                    int num1 = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                     int num2 = 0;
                     if (0 >= num1)
                     {
