@@ -74,7 +74,7 @@ namespace PhonebookAdapterDS3
         {
             lock (this)
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 int num = 0;
                 if (0 < count)
                 {
@@ -130,7 +130,7 @@ namespace PhonebookAdapterDS3
         {
             lock (this)
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 int num = 0;
                 if (0 < count)
                 {
@@ -181,7 +181,7 @@ namespace PhonebookAdapterDS3
         {
             lock (this)
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
                 int num = 0;
                 if (0 < count)
                 {
