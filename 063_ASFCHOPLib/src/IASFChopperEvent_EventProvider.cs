@@ -100,7 +100,7 @@ namespace ASFCHOPLib {
             try {
                 // Only the first sink whose delegate matches is removed. The loop breaks straight
                 // after RemoveAt, so the shifted indexes and the stale count are never used.
-                int numSinks = m_aEventSinkHelpers.Count;
+                int numSinks = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 
                 for(int index = 0; index < numSinks; index++) {
                     IASFChopperEvent_SinkHelper sink = (IASFChopperEvent_SinkHelper)m_aEventSinkHelpers[index];
@@ -175,7 +175,7 @@ namespace ASFCHOPLib {
         public void remove_Info(IASFChopperEvent_InfoEventHandler handler) {
             Monitor.Enter(this);
             try {
-                int numSinks = m_aEventSinkHelpers.Count;
+                int numSinks = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 
                 for(int index = 0; index < numSinks; index++) {
                     IASFChopperEvent_SinkHelper sink = (IASFChopperEvent_SinkHelper)m_aEventSinkHelpers[index];
@@ -237,7 +237,7 @@ namespace ASFCHOPLib {
         public void remove_Finished(IASFChopperEvent_FinishedEventHandler handler) {
             Monitor.Enter(this);
             try {
-                int numSinks = m_aEventSinkHelpers.Count;
+                int numSinks = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                 
                 for(int index = 0; index < numSinks; index++) {
                     IASFChopperEvent_SinkHelper sink = (IASFChopperEvent_SinkHelper)m_aEventSinkHelpers[index];
