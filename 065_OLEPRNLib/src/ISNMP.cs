@@ -25,7 +25,7 @@ namespace OLEPRNLib
         object GetList([In, MarshalAs(UnmanagedType.Struct)] ref object varList);
         [return: MarshalAs(UnmanagedType.Struct)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(4)]
-        object GetTree([In, MarshalAs(UnmanagedType.BStr)] string varTree);
+        object GetTree([In, MarshalAs(UnmanagedType.Struct)] ref object varTree);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(5)]
         void Close();
         [return: MarshalAs(UnmanagedType.Struct)]

@@ -25,7 +25,7 @@ namespace OLEPRNLib
         public virtual extern object GetList([In, MarshalAs(UnmanagedType.Struct)] ref object varList);
         [return: MarshalAs(UnmanagedType.Struct)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(4)]
-        public virtual extern object GetTree([In, MarshalAs(UnmanagedType.BStr)] string varTree);
+        public virtual extern object GetTree([In, MarshalAs(UnmanagedType.Struct)] ref object varTree);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(5)]
         public virtual extern void Close();
         [return: MarshalAs(UnmanagedType.Struct)]
