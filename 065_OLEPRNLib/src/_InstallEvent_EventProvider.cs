@@ -80,7 +80,7 @@ namespace OLEPRNLib
             {
                 // The count is taken before removal. A value of 1 means the sink being removed is
                 // the last one.
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _InstallEvent_SinkHelper helper = (_InstallEvent_SinkHelper) this.m_aEventSinkHelpers[i];
@@ -110,7 +110,7 @@ namespace OLEPRNLib
         {
             lock (this)
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _InstallEvent_SinkHelper helper = (_InstallEvent_SinkHelper) this.m_aEventSinkHelpers[i];
