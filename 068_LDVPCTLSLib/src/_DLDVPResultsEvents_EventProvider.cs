@@ -69,7 +69,7 @@ namespace LDVPCTLSLib {
            try {
               // Count is read once. This holds only because the loop breaks right after removing
               // an entry.
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  // Helpers for other events have a null field here and are skipped. Delegate
@@ -133,7 +133,7 @@ namespace LDVPCTLSLib {
         public void remove_PausetheScan(LDVPCTLSLib._DLDVPResultsEvents_PausetheScanEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_PausetheScanDelegate != null) 
@@ -178,7 +178,7 @@ namespace LDVPCTLSLib {
         public void remove_StarttheScan(LDVPCTLSLib._DLDVPResultsEvents_StarttheScanEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_StarttheScanDelegate != null) 
@@ -225,7 +225,7 @@ namespace LDVPCTLSLib {
         public void remove_AddToQuarantine(LDVPCTLSLib._DLDVPResultsEvents_AddToQuarantineEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_AddToQuarantineDelegate != null) 
@@ -272,7 +272,7 @@ namespace LDVPCTLSLib {
         public void remove_ScanDeliver(LDVPCTLSLib._DLDVPResultsEvents_ScanDeliverEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_ScanDeliverDelegate != null) 
@@ -319,7 +319,7 @@ namespace LDVPCTLSLib {
         public void remove_FilterEvents(LDVPCTLSLib._DLDVPResultsEvents_FilterEventsEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_FilterEventsDelegate != null) 
@@ -366,7 +366,7 @@ namespace LDVPCTLSLib {
         public void remove_ActionRequested(LDVPCTLSLib._DLDVPResultsEvents_ActionRequestedEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_ActionRequestedDelegate != null) 
@@ -413,7 +413,7 @@ namespace LDVPCTLSLib {
         public void remove_ShowDetails(LDVPCTLSLib._DLDVPResultsEvents_ShowDetailsEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_ShowDetailsDelegate != null) 
@@ -460,7 +460,7 @@ namespace LDVPCTLSLib {
         public void remove_SelectionChanged(LDVPCTLSLib._DLDVPResultsEvents_SelectionChangedEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_SelectionChangedDelegate != null) 
@@ -507,7 +507,7 @@ namespace LDVPCTLSLib {
         public void remove_DestroyingItem(LDVPCTLSLib._DLDVPResultsEvents_DestroyingItemEventHandler eventHandler) {
            System.Threading.Monitor.Enter(this);
            try {
-              int cnt = m_aEventSinkHelpers.Count;
+              int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_DestroyingItemDelegate != null) 
