@@ -60,7 +60,7 @@ namespace DGLOGSLib
             Monitor.Enter(this);
             try
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
                     _IDglogsComEvents_SinkHelper helper = (_IDglogsComEvents_SinkHelper)m_aEventSinkHelpers[i];
