@@ -244,7 +244,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -305,7 +305,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -353,7 +353,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -401,7 +401,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -449,7 +449,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -497,7 +497,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -545,7 +545,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -593,7 +593,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -641,7 +641,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -689,7 +689,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -737,7 +737,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -785,7 +785,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -833,7 +833,7 @@ namespace MSForms
         {
             lock (this)
             {
-                int cnt = m_aEventSinkHelpers.Count;
+                int cnt = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (int i = 0; (i < cnt); i = (i + 1))
                 {
                     CommandButtonEvents_SinkHelper s = ((CommandButtonEvents_SinkHelper)(m_aEventSinkHelpers[i]));
