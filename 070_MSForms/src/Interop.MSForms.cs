@@ -91,7 +91,7 @@ namespace MSForms
             {
                 // The count is taken before removal, so a value of 1 means this sink was the last
                 // subscription of any event kind, not just AfterUpdate.
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -163,7 +163,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -226,7 +226,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -289,7 +289,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -352,7 +352,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -415,7 +415,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -478,7 +478,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -541,7 +541,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -604,7 +604,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -667,7 +667,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -731,7 +731,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
@@ -794,7 +794,7 @@ namespace MSForms
 
             try
             {
-                int iCount = m_aEventSinkHelpers.Count;
+                int iCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int i;
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
