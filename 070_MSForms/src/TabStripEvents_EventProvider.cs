@@ -101,7 +101,7 @@ namespace MSForms {
                 // Count is taken before removal, so tempInt <= 1 below means this sink was the
                 // only one. With one sink listed, tempInt is 1, the sink is removed and the
                 // connection point is released.
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -161,7 +161,7 @@ namespace MSForms {
         public void remove_Enter(MSForms.TabStripEvents_EnterEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -212,7 +212,7 @@ namespace MSForms {
         public void remove_MouseUp(MSForms.TabStripEvents_MouseUpEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -263,7 +263,7 @@ namespace MSForms {
         public void remove_MouseMove(MSForms.TabStripEvents_MouseMoveEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -314,7 +314,7 @@ namespace MSForms {
         public void remove_MouseDown(MSForms.TabStripEvents_MouseDownEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -365,7 +365,7 @@ namespace MSForms {
         public void remove_KeyUp(MSForms.TabStripEvents_KeyUpEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -416,7 +416,7 @@ namespace MSForms {
         public void remove_KeyPress(MSForms.TabStripEvents_KeyPressEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -467,7 +467,7 @@ namespace MSForms {
         public void remove_KeyDown(MSForms.TabStripEvents_KeyDownEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -518,7 +518,7 @@ namespace MSForms {
         public void remove_Error(MSForms.TabStripEvents_ErrorEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -569,7 +569,7 @@ namespace MSForms {
         public void remove_DblClick(MSForms.TabStripEvents_DblClickEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -620,7 +620,7 @@ namespace MSForms {
         public void remove_Click(MSForms.TabStripEvents_ClickEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -671,7 +671,7 @@ namespace MSForms {
         public void remove_Change(MSForms.TabStripEvents_ChangeEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -722,7 +722,7 @@ namespace MSForms {
         public void remove_BeforeDropOrPaste(MSForms.TabStripEvents_BeforeDropOrPasteEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
@@ -773,7 +773,7 @@ namespace MSForms {
         public void remove_BeforeDragOver(MSForms.TabStripEvents_BeforeDragOverEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = this.m_aEventSinkHelpers.Count;
+                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
                 if ((0 < tempInt)) {
                     for (; (i < tempInt); i = (i + 1)) {
