@@ -75,7 +75,7 @@ namespace SnapshotViewerControl
 			try
 			{
 				int intIndex = 0;
-				int intCount = m_aEventSinkHelpers.Count;
+				int intCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				while (intIndex < intCount)
 				{
 					DSnapshotViewerEvents_SinkHelper tmpSinkHelper = (DSnapshotViewerEvents_SinkHelper) m_aEventSinkHelpers[intIndex];
@@ -140,7 +140,7 @@ namespace SnapshotViewerControl
 			try
 			{
 				int intIndex = 0;
-				int intCount = m_aEventSinkHelpers.Count;
+				int intCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				while (intIndex < intCount)
 				{
 					DSnapshotViewerEvents_SinkHelper tmpSinkHelper = (DSnapshotViewerEvents_SinkHelper) m_aEventSinkHelpers[intIndex];
@@ -193,7 +193,7 @@ namespace SnapshotViewerControl
 			try
 			{
 				int intIndex = 0;
-				int intCount = m_aEventSinkHelpers.Count;
+				int intCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				while (intIndex < intCount)
 				{
 					DSnapshotViewerEvents_SinkHelper tmpSinkHelper = (DSnapshotViewerEvents_SinkHelper) m_aEventSinkHelpers[intIndex];
@@ -246,7 +246,7 @@ namespace SnapshotViewerControl
 			try
 			{
 				int intIndex = 0;
-				int intCount = m_aEventSinkHelpers.Count;
+				int intCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				while (intIndex < intCount)
 				{
 					DSnapshotViewerEvents_SinkHelper tmpSinkHelper = (DSnapshotViewerEvents_SinkHelper) m_aEventSinkHelpers[intIndex];
@@ -299,7 +299,7 @@ namespace SnapshotViewerControl
 			try
 			{
 				int intIndex = 0;
-				int intCount = m_aEventSinkHelpers.Count;
+				int intCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				while (intIndex < intCount)
 				{
 					DSnapshotViewerEvents_SinkHelper tmpSinkHelper = (DSnapshotViewerEvents_SinkHelper) m_aEventSinkHelpers[intIndex];
@@ -352,7 +352,7 @@ namespace SnapshotViewerControl
 			try
 			{
 				int intIndex = 0;
-				int intCount = m_aEventSinkHelpers.Count;
+				int intCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				while (intIndex < intCount)
 				{
 					DSnapshotViewerEvents_SinkHelper tmpSinkHelper = (DSnapshotViewerEvents_SinkHelper) m_aEventSinkHelpers[intIndex];
