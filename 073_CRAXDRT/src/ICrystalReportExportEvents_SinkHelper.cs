@@ -107,7 +107,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                     int i;
                     i = 0;
                     // Removing from an empty list, or removing a handler that was never added,
@@ -170,7 +170,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                     int i;
                     i = 0;
                     if ((0 < count)) {
@@ -223,7 +223,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                     int i;
                     i = 0;
                     if ((0 < count)) {
