@@ -128,7 +128,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                     int i;
                     i = 0;
                     // An empty list, or a handler that was never added, leaves everything
@@ -191,7 +191,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                     int i;
                     i = 0;
                     if ((0 < count)) {
@@ -244,7 +244,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                     int i;
                     i = 0;
                     if ((0 < count)) {
@@ -297,7 +297,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                     int i;
                     i = 0;
                     if ((0 < count)) {
