@@ -123,7 +123,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     int i;
                     i = 0;
                     // Zero helpers means there is nothing to match, so remove simply returns.
@@ -185,7 +185,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     int i;
                     i = 0;
                     if ((0 < count)) {
@@ -238,7 +238,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     int i;
                     i = 0;
                     if ((0 < count)) {
@@ -291,7 +291,7 @@ namespace CRAXDRT
                 System.Threading.Monitor.Enter(this);
                 try {
                     int count;
-                    count = this.m_aEventSinkHelpers.Count;
+                    count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     int i;
                     i = 0;
                     if ((0 < count)) {
