@@ -84,6 +84,9 @@ namespace CRAXDRT
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
+                    if ((this.m_aEventSinkHelpers == null)) {
+                        return;
+                    }
                     int count;
                     count = this.m_aEventSinkHelpers.Count;
                     int i;
