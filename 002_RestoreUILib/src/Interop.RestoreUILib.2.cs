@@ -85,7 +85,7 @@ namespace RestoreUILib
                     // Count is taken before RemoveAt, so Count <= 1 means the helper being removed
                     // was the last one. The loop breaks right after removing, so the outdated
                     // Count is never used to index.
-                    System.Int32 Count = m_aEventSinkHelpers.Count ;
+                    System.Int32 Count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count ;
                     for ( int index = 0 ; index < Count ; index++ )
                     {
                         DRstrProgressEvents_SinkHelper sinkHelperHandler = (DRstrProgressEvents_SinkHelper)m_aEventSinkHelpers [index] ;
