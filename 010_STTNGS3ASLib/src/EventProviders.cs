@@ -136,7 +136,7 @@ namespace STTNGS3A_SLib
             try
             {
                 IAOCNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -351,7 +351,7 @@ namespace STTNGS3A_SLib
             try
             {
                 INetworkNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -387,7 +387,7 @@ namespace STTNGS3A_SLib
             try
             {
                 INetworkNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -423,7 +423,7 @@ namespace STTNGS3A_SLib
             try
             {
                 INetworkNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -459,7 +459,7 @@ namespace STTNGS3A_SLib
             try
             {
                 INetworkNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -612,7 +612,7 @@ namespace STTNGS3A_SLib
             try
             {
                 IPhoneInfoNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -648,7 +648,7 @@ namespace STTNGS3A_SLib
             try
             {
                 IPhoneInfoNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
