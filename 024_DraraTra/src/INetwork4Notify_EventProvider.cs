@@ -59,7 +59,7 @@ namespace DraraTra
         {
           // The count covers helpers of all six events. The connection point is released only when
           // the last helper of any event leaves.
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
@@ -113,7 +113,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
@@ -163,7 +163,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
@@ -215,7 +215,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
@@ -265,7 +265,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
@@ -315,7 +315,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {

@@ -55,7 +55,7 @@ namespace DraraTra
         {
           // The count includes helpers of all four events, so releasing happens only when the
           // whole list holds a single helper.
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
@@ -109,7 +109,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
@@ -157,7 +157,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
@@ -207,7 +207,7 @@ namespace DraraTra
       {
         lock (this)
         {
-          Int32 numCookies = this.m_aEventSinkHelpers.Count;
+          Int32 numCookies = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
           Int32 idx = 0;
           while (idx < numCookies)
           {
