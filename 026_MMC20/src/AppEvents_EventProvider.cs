@@ -56,7 +56,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -113,7 +113,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -170,7 +170,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -227,7 +227,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -284,7 +284,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -341,7 +341,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -398,7 +398,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -455,7 +455,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -512,7 +512,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -569,7 +569,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -626,7 +626,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -683,7 +683,7 @@ namespace MMC20
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     AppEvents_SinkHelper helper = (AppEvents_SinkHelper) this.m_aEventSinkHelpers[index];
