@@ -94,7 +94,7 @@ namespace HelpServiceTypeLib
                 int i;
                 // count is read before RemoveAt; the loop breaks right after removing, so shifted
                 // indices are never read.
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (i = 0; (i < count); i = (i + 1))
                 {
                     DSAFCabinetEvents_SinkHelper sinkhelper;
@@ -156,7 +156,7 @@ namespace HelpServiceTypeLib
             try
             {
                 int i;
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (i = 0; (i < count); i = (i + 1))
                 {
                     DSAFCabinetEvents_SinkHelper sinkhelper;
@@ -216,7 +216,7 @@ namespace HelpServiceTypeLib
             try
             {
                 int i;
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (i = 0; (i < count); i = (i + 1))
                 {
                     DSAFCabinetEvents_SinkHelper sinkhelper;
