@@ -56,7 +56,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -113,7 +113,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -170,7 +170,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -227,7 +227,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -284,7 +284,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -341,7 +341,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -398,7 +398,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -455,7 +455,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -512,7 +512,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -569,7 +569,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -626,7 +626,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -683,7 +683,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -740,7 +740,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -797,7 +797,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -854,7 +854,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -911,7 +911,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -968,7 +968,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1025,7 +1025,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1082,7 +1082,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1139,7 +1139,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1196,7 +1196,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1253,7 +1253,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1310,7 +1310,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1367,7 +1367,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1424,7 +1424,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1481,7 +1481,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1538,7 +1538,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1595,7 +1595,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1652,7 +1652,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1709,7 +1709,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1766,7 +1766,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1823,7 +1823,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1880,7 +1880,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1937,7 +1937,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -1994,7 +1994,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -2051,7 +2051,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -2108,7 +2108,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -2165,7 +2165,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -2222,7 +2222,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -2279,7 +2279,7 @@ namespace Messenger
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     DMsgrObjectEvents_SinkHelper helper = (DMsgrObjectEvents_SinkHelper) this.m_aEventSinkHelpers[index];
