@@ -56,7 +56,7 @@ namespace VsHelp
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsHelpEvents_SinkHelper helper = (IVsHelpEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -113,7 +113,7 @@ namespace VsHelp
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsHelpEvents_SinkHelper helper = (IVsHelpEvents_SinkHelper) this.m_aEventSinkHelpers[index];
