@@ -206,7 +206,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -265,7 +265,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -324,7 +324,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -383,7 +383,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -442,7 +442,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -501,7 +501,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -560,7 +560,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -619,7 +619,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -678,7 +678,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -737,7 +737,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -796,7 +796,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -855,7 +855,7 @@ namespace Access
             try
             {
                 _CommandButtonEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
