@@ -82,7 +82,7 @@ namespace BTWIZARDLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int eventSinkCount = this.m_aEventSinkHelpers.Count;
+                    int eventSinkCount = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     for (
                     ; (index < eventSinkCount); 
@@ -140,7 +140,7 @@ namespace BTWIZARDLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int eventSinkCount = this.m_aEventSinkHelpers.Count;
+                    int eventSinkCount = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     for (
                     ; (index < eventSinkCount); 
@@ -187,7 +187,7 @@ namespace BTWIZARDLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int eventSinkCount = this.m_aEventSinkHelpers.Count;
+                    int eventSinkCount = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     for (
                     ; (index < eventSinkCount); 
@@ -234,7 +234,7 @@ namespace BTWIZARDLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int eventSinkCount = this.m_aEventSinkHelpers.Count;
+                    int eventSinkCount = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     for (
                     ; (index < eventSinkCount); 
