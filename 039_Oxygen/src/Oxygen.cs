@@ -160,7 +160,7 @@ namespace Oxygen {
             try {
                 // The count is taken once, before any removal. The loop ends at the first match,
                 // so it never reads past the shrunken list.
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -225,7 +225,7 @@ namespace Oxygen {
         public void remove_OnFileUpload(IMobileEvents_OnFileUploadEventHandler value) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -274,7 +274,7 @@ namespace Oxygen {
         public void remove_OnSMSMessageSend(IMobileEvents_OnSMSMessageSendEventHandler value) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -323,7 +323,7 @@ namespace Oxygen {
         public void remove_OnClose(IMobileEvents_OnCloseEventHandler value) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -372,7 +372,7 @@ namespace Oxygen {
         public void remove_OnConnectionError(IMobileEvents_OnConnectionErrorEventHandler value) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -421,7 +421,7 @@ namespace Oxygen {
         public void remove_OnOpen(IMobileEvents_OnOpenEventHandler value) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -470,7 +470,7 @@ namespace Oxygen {
         public void remove_OnSMSReportReceived(IMobileEvents_OnSMSReportReceivedEventHandler value) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -519,7 +519,7 @@ namespace Oxygen {
         public void remove_OnSMSMessageReceived(IMobileEvents_OnSMSMessageReceivedEventHandler value) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
