@@ -62,7 +62,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				// counter is read once, so the loop must stop as soon as RemoveAt shifts the list.
 				// The break below does that.
@@ -119,7 +119,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -167,7 +167,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -215,7 +215,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -263,7 +263,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -311,7 +311,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -359,7 +359,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -407,7 +407,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -455,7 +455,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -503,7 +503,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -551,7 +551,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
@@ -599,7 +599,7 @@ namespace DirectAnimation
 			lock(this) 
 			{
 				// we should already have a connection point setup if we are Removing and event!
-				int counter = m_aEventSinkHelpers.Count;
+				int counter = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (int i = 0; i < counter; i ++) 
 				{
