@@ -41,7 +41,7 @@ namespace LDVPTASKFSLib
             {
                 // The count is read before RemoveAt, so a value of 1 means the list is empty after
                 // this removal. That is the point where the shared connection point is released.
-                int eventSinkCount = m_aEventSinkHelpers.Count;
+                int eventSinkCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < eventSinkCount; ++index)
                 {
                     _DLDVPTaskFSEvents_SinkHelper sinkHelper = (_DLDVPTaskFSEvents_SinkHelper) m_aEventSinkHelpers[index];
@@ -107,7 +107,7 @@ namespace LDVPTASKFSLib
         {
             lock(this)
             {
-                int eventSinkCount = m_aEventSinkHelpers.Count;
+                int eventSinkCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < eventSinkCount; ++index)
                 {
                     _DLDVPTaskFSEvents_SinkHelper sinkHelper = (_DLDVPTaskFSEvents_SinkHelper) m_aEventSinkHelpers[index];
@@ -149,7 +149,7 @@ namespace LDVPTASKFSLib
         {
             lock(this)
             {
-                int eventSinkCount = m_aEventSinkHelpers.Count;
+                int eventSinkCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < eventSinkCount; ++index)
                 {
                     _DLDVPTaskFSEvents_SinkHelper sinkHelper = (_DLDVPTaskFSEvents_SinkHelper) m_aEventSinkHelpers[index];
@@ -191,7 +191,7 @@ namespace LDVPTASKFSLib
         {
             lock(this)
             {
-                int eventSinkCount = m_aEventSinkHelpers.Count;
+                int eventSinkCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < eventSinkCount; ++index)
                 {
                     _DLDVPTaskFSEvents_SinkHelper sinkHelper = (_DLDVPTaskFSEvents_SinkHelper) m_aEventSinkHelpers[index];
@@ -233,7 +233,7 @@ namespace LDVPTASKFSLib
         {
             lock(this)
             {
-                int eventSinkCount = m_aEventSinkHelpers.Count;
+                int eventSinkCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < eventSinkCount; ++index)
                 {
                     _DLDVPTaskFSEvents_SinkHelper sinkHelper = (_DLDVPTaskFSEvents_SinkHelper) m_aEventSinkHelpers[index];
@@ -275,7 +275,7 @@ namespace LDVPTASKFSLib
         {
             lock(this)
             {
-                int eventSinkCount = m_aEventSinkHelpers.Count;
+                int eventSinkCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < eventSinkCount; ++index)
                 {
                     _DLDVPTaskFSEvents_SinkHelper sinkHelper = (_DLDVPTaskFSEvents_SinkHelper) m_aEventSinkHelpers[index];
@@ -317,7 +317,7 @@ namespace LDVPTASKFSLib
         {
             lock(this)
             {
-                int eventSinkCount = m_aEventSinkHelpers.Count;
+                int eventSinkCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < eventSinkCount; ++index)
                 {
                     _DLDVPTaskFSEvents_SinkHelper sinkHelper = (_DLDVPTaskFSEvents_SinkHelper) m_aEventSinkHelpers[index];
@@ -359,7 +359,7 @@ namespace LDVPTASKFSLib
         {
             lock(this)
             {
-                int eventSinkCount = m_aEventSinkHelpers.Count;
+                int eventSinkCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < eventSinkCount; ++index)
                 {
                     _DLDVPTaskFSEvents_SinkHelper sinkHelper = (_DLDVPTaskFSEvents_SinkHelper) m_aEventSinkHelpers[index];
