@@ -203,7 +203,7 @@ internal sealed class IWinHttpRequestEvents_EventProvider : IWinHttpRequestEvent
 		try
 		{
 			IWinHttpRequestEvents_SinkHelper helper;
-			int count = this.m_aEventSinkHelpers.Count;
+			int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 			int index = 0;
 			if (0 < count)
 			{
@@ -239,7 +239,7 @@ internal sealed class IWinHttpRequestEvents_EventProvider : IWinHttpRequestEvent
 		try
 		{
 			IWinHttpRequestEvents_SinkHelper helper;
-			int count = this.m_aEventSinkHelpers.Count;
+			int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 			int index = 0;
 			if (0 < count)
 			{
@@ -275,7 +275,7 @@ internal sealed class IWinHttpRequestEvents_EventProvider : IWinHttpRequestEvent
 		try
 		{
 			IWinHttpRequestEvents_SinkHelper helper;
-			int count = this.m_aEventSinkHelpers.Count;
+			int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 			int index = 0;
 			if (0 < count)
 			{
@@ -311,7 +311,7 @@ internal sealed class IWinHttpRequestEvents_EventProvider : IWinHttpRequestEvent
 		try
 		{
 			IWinHttpRequestEvents_SinkHelper helper;
-			int count = this.m_aEventSinkHelpers.Count;
+			int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 			int index = 0;
 			if (0 < count)
 			{
