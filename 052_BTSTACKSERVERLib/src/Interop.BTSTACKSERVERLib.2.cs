@@ -86,7 +86,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				// The bound is the count taken before any removal. That holds because the loop
 				// breaks right after its only RemoveAt, so the shifted list is never indexed
 				// again.
@@ -167,7 +167,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -240,7 +240,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -312,7 +312,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -386,7 +386,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -457,7 +457,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -528,7 +528,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -599,7 +599,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -670,7 +670,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -741,7 +741,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
@@ -900,7 +900,7 @@ namespace BTSTACKSERVERLib
 			try
 			{
 				//Get the number of event sinks currently connected to the client
-				int nSinkHelpers = m_aEventSinkHelpers.Count;
+				int nSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (i = 0; i < nSinkHelpers; ++i)
 				{
 					//Get the current sink helper from the list
