@@ -179,7 +179,7 @@ namespace SMS3ASuiteLib
             try
             {
                 ISMSReceiveNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -215,7 +215,7 @@ namespace SMS3ASuiteLib
             try
             {
                 ISMSReceiveNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -251,7 +251,7 @@ namespace SMS3ASuiteLib
             try
             {
                 ISMSReceiveNotify_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
