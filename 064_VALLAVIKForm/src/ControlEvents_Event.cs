@@ -71,7 +71,7 @@ namespace VALLAVIKForm
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     ControlEvents_SinkHelper helper = (ControlEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -128,7 +128,7 @@ namespace VALLAVIKForm
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     ControlEvents_SinkHelper helper = (ControlEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -185,7 +185,7 @@ namespace VALLAVIKForm
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     ControlEvents_SinkHelper helper = (ControlEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -242,7 +242,7 @@ namespace VALLAVIKForm
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     ControlEvents_SinkHelper helper = (ControlEvents_SinkHelper) this.m_aEventSinkHelpers[index];
