@@ -119,7 +119,7 @@ namespace LDVPCTLSLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     // Count is read once before the loop; every match breaks right after RemoveAt,
                     // so the shortened list is never indexed with the old count.
                     for (int index = 0; (index < count); index = (index + 1)) {
@@ -178,7 +178,7 @@ namespace LDVPCTLSLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int index = 0; (index < count); index = (index + 1)) {
                         LDVPCTLSLib._DLDVPVirusDetailsEvents_SinkHelper helper = ((LDVPCTLSLib._DLDVPVirusDetailsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                         // Skips helpers created for the other two events; only the first match is
@@ -227,7 +227,7 @@ namespace LDVPCTLSLib {
             remove {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = this.m_aEventSinkHelpers.Count;
+                    int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                     for (int index = 0; (index < count); index = (index + 1)) {
                         LDVPCTLSLib._DLDVPVirusDetailsEvents_SinkHelper helper = ((LDVPCTLSLib._DLDVPVirusDetailsEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
                         if (((helper.m_DialogClosedDelegate != null) 
