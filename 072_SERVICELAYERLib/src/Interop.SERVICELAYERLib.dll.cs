@@ -72,7 +72,7 @@ namespace SERVICELAYERLib
                 // Count is read before removal, so Count == 1 below means this helper was the only
                 // subscription left. The loop breaks right after RemoveAt, so the stale Count is
                 // never used to index the shortened list.
-                int Count = m_aEventSinkHelpers.Count;
+                int Count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < Count; i++)
                 {
                     ISLDeviceListNotify_SinkHelper tmpSinkHelper = (ISLDeviceListNotify_SinkHelper)m_aEventSinkHelpers[i];
@@ -173,7 +173,7 @@ namespace SERVICELAYERLib
                 // This provider keeps MediumAdded and MediumRemoved subscriptions in one list on
                 // one connection point, so Count == 1 releases the connection point only when no
                 // subscription of either kind remains.
-                int Count = m_aEventSinkHelpers.Count;
+                int Count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < Count; i++)
                 {
                     ISLMediaControlNotify_SinkHelper tmpSinkHelper = (ISLMediaControlNotify_SinkHelper)m_aEventSinkHelpers[i];
@@ -231,7 +231,7 @@ namespace SERVICELAYERLib
             Monitor.Enter(this);
             try
             {
-                int Count = m_aEventSinkHelpers.Count;
+                int Count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < Count; i++)
                 {
                     ISLMediaControlNotify_SinkHelper tmpSinkHelper = (ISLMediaControlNotify_SinkHelper)m_aEventSinkHelpers[i];
