@@ -48,7 +48,7 @@ namespace COMPATUILib
             {
                 lock (this)
                 {
-                    int aCount = m_aEventSinkHelpers.Count;
+                    int aCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < aCount; i++)
                     {
                         _IProgViewEvents_SinkHelper helper = (_IProgViewEvents_SinkHelper)(m_aEventSinkHelpers[i]);
@@ -97,7 +97,7 @@ namespace COMPATUILib
             {
                 lock (this)
                 {
-                    int aCount = m_aEventSinkHelpers.Count;
+                    int aCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < aCount; i++)
                     {
                         _IProgViewEvents_SinkHelper helper = (_IProgViewEvents_SinkHelper)(m_aEventSinkHelpers[i]);
@@ -173,7 +173,7 @@ namespace COMPATUILib
             {
                 lock (this)
                 {
-                    int aCount = m_aEventSinkHelpers.Count;
+                    int aCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < aCount; i++)
                     {
                         _ISelectFileEvents_SinkHelper helper = (_ISelectFileEvents_SinkHelper)(m_aEventSinkHelpers[i]);
@@ -218,7 +218,7 @@ namespace COMPATUILib
             {
                 lock (this)
                 {
-                    int aCount = m_aEventSinkHelpers.Count;
+                    int aCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                     for (int i = 0; i < aCount; i++)
                     {
                         _ISelectFileEvents_SinkHelper helper = (_ISelectFileEvents_SinkHelper)(m_aEventSinkHelpers[i]);
