@@ -36,7 +36,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -95,7 +95,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -154,7 +154,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -213,7 +213,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -272,7 +272,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -331,7 +331,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -390,7 +390,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -449,7 +449,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -508,7 +508,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -567,7 +567,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -626,7 +626,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -685,7 +685,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -744,7 +744,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -803,7 +803,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -862,7 +862,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -921,7 +921,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -980,7 +980,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -1039,7 +1039,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -1098,7 +1098,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -1157,7 +1157,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -1216,7 +1216,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -1275,7 +1275,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -1334,7 +1334,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -1393,7 +1393,7 @@ namespace SourceView
             try
             {
                 _ISourceViewEvents_SinkHelper helper;
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
