@@ -147,7 +147,7 @@ namespace CALL3ALib {
             try {
                 // count is read before RemoveAt, so count == 1 below means the list has just
                 // become empty.
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_USSDStringReceivedDelegate != null && sinkHelper.m_USSDStringReceivedDelegate.Equals(handler)) {
@@ -205,7 +205,7 @@ namespace CALL3ALib {
         public void remove_CreatingCall(ICallNotify_CreatingCallEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_CreatingCallDelegate != null && sinkHelper.m_CreatingCallDelegate.Equals(handler)) {
@@ -254,7 +254,7 @@ namespace CALL3ALib {
         public void remove_HSCSDServiceChanged(ICallNotify_HSCSDServiceChangedEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_HSCSDServiceChangedDelegate != null && sinkHelper.m_HSCSDServiceChangedDelegate.Equals(handler)) {
@@ -302,7 +302,7 @@ namespace CALL3ALib {
         public void remove_SSNotify(ICallNotify_SSNotifyEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_SSNotifyDelegate != null && sinkHelper.m_SSNotifyDelegate.Equals(handler)) {
@@ -351,7 +351,7 @@ namespace CALL3ALib {
         public void remove_HeadsetStatusChanged(ICallNotify_HeadsetStatusChangedEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_HeadsetStatusChangedDelegate != null && sinkHelper.m_HeadsetStatusChangedDelegate.Equals(handler)) {
@@ -399,7 +399,7 @@ namespace CALL3ALib {
         public void remove_ModeSwitched(ICallNotify_ModeSwitchedEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_ModeSwitchedDelegate != null && sinkHelper.m_ModeSwitchedDelegate.Equals(handler)) {
@@ -447,7 +447,7 @@ namespace CALL3ALib {
         public void remove_Transferred(ICallNotify_TransferredEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_TransferredDelegate != null && sinkHelper.m_TransferredDelegate.Equals(handler)) {
@@ -495,7 +495,7 @@ namespace CALL3ALib {
         public void remove_Split(ICallNotify_SplitEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_SplitDelegate != null && sinkHelper.m_SplitDelegate.Equals(handler)) {
@@ -543,7 +543,7 @@ namespace CALL3ALib {
         public void remove_Joined(ICallNotify_JoinedEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_JoinedDelegate != null && sinkHelper.m_JoinedDelegate.Equals(handler)) {
@@ -591,7 +591,7 @@ namespace CALL3ALib {
         public void remove_Swapped(ICallNotify_SwappedEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_SwappedDelegate != null && sinkHelper.m_SwappedDelegate.Equals(handler)) {
@@ -639,7 +639,7 @@ namespace CALL3ALib {
         public void remove_Retrieved(ICallNotify_RetrievedEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_RetrievedDelegate != null && sinkHelper.m_RetrievedDelegate.Equals(handler)) {
@@ -687,7 +687,7 @@ namespace CALL3ALib {
         public void remove_Held(ICallNotify_HeldEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_HeldDelegate != null && sinkHelper.m_HeldDelegate.Equals(handler)) {
@@ -735,7 +735,7 @@ namespace CALL3ALib {
         public void remove_Released(ICallNotify_ReleasedEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_ReleasedDelegate != null && sinkHelper.m_ReleasedDelegate.Equals(handler)) {
@@ -783,7 +783,7 @@ namespace CALL3ALib {
         public void remove_Established(ICallNotify_EstablishedEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_EstablishedDelegate != null && sinkHelper.m_EstablishedDelegate.Equals(handler)) {
@@ -831,7 +831,7 @@ namespace CALL3ALib {
         public void remove_CallComing(ICallNotify_CallComingEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_CallComingDelegate != null && sinkHelper.m_CallComingDelegate.Equals(handler)) {
@@ -879,7 +879,7 @@ namespace CALL3ALib {
         public void remove_DTMFStringSent(ICallNotify_DTMFStringSentEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_DTMFStringSentDelegate != null && sinkHelper.m_DTMFStringSentDelegate.Equals(handler)) {
@@ -927,7 +927,7 @@ namespace CALL3ALib {
         public void remove_RemoteOper(ICallNotify_RemoteOperEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_RemoteOperDelegate != null && sinkHelper.m_RemoteOperDelegate.Equals(handler)) {
@@ -975,7 +975,7 @@ namespace CALL3ALib {
         public void remove_RemoteAlerting(ICallNotify_RemoteAlertingEventHandler   handler) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     ICallNotify_SinkHelper sinkHelper = (ICallNotify_SinkHelper)m_aEventSinkHelpers[index];
                     if (sinkHelper.m_RemoteAlertingDelegate != null && sinkHelper.m_RemoteAlertingDelegate.Equals(handler)) {
