@@ -91,7 +91,7 @@ namespace BrasaTor
 				// count is read before RemoveAt, so count <= 1 means this was the last
 				// subscription of any of the three events. Example: with a close and a progress
 				// subscription, the first remove sees 2 and keeps the connection point.
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{
@@ -160,7 +160,7 @@ namespace BrasaTor
 			Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{
@@ -226,7 +226,7 @@ namespace BrasaTor
 			Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{

@@ -97,7 +97,7 @@ namespace BrasaTor
 				// empty. Example: with one folder-add and one search-delete subscription, the
 				// first remove sees 2 and keeps the connection point. The second sees 1 and
 				// releases it.
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{
@@ -169,7 +169,7 @@ namespace BrasaTor
 			Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{
@@ -238,7 +238,7 @@ namespace BrasaTor
 			Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{
@@ -307,7 +307,7 @@ namespace BrasaTor
 			Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{
@@ -376,7 +376,7 @@ namespace BrasaTor
 			Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{
@@ -445,7 +445,7 @@ namespace BrasaTor
 			Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < count)
 				{

@@ -107,7 +107,7 @@ namespace BrasaTor
                 int tempCount;
                 // The count is read before RemoveAt, so a value of 1 further down means the list
                 // has just become empty.
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -188,7 +188,7 @@ namespace BrasaTor
             try
             {
                 int tempCount;
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -257,7 +257,7 @@ namespace BrasaTor
             try
             {
                 int tempCount;
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -406,7 +406,7 @@ namespace BrasaTor
             {
                 int tempCount;
                 // Read before RemoveAt, so a value of 1 means this removal empties the list.
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -555,7 +555,7 @@ namespace BrasaTor
                 int tempCount;
                 // Read before RemoveAt, and it covers helpers of every folder event. A value of 1
                 // means no handler of any kind is left.
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -629,7 +629,7 @@ namespace BrasaTor
             try
             {
                 int tempCount;
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -699,7 +699,7 @@ namespace BrasaTor
             try
             {
                 int tempCount;
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -769,7 +769,7 @@ namespace BrasaTor
             try
             {
                 int tempCount;
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -839,7 +839,7 @@ namespace BrasaTor
             try
             {
                 int tempCount;
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {
@@ -909,7 +909,7 @@ namespace BrasaTor
             try
             {
                 int tempCount;
-                tempCount = m_aEventSinkHelpers.Count;
+                tempCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int tempIndex = 0;
                 if ((0 < tempCount))
                 {

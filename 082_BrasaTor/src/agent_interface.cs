@@ -60,7 +60,7 @@ namespace BrasaTor {
             try {
                 // The count is read before RemoveAt. So count > 1 below means at least one other
                 // helper, of any event kind, still relies on the connection point.
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -115,7 +115,7 @@ namespace BrasaTor {
         public void remove_OnResultUpdate(DSearchEvents_OnResultUpdateEventHandler value) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -162,7 +162,7 @@ namespace BrasaTor {
         public void remove_OnResultAdd(DSearchEvents_OnResultAddEventHandler value) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -247,7 +247,7 @@ namespace BrasaTor {
             try {
                 // The count is read before removal. Only when this was the sole helper is the
                 // connection point released and reset for a later Init.
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -300,7 +300,7 @@ namespace BrasaTor {
         public void remove_OnApplicationClose(IApplicationEvents_OnApplicationCloseEventHandler_2 value) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -348,7 +348,7 @@ namespace BrasaTor {
         public void remove_OnApplicationStatusChange(IApplicationEvents_OnApplicationStatusChangeEventHandler_2 value) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
@@ -396,7 +396,7 @@ namespace BrasaTor {
         public void remove_OnApplicationProgressChange(IApplicationEvents_OnApplicationProgressChangeEventHandler_2 value) {
             System.Threading.Monitor.Enter(this);
             try {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count) {
                     do {
