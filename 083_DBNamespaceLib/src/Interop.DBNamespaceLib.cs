@@ -223,7 +223,7 @@ namespace DBNamespaceLib
             lock (this)
             {
                 //loop over all the registered event sink helpers..
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 // count is read once before the loop and never refreshed after RemoveAt. This
                 // holds only because every match returns at once, so the loop never reads past the
                 // shortened list.
@@ -292,7 +292,7 @@ namespace DBNamespaceLib
             lock (this)
             {
                 //loop over all the registered event sink helpers..
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
 
@@ -352,7 +352,7 @@ namespace DBNamespaceLib
             lock (this)
             {
                 //loop over all the registered event sink helpers..
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
 
@@ -412,7 +412,7 @@ namespace DBNamespaceLib
             lock (this)
             {
                 //loop over all the registered event sink helpers..
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
 
@@ -472,7 +472,7 @@ namespace DBNamespaceLib
             lock (this)
             {
                 //loop over all the registered event sink helpers..
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
 
@@ -532,7 +532,7 @@ namespace DBNamespaceLib
             lock (this)
             {
                 //loop over all the registered event sink helpers..
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
 
