@@ -84,7 +84,7 @@ namespace DDSLibrary
 				// Count is taken before RemoveAt, so count == 1 below means the list held only
 				// this helper. With two helpers, the first remove sees 2 and keeps the connection,
 				// and the second sees 1 and releases it.
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					IPolylineEvents_SinkHelper tmp = (IPolylineEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -146,7 +146,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					IPolylineEvents_SinkHelper tmp = (IPolylineEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -203,7 +203,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					IPolylineEvents_SinkHelper tmp = (IPolylineEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -260,7 +260,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					IPolylineEvents_SinkHelper tmp = (IPolylineEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -361,7 +361,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					ICombEvents_SinkHelper tmp = (ICombEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -412,7 +412,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					ICombEvents_SinkHelper tmp = (ICombEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -463,7 +463,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					ICombEvents_SinkHelper tmp = (ICombEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -514,7 +514,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					ICombEvents_SinkHelper tmp = (ICombEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -607,7 +607,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					IDDSIconEvents_SinkHelper tmp = (IDDSIconEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -703,7 +703,7 @@ namespace DDSLibrary
 			{
 				// Counts helpers for all three events together. The connection point is released
 				// only when the last helper of any kind is removed.
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					IDdsSurfaceEventLayout_SinkHelper tmp = (IDdsSurfaceEventLayout_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -758,7 +758,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					IDdsSurfaceEventLayout_SinkHelper tmp = (IDdsSurfaceEventLayout_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -812,7 +812,7 @@ namespace DDSLibrary
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int count = this.m_aEventSinkHelpers.Count;
+				int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
 				for (int index = 0; index < count; index++)
 				{
 					IDdsSurfaceEventLayout_SinkHelper tmp = (IDdsSurfaceEventLayout_SinkHelper) this.m_aEventSinkHelpers[index];

@@ -51,7 +51,7 @@ namespace DDSLibrary
     {
       lock (this)
       {
-        Int32 Count = m_aEventSinkHelpers.Count;
+        Int32 Count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
         for (Int32 i = 0; i < Count; i++)
         {
@@ -104,7 +104,7 @@ namespace DDSLibrary
     {
       lock (this)
       {
-        Int32 Count = m_aEventSinkHelpers.Count;
+        Int32 Count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
         for (Int32 i = 0; i < Count; i++)
         {

@@ -94,7 +94,7 @@ namespace DDSLibrary
 				int i;
 				// Count is read once, before the loop. The loop breaks right after RemoveAt, so
 				// the stale count is never used to index the shorter list.
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				// Linear search in registration order. Delegate.Equals compares target and method,
 				// so a separately created delegate for the same method on the same object still
@@ -170,7 +170,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -234,7 +234,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -300,7 +300,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -365,7 +365,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -429,7 +429,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -493,7 +493,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -557,7 +557,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -621,7 +621,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -687,7 +687,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -752,7 +752,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -816,7 +816,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -880,7 +880,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -944,7 +944,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -1008,7 +1008,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -1072,7 +1072,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -1137,7 +1137,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -1202,7 +1202,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -1266,7 +1266,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -1331,7 +1331,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -1395,7 +1395,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
@@ -1460,7 +1460,7 @@ namespace DDSLibrary
 			{
 				IDdsSurfaceEventControl_SinkHelper eventSink;
 				int i;
-				int nEventSinkHelpers = m_aEventSinkHelpers.Count;
+				int nEventSinkHelpers = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for (i=0; i<nEventSinkHelpers; i++) 
 				{
