@@ -75,7 +75,7 @@ namespace DeploymentLib
 			{
 				// len is the count before removal. Removing the only handler (len 1) triggers the
 				// release below, while len 2 or more leaves the connection point in place.
-				int len = m_aEventSinkHelpers.Count;
+				int len = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(int i = 0; i < len; i++)
 				{
@@ -138,7 +138,7 @@ namespace DeploymentLib
 			Monitor.Enter(this);
 			try	
 			{
-				int len = m_aEventSinkHelpers.Count;
+				int len = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(int i = 0; i < len; i++)
 				{
@@ -195,7 +195,7 @@ namespace DeploymentLib
 			Monitor.Enter(this);
 			try	
 			{
-				int len = m_aEventSinkHelpers.Count;
+				int len = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(int i = 0; i < len; i++)
 				{
@@ -252,7 +252,7 @@ namespace DeploymentLib
 			Monitor.Enter(this);
 			try	
 			{
-				int len = m_aEventSinkHelpers.Count;
+				int len = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(int i = 0; i < len; i++)
 				{
@@ -309,7 +309,7 @@ namespace DeploymentLib
 			Monitor.Enter(this);
 			try	
 			{
-				int len = m_aEventSinkHelpers.Count;
+				int len = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(int i = 0; i < len; i++)
 				{

@@ -56,7 +56,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdDeployableDeployEvent_SinkHelper SinkHelper = (IVsdDeployableDeployEvent_SinkHelper) m_aEventSinkHelpers[index];
@@ -108,7 +108,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdDeployableDeployEvent_SinkHelper SinkHelper = (IVsdDeployableDeployEvent_SinkHelper) m_aEventSinkHelpers[index];
@@ -150,7 +150,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdDeployableDeployEvent_SinkHelper SinkHelper = (IVsdDeployableDeployEvent_SinkHelper) m_aEventSinkHelpers[index];
@@ -192,7 +192,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdDeployableDeployEvent_SinkHelper SinkHelper = (IVsdDeployableDeployEvent_SinkHelper) m_aEventSinkHelpers[index];

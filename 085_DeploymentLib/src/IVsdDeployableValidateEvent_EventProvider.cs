@@ -56,7 +56,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdDeployableValidateEvent_SinkHelper SinkHelper = (IVsdDeployableValidateEvent_SinkHelper) m_aEventSinkHelpers[index];
@@ -104,7 +104,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdDeployableValidateEvent_SinkHelper SinkHelper = (IVsdDeployableValidateEvent_SinkHelper) m_aEventSinkHelpers[index];
@@ -146,7 +146,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdDeployableValidateEvent_SinkHelper SinkHelper = (IVsdDeployableValidateEvent_SinkHelper) m_aEventSinkHelpers[index];

@@ -73,7 +73,7 @@ namespace DeploymentLib
 			{
 				// Count is read before RemoveAt. A len of 1 therefore means the list is now empty.
 				// With three handlers, len is 3 and only the matching sink is unadvised.
-				int len = m_aEventSinkHelpers.Count;
+				int len = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(int i = 0; i < len; i++)
 				{
@@ -136,7 +136,7 @@ namespace DeploymentLib
 			Monitor.Enter(this);
 			try	
 			{
-				int len = m_aEventSinkHelpers.Count;
+				int len = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(int i = 0; i < len; i++)
 				{
@@ -193,7 +193,7 @@ namespace DeploymentLib
 			Monitor.Enter(this);
 			try	
 			{
-				int len = m_aEventSinkHelpers.Count;
+				int len = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 
 				for(int i = 0; i < len; i++)
 				{

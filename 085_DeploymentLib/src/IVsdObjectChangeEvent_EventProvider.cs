@@ -52,7 +52,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdObjectChangeEvent_SinkHelper SinkHelper = (IVsdObjectChangeEvent_SinkHelper) m_aEventSinkHelpers[index];
@@ -98,7 +98,7 @@ namespace DeploymentLib
         {
             lock(this)
             {
-                int count = m_aEventSinkHelpers.Count;
+                int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IVsdObjectChangeEvent_SinkHelper SinkHelper = (IVsdObjectChangeEvent_SinkHelper) m_aEventSinkHelpers[index];
