@@ -106,7 +106,7 @@ namespace VALLAVIK
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     _IDdsGenericEvents_SinkHelper helper = (_IDdsGenericEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -163,7 +163,7 @@ namespace VALLAVIK
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     _IDdsGenericEvents_SinkHelper helper = (_IDdsGenericEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -220,7 +220,7 @@ namespace VALLAVIK
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     _IDdsGenericEvents_SinkHelper helper = (_IDdsGenericEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -332,7 +332,7 @@ namespace VALLAVIK
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     _IDdsIconEvents_SinkHelper helper = (_IDdsIconEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -444,7 +444,7 @@ namespace VALLAVIK
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     _IDdsTextEvents_SinkHelper helper = (_IDdsTextEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -501,7 +501,7 @@ namespace VALLAVIK
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     _IDdsTextEvents_SinkHelper helper = (_IDdsTextEvents_SinkHelper) this.m_aEventSinkHelpers[index];
@@ -558,7 +558,7 @@ namespace VALLAVIK
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     _IDdsTextEvents_SinkHelper helper = (_IDdsTextEvents_SinkHelper) this.m_aEventSinkHelpers[index];
