@@ -80,7 +80,7 @@ namespace BRADELIX {
             try {
                 int i = 0;
                 for (
-                ; (i < m_aEventSinkHelpers.Count); 
+                ; ((m_aEventSinkHelpers != null) && (i < m_aEventSinkHelpers.Count)); 
                  i = (i + 1)) {
                     _IDdsLayoutManagerEvents_SinkHelper sink = ((_IDdsLayoutManagerEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                     // Delegate Equals compares target and method. Only the first matching sink is
@@ -131,7 +131,7 @@ namespace BRADELIX {
             try {
                 int i = 0;
                 for (
-                ; (i < m_aEventSinkHelpers.Count); 
+                ; ((m_aEventSinkHelpers != null) && (i < m_aEventSinkHelpers.Count)); 
                  i = (i + 1)) {
                     _IDdsLayoutManagerEvents_SinkHelper sink = ((_IDdsLayoutManagerEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                     if (((sink.m_QueryValidAttachPointsDelegate != null) 
@@ -175,7 +175,7 @@ namespace BRADELIX {
             try {
                 int i = 0;
                 for (
-                ; (i < m_aEventSinkHelpers.Count); 
+                ; ((m_aEventSinkHelpers != null) && (i < m_aEventSinkHelpers.Count)); 
                  i = (i + 1)) {
                     _IDdsLayoutManagerEvents_SinkHelper sink = ((_IDdsLayoutManagerEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                     if (((sink.m_UpdateAttachPointsDelegate != null) 
@@ -219,7 +219,7 @@ namespace BRADELIX {
             try {
                 int i = 0;
                 for (
-                ; (i < m_aEventSinkHelpers.Count); 
+                ; ((m_aEventSinkHelpers != null) && (i < m_aEventSinkHelpers.Count)); 
                  i = (i + 1)) {
                     _IDdsLayoutManagerEvents_SinkHelper sink = ((_IDdsLayoutManagerEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                     if (((sink.m_UpdateSurfaceDelegate != null) 
