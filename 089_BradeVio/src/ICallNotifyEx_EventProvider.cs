@@ -74,7 +74,7 @@ namespace BradeVio
 			{
 				// Count is read once and reused below to tell whether this removal empties the
 				// list.
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -136,7 +136,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -181,7 +181,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -227,7 +227,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -272,7 +272,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -317,7 +317,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -363,7 +363,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -408,7 +408,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -454,7 +454,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -499,7 +499,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -544,7 +544,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -589,7 +589,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -634,7 +634,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -679,7 +679,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -724,7 +724,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -769,7 +769,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -814,7 +814,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -859,7 +859,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -904,7 +904,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -949,7 +949,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -994,7 +994,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -1039,7 +1039,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -1084,7 +1084,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
@@ -1129,7 +1129,7 @@ namespace BradeVio
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i=0;i<size;i++)
 				{
 					ICallNotifyEx_SinkHelper helper = (ICallNotifyEx_SinkHelper)m_aEventSinkHelpers[i];
