@@ -256,7 +256,7 @@ namespace CalleTro
                 ISMLNotify_SinkHelper item;
                 // Count is read once. The loop breaks right after a removal, so it never reads the
                 // indices that RemoveAt shifted.
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -304,7 +304,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -345,7 +345,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -386,7 +386,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -427,7 +427,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -468,7 +468,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -509,7 +509,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {

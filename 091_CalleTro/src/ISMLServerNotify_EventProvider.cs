@@ -226,7 +226,7 @@ namespace CalleTro
                 ISMLServerNotify_SinkHelper item;
                 // The size is taken before the loop. Breaking right after RemoveAt keeps the stale
                 // count and the shifted indices from being used.
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -273,7 +273,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLServerNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -314,7 +314,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLServerNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -355,7 +355,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLServerNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -396,7 +396,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLServerNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
@@ -437,7 +437,7 @@ namespace CalleTro
                 int count;
                 int num2;
                 ISMLServerNotify_SinkHelper item;
-                count = this.m_aEventSinkHelpers.Count;
+                count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 num2 = 0;
                 if (0 < count)
                 {
