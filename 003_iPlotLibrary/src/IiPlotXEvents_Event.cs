@@ -1166,7 +1166,7 @@ namespace iPlotLibrary
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IiPlotXEvents_SinkHelper helper = (IiPlotXEvents_SinkHelper) this.m_aEventSinkHelpers[index];

@@ -1166,7 +1166,7 @@ namespace iPlotLibrary
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     IiXYPlotXEvents_SinkHelper helper = (IiXYPlotXEvents_SinkHelper) this.m_aEventSinkHelpers[index];
