@@ -81,7 +81,7 @@ namespace NetMeetingLib
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     _INetMeetingEvents_SinkHelper helper = (_INetMeetingEvents_SinkHelper) this.m_aEventSinkHelpers[index];
