@@ -171,7 +171,7 @@ namespace ASControls {
         private void Remove(Predicate<DInstallEngineCtlEvents_SinkHelper> holdsHandler) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     DInstallEngineCtlEvents_SinkHelper helper = (DInstallEngineCtlEvents_SinkHelper) this.m_aEventSinkHelpers[index];
                     if (holdsHandler(helper)) {
