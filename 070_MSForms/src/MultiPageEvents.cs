@@ -178,7 +178,7 @@ namespace MSForms
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     MultiPageEvents_SinkHelper helper = (MultiPageEvents_SinkHelper) this.m_aEventSinkHelpers[index];

@@ -162,7 +162,7 @@ namespace MSForms
             Monitor.Enter(this);
             try
             {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++)
                 {
                     OptionFrameEvents_SinkHelper helper = (OptionFrameEvents_SinkHelper) this.m_aEventSinkHelpers[index];
