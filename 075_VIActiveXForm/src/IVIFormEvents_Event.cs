@@ -102,7 +102,7 @@ namespace VIActiveXForm {
         private void Remove(Predicate<IVIFormEvents_SinkHelper> holdsHandler) {
             Monitor.Enter(this);
             try {
-                int count = this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 for (int index = 0; index < count; index++) {
                     IVIFormEvents_SinkHelper helper = (IVIFormEvents_SinkHelper) this.m_aEventSinkHelpers[index];
                     if (holdsHandler(helper)) {
