@@ -115,6 +115,11 @@ namespace Interop.Tests
 
             EventInfo[] events = eventInterface.GetEvents();
             Assert.NotEmpty(events);
+            // Removing a handler before any was added changes nothing.
+            foreach (EventInfo ev in events)
+            {
+                ev.RemoveEventHandler(provider, MakeHandler(ev.EventHandlerType, new Recorder()));
+            }
             var recorders = new Dictionary<string, Recorder>();
             var handlers = new Dictionary<string, Delegate>();
             foreach (EventInfo ev in events)
