@@ -76,7 +76,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(CrossTabGroupsClass))]
-    [Guid("66589B90-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589B91-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface CrossTabGroups : ICRCrossTabGroups, System.Collections.IEnumerable
     {
@@ -87,7 +87,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(DatabaseClass))]
-    [Guid("66589940-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589941-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface Database : ICRDatabase
     {
@@ -98,7 +98,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(DatabaseFieldDefinitionsClass))]
-    [Guid("66589C50-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589C51-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface DatabaseFieldDefinitions : ICRDatabaseFieldDefinitions, System.Collections.IEnumerable
     {
@@ -109,7 +109,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(DatabaseLinksClass))]
-    [Guid("66589C30-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589C31-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface DatabaseLinks : ICRDatabaseLinks, System.Collections.IEnumerable
     {
@@ -120,7 +120,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(DatabaseParametersClass))]
-    [Guid("66589C40-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589C41-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface DatabaseParameters : ICRDatabaseParameters, System.Collections.IEnumerable
     {
@@ -131,7 +131,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(DatabaseTableClass))]
-    [Guid("66589C20-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589C21-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface DatabaseTable : ICRDatabaseTable
     {
@@ -142,7 +142,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(DatabaseTablesClass))]
-    [Guid("665899D0-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("665899D1-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface DatabaseTables : ICRDatabaseTables, System.Collections.IEnumerable
     {
@@ -153,7 +153,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(EmbeddedFieldsClass))]
-    [Guid("66589B50-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589B51-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface EmbeddedFields : ICREmbeddedFields, System.Collections.IEnumerable
     {
@@ -164,7 +164,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(ExportOptionsClass))]
-    [Guid("66589A50-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589A51-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface ExportOptions : ICRExportOptions
     {
@@ -175,7 +175,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(FieldDefinitionsClass))]
-    [Guid("66589BA0-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589BA1-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface FieldDefinitions : ICRFieldDefinitions, System.Collections.IEnumerable
     {
@@ -186,7 +186,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(FormulaFieldDefinitionClass))]
-    [Guid("66589980-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589981-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface FormulaFieldDefinition : ICRFormulaFieldDefinition
     {
@@ -197,7 +197,7 @@ namespace CRPEAuto
     /// </summary>
     [ComImport]
     [CoClass(typeof(FormulaFieldDefinitionsClass))]
-    [Guid("66589A00-8F68-11D0-AA69-00A0C9274B91")]
+    [Guid("66589A01-8F68-11D0-AA69-00A0C9274B91")]
     [TypeLibType(2)]
     public interface FormulaFieldDefinitions : ICRFormulaFieldDefinitions, System.Collections.IEnumerable
     {
