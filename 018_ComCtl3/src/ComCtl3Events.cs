@@ -113,6 +113,30 @@ namespace ComCtl3
             add { this.add_OLECompleteDrag(value); }
             remove { this.remove_OLECompleteDrag(value); }
         }
+
+        // Dispose reaches this through object.Finalize: unadvise every sink, release the point.
+        ~__CoolBar_EventProvider()
+        {
+            try
+            {
+                lock (this)
+                {
+                    if (m_ConnectionPoint != null)
+                    {
+                        foreach (__CoolBar_SinkHelper helper in m_aEventSinkHelpers)
+                        {
+                            m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                        }
+                        Marshal.ReleaseComObject(m_ConnectionPoint);
+                        m_ConnectionPoint = null;
+                        m_aEventSinkHelpers = null;
+                    }
+                }
+            }
+            catch (Exception)
+            {
+            }
+        }
     }
 
     // The coclass interfaces carry the Guid of their coclass's default interface.
