@@ -162,6 +162,33 @@ namespace X3Formula
             this.m_ConnectionPointContainer = (UCOMIConnectionPointContainer)ConnectionPointContainer;
         }
 
+        ~__X3Formule_EventProvider()
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (this.m_ConnectionPoint != null)
+                {
+                    int num1 = this.m_aEventSinkHelpers.Count;
+                    for (int num2 = 0; num2 < num1; num2++)
+                    {
+                        __X3Formule_SinkHelper obj1 = (__X3Formule_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        this.m_ConnectionPoint.Unadvise(obj1.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            catch (Exception)
+            {
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+
         public void  Dispose()
         {
             typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
