@@ -198,6 +198,32 @@ namespace LDVPCTLSLib
             add { this.add_DestroyingItem(value); }
             remove { this.remove_DestroyingItem(value); }
         }
+
+        // Dispose's cleanup: every sink unadvised and the connection point released.
+        ~_DLDVPResultsEvents_EventProvider()
+        {
+            Monitor.Enter(this);
+            try
+            {
+                if (this.m_ConnectionPoint != null)
+                {
+                    foreach (_DLDVPResultsEvents_SinkHelper helper in this.m_aEventSinkHelpers)
+                    {
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            catch (Exception)
+            {
+            }
+            finally
+            {
+                Monitor.Exit(this);
+            }
+        }
     }
 
     // The Guid is the one _DLDVPUpdateManagerEvents_EventProvider asks the connection point for.
