@@ -11,6 +11,25 @@ namespace SERVICELAYERLib {
             add { this.add_DeviceListChanged(value); }
             remove { this.remove_DeviceListChanged(value); }
         }
+
+        ~ISLDeviceListNotify_EventProvider() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if (m_ConnectionPoint != null) {
+                    foreach (ISLDeviceListNotify_SinkHelper sinkhelper in m_aEventSinkHelpers) {
+                        m_ConnectionPoint.Unadvise(sinkhelper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            catch (System.Exception) {
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
     }
 
     [ComEventInterface(typeof(ISLMediaControlNotify), typeof(ISLMediaControlNotify_EventProvider)), ComVisible(false)]
@@ -28,6 +47,25 @@ namespace SERVICELAYERLib {
         event ISLMediaControlNotify_MediumAddedEventHandler ISLMediaControlNotify_Event.MediumAdded {
             add { this.add_MediumAdded(value); }
             remove { this.remove_MediumAdded(value); }
+        }
+
+        ~ISLMediaControlNotify_EventProvider() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if (m_ConnectionPoint != null) {
+                    foreach (ISLMediaControlNotify_SinkHelper sinkhelper in m_aEventSinkHelpers) {
+                        m_ConnectionPoint.Unadvise(sinkhelper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            catch (System.Exception) {
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
         }
     }
 
