@@ -95,6 +95,19 @@ namespace QuabeVo
 		}
 		public void Dispose()
 		{
+			lock(this)
+			{
+				if (m_ConnectionPoint != null)
+				{
+					foreach (ICalendarNotify_SinkHelper EvSinkHelper in m_aEventSinkHelpers)
+					{
+						m_ConnectionPoint.Unadvise(EvSinkHelper.m_dwCookie);
+					}
+					Marshal.ReleaseComObject(m_ConnectionPoint);
+					m_ConnectionPoint = null;
+					m_aEventSinkHelpers = null;
+				}
+			}
 			GC.SuppressFinalize(this);
 		}
 	}
