@@ -314,6 +314,32 @@ namespace DDSLibrary
             add { this.add_NotifyControlCreated(value); }
             remove { this.remove_NotifyControlCreated(value); }
         }
+
+        // Dispose's cleanup: every sink unadvised and the connection point released.
+        private void Finalize()
+        {
+            Monitor.Enter(this);
+            try
+            {
+                if (this.m_ConnectionPoint != null)
+                {
+                    foreach (IDdsSurfaceEventControl_SinkHelper helper in this.m_aEventSinkHelpers)
+                    {
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            catch (Exception)
+            {
+            }
+            finally
+            {
+                Monitor.Exit(this);
+            }
+        }
     }
 
     [ComEventInterface(typeof(IDdsSurfaceEventLayout), typeof(IDdsSurfaceEventLayout_EventProvider))]

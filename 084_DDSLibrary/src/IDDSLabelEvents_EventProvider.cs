@@ -129,6 +129,19 @@ namespace DDSLibrary
 
     public void Dispose()
     {
+      lock (this)
+      {
+        if (m_ConnectionPoint != null)
+        {
+          foreach (IDDSLabelEvents_SinkHelper SinkHelper in m_aEventSinkHelpers)
+          {
+            m_ConnectionPoint.Unadvise(SinkHelper.m_dwCookie);
+          }
+          Marshal.ReleaseComObject(m_ConnectionPoint);
+          m_ConnectionPoint = null;
+          m_aEventSinkHelpers = null;
+        }
+      }
       GC.SuppressFinalize(this);
     }
   }
