@@ -50,6 +50,32 @@ namespace DeploymentLib
             add { this.add_OnBuildStart(value); }
             remove { this.remove_OnBuildStart(value); }
         }
+
+        // Dispose's cleanup: every sink unadvised and the connection point released.
+        ~IVsdDeployableBuildEvent_EventProvider()
+        {
+            Monitor.Enter(this);
+            try
+            {
+                if (this.m_ConnectionPoint != null)
+                {
+                    foreach (IVsdDeployableBuildEvent_SinkHelper helper in this.m_aEventSinkHelpers)
+                    {
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            catch (Exception)
+            {
+            }
+            finally
+            {
+                Monitor.Exit(this);
+            }
+        }
     }
 
     [ComEventInterface(typeof(IVsdDeployableDeployEvent), typeof(IVsdDeployableDeployEvent_EventProvider))]
@@ -201,6 +227,32 @@ namespace DeploymentLib
         {
             add { this.add_OnAddObject(value); }
             remove { this.remove_OnAddObject(value); }
+        }
+
+        // Dispose's cleanup: every sink unadvised and the connection point released.
+        ~IVsdManagedCollectionEvent_EventProvider()
+        {
+            Monitor.Enter(this);
+            try
+            {
+                if (this.m_ConnectionPoint != null)
+                {
+                    foreach (IVsdManagedCollectionEvent_SinkHelper helper in this.m_aEventSinkHelpers)
+                    {
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            catch (Exception)
+            {
+            }
+            finally
+            {
+                Monitor.Exit(this);
+            }
         }
     }
 
