@@ -155,6 +155,17 @@ namespace Interop.Tests
             }
             RaiseAll(source, events, container, recorders, null);
             Assert.Empty(second.Calls);
+
+            // Dispose ends every advisory connection still open. The stand-in is not a COM object, so
+            // Marshal.ReleaseComObject rejects it when the connection point is released.
+            try
+            {
+                ((IDisposable)provider).Dispose();
+            }
+            catch (Exception e) when ((e as TargetInvocationException)?.InnerException is ArgumentException || e is ArgumentException)
+            {
+            }
+            Assert.Empty(container.Sinks);
         }
 
         private static void RaiseAll(Type source, EventInfo[] events, ConnectionPointStandIn container,
