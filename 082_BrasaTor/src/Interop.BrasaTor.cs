@@ -184,12 +184,11 @@ namespace BrasaTor
     public interface DApplicationEvents
     {
         /// <summary>
-        /// Unlike IApplicationEvents.OnStatusChanged, this dispatch event takes the status as a
-        /// BStr string rather than ApplicationStatusEnum, so a sink on this interface receives
-        /// text, not the numeric values 0 to 6.
+        /// Like IApplicationEvents.OnStatusChanged, this dispatch event takes the status as
+        /// ApplicationStatusEnum, so a sink on this interface receives the numeric values 0 to 6.
         /// </summary>
         [DispId(1)]
-        void OnStatusChanged([MarshalAs(UnmanagedType.BStr)] string Status);
+        void OnStatusChanged([In] ApplicationStatusEnum Status);
     }
 #endif
 
