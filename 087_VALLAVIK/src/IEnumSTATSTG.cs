@@ -15,7 +15,6 @@ public interface IEnumSTATSTG
     /// rgelt is a single out value, so only celt of 1 can be marshalled correctly.
     /// </summary>
     void Next([In] uint celt, out tagSTATSTG rgelt, out uint pceltFetched);
-    void RemoteNext([In] uint celt, out tagSTATSTG rgelt, out uint pceltFetched);
     void Skip([In] uint celt);
     void Reset();
     void Clone([MarshalAs(UnmanagedType.Interface)] out IEnumSTATSTG ppenum);
