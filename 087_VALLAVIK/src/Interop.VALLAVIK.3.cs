@@ -212,6 +212,6 @@ namespace VALLAVIK
         /// Passed by reference, so the component may replace the points collection the caller
         /// supplied.
         /// </summary>
-        void UpdateAttachPoints([In, MarshalAs(UnmanagedType.Interface)] ref IDdsPoints AttachPoints);
+        void UpdateAttachPoints([In, Out, MarshalAs(UnmanagedType.Interface)] ref IDdsPoints AttachPoints);
     }
 }
