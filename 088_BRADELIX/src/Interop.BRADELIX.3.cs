@@ -350,7 +350,7 @@ namespace BRADELIX
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(0x232e)]
-        void HitTest([In] int x, [In] int y, [In] DdsHitTestContext HitTestContext, [In, MarshalAs(UnmanagedType.Interface)] ref IDdsLayoutObject LayoutObject);
+        void HitTest([In] int x, [In] int y, [In] DdsHitTestContext HitTestContext, [In, Out, MarshalAs(UnmanagedType.Interface)] ref IDdsLayoutObject LayoutObject);
     }
 
     /// <summary>
