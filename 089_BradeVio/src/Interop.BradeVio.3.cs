@@ -159,9 +159,12 @@ namespace BradeVio {
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string GetDTMFTone();
         
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        public virtual extern void SetEmergencyNumber([System.Runtime.InteropServices.InAttribute()] int OperCode, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.ComAliasNameAttribute("BradeVio.NumberingPlan")] NumberingPlan NumPlan, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.ComAliasNameAttribute("BradeVio.TypeOfAddress")] TypeOfAddress AddressType, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string BSTREmergencyNumber);
+        
         /// <summary>
-        /// FHidden (64) applies. This getter has no matching setter in this class. The operation
-        /// code comes back as a plain int, not an enum.
+        /// FHidden (64) applies. The operation code comes back as a plain int, not an enum.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]

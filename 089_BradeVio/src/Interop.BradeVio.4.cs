@@ -58,6 +58,8 @@ namespace BradeVio
         void SetDTMFTone([In, MarshalAs(UnmanagedType.BStr)] string BSTRDTMFTone);
         [MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.BStr)]
         string GetDTMFTone();
+        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden)]
+        void SetEmergencyNumber([In] int OperCode, [In] NumberingPlan NumPlan, [In] TypeOfAddress AddressType, [In, MarshalAs(UnmanagedType.BStr)] string BSTREmergencyNumber);
         [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden)][return: MarshalAs(UnmanagedType.BStr)]
         string GetEmergencyNumber(out int pOperCode, out NumberingPlan pNumPlan, out TypeOfAddress pAddressType);
         [MethodImpl(MethodImplOptions.InternalCall)]
