@@ -281,6 +281,6 @@ namespace VALLAVIK
         /// reference.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x1582)]
-        void UpdateAttachPoints([MarshalAs(UnmanagedType.Interface), In] ref IDdsPoints AttachPoints);
+        void UpdateAttachPoints([MarshalAs(UnmanagedType.Interface), In, Out] ref IDdsPoints AttachPoints);
     }
 }
