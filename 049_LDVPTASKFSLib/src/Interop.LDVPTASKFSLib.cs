@@ -422,7 +422,7 @@ namespace LDVPTASKFSLib
             // interface.
             Guid aGuid = new Guid("{64B4A5AD-0799-11D1-812A-00A0C95C0756}");
             this.m_ConnectionPointContainer.FindConnectionPoint(ref aGuid, out aPoint);
-            m_ConnectionPoint = (UCOMIConnectionPoint) aPoint;
+            m_ConnectionPoint = aPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         #endregion
