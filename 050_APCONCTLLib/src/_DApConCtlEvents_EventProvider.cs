@@ -21,7 +21,7 @@ namespace APCONCTLLib
             UCOMIConnectionPoint pCP = null;
             Guid tmp = new Guid(new byte[] { 0x49, 0x3b, 0x6c, 0xfa, 0x78, 0x5d, 0xd3, 0x11, 0xae, 0xae, 0x00, 0x04, 0xac, 0xcf, 0x17, 0x91 });
             m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pCP);
-            m_ConnectionPoint = (UCOMIConnectionPoint) pCP;
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new ArrayList();
         }
 
