@@ -41,7 +41,7 @@ namespace BTSTACKSERVERLib
       // little-endian.
       Guid tmpGuid = new Guid(new byte[] { 0x46, 0xfb, 0xcb, 0xfd, 0x33, 0x3c, 0x59, 0x4e, 0xb2, 0xa8, 0xbb, 0x3f, 0x17, 0x57, 0x36, 0x5a });
       m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out pPoint);
-      m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) pPoint;
+      m_ConnectionPoint = pPoint;
       m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
 
@@ -236,7 +236,7 @@ namespace BTSTACKSERVERLib
       // as the other provider.
       Guid tmpGuid = new Guid(new byte[] { 0x92, 0xca, 0x05, 0x59, 0x87, 0x5e, 0xd4, 0x11, 0x98, 0xec, 0x00, 0x60, 0x08, 0xbf, 0x43, 0x0c });
       m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out pPoint);
-      m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) pPoint;
+      m_ConnectionPoint = pPoint;
       m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
 

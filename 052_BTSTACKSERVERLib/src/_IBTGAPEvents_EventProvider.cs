@@ -35,7 +35,7 @@ namespace BTSTACKSERVERLib {
             // If the container has no connection point for this IID, cp stays null. The Advise
             // call in the add accessor then fails with a NullReferenceException.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref IID_IDispatch, out cp);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(cp));
+            this.m_ConnectionPoint = cp;
             // A new list replaces any earlier one. This is only reached after the remove path has
             // nulled both the connection point and the list.
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();

@@ -53,7 +53,7 @@ namespace BTSTACKSERVERLib {
             // If the container does not support this interface, the COM call fails and the failure
             // surfaces from add_OnDataRequest.
             m_ConnectionPointContainer.FindConnectionPoint(ref m_uuid, out pCP);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new ArrayList();
         }
         

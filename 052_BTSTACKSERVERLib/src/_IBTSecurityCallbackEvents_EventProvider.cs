@@ -59,7 +59,7 @@ namespace BTSTACKSERVERLib {
             // If the container has no connection point for this interface, the COM call fails and
             // the exception propagates out of the add method.
             m_ConnectionPointContainer.FindConnectionPoint(ref m_uuid, out pCP);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             // The list is created only here, so a remove that runs before any add finds the list
             // null.
             m_aEventSinkHelpers = new ArrayList();

@@ -53,7 +53,7 @@ namespace BTSTACKSERVERLib
       // The connection point is looked up by the event interface ID; the container decides which
       // point, if any, comes back.
       m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out pConnectionPoint);
-      m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pConnectionPoint;
+      m_ConnectionPoint = pConnectionPoint;
       // A fresh list goes with each fresh connection point, so cookies from a released point are
       // never mixed with new ones.
       m_aEventSinkHelpers = new ArrayList();
@@ -198,7 +198,7 @@ namespace BTSTACKSERVERLib
 	0x64, 0x81, 0xBC, 0x52, 0xDB, 0x14, 0xEF, 0x47, 0xA8, 0xE5, 0x3F, 0x48, 0xD2, 0xF2, 0xCB, 0x7B
 	});
       m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out pConnectionPoint);
-      m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pConnectionPoint;
+      m_ConnectionPoint = pConnectionPoint;
       m_aEventSinkHelpers = new ArrayList();
     }
     
@@ -387,7 +387,7 @@ namespace BTSTACKSERVERLib
 	0xEB, 0xEA, 0x13, 0xE3, 0x42, 0xCB, 0x24, 0x4C, 0x82, 0xBC, 0x46, 0xF, 0x5E, 0x13, 0x20, 0x8B
 	});
       m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out pConnectionPoint);
-      m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pConnectionPoint;
+      m_ConnectionPoint = pConnectionPoint;
       m_aEventSinkHelpers = new ArrayList();
     }
     
@@ -596,7 +596,7 @@ namespace BTSTACKSERVERLib
 	0x2E, 0xCF, 0xAB, 0xA7, 0x17, 0x9E, 0xA4, 0x46, 0xBD, 0x24, 0xA8, 0x52, 0x3C, 0x9A, 0x1, 0x23
 	});
       m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out pConnectionPoint);
-      m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pConnectionPoint;
+      m_ConnectionPoint = pConnectionPoint;
       m_aEventSinkHelpers = new ArrayList();
     }
     
@@ -700,7 +700,7 @@ namespace BTSTACKSERVERLib
 	0x41, 0x3, 0x36, 0xBB, 0xA7, 0x57, 0x99, 0x4D, 0x86, 0xA8, 0x97, 0xF, 0x40, 0xE3, 0xD, 0xED
 	});
       m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out pConnectionPoint);
-      m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pConnectionPoint;
+      m_ConnectionPoint = pConnectionPoint;
       m_aEventSinkHelpers = new ArrayList();
     }
     
@@ -793,7 +793,7 @@ namespace BTSTACKSERVERLib
 	0x21, 0xED, 0x12, 0x9, 0xBA, 0x9, 0xD5, 0x11, 0xA1, 0xFB, 0x0, 0x90, 0x96, 0x2, 0x18, 0xCB
 	});
       m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out pConnectionPoint);
-      m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pConnectionPoint;
+      m_ConnectionPoint = pConnectionPoint;
       m_aEventSinkHelpers = new ArrayList();
     }
     
