@@ -19,7 +19,7 @@ namespace CALADAPTERLib
             UCOMIConnectionPoint tmp;
             Guid riid = new Guid(new byte[] { 0xac, 0x92, 4, 0xc1, 190, 0xd3, 0x97, 0x4c, 0xa4, 0x1f, 0x5e, 0x89, 2, 0x76, 0xee, 0xc6 });
             m_ConnectionPointContainer.FindConnectionPoint(ref riid, out tmp);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
@@ -119,7 +119,7 @@ namespace CALADAPTERLib
             UCOMIConnectionPoint tmp;
             Guid riid = new Guid(new byte[] { 0xaf, 0x27, 0x44, 0x84, 0x42, 70, 0xd1, 0x11, 0xb1, 0xfb, 0, 0x60, 0x97, 0x83, 0x84, 0x10 });
             m_ConnectionPointContainer.FindConnectionPoint(ref riid, out tmp);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
