@@ -22,7 +22,7 @@ namespace POPUPLib
             UCOMIConnectionPoint tmp_ConnectionPoint = null;
             Guid tmp_Guid = new Guid(0x8f0dd2c9, 0x786e, 0x11d0, 0xa6, 0x71, 0x00, 0x00, 0x92, 0x90, 0x9a, 0xb2);
             m_ConnectionPointContainer.FindConnectionPoint(ref tmp_Guid, out tmp_ConnectionPoint);
-            m_ConnectionPoint = (UCOMIConnectionPoint)tmp_ConnectionPoint;
+            m_ConnectionPoint = tmp_ConnectionPoint;
             m_aEventSinkHelpers = new ArrayList();
         }
 
