@@ -5,7 +5,7 @@ namespace DFRGUILib {
             // The connection point is looked up by the identifier of the outgoing event interface.
             System.Guid g = new System.Guid("{57BC50BF-780B-11D1-8C44-0060083E866C}");
             m_ConnectionPointContainer.FindConnectionPoint(ref g, out pConnectionPoint);
-            this.m_ConnectionPoint=(System.Runtime.InteropServices.UCOMIConnectionPoint)pConnectionPoint;
+            this.m_ConnectionPoint=pConnectionPoint;
             m_aEventSinkHelpers= new System.Collections.ArrayList();
         }
 
