@@ -18,7 +18,7 @@ namespace NUSRMGRLib
             System.Runtime.InteropServices.UCOMIConnectionPoint pConnPoint = null;
             System.Guid guid = new System.Guid(new byte[] { 39, 68, 6, 165, 65, 213, 212, 17, 149, 35, 0, 176, 208, 34, 202, 100 });
             m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pConnPoint);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pConnPoint;
+            m_ConnectionPoint = pConnPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
