@@ -278,7 +278,7 @@ namespace SrchUILib {
             tmpIID = new System.Guid(new byte[] { 0x62, 0xcc, 0x88, 0xfc, 0x33, 0x5f, 0x88, 0x42,
                         0x97, 0x15, 0x1f, 0x21, 0x67, 0x87, 0xdd, 0xd5 });
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(tmpConnectionPoint));
+            m_ConnectionPoint = tmpConnectionPoint;
             // The sink helper list is created only in Init, together with the connection point
             // lookup.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -320,7 +320,7 @@ namespace SrchUILib {
             tmpIID = new System.Guid(new byte[] { 0xc1, 0x1e, 0x6, 0xc, 0x5c, 0xeb, 0xcf, 0x45, 0xad,
                         0x26, 0xe9, 0x4b, 0x40, 0xbb, 0x2d, 0xe9 });
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(tmpConnectionPoint));
+            m_ConnectionPoint = tmpConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
