@@ -31,10 +31,10 @@ namespace BTSTACKSERVERLib {
             System.Runtime.InteropServices.UCOMIConnectionPoint cp = null;
             
             // Get a reference to the connection point
-            System.Guid IID_IDispatch = new System.Guid(new byte[] {0xFF, 0x43, 0xBB, 0x7F, 0x8E, 0x54, 0x6E, 0x4A, 0xA4, 0x45, 0x15, 0xBC, 0xA2, 0x91, 0xEC, 0x31});
+            System.Guid IID_Event = new System.Guid(new byte[] {0xFF, 0x43, 0xBB, 0x7F, 0x8E, 0x54, 0x6E, 0x4A, 0xA4, 0x45, 0x15, 0xBC, 0xA2, 0x91, 0xEC, 0x31});
             // If the container has no connection point for this IID, cp stays null. The Advise
             // call in the add accessor then fails with a NullReferenceException.
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref IID_IDispatch, out cp);
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out cp);
             this.m_ConnectionPoint = cp;
             // A new list replaces any earlier one. This is only reached after the remove path has
             // nulled both the connection point and the list.

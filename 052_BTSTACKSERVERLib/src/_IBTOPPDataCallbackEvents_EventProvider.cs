@@ -30,10 +30,10 @@ namespace BTSTACKSERVERLib {
         
         private void Init() {
             UCOMIConnectionPoint pCP = null;
-            Guid m_uuid;
+            Guid IID_Event;
             // Interface identifier of the data-request event interface, laid out for the Guid
             // byte-array constructor.
-            m_uuid = new Guid(new byte[] {
+            IID_Event = new Guid(new byte[] {
                     129, 
                     61, 
                     66, 
@@ -52,7 +52,7 @@ namespace BTSTACKSERVERLib {
                     8});
             // If the container does not support this interface, the COM call fails and the failure
             // surfaces from add_OnDataRequest.
-            m_ConnectionPointContainer.FindConnectionPoint(ref m_uuid, out pCP);
+            m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out pCP);
             m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new ArrayList();
         }

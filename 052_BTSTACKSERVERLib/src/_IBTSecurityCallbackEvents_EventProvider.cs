@@ -36,10 +36,10 @@ namespace BTSTACKSERVERLib {
         /// </summary>
         private void Init() {
             UCOMIConnectionPoint pCP = null;
-            Guid m_uuid;
+            Guid IID_Event;
             // Interface identifier of the event interface, given as raw bytes in the layout the
             // Guid byte-array constructor expects.
-            m_uuid = new Guid(new byte[] {
+            IID_Event = new Guid(new byte[] {
                     128, 
                     255, 
                     179, 
@@ -58,7 +58,7 @@ namespace BTSTACKSERVERLib {
                     8});
             // If the container has no connection point for this interface, the COM call fails and
             // the exception propagates out of the add method.
-            m_ConnectionPointContainer.FindConnectionPoint(ref m_uuid, out pCP);
+            m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out pCP);
             m_ConnectionPoint = pCP;
             // The list is created only here, so a remove that runs before any add finds the list
             // null.
