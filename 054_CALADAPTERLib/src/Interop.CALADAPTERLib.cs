@@ -55,9 +55,9 @@ namespace CALADAPTERLib
             Monitor.Enter(this);
             try
             {
-                int num = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
-                if (0 < num)
+                if (0 < count)
                 {
                     do
                     {
@@ -69,10 +69,10 @@ namespace CALADAPTERLib
                         {
                             this.m_aEventSinkHelpers.RemoveAt(index);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                            // num is the count read before RemoveAt, so num <= 1 means the list is
+                            // count was read before RemoveAt, so count <= 1 means the list is
                             // now empty. The connection point is then released and both fields
                             // cleared, and the next add runs Init again.
-                            if (num <= 1)
+                            if (count <= 1)
                             {
                                 Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
@@ -82,7 +82,7 @@ namespace CALADAPTERLib
                         }
                         index++;
                     }
-                    while (index < num);
+                    while (index < count);
                 }
             }
             finally
@@ -152,9 +152,9 @@ namespace CALADAPTERLib
             Monitor.Enter(this);
             try
             {
-                int num = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
-                if (0 < num)
+                if (0 < count)
                 {
                     do
                     {
@@ -166,7 +166,7 @@ namespace CALADAPTERLib
                             // Count was taken before RemoveAt. At 1, this was the last sink of
                             // either event, since PhoneAttached and PhoneRemoved share one
                             // connection point and one list.
-                            if (num <= 1)
+                            if (count <= 1)
                             {
                                 Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
@@ -176,7 +176,7 @@ namespace CALADAPTERLib
                         }
                         index++;
                     }
-                    while (index < num);
+                    while (index < count);
                 }
             }
             finally
@@ -212,9 +212,9 @@ namespace CALADAPTERLib
             Monitor.Enter(this);
             try
             {
-                int num = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
-                if (0 < num)
+                if (0 < count)
                 {
                     do
                     {
@@ -225,7 +225,7 @@ namespace CALADAPTERLib
                         {
                             this.m_aEventSinkHelpers.RemoveAt(index);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                            if (num <= 1)
+                            if (count <= 1)
                             {
                                 Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
@@ -235,7 +235,7 @@ namespace CALADAPTERLib
                         }
                         index++;
                     }
-                    while (index < num);
+                    while (index < count);
                 }
             }
             finally
