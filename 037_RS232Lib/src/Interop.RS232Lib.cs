@@ -78,12 +78,12 @@ namespace RS232Lib {
         }
 
         private void Init() {
-            System.Runtime.InteropServices.UCOMIConnectionPoint tmp0 = null;
+            System.Runtime.InteropServices.UCOMIConnectionPoint connectionPoint = null;
             // These bytes form the IID of the event interface whose connection point is requested.
             // FindConnectionPoint throws a COMException if the control exposes no such point.
-            System.Guid tmp1 = new System.Guid(new byte[] {46, 247, 180, 82, 141, 127, 104, 66, 178, 150, 231, 205, 72, 8, 137, 101});
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp1, out tmp0);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tmp0));
+            System.Guid eventsGuid = new System.Guid(new byte[] {46, 247, 180, 82, 141, 127, 104, 66, 178, 150, 231, 205, 72, 8, 137, 101});
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out connectionPoint);
+            this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(connectionPoint));
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
