@@ -83,7 +83,7 @@ namespace RS232Lib {
             // FindConnectionPoint throws a COMException if the control exposes no such point.
             System.Guid eventsGuid = new System.Guid(new byte[] {46, 247, 180, 82, 141, 127, 104, 66, 178, 150, 231, 205, 72, 8, 137, 101});
             this.m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out connectionPoint);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(connectionPoint));
+            this.m_ConnectionPoint = connectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
