@@ -49,7 +49,7 @@ namespace SchGridObjects
                                                                   (byte) 0xBE,
                                                                   (byte) 0xBF});
             m_ConnectionPointContainer.FindConnectionPoint(ref tempguid, out tempConnectionPoint);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)tempConnectionPoint;
+            m_ConnectionPoint = tempConnectionPoint;
             // The sink list is created only after the lookup succeeds.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
