@@ -124,7 +124,7 @@ namespace Oxygen {
             // no connection point is found.
             Guid eventsInterfaceId = new System.Guid(new byte[] { (byte)50, (byte)185, (byte)105, (byte)42, (byte)216, (byte)92, (byte)136, (byte)76, (byte)140, (byte)82, (byte)126, (byte)21, (byte)73, (byte)137, (byte)162, (byte)105 });
             this.m_ConnectionPointContainer.FindConnectionPoint(ref eventsInterfaceId, out connectionPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)connectionPoint;
+            this.m_ConnectionPoint = connectionPoint;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
