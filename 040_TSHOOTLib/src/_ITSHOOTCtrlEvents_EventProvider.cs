@@ -20,7 +20,7 @@ namespace TSHOOTLib
             UCOMIConnectionPoint cp = null;
             Guid iid = new Guid(new byte[] { 115, 104, 16, 75, 54, 221, 208, 17, 139, 68, 0, 160, 36, 221, 158, 255 });
             this.m_ConnectionPointContainer.FindConnectionPoint(ref iid, out cp);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint) cp;
+            this.m_ConnectionPoint = cp;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
@@ -91,7 +91,7 @@ namespace TSHOOTLib
             Monitor.Enter(this);
             try
             {
-                int count = (this.m_aEventSinkHelpers == null) ? 0 : ((ICollection) this.m_aEventSinkHelpers).Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
@@ -134,7 +134,7 @@ namespace TSHOOTLib
             Monitor.Enter(this);
             try
             {
-                int count = (this.m_aEventSinkHelpers == null) ? 0 : ((ICollection) this.m_aEventSinkHelpers).Count;
+                int count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
                 int index = 0;
                 if (0 < count)
                 {
