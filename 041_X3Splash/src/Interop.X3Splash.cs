@@ -79,7 +79,7 @@ namespace X3Splash
             // container. FindConnectionPoint raises a COMException if the control has no
             // connection point for this Guid.
             m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(tmp));
+            m_ConnectionPoint = tmp;
             // A second call to Init replaces this list and loses track of any sink helpers already
             // recorded.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
