@@ -19,7 +19,7 @@ namespace DirectAnimation
 			// stay as it is, or no connection point will match.
 			Guid tmpEventsGuid = new Guid(0x3584f274, 0x61ea, 0x11d2, 0x8b, 0xd9, 0x0, 0xc0, 0x4f, 0xc2, 0xf5, 0x1d);
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpEventsGuid, out tmpConnectionPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+			m_ConnectionPoint = tmpConnectionPoint;
 			// A fresh list is made on every Init, because the last remove sets the old one to null
 			// together with the connection point.
 			m_aEventSinkHelpers = new ArrayList();
