@@ -185,7 +185,7 @@ using System.Runtime.InteropServices;
 			System.Runtime.InteropServices.UCOMIConnectionPoint ifc = null ;
 			System.Guid g = new System.Guid(unchecked((int)0xb0edf164), unchecked((short)0x910a), unchecked((short)0x11D2), unchecked((byte)0xb6), unchecked((byte)0x32), unchecked((byte)0x00), unchecked((byte)0xc0), unchecked((byte)0x4f), unchecked((byte)0x79), unchecked((byte)0x49), unchecked((byte)0x8e));
 			m_ConnectionPointContainer.FindConnectionPoint(ref g,out ifc );
-			m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)ifc;
+			m_ConnectionPoint = ifc;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -196,7 +196,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ClickDelegate= _IMSVidCtlEventsDelegate;
@@ -235,7 +235,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_DblClickDelegate= _IMSVidCtlEventsDelegate;
@@ -274,7 +274,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_KeyDownDelegate= _IMSVidCtlEventsDelegate;
@@ -313,7 +313,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_KeyPressDelegate= _IMSVidCtlEventsDelegate;
@@ -352,7 +352,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_KeyUpDelegate= _IMSVidCtlEventsDelegate;
@@ -391,7 +391,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_MouseDownDelegate= _IMSVidCtlEventsDelegate;
@@ -430,7 +430,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_MouseMoveDelegate= _IMSVidCtlEventsDelegate;
@@ -469,7 +469,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_MouseUpDelegate= _IMSVidCtlEventsDelegate;
@@ -508,7 +508,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ErrorDelegate= _IMSVidCtlEventsDelegate;
@@ -547,7 +547,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = (MSVidCtlLib._IMSVidCtlEvents_SinkHelper) new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
+				MSVidCtlLib._IMSVidCtlEvents_SinkHelper EventSinkHelper = new MSVidCtlLib._IMSVidCtlEvents_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_StateChangeDelegate= _IMSVidCtlEventsDelegate;
@@ -815,7 +815,7 @@ using System.Runtime.InteropServices;
 			System.Runtime.InteropServices.UCOMIConnectionPoint ifc = null ;
 			System.Guid g = new System.Guid(unchecked((int)0xb4f7a674), unchecked((short)0x9b83), unchecked((short)0x49CB), unchecked((byte)0xa3), unchecked((byte)0x57), unchecked((byte)0xc6), unchecked((byte)0x3b), unchecked((byte)0x87), unchecked((byte)0x1b), unchecked((byte)0xe9), unchecked((byte)0x58));
 			m_ConnectionPointContainer.FindConnectionPoint(ref g,out ifc );
-			m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)ifc;
+			m_ConnectionPoint = ifc;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -826,7 +826,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ChangeVideoPresModeDelegate= IMSVidWebDVDEventDelegate;
@@ -865,7 +865,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ChangeKaraokePresModeDelegate= IMSVidWebDVDEventDelegate;
@@ -904,7 +904,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayPrevChapterDelegate= IMSVidWebDVDEventDelegate;
@@ -943,7 +943,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayTitleDelegate= IMSVidWebDVDEventDelegate;
@@ -982,7 +982,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ReturnFromSubmenuDelegate= IMSVidWebDVDEventDelegate;
@@ -1021,7 +1021,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_StopDelegate= IMSVidWebDVDEventDelegate;
@@ -1060,7 +1060,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayNextChapterDelegate= IMSVidWebDVDEventDelegate;
@@ -1099,7 +1099,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ReplayChapterDelegate= IMSVidWebDVDEventDelegate;
@@ -1138,7 +1138,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayChapterDelegate= IMSVidWebDVDEventDelegate;
@@ -1177,7 +1177,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayChapterInTitleDelegate= IMSVidWebDVDEventDelegate;
@@ -1216,7 +1216,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayAtTimeDelegate= IMSVidWebDVDEventDelegate;
@@ -1255,7 +1255,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayAtTimeInTitleDelegate= IMSVidWebDVDEventDelegate;
@@ -1294,7 +1294,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ChangeCurrentAngleDelegate= IMSVidWebDVDEventDelegate;
@@ -1333,7 +1333,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ChangeCurrentSubpictureStreamDelegate= IMSVidWebDVDEventDelegate;
@@ -1372,7 +1372,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ChangeCurrentAudioStreamDelegate= IMSVidWebDVDEventDelegate;
@@ -1411,7 +1411,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PauseOnDelegate= IMSVidWebDVDEventDelegate;
@@ -1450,7 +1450,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_StillOffDelegate= IMSVidWebDVDEventDelegate;
@@ -1489,7 +1489,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_SelectOrActivateButtonDelegate= IMSVidWebDVDEventDelegate;
@@ -1528,7 +1528,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ResumeDelegate= IMSVidWebDVDEventDelegate;
@@ -1567,7 +1567,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ShowMenuDelegate= IMSVidWebDVDEventDelegate;
@@ -1606,7 +1606,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayBackwardsDelegate= IMSVidWebDVDEventDelegate;
@@ -1645,7 +1645,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_PlayForwardsDelegate= IMSVidWebDVDEventDelegate;
@@ -1684,7 +1684,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_DVDNotifyDelegate= IMSVidWebDVDEventDelegate;
@@ -1723,7 +1723,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper) new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
+				MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidWebDVDEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_EndOfMediaDelegate= IMSVidWebDVDEventDelegate;
@@ -2037,7 +2037,7 @@ using System.Runtime.InteropServices;
 			System.Runtime.InteropServices.UCOMIConnectionPoint ifc = null ;
 			System.Guid g = new System.Guid(unchecked((int)0x37b03545), unchecked((short)0xa4c8), unchecked((short)0x11D2), unchecked((byte)0xb6), unchecked((byte)0x34), unchecked((byte)0x00), unchecked((byte)0xc0), unchecked((byte)0x4f), unchecked((byte)0x79), unchecked((byte)0x49), unchecked((byte)0x8e));
 			m_ConnectionPointContainer.FindConnectionPoint(ref g,out ifc );
-			m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)ifc;
+			m_ConnectionPoint = ifc;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -2048,7 +2048,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper) new MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper();
+				MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_StateChangeDelegate= IMSVidVideoRendererEventDelegate;
@@ -2087,7 +2087,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper) new MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper();
+				MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidVideoRendererEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_OverlayUnavailableDelegate= IMSVidVideoRendererEventDelegate;
@@ -2229,7 +2229,7 @@ using System.Runtime.InteropServices;
 			System.Runtime.InteropServices.UCOMIConnectionPoint ifc = null ;
 			System.Guid g = new System.Guid(unchecked((int)0xf798a36b), unchecked((short)0xb05b), unchecked((short)0x4BBE), unchecked((byte)0x97), unchecked((byte)0x03), unchecked((byte)0xea), unchecked((byte)0xea), unchecked((byte)0x7d), unchecked((byte)0x61), unchecked((byte)0xcd), unchecked((byte)0x51));
 			m_ConnectionPointContainer.FindConnectionPoint(ref g,out ifc );
-			m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)ifc;
+			m_ConnectionPoint = ifc;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -2240,7 +2240,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_StateChangeDelegate= IMSVidStreamBufferSinkEventDelegate;
@@ -2279,7 +2279,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_CertificateFailureDelegate= IMSVidStreamBufferSinkEventDelegate;
@@ -2318,7 +2318,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_CertificateSuccessDelegate= IMSVidStreamBufferSinkEventDelegate;
@@ -2357,7 +2357,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSinkEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_WriteFailureDelegate= IMSVidStreamBufferSinkEventDelegate;
@@ -2565,7 +2565,7 @@ using System.Runtime.InteropServices;
 			System.Runtime.InteropServices.UCOMIConnectionPoint ifc = null ;
 			System.Guid g = new System.Guid(unchecked((int)0x50ce8a7d), unchecked((short)0x9c28), unchecked((short)0x4DA8), unchecked((byte)0x90), unchecked((byte)0x42), unchecked((byte)0xcd), unchecked((byte)0xfa), unchecked((byte)0x71), unchecked((byte)0x16), unchecked((byte)0xf9), unchecked((byte)0x79));
 			m_ConnectionPointContainer.FindConnectionPoint(ref g,out ifc );
-			m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)ifc;
+			m_ConnectionPoint = ifc;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -2576,7 +2576,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_EndOfMediaDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2615,7 +2615,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_CertificateFailureDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2654,7 +2654,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_CertificateSuccessDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2693,7 +2693,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_RatingsBlockedDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2732,7 +2732,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_RatingsUnblockedDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2771,7 +2771,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_RatingsChangedDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2810,7 +2810,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_TimeHoleDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2849,7 +2849,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_StaleDataReadDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2888,7 +2888,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_ContentBecomingStaleDelegate= IMSVidStreamBufferSourceEventDelegate;
@@ -2927,7 +2927,7 @@ using System.Runtime.InteropServices;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper) new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
+				MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidStreamBufferSourceEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_StaleFileDeletedDelegate= IMSVidStreamBufferSourceEventDelegate;

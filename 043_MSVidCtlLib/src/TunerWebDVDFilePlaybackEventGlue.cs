@@ -45,7 +45,7 @@ using System.Collections;
 			// wraps to -28387.
 			System.Guid g = new System.Guid(unchecked((int)0x1c15d485), unchecked((short)0x911d), unchecked((short)0x11D2), unchecked((byte)0xb6), unchecked((byte)0x32), unchecked((byte)0x00), unchecked((byte)0xc0), unchecked((byte)0x4f), unchecked((byte)0x79), unchecked((byte)0x49), unchecked((byte)0x8e));
 			m_ConnectionPointContainer.FindConnectionPoint(ref g,out ifc );
-			m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)ifc;
+			m_ConnectionPoint = ifc;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -62,7 +62,7 @@ using System.Collections;
 				int dwCookie = 0;
 				// Each subscriber gets its own sink helper and its own Advise cookie, so handlers
 				// can be detached one at a time.
-				MSVidCtlLib.IMSVidTunerEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidTunerEvent_SinkHelper) new MSVidCtlLib.IMSVidTunerEvent_SinkHelper();
+				MSVidCtlLib.IMSVidTunerEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidTunerEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				// The delegate is set after Advise. An event arriving in between finds it null and
@@ -378,7 +378,7 @@ using System.Collections;
 			// (42184) also exceeds short.MaxValue, so unchecked wraps it to -23352.
 			System.Guid g = new System.Guid(unchecked((int)0x37b0353a), unchecked((short)0xa4c8), unchecked((short)0x11D2), unchecked((byte)0xb6), unchecked((byte)0x34), unchecked((byte)0x00), unchecked((byte)0xc0), unchecked((byte)0x4f), unchecked((byte)0x79), unchecked((byte)0x49), unchecked((byte)0x8e));
 			m_ConnectionPointContainer.FindConnectionPoint(ref g,out ifc );
-			m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)ifc;
+			m_ConnectionPoint = ifc;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -393,7 +393,7 @@ using System.Collections;
 				if(m_ConnectionPoint == null)
 					Init();
 				int dwCookie = 0;
-				MSVidCtlLib.IMSVidFilePlaybackEvent_SinkHelper EventSinkHelper = (MSVidCtlLib.IMSVidFilePlaybackEvent_SinkHelper) new MSVidCtlLib.IMSVidFilePlaybackEvent_SinkHelper();
+				MSVidCtlLib.IMSVidFilePlaybackEvent_SinkHelper EventSinkHelper = new MSVidCtlLib.IMSVidFilePlaybackEvent_SinkHelper();
 				m_ConnectionPoint.Advise(EventSinkHelper,out dwCookie );
 				EventSinkHelper.m_dwCookie = dwCookie;
 				EventSinkHelper.m_EndOfMediaDelegate= PlaybackEventDelegate;
