@@ -133,7 +133,7 @@ namespace MessengerPrivate
 			// the order of the GUID's text form.
 			IID_Event = new System.Guid(IIDSourceItfGuid);
 			m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out tempConnectionPoint);
-			this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint) (tempConnectionPoint));
+			this.m_ConnectionPoint = tempConnectionPoint;
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 		

@@ -160,7 +160,7 @@ namespace MessengerPrivate
 			// the array order differs from the text form of the GUID.
 			IID_Event = new System.Guid(IIDSourceItfGuid);
 			m_ConnectionPointContainer.FindConnectionPoint(ref IID_Event, out tempConnectionPoint);
-			this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint) (tempConnectionPoint));
+			this.m_ConnectionPoint = tempConnectionPoint;
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 		
