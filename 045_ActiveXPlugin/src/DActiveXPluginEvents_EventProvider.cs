@@ -17,7 +17,7 @@ namespace ActiveXPlugin {
             // container has no connection point for it.
             Guid g_IID_DActiveXPluginEvents = new Guid(0x6dd38d2, 0xd187, 0x11cf, 0xa8, 0xd, 0, 0xc0, 0x4f, 0xd7, 0x4a, 0xd8);
             m_ConnectionPointContainer.FindConnectionPoint(ref g_IID_DActiveXPluginEvents, out pCP);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new ArrayList();
         }
         
