@@ -74,7 +74,7 @@ namespace PrineTro
             // Asks the container for the connection point of the events interface identified by
             // this IID.
             m_ConnectionPointContainer.FindConnectionPoint ( ref eventsGuid , out connectionPoint );
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
 
             // Create the sink list
             m_aEventSinkHelpers = new System.Collections.ArrayList ();
