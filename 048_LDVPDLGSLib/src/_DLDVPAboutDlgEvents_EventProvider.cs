@@ -27,7 +27,7 @@ namespace LDVPDLGSLib
 			UCOMIConnectionPoint tmp = null;
 			Guid g = new Guid(new byte[] { 0xBC, 0xB8, 0xBA, 0xAB, 0xF1, 0xE4, 0xD1, 0x11, 0xA4, 0x2C, 0x00, 0xA0, 0xC9, 0xA2, 0x43, 0xC6 });
 			m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 		#endregion

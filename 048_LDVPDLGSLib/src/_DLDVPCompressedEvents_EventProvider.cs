@@ -27,7 +27,7 @@ namespace LDVPDLGSLib
 			UCOMIConnectionPoint tmp = null;
 			Guid g = new Guid(new byte[] { 0x36, 0x58, 0x36, 0x7F, 0x78, 0xF5, 0xD1, 0x11, 0xB7, 0xB2, 0x00, 0xA0, 0xC9, 0x9C, 0x71, 0x31 });
 			m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 		#endregion

@@ -27,7 +27,7 @@ namespace LDVPDLGSLib
 			UCOMIConnectionPoint tmp = null;
 			Guid g = new Guid(new byte[] { 0xBE, 0xB2, 0x76, 0x2E, 0x03, 0xC6, 0xD1, 0x11, 0x82, 0x6C, 0x00, 0xA0, 0xC9, 0x5C, 0x07, 0x56 });
 			m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 		#endregion

@@ -28,7 +28,7 @@ namespace LDVPDLGSLib
 			UCOMIConnectionPoint tmp = null;
 			Guid g = new Guid(new byte[] { 0xF4, 0x7B, 0xC5, 0x40, 0x86, 0xCA, 0xD1, 0x11, 0xB7, 0x82, 0x00, 0xA0, 0xC9, 0x9C, 0x71, 0x31 });
 			m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
