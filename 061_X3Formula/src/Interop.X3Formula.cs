@@ -13,15 +13,15 @@ namespace X3Formula
 
         private void Init()
         {
-            UCOMIConnectionPoint ptr1 = null;
-            Guid gUID = new Guid(
+            UCOMIConnectionPoint connectionPoint = null;
+            Guid guid = new Guid(
                 new byte[] { 0x4f, 0x72, 0xe4, 0x9b, 0x4f, 0x5b, 0x8e, 0x4e, 0x9d, 0x94, 0x28, 0x58, 0x6f, 0xec, 0x18, 0x5e }    
                 );
             // The GUID names the outgoing event interface whose connection point is requested;
             // Init runs only while m_ConnectionPoint is null, so it is fetched once per live
             // subscription period.
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref gUID, out ptr1);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)ptr1;
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out connectionPoint);
+            this.m_ConnectionPoint = (UCOMIConnectionPoint)connectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
@@ -38,14 +38,14 @@ namespace X3Formula
                     {
                         this.Init();
                     }
-                        __X3Formule_SinkHelper obj1 = new __X3Formule_SinkHelper();
-                        int num1 = 0;
+                        __X3Formule_SinkHelper helper = new __X3Formule_SinkHelper();
+                        int cookie = 0;
                         // Each handler gets its own sink and cookie, so adding the same delegate
                         // twice advises twice and needs two removes.
-                        this.m_ConnectionPoint.Advise(obj1, out num1);
-                        obj1.m_dwCookie = num1;
-                        obj1.m_OpenItemDelegate = value;
-                        this.m_aEventSinkHelpers.Add(obj1);
+                        this.m_ConnectionPoint.Advise(helper, out cookie);
+                        helper.m_dwCookie = cookie;
+                        helper.m_OpenItemDelegate = value;
+                        this.m_aEventSinkHelpers.Add(helper);
                 }
                 finally
                 {
@@ -57,26 +57,26 @@ namespace X3Formula
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    // The count is read before RemoveAt, so num1 <= 1 below means the sink being
+                    // The count is read before RemoveAt, so count <= 1 below means the sink being
                     // removed is the only one left.
-                    int num1 = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    if (0 >= num1)
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
+                    int index = 0;
+                    if (0 >= count)
                     {
                         return;
                     }
                     do
                     {
-                        __X3Formule_SinkHelper obj1 = (__X3Formule_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        __X3Formule_SinkHelper helper = (__X3Formule_SinkHelper) this.m_aEventSinkHelpers[index];
                         // A sink carries only one of the two delegates, so the other field is null
                         // here. Only the first matching sink is removed.
-                        if ((obj1.m_OpenItemDelegate != null) && obj1.m_OpenItemDelegate.Equals(value))
+                        if ((helper.m_OpenItemDelegate != null) && helper.m_OpenItemDelegate.Equals(value))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
-                            this.m_ConnectionPoint.Unadvise(obj1.m_dwCookie);
+                            this.m_aEventSinkHelpers.RemoveAt(index);
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             // With no sinks left, the connection point is released and both fields
                             // are cleared, so the next add runs Init again.
-                            if (num1 <= 1)
+                            if (count <= 1)
                             {
                                 Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
@@ -84,9 +84,9 @@ namespace X3Formula
                             }
                             break;
                         }
-                        num2++;
+                        index++;
                     }
-                    while (num2 < num1);
+                    while (index < count);
                 }
                 finally
                 {
@@ -106,12 +106,12 @@ namespace X3Formula
                     {
                         this.Init();
                     }
-                    __X3Formule_SinkHelper obj1 = new __X3Formule_SinkHelper();
-                    int num1 = 0;
-                    this.m_ConnectionPoint.Advise(obj1, out num1);
-                    obj1.m_dwCookie = num1;
-                    obj1.m_ItemClickDelegate = value;
-                    this.m_aEventSinkHelpers.Add(obj1);
+                    __X3Formule_SinkHelper helper = new __X3Formule_SinkHelper();
+                    int cookie = 0;
+                    this.m_ConnectionPoint.Advise(helper, out cookie);
+                    helper.m_dwCookie = cookie;
+                    helper.m_ItemClickDelegate = value;
+                    this.m_aEventSinkHelpers.Add(helper);
                 }
                 finally
                 {
@@ -123,20 +123,20 @@ namespace X3Formula
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int num1 = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    if (0 >= num1)
+                    int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
+                    int index = 0;
+                    if (0 >= count)
                     {
                         return;
                     }
                     do
                     {
-                        __X3Formule_SinkHelper obj1 = (__X3Formule_SinkHelper) this.m_aEventSinkHelpers[num2];
-                        if ((obj1.m_ItemClickDelegate != null) && obj1.m_ItemClickDelegate.Equals(value))
+                        __X3Formule_SinkHelper helper = (__X3Formule_SinkHelper) this.m_aEventSinkHelpers[index];
+                        if ((helper.m_ItemClickDelegate != null) && helper.m_ItemClickDelegate.Equals(value))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
-                            this.m_ConnectionPoint.Unadvise(obj1.m_dwCookie);
-                            if (num1 <= 1)
+                            this.m_aEventSinkHelpers.RemoveAt(index);
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            if (count <= 1)
                             {
                                 Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
@@ -144,9 +144,9 @@ namespace X3Formula
                             }
                             break;
                         }
-                        num2++;
+                        index++;
                     }
-                    while (num2 < num1);
+                    while (index < count);
                 }
                 finally
                 {
@@ -169,11 +169,11 @@ namespace X3Formula
             {
                 if (this.m_ConnectionPoint != null)
                 {
-                    int num1 = this.m_aEventSinkHelpers.Count;
-                    for (int num2 = 0; num2 < num1; num2++)
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int index = 0; index < count; index++)
                     {
-                        __X3Formule_SinkHelper obj1 = (__X3Formule_SinkHelper) this.m_aEventSinkHelpers[num2];
-                        this.m_ConnectionPoint.Unadvise(obj1.m_dwCookie);
+                        __X3Formule_SinkHelper helper = (__X3Formule_SinkHelper) this.m_aEventSinkHelpers[index];
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                     }
                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                     this.m_ConnectionPoint = null;
