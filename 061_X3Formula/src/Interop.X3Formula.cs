@@ -21,7 +21,7 @@ namespace X3Formula
             // Init runs only while m_ConnectionPoint is null, so it is fetched once per live
             // subscription period.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out connectionPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)connectionPoint;
+            this.m_ConnectionPoint = connectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
