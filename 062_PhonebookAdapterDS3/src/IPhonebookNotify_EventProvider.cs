@@ -22,7 +22,7 @@ namespace PhonebookAdapterDS3
         {
             UCOMIConnectionPoint connectionPoint = null;
             // Interface id of the event interface whose connection point is requested.
-            Guid gUID = new Guid(new byte[]
+            Guid guid = new Guid(new byte[]
             {
         224,
         173,
@@ -41,7 +41,7 @@ namespace PhonebookAdapterDS3
         155,
         49
             });
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref gUID, out connectionPoint);
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out connectionPoint);
             this.m_ConnectionPoint = connectionPoint;
             this.m_aEventSinkHelpers = new ArrayList();
         }
@@ -60,13 +60,13 @@ namespace PhonebookAdapterDS3
                 }
                 // Each handler gets its own sink and cookie, so adding the same handler twice
                 // advises twice and needs two removals.
-                IPhonebookNotify_SinkHelper iPhonebookNotify_SinkHelper = new IPhonebookNotify_SinkHelper();
-                int num;
+                IPhonebookNotify_SinkHelper helper = new IPhonebookNotify_SinkHelper();
+                int cookie;
                 // The cookie returned here is the only way to Unadvise this sink later.
-                this.m_ConnectionPoint.Advise(iPhonebookNotify_SinkHelper, out num);
-                iPhonebookNotify_SinkHelper.m_dwCookie = num;
-                iPhonebookNotify_SinkHelper.m_ContactModifiedDelegate = handler;
-                this.m_aEventSinkHelpers.Add(iPhonebookNotify_SinkHelper);
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_ContactModifiedDelegate = handler;
+                this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
@@ -75,22 +75,22 @@ namespace PhonebookAdapterDS3
             lock (this)
             {
                 int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-                int num = 0;
+                int index = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        IPhonebookNotify_SinkHelper iPhonebookNotify_SinkHelper =
-                            (IPhonebookNotify_SinkHelper)this.m_aEventSinkHelpers[num];
+                        IPhonebookNotify_SinkHelper helper =
+                            (IPhonebookNotify_SinkHelper)this.m_aEventSinkHelpers[index];
                         // A sink carries only one of the three delegates; the null check skips
                         // sinks that belong to the other events.
-                        if (iPhonebookNotify_SinkHelper.m_ContactModifiedDelegate != null &&
-                            iPhonebookNotify_SinkHelper.m_ContactModifiedDelegate.Equals(handler))
+                        if (helper.m_ContactModifiedDelegate != null &&
+                            helper.m_ContactModifiedDelegate.Equals(handler))
                         {
                             // Only the first matching sink is removed; the break that follows
                             // keeps the index shift from RemoveAt from mattering.
-                            this.m_aEventSinkHelpers.RemoveAt(num);
-                            this.m_ConnectionPoint.Unadvise(iPhonebookNotify_SinkHelper.m_dwCookie);
+                            this.m_aEventSinkHelpers.RemoveAt(index);
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             // The count was taken before RemoveAt, so 1 here means the list is now
                             // empty, e.g. count 1 becomes 0.
                             if (count <= 1)
@@ -102,9 +102,9 @@ namespace PhonebookAdapterDS3
                             }
                             break;
                         }
-                        num++;
+                        index++;
                     }
-                    while (num < count);
+                    while (index < count);
                 }
             }
         }
@@ -117,12 +117,12 @@ namespace PhonebookAdapterDS3
                 {
                     this.Init();
                 }
-                IPhonebookNotify_SinkHelper iPhonebookNotify_SinkHelper = new IPhonebookNotify_SinkHelper();
-                int num;
-                this.m_ConnectionPoint.Advise(iPhonebookNotify_SinkHelper, out num);
-                iPhonebookNotify_SinkHelper.m_dwCookie = num;
-                iPhonebookNotify_SinkHelper.m_ContactDeletedDelegate = handler;
-                this.m_aEventSinkHelpers.Add(iPhonebookNotify_SinkHelper);
+                IPhonebookNotify_SinkHelper helper = new IPhonebookNotify_SinkHelper();
+                int cookie;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_ContactDeletedDelegate = handler;
+                this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
@@ -131,20 +131,20 @@ namespace PhonebookAdapterDS3
             lock (this)
             {
                 int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-                int num = 0;
+                int index = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        IPhonebookNotify_SinkHelper iPhonebookNotify_SinkHelper =
-                            (IPhonebookNotify_SinkHelper)this.m_aEventSinkHelpers[num];
+                        IPhonebookNotify_SinkHelper helper =
+                            (IPhonebookNotify_SinkHelper)this.m_aEventSinkHelpers[index];
                         // Same matching rule as the ContactModified removal, applied to the
                         // deleted delegate.
-                        if (iPhonebookNotify_SinkHelper.m_ContactDeletedDelegate != null &&
-                            iPhonebookNotify_SinkHelper.m_ContactDeletedDelegate.Equals(handler))
+                        if (helper.m_ContactDeletedDelegate != null &&
+                            helper.m_ContactDeletedDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num);
-                            this.m_ConnectionPoint.Unadvise(iPhonebookNotify_SinkHelper.m_dwCookie);
+                            this.m_aEventSinkHelpers.RemoveAt(index);
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
                                 Marshal.ReleaseComObject(this.m_ConnectionPoint);
@@ -153,9 +153,9 @@ namespace PhonebookAdapterDS3
                             }
                             break;
                         }
-                        num++;
+                        index++;
                     }
-                    while (num < count);
+                    while (index < count);
                 }
             }
         }
@@ -168,12 +168,12 @@ namespace PhonebookAdapterDS3
                 {
                     this.Init();
                 }
-                IPhonebookNotify_SinkHelper iPhonebookNotify_SinkHelper = new IPhonebookNotify_SinkHelper();
-                int num;
-                this.m_ConnectionPoint.Advise(iPhonebookNotify_SinkHelper, out num);
-                iPhonebookNotify_SinkHelper.m_dwCookie = num;
-                iPhonebookNotify_SinkHelper.m_ContactAddedDelegate = handler;
-                this.m_aEventSinkHelpers.Add(iPhonebookNotify_SinkHelper);
+                IPhonebookNotify_SinkHelper helper = new IPhonebookNotify_SinkHelper();
+                int cookie;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_ContactAddedDelegate = handler;
+                this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
@@ -182,20 +182,20 @@ namespace PhonebookAdapterDS3
             lock (this)
             {
                 int count = this.m_aEventSinkHelpers == null ? 0 : this.m_aEventSinkHelpers.Count;
-                int num = 0;
+                int index = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        IPhonebookNotify_SinkHelper iPhonebookNotify_SinkHelper =
-                            (IPhonebookNotify_SinkHelper)this.m_aEventSinkHelpers[num];
+                        IPhonebookNotify_SinkHelper helper =
+                            (IPhonebookNotify_SinkHelper)this.m_aEventSinkHelpers[index];
                         // Same matching rule as the ContactModified removal, applied to the added
                         // delegate.
-                        if (iPhonebookNotify_SinkHelper.m_ContactAddedDelegate != null &&
-                            iPhonebookNotify_SinkHelper.m_ContactAddedDelegate.Equals(handler))
+                        if (helper.m_ContactAddedDelegate != null &&
+                            helper.m_ContactAddedDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num);
-                            this.m_ConnectionPoint.Unadvise(iPhonebookNotify_SinkHelper.m_dwCookie);
+                            this.m_aEventSinkHelpers.RemoveAt(index);
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
                                 Marshal.ReleaseComObject(this.m_ConnectionPoint);
@@ -204,9 +204,9 @@ namespace PhonebookAdapterDS3
                             }
                             break;
                         }
-                        num++;
+                        index++;
                     }
-                    while (num < count);
+                    while (index < count);
                 }
             }
         }
