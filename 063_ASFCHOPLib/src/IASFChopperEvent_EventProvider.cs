@@ -45,7 +45,7 @@ namespace ASFCHOPLib {
             m_ConnectionPointContainer.FindConnectionPoint(ref IID_IASFChopperEvent, out connectionPoint);
                    
             //Save the connection point.
-            m_ConnectionPoint = (UCOMIConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             
             //Create a temporary array for the sink objects.
             m_aEventSinkHelpers  = new ArrayList();
