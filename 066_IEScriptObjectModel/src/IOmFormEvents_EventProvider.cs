@@ -19,7 +19,7 @@ namespace IEScriptObjectModel {
             Guid guid;
             guid = new Guid("0D04D284-6BEC-11CF-8B97-00AA00476DA6");
             m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 

@@ -23,7 +23,7 @@ namespace IEScriptObjectModel {
             UCOMIConnectionPoint pCP = null;
             Guid guid = new Guid("163BB1E3-6E00-11CF-837A-48DC04C10000");
             m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 

@@ -31,7 +31,7 @@ namespace IEScriptObjectModel {
             Guid guid;
             guid = new Guid("96A0A4E0-D062-11CF-94B6-00AA0060275C");
             m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
