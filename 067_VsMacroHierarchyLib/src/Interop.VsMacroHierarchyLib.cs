@@ -32,7 +32,7 @@ namespace VsMacroHierarchyLib {
             // Looks up the connection point for the event interface whose IID is given by the 16
             // bytes above; Guid(byte[]) requires exactly 16 bytes.
             m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pCP;
+            m_ConnectionPoint = pCP;
             // Init replaces this list, so running it a second time drops any helpers already held.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
@@ -81,7 +81,7 @@ namespace VsMacroHierarchyLib {
             59, 124, 213, 157, 126, 
             120});
             m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pCP;
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
