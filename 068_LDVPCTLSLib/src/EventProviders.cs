@@ -37,7 +37,7 @@ namespace LDVPCTLSLib {
             // Connection point lookup happens here rather than in the constructor, so a provider
             // that never gets a subscriber never touches the control's connection points.
             m_ConnectionPointContainer.FindConnectionPoint(ref (IID_Event), out (pCP));
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             // The list is created together with the connection point; the two are set and cleared
             // as a pair.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -83,7 +83,7 @@ namespace LDVPCTLSLib {
                         7, 
                         86});
             m_ConnectionPointContainer.FindConnectionPoint(ref (IID_Event), out (pCP));
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -289,7 +289,7 @@ namespace LDVPCTLSLib {
                         7, 
                         86});
             m_ConnectionPointContainer.FindConnectionPoint(ref (IID_Event), out (pCP));
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -333,7 +333,7 @@ namespace LDVPCTLSLib {
                         158, 
                         131});
             m_ConnectionPointContainer.FindConnectionPoint(ref (IID_Event), out (pCP));
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         

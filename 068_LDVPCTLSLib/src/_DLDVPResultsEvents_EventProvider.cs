@@ -25,7 +25,7 @@ namespace LDVPCTLSLib {
             // interface. The add that triggered it then fails, m_ConnectionPoint stays null, and
             // the next add tries again.
             m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             // The list and the connection point are set and cleared together. The add methods test
             // only m_ConnectionPoint, so the two must not drift apart.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -76,7 +76,7 @@ namespace LDVPCTLSLib {
                  // equality compares target and method, so a newly built delegate for the same
                  // method on the same object matches.
                  if (((_SinkHelper.m_StoptheScanDelegate != null) 
-                             && ((bool)(_SinkHelper.m_StoptheScanDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_StoptheScanDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             // The cookie saved at Advise time is what tells the connection point
                             // which sink to drop.
@@ -137,7 +137,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_PausetheScanDelegate != null) 
-                             && ((bool)(_SinkHelper.m_PausetheScanDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_PausetheScanDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
@@ -182,7 +182,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_StarttheScanDelegate != null) 
-                             && ((bool)(_SinkHelper.m_StarttheScanDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_StarttheScanDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
@@ -229,7 +229,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_AddToQuarantineDelegate != null) 
-                             && ((bool)(_SinkHelper.m_AddToQuarantineDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_AddToQuarantineDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
@@ -276,7 +276,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_ScanDeliverDelegate != null) 
-                             && ((bool)(_SinkHelper.m_ScanDeliverDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_ScanDeliverDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
@@ -323,7 +323,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_FilterEventsDelegate != null) 
-                             && ((bool)(_SinkHelper.m_FilterEventsDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_FilterEventsDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
@@ -370,7 +370,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_ActionRequestedDelegate != null) 
-                             && ((bool)(_SinkHelper.m_ActionRequestedDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_ActionRequestedDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
@@ -417,7 +417,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_ShowDetailsDelegate != null) 
-                             && ((bool)(_SinkHelper.m_ShowDetailsDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_ShowDetailsDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
@@ -464,7 +464,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_SelectionChangedDelegate != null) 
-                             && ((bool)(_SinkHelper.m_SelectionChangedDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_SelectionChangedDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
@@ -511,7 +511,7 @@ namespace LDVPCTLSLib {
               for (int i = 0; (i < cnt); i = (i + 1)) {
                  LDVPCTLSLib._DLDVPResultsEvents_SinkHelper _SinkHelper = ((LDVPCTLSLib._DLDVPResultsEvents_SinkHelper)(m_aEventSinkHelpers[i]));
                  if (((_SinkHelper.m_DestroyingItemDelegate != null) 
-                             && ((bool)(_SinkHelper.m_DestroyingItemDelegate.Equals(eventHandler))))) {
+                             && _SinkHelper.m_DestroyingItemDelegate.Equals(eventHandler))) {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(_SinkHelper.m_dwCookie);
                             if ((cnt == 1)) {
