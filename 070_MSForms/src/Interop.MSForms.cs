@@ -15,16 +15,16 @@ namespace MSForms
         private void Init()
         {
             System.Runtime.InteropServices.UCOMIConnectionPoint pCP;
-            System.Guid g_AO010304;
+            System.Guid iIDEventsGuid;
             // These 16 bytes are the interface identifier passed to FindConnectionPoint. The
             // element order must stay as it is, because the Guid(byte[]) constructor reads it
             // exactly and needs exactly 16 bytes.
             byte[] temp_byte_array_0 = new byte[] { 194, (byte)14, (byte)2, (byte)123, (byte)108, (byte)175, (byte)206, (byte)17, (byte)159, (byte)70, (byte)0, (byte)170, (byte)0, (byte)87, (byte)74, (byte)79 };
-            g_AO010304 = new System.Guid(temp_byte_array_0);
+            iIDEventsGuid = new System.Guid(temp_byte_array_0);
             // If the container has no connection point for this identifier, the COM call fails and
             // the exception leaves the add method. Both fields then stay as they were, and the
             // next add retries Init.
-            m_ConnectionPointContainer.FindConnectionPoint(ref g_AO010304, out pCP);
+            m_ConnectionPointContainer.FindConnectionPoint(ref iIDEventsGuid, out pCP);
             m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pCP;
             // A new list is created each time, so sinks from an earlier torn-down connection are
             // never carried over.
@@ -56,14 +56,14 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
+                int cookie;
                 // Advise is called before the sink is stored. If Advise throws, the sink never
                 // enters the list, and no later remove can try to Unadvise a cookie that was never
                 // issued.
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
                 // The cookie is what Unadvise needs later, so it must be kept on the sink that
                 // received it.
-                EventSink_Obj.m_dwCookie = tempInt;
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_AfterUpdateDelegate = handler;
                 // The list holds one entry per Advise call, so its Count equals the number of live
                 // subscriptions of all event kinds together.
@@ -141,9 +141,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_BeforeUpdateDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -204,9 +204,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_ExitDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -267,9 +267,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_EnterDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -330,9 +330,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_ScrollDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -393,9 +393,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_KeyUpDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -456,9 +456,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_KeyPressDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -519,9 +519,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_KeyDownDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -582,9 +582,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_ErrorDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -645,9 +645,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_ChangeDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -709,9 +709,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_BeforeDropOrPasteDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 
@@ -772,9 +772,9 @@ namespace MSForms
                 ScrollbarEvents_SinkHelper EventSink_Obj;
 
                 EventSink_Obj = new ScrollbarEvents_SinkHelper();
-                int tempInt;
-                m_ConnectionPoint.Advise(EventSink_Obj, out tempInt);
-                EventSink_Obj.m_dwCookie = tempInt;
+                int cookie;
+                m_ConnectionPoint.Advise(EventSink_Obj, out cookie);
+                EventSink_Obj.m_dwCookie = cookie;
                 EventSink_Obj.m_BeforeDragOverDelegate = handler;
                 m_aEventSinkHelpers.Add(EventSink_Obj);
 

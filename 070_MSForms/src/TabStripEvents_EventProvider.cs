@@ -74,14 +74,14 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
+                int cookie = 0;
                 // Advise runs before the delegate is stored, so an event raised in between meets a
                 // null delegate and is dropped. If Advise throws, the sink is never listed and the
                 // lock is still released.
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
                 // The cookie is stored before the sink is listed, because remove_ passes it to
                 // Unadvise.
-                temp_SinkHelper.m_dwCookie = tempInt;
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_ExitDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -98,13 +98,13 @@ namespace MSForms {
         public void remove_Exit(MSForms.TabStripEvents_ExitEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                // Count is taken before removal, so tempInt <= 1 below means this sink was the
-                // only one. With one sink listed, tempInt is 1, the sink is removed and the
+                // Count is taken before removal, so count <= 1 below means this sink was the
+                // only one. With one sink listed, count is 1, the sink is removed and the
                 // connection point is released.
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         // Sinks made for other events hold null here and are skipped, so only Exit
                         // subscriptions can match.
@@ -117,7 +117,7 @@ namespace MSForms {
                             // With the last subscription gone, the connection point wrapper is
                             // released and both fields are reset, so the next add_ reconnects
                             // through Init.
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -144,9 +144,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_EnterDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -161,16 +161,16 @@ namespace MSForms {
         public void remove_Enter(MSForms.TabStripEvents_EnterEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_EnterDelegate != null) 
                                     && tempSinkHelper.m_EnterDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -195,9 +195,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_MouseUpDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -212,16 +212,16 @@ namespace MSForms {
         public void remove_MouseUp(MSForms.TabStripEvents_MouseUpEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_MouseUpDelegate != null) 
                                     && tempSinkHelper.m_MouseUpDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -246,9 +246,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_MouseMoveDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -263,16 +263,16 @@ namespace MSForms {
         public void remove_MouseMove(MSForms.TabStripEvents_MouseMoveEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_MouseMoveDelegate != null) 
                                     && tempSinkHelper.m_MouseMoveDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -297,9 +297,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_MouseDownDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -314,16 +314,16 @@ namespace MSForms {
         public void remove_MouseDown(MSForms.TabStripEvents_MouseDownEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_MouseDownDelegate != null) 
                                     && tempSinkHelper.m_MouseDownDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -348,9 +348,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_KeyUpDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -365,16 +365,16 @@ namespace MSForms {
         public void remove_KeyUp(MSForms.TabStripEvents_KeyUpEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_KeyUpDelegate != null) 
                                     && tempSinkHelper.m_KeyUpDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -399,9 +399,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_KeyPressDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -416,16 +416,16 @@ namespace MSForms {
         public void remove_KeyPress(MSForms.TabStripEvents_KeyPressEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_KeyPressDelegate != null) 
                                     && tempSinkHelper.m_KeyPressDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -450,9 +450,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_KeyDownDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -467,16 +467,16 @@ namespace MSForms {
         public void remove_KeyDown(MSForms.TabStripEvents_KeyDownEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_KeyDownDelegate != null) 
                                     && tempSinkHelper.m_KeyDownDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -501,9 +501,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_ErrorDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -518,16 +518,16 @@ namespace MSForms {
         public void remove_Error(MSForms.TabStripEvents_ErrorEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_ErrorDelegate != null) 
                                     && tempSinkHelper.m_ErrorDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -552,9 +552,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_DblClickDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -569,16 +569,16 @@ namespace MSForms {
         public void remove_DblClick(MSForms.TabStripEvents_DblClickEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_DblClickDelegate != null) 
                                     && tempSinkHelper.m_DblClickDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -603,9 +603,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_ClickDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -620,16 +620,16 @@ namespace MSForms {
         public void remove_Click(MSForms.TabStripEvents_ClickEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_ClickDelegate != null) 
                                     && tempSinkHelper.m_ClickDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -654,9 +654,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_ChangeDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -671,16 +671,16 @@ namespace MSForms {
         public void remove_Change(MSForms.TabStripEvents_ChangeEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_ChangeDelegate != null) 
                                     && tempSinkHelper.m_ChangeDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -705,9 +705,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_BeforeDropOrPasteDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -722,16 +722,16 @@ namespace MSForms {
         public void remove_BeforeDropOrPaste(MSForms.TabStripEvents_BeforeDropOrPasteEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_BeforeDropOrPasteDelegate != null) 
                                     && tempSinkHelper.m_BeforeDropOrPasteDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -756,9 +756,9 @@ namespace MSForms {
                     this.Init();
                 }
                 MSForms.TabStripEvents_SinkHelper temp_SinkHelper = new MSForms.TabStripEvents_SinkHelper();
-                int tempInt = 0;
-                this.m_ConnectionPoint.Advise(temp_SinkHelper, out tempInt);
-                temp_SinkHelper.m_dwCookie = tempInt;
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(temp_SinkHelper, out cookie);
+                temp_SinkHelper.m_dwCookie = cookie;
                 temp_SinkHelper.m_BeforeDragOverDelegate = a;
                 this.m_aEventSinkHelpers.Add(temp_SinkHelper);
             }
@@ -773,16 +773,16 @@ namespace MSForms {
         public void remove_BeforeDragOver(MSForms.TabStripEvents_BeforeDragOverEventHandler a) {
             System.Threading.Monitor.Enter(this);
             try {
-                int tempInt = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
+                int count = ((this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count);
                 int i = 0;
-                if ((0 < tempInt)) {
-                    for (; (i < tempInt); i = (i + 1)) {
+                if ((0 < count)) {
+                    for (; (i < count); i = (i + 1)) {
                         MSForms.TabStripEvents_SinkHelper tempSinkHelper = ((MSForms.TabStripEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         if (((tempSinkHelper.m_BeforeDragOverDelegate != null) 
                                     && tempSinkHelper.m_BeforeDragOverDelegate.Equals(a))) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((tempInt <= 1)) {
+                            if ((count <= 1)) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
