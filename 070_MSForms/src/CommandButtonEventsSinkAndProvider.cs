@@ -210,7 +210,7 @@ namespace MSForms
             // If the container has no connection point for this ID, the call throws and
             // m_ConnectionPoint stays null, so a later add tries the lookup again.
             m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
-            m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new ArrayList();
         }
         

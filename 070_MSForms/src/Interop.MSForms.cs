@@ -19,13 +19,12 @@ namespace MSForms
             // These 16 bytes are the interface identifier passed to FindConnectionPoint. The
             // element order must stay as it is, because the Guid(byte[]) constructor reads it
             // exactly and needs exactly 16 bytes.
-            byte[] temp_byte_array_0 = new byte[] { 194, (byte)14, (byte)2, (byte)123, (byte)108, (byte)175, (byte)206, (byte)17, (byte)159, (byte)70, (byte)0, (byte)170, (byte)0, (byte)87, (byte)74, (byte)79 };
-            iIDEventsGuid = new System.Guid(temp_byte_array_0);
+            iIDEventsGuid = new System.Guid(new byte[] { 194, 14, 2, 123, 108, 175, 206, 17, 159, 70, 0, 170, 0, 87, 74, 79 });
             // If the container has no connection point for this identifier, the COM call fails and
             // the exception leaves the add method. Both fields then stay as they were, and the
             // next add retries Init.
             m_ConnectionPointContainer.FindConnectionPoint(ref iIDEventsGuid, out pCP);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pCP;
+            m_ConnectionPoint = pCP;
             // A new list is created each time, so sinks from an earlier torn-down connection are
             // never carried over.
             m_aEventSinkHelpers = new System.Collections.ArrayList();

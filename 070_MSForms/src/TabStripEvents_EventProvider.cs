@@ -55,7 +55,7 @@ namespace MSForms {
             // exception. m_ConnectionPoint then stays null and no list is made, so the next add_
             // tries Init again.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid, out tempConnectionPoint);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            this.m_ConnectionPoint = tempConnectionPoint;
             // A new list is made on every Init, because the last removal sets the old one to null.
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
