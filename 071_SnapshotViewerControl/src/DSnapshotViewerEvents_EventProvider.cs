@@ -23,7 +23,7 @@ namespace SnapshotViewerControl
 			// FindConnectionPoint asks the container for the connection point of the event
 			// interface with this IID.
 			m_ConnectionPointContainer.FindConnectionPoint (ref tmpIID, out tmpConnectionPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint) tmpConnectionPoint;
+			m_ConnectionPoint = tmpConnectionPoint;
 
 			m_aEventSinkHelpers = new ArrayList ();
 		}
