@@ -25,9 +25,9 @@ namespace SERVICELAYERLib
             // This is the IID of the outgoing event interface, passed to FindConnectionPoint on
             // the container.
             Guid tmpIID = new Guid(new byte[] { 0x20, 0xdd, 0x17, 0x5d, 0x29, 0x5f, 0x1b, 0x47, 0x9f, 0x58, 0xc7, 0xe7, 0x38, 0xc3, 0x12,
-     (byte)0x3e });
+     0x3e });
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+            m_ConnectionPoint = tmpConnectionPoint;
             m_aEventSinkHelpers = new ArrayList();
         }
 
@@ -133,9 +133,9 @@ namespace SERVICELAYERLib
         {
             UCOMIConnectionPoint tmpConnectionPoint = null;
             Guid tmpIID = new Guid(new byte[] { 0xda, 0x69, 0xdd, 0x49, 0x2a, 0x7, 0x8a, 0x42, 0x8e, 0x7e, 0x1, 0x37, 0xd0, 0x81, 0x5d,
-     (byte)0x21 });
+     0x21 });
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+            m_ConnectionPoint = tmpConnectionPoint;
             m_aEventSinkHelpers = new ArrayList();
         }
 
