@@ -31,7 +31,7 @@ namespace CalleTro
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 // The connection point is looked up lazily: on the first subscription, and again
                 // after removing the last subscription released it.
                 if (this.m_ConnectionPoint == null)
@@ -41,10 +41,10 @@ namespace CalleTro
                 pSinkHelper = new ISMLNotify_SinkHelper();
                 // Advise registers the sink with the COM source and returns the cookie that
                 // Unadvise needs later. If Advise throws, the sink never reaches the list.
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
                 // The cookie is kept on the sink because remove finds a sink by its handler and
                 // then unregisters it by this cookie.
-                pSinkHelper.m_dwCookie = num2;
+                pSinkHelper.m_dwCookie = cookie;
                 // Only this event's delegate field is assigned, so removers for other events never
                 // match this sink.
                 pSinkHelper.m_DataTransferredNotifyDelegate = handler;
@@ -65,14 +65,14 @@ namespace CalleTro
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the error delegate. Only
                 // remove_ErrorInSMLProcessNotify can match it.
                 pSinkHelper.m_ErrorInSMLProcessNotifyDelegate = handler;
@@ -91,14 +91,14 @@ namespace CalleTro
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the general delegate. Only
                 // remove_GeneralSMLNotify can match it.
                 pSinkHelper.m_GeneralSMLNotifyDelegate = handler;
@@ -117,14 +117,14 @@ namespace CalleTro
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the incoming-package delegate.
                 // Only remove_IncomingPackageNotify can match it.
                 pSinkHelper.m_IncomingPackageNotifyDelegate = handler;
@@ -143,14 +143,14 @@ namespace CalleTro
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the incoming SML delegate. Only
                 // remove_IncomingSMLNotify can match it.
                 pSinkHelper.m_IncomingSMLNotifyDelegate = handler;
@@ -169,14 +169,14 @@ namespace CalleTro
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the password delegate. Only
                 // remove_PasswordNotify can match it.
                 pSinkHelper.m_PasswordNotifyDelegate = handler;
@@ -195,14 +195,14 @@ namespace CalleTro
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the status delegate. Only
                 // remove_StatusNotify can match it.
                 pSinkHelper.m_StatusNotifyDelegate = handler;
@@ -233,14 +233,14 @@ namespace CalleTro
 
         private void Init()
         {
-            UCOMIConnectionPoint m_ConnectionPoint;
+            UCOMIConnectionPoint connectionPoint;
             // This is the interface ID requested from the container. It must be one the COM object
             // exposes as a connection point, or FindConnectionPoint fails and no sink is advised.
-            Guid pindd = new Guid("46298f52-006b-4017-82c2-f0fe9bfab51c");
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref pindd, out m_ConnectionPoint);
+            Guid guid = new Guid("46298f52-006b-4017-82c2-f0fe9bfab51c");
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out connectionPoint);
             // GetObjectValue returns the same reference for a reference-type value, so this only
             // stores the interface found above.
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)RuntimeHelpers.GetObjectValue((object)m_ConnectionPoint);
+            this.m_ConnectionPoint = (UCOMIConnectionPoint)RuntimeHelpers.GetObjectValue((object)connectionPoint);
             // Init runs only while m_ConnectionPoint is null, so every run starts a fresh, empty
             // list.
             this.m_aEventSinkHelpers = new ArrayList();
@@ -252,24 +252,24 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLNotify_SinkHelper item;
                 // Count is read once. The loop breaks right after a removal, so it never reads the
                 // indices that RemoveAt shifted.
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Delegate.Equals compares target and method, so a delegate built again
                         // from the same instance and method still matches. A null handler never
                         // matches, so removing null changes nothing.
                         if ((item.m_DataTransferredNotifyDelegate != null) && item.m_DataTransferredNotifyDelegate.Equals((object)handler))
                         {
                             // Only the first matching sink is removed per call.
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             // count is the size before RemoveAt, so this is true only when the
                             // list is now empty. For example, count 1 leaves 0 and releases the
@@ -284,9 +284,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -302,20 +302,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the error delegate field is checked here. The first-match and
                         // last-one-releases rules are the same as in remove_DataTransferredNotify.
                         if ((item.m_ErrorInSMLProcessNotifyDelegate != null) && item.m_ErrorInSMLProcessNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -325,9 +325,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -343,20 +343,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the general delegate field is checked here. It removes the first
                         // match and releases the connection point once the list empties.
                         if ((item.m_GeneralSMLNotifyDelegate != null) && item.m_GeneralSMLNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -366,9 +366,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -384,20 +384,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the incoming-package delegate field is checked here. It removes the
                         // first match and releases the connection point once the list empties.
                         if ((item.m_IncomingPackageNotifyDelegate != null) && item.m_IncomingPackageNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -407,9 +407,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -425,20 +425,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the incoming SML delegate field is checked here. It removes the
                         // first match and releases the connection point once the list empties.
                         if ((item.m_IncomingSMLNotifyDelegate != null) && item.m_IncomingSMLNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -448,9 +448,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -466,20 +466,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the password delegate field is checked here. It removes the first
                         // match and releases the connection point once the list empties.
                         if ((item.m_PasswordNotifyDelegate != null) && item.m_PasswordNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -489,9 +489,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -507,20 +507,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the status delegate field is checked here. It removes the first
                         // match and releases the connection point once the list empties.
                         if ((item.m_StatusNotifyDelegate != null) && item.m_StatusNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -530,9 +530,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally

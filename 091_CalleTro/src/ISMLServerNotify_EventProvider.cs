@@ -31,7 +31,7 @@ namespace CalleTro
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 // The connection point is looked up lazily, and looked up again after the last
                 // removal released it.
                 if (this.m_ConnectionPoint == null)
@@ -41,9 +41,9 @@ namespace CalleTro
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
                 // Each subscription gets its own Advise registration. If Advise throws, nothing is
                 // added to the list.
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
                 // remove unregisters by this cookie, so it has to stay on the sink.
-                pSinkHelper.m_dwCookie = num2;
+                pSinkHelper.m_dwCookie = cookie;
                 // Only this event's delegate is set on the sink, so removers for the other server
                 // events skip it.
                 pSinkHelper.m_DataTransferredSrvNotifyDelegate = handler;
@@ -63,14 +63,14 @@ namespace CalleTro
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only this error delegate, which only
                 // remove_ErrorWithIncomingSrvNotify matches.
                 pSinkHelper.m_ErrorWithIncomingSrvNotifyDelegate = handler;
@@ -89,14 +89,14 @@ namespace CalleTro
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only the package delegate, which only
                 // remove_ExchangeSrvPackageNotify matches.
                 pSinkHelper.m_ExchangeSrvPackageNotifyDelegate = handler;
@@ -115,14 +115,14 @@ namespace CalleTro
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only the connect delegate, which only
                 // remove_IncomingSrvConnectNotify matches.
                 pSinkHelper.m_IncomingSrvConnectNotifyDelegate = handler;
@@ -141,14 +141,14 @@ namespace CalleTro
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only the password delegate, which only
                 // remove_PasswordSrvNotify matches.
                 pSinkHelper.m_PasswordSrvNotifyDelegate = handler;
@@ -167,14 +167,14 @@ namespace CalleTro
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
-                int num2;
+                int cookie;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out num2);
-                pSinkHelper.m_dwCookie = num2;
+                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only the status delegate, which only
                 // remove_StatusSrvNotify matches.
                 pSinkHelper.m_StatusSrvNotifyDelegate = handler;
@@ -205,12 +205,12 @@ namespace CalleTro
 
         private void Init()
         {
-            UCOMIConnectionPoint m_ConnectionPoint;
+            UCOMIConnectionPoint connectionPoint;
             // This interface ID differs from the client provider's, so server subscriptions go to
             // their own connection point.
             Guid guid = new Guid("39e7bb81-286a-4592-a157-5bf10acf4c8c");
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out m_ConnectionPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)RuntimeHelpers.GetObjectValue((object)m_ConnectionPoint);
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out connectionPoint);
+            this.m_ConnectionPoint = (UCOMIConnectionPoint)RuntimeHelpers.GetObjectValue((object)connectionPoint);
             // A new, empty list is created on every Init, which happens only when
             // m_ConnectionPoint is null.
             this.m_aEventSinkHelpers = new ArrayList();
@@ -222,23 +222,23 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLServerNotify_SinkHelper item;
                 // The size is taken before the loop. Breaking right after RemoveAt keeps the stale
                 // count and the shifted indices from being used.
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Delegate.Equals matches on target and method. A null handler never
                         // matches, so removing null has no effect.
                         if ((item.m_DataTransferredSrvNotifyDelegate != null) && item.m_DataTransferredSrvNotifyDelegate.Equals((object)handler))
                         {
                             // Only the first matching sink is removed.
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             // count is the size before removal. For example, 1 means the list is
                             // now empty and the connection point is released, while 2 leaves one
@@ -253,9 +253,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -271,20 +271,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLServerNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the error delegate field is checked here. The rules are the same as
                         // in remove_DataTransferredSrvNotify.
                         if ((item.m_ErrorWithIncomingSrvNotifyDelegate != null) && item.m_ErrorWithIncomingSrvNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -294,9 +294,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -312,20 +312,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLServerNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the package delegate field is checked here. It removes the first
                         // match and releases the connection point when the list empties.
                         if ((item.m_ExchangeSrvPackageNotifyDelegate != null) && item.m_ExchangeSrvPackageNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -335,9 +335,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -353,20 +353,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLServerNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the connect delegate field is checked here. It removes the first
                         // match and releases the connection point when the list empties.
                         if ((item.m_IncomingSrvConnectNotifyDelegate != null) && item.m_IncomingSrvConnectNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -376,9 +376,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -394,20 +394,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLServerNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the password delegate field is checked here. It removes the first
                         // match and releases the connection point when the list empties.
                         if ((item.m_PasswordSrvNotifyDelegate != null) && item.m_PasswordSrvNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -417,9 +417,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
@@ -435,20 +435,20 @@ namespace CalleTro
             try
             {
                 int count;
-                int num2;
+                int i;
                 ISMLServerNotify_SinkHelper item;
                 count = (this.m_aEventSinkHelpers == null) ? 0 : this.m_aEventSinkHelpers.Count;
-                num2 = 0;
+                i = 0;
                 if (0 < count)
                 {
                     do
                     {
-                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[num2];
+                        item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the status delegate field is checked here. It removes the first
                         // match and releases the connection point when the list empties.
                         if ((item.m_StatusSrvNotifyDelegate != null) && item.m_StatusSrvNotifyDelegate.Equals((object)handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
@@ -458,9 +458,9 @@ namespace CalleTro
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
-                    while (num2 < count);
+                    while (i < count);
                 }
             }
             finally
