@@ -2,7 +2,6 @@ namespace CalleTro
 {
     using System;
     using System.Collections;
-    using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
     using System.Threading;
 
@@ -27,7 +26,7 @@ namespace CalleTro
         {
             // Locks on this instance, so adds and removes for all seven events run one at a time.
             // The lock is also held during the COM Advise call.
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
@@ -41,7 +40,7 @@ namespace CalleTro
                 pSinkHelper = new ISMLNotify_SinkHelper();
                 // Advise registers the sink with the COM source and returns the cookie that
                 // Unadvise needs later. If Advise throws, the sink never reaches the list.
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 // The cookie is kept on the sink because remove finds a sink by its handler and
                 // then unregisters it by this cookie.
                 pSinkHelper.m_dwCookie = cookie;
@@ -50,18 +49,18 @@ namespace CalleTro
                 pSinkHelper.m_DataTransferredNotifyDelegate = handler;
                 // Adding the same handler twice creates two sinks with two cookies, and it takes
                 // two removes to drop both.
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_ErrorInSMLProcessNotify(ISMLNotify_ErrorInSMLProcessNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
@@ -71,23 +70,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the error delegate. Only
                 // remove_ErrorInSMLProcessNotify can match it.
                 pSinkHelper.m_ErrorInSMLProcessNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_GeneralSMLNotify(ISMLNotify_GeneralSMLNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
@@ -97,23 +96,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the general delegate. Only
                 // remove_GeneralSMLNotify can match it.
                 pSinkHelper.m_GeneralSMLNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_IncomingPackageNotify(ISMLNotify_IncomingPackageNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
@@ -123,23 +122,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the incoming-package delegate.
                 // Only remove_IncomingPackageNotify can match it.
                 pSinkHelper.m_IncomingPackageNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_IncomingSMLNotify(ISMLNotify_IncomingSMLNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
@@ -149,23 +148,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the incoming SML delegate. Only
                 // remove_IncomingSMLNotify can match it.
                 pSinkHelper.m_IncomingSMLNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_PasswordNotify(ISMLNotify_PasswordNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
@@ -175,23 +174,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the password delegate. Only
                 // remove_PasswordNotify can match it.
                 pSinkHelper.m_PasswordNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_StatusNotify(ISMLNotify_StatusNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLNotify_SinkHelper pSinkHelper;
@@ -201,16 +200,16 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink and sets only the status delegate. Only
                 // remove_StatusNotify can match it.
                 pSinkHelper.m_StatusNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
@@ -227,7 +226,7 @@ namespace CalleTro
             // Runs the finalizer's cleanup directly. SuppressFinalize then stops the runtime from
             // running it a second time.
             this.Finalize();
-            GC.SuppressFinalize((object)this);
+            GC.SuppressFinalize(this);
             return;
         }
 
@@ -238,9 +237,7 @@ namespace CalleTro
             // exposes as a connection point, or FindConnectionPoint fails and no sink is advised.
             Guid guid = new Guid("46298f52-006b-4017-82c2-f0fe9bfab51c");
             this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out connectionPoint);
-            // GetObjectValue returns the same reference for a reference-type value, so this only
-            // stores the interface found above.
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)RuntimeHelpers.GetObjectValue((object)connectionPoint);
+            this.m_ConnectionPoint = connectionPoint;
             // Init runs only while m_ConnectionPoint is null, so every run starts a fresh, empty
             // list.
             this.m_aEventSinkHelpers = new ArrayList();
@@ -248,7 +245,7 @@ namespace CalleTro
 
         public void remove_DataTransferredNotify(ISMLNotify_DataTransferredNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -266,7 +263,7 @@ namespace CalleTro
                         // Delegate.Equals compares target and method, so a delegate built again
                         // from the same instance and method still matches. A null handler never
                         // matches, so removing null changes nothing.
-                        if ((item.m_DataTransferredNotifyDelegate != null) && item.m_DataTransferredNotifyDelegate.Equals((object)handler))
+                        if ((item.m_DataTransferredNotifyDelegate != null) && item.m_DataTransferredNotifyDelegate.Equals(handler))
                         {
                             // Only the first matching sink is removed per call.
                             this.m_aEventSinkHelpers.RemoveAt(i);
@@ -278,7 +275,7 @@ namespace CalleTro
                             {
                                 // This drops the wrapper's hold on the COM connection point.
                                 // Nulling both fields makes the next add run Init again.
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -291,14 +288,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_ErrorInSMLProcessNotify(ISMLNotify_ErrorInSMLProcessNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -313,13 +310,13 @@ namespace CalleTro
                         item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the error delegate field is checked here. The first-match and
                         // last-one-releases rules are the same as in remove_DataTransferredNotify.
-                        if ((item.m_ErrorInSMLProcessNotifyDelegate != null) && item.m_ErrorInSMLProcessNotifyDelegate.Equals((object)handler))
+                        if ((item.m_ErrorInSMLProcessNotifyDelegate != null) && item.m_ErrorInSMLProcessNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -332,14 +329,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_GeneralSMLNotify(ISMLNotify_GeneralSMLNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -354,13 +351,13 @@ namespace CalleTro
                         item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the general delegate field is checked here. It removes the first
                         // match and releases the connection point once the list empties.
-                        if ((item.m_GeneralSMLNotifyDelegate != null) && item.m_GeneralSMLNotifyDelegate.Equals((object)handler))
+                        if ((item.m_GeneralSMLNotifyDelegate != null) && item.m_GeneralSMLNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -373,14 +370,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_IncomingPackageNotify(ISMLNotify_IncomingPackageNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -395,13 +392,13 @@ namespace CalleTro
                         item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the incoming-package delegate field is checked here. It removes the
                         // first match and releases the connection point once the list empties.
-                        if ((item.m_IncomingPackageNotifyDelegate != null) && item.m_IncomingPackageNotifyDelegate.Equals((object)handler))
+                        if ((item.m_IncomingPackageNotifyDelegate != null) && item.m_IncomingPackageNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -414,14 +411,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_IncomingSMLNotify(ISMLNotify_IncomingSMLNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -436,13 +433,13 @@ namespace CalleTro
                         item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the incoming SML delegate field is checked here. It removes the
                         // first match and releases the connection point once the list empties.
-                        if ((item.m_IncomingSMLNotifyDelegate != null) && item.m_IncomingSMLNotifyDelegate.Equals((object)handler))
+                        if ((item.m_IncomingSMLNotifyDelegate != null) && item.m_IncomingSMLNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -455,14 +452,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_PasswordNotify(ISMLNotify_PasswordNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -477,13 +474,13 @@ namespace CalleTro
                         item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the password delegate field is checked here. It removes the first
                         // match and releases the connection point once the list empties.
-                        if ((item.m_PasswordNotifyDelegate != null) && item.m_PasswordNotifyDelegate.Equals((object)handler))
+                        if ((item.m_PasswordNotifyDelegate != null) && item.m_PasswordNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -496,14 +493,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_StatusNotify(ISMLNotify_StatusNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -518,13 +515,13 @@ namespace CalleTro
                         item = (ISMLNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the status delegate field is checked here. It removes the first
                         // match and releases the connection point once the list empties.
-                        if ((item.m_StatusNotifyDelegate != null) && item.m_StatusNotifyDelegate.Equals((object)handler))
+                        if ((item.m_StatusNotifyDelegate != null) && item.m_StatusNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -537,7 +534,7 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }

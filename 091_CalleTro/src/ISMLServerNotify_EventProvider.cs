@@ -2,7 +2,6 @@ namespace CalleTro
 {
     using System;
     using System.Collections;
-    using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
     using System.Threading;
 
@@ -27,7 +26,7 @@ namespace CalleTro
             // Locks on this instance, so all six server add and remove methods run one at a time,
             // including the COM Advise and Unadvise calls. This lock is separate from the client
             // provider's lock.
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
@@ -41,25 +40,25 @@ namespace CalleTro
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
                 // Each subscription gets its own Advise registration. If Advise throws, nothing is
                 // added to the list.
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 // remove unregisters by this cookie, so it has to stay on the sink.
                 pSinkHelper.m_dwCookie = cookie;
                 // Only this event's delegate is set on the sink, so removers for the other server
                 // events skip it.
                 pSinkHelper.m_DataTransferredSrvNotifyDelegate = handler;
                 // A handler added twice leaves two entries and needs two removes.
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_ErrorWithIncomingSrvNotify(ISMLServerNotify_ErrorWithIncomingSrvNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
@@ -69,23 +68,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only this error delegate, which only
                 // remove_ErrorWithIncomingSrvNotify matches.
                 pSinkHelper.m_ErrorWithIncomingSrvNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_ExchangeSrvPackageNotify(ISMLServerNotify_ExchangeSrvPackageNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
@@ -95,23 +94,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only the package delegate, which only
                 // remove_ExchangeSrvPackageNotify matches.
                 pSinkHelper.m_ExchangeSrvPackageNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_IncomingSrvConnectNotify(ISMLServerNotify_IncomingSrvConnectNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
@@ -121,23 +120,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only the connect delegate, which only
                 // remove_IncomingSrvConnectNotify matches.
                 pSinkHelper.m_IncomingSrvConnectNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_PasswordSrvNotify(ISMLServerNotify_PasswordSrvNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
@@ -147,23 +146,23 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only the password delegate, which only
                 // remove_PasswordSrvNotify matches.
                 pSinkHelper.m_PasswordSrvNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void add_StatusSrvNotify(ISMLServerNotify_StatusSrvNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 ISMLServerNotify_SinkHelper pSinkHelper;
@@ -173,16 +172,16 @@ namespace CalleTro
                     this.Init();
                 }
                 pSinkHelper = new ISMLServerNotify_SinkHelper();
-                this.m_ConnectionPoint.Advise((object)pSinkHelper, out cookie);
+                this.m_ConnectionPoint.Advise(pSinkHelper, out cookie);
                 pSinkHelper.m_dwCookie = cookie;
                 // Each call advises a separate sink holding only the status delegate, which only
                 // remove_StatusSrvNotify matches.
                 pSinkHelper.m_StatusSrvNotifyDelegate = handler;
-                this.m_aEventSinkHelpers.Add((object)pSinkHelper);
+                this.m_aEventSinkHelpers.Add(pSinkHelper);
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
@@ -199,7 +198,7 @@ namespace CalleTro
             // Runs the finalizer's cleanup now, and SuppressFinalize prevents a second run by the
             // runtime.
             this.Finalize();
-            GC.SuppressFinalize((object)this);
+            GC.SuppressFinalize(this);
             return;
         }
 
@@ -210,7 +209,7 @@ namespace CalleTro
             // their own connection point.
             Guid guid = new Guid("39e7bb81-286a-4592-a157-5bf10acf4c8c");
             this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out connectionPoint);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint)RuntimeHelpers.GetObjectValue((object)connectionPoint);
+            this.m_ConnectionPoint = connectionPoint;
             // A new, empty list is created on every Init, which happens only when
             // m_ConnectionPoint is null.
             this.m_aEventSinkHelpers = new ArrayList();
@@ -218,7 +217,7 @@ namespace CalleTro
 
         public void remove_DataTransferredSrvNotify(ISMLServerNotify_DataTransferredSrvNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -235,7 +234,7 @@ namespace CalleTro
                         item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Delegate.Equals matches on target and method. A null handler never
                         // matches, so removing null has no effect.
-                        if ((item.m_DataTransferredSrvNotifyDelegate != null) && item.m_DataTransferredSrvNotifyDelegate.Equals((object)handler))
+                        if ((item.m_DataTransferredSrvNotifyDelegate != null) && item.m_DataTransferredSrvNotifyDelegate.Equals(handler))
                         {
                             // Only the first matching sink is removed.
                             this.m_aEventSinkHelpers.RemoveAt(i);
@@ -247,7 +246,7 @@ namespace CalleTro
                             {
                                 // Once released, the nulled fields make the next add call Init
                                 // again.
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -260,14 +259,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_ErrorWithIncomingSrvNotify(ISMLServerNotify_ErrorWithIncomingSrvNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -282,13 +281,13 @@ namespace CalleTro
                         item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the error delegate field is checked here. The rules are the same as
                         // in remove_DataTransferredSrvNotify.
-                        if ((item.m_ErrorWithIncomingSrvNotifyDelegate != null) && item.m_ErrorWithIncomingSrvNotifyDelegate.Equals((object)handler))
+                        if ((item.m_ErrorWithIncomingSrvNotifyDelegate != null) && item.m_ErrorWithIncomingSrvNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -301,14 +300,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_ExchangeSrvPackageNotify(ISMLServerNotify_ExchangeSrvPackageNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -323,13 +322,13 @@ namespace CalleTro
                         item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the package delegate field is checked here. It removes the first
                         // match and releases the connection point when the list empties.
-                        if ((item.m_ExchangeSrvPackageNotifyDelegate != null) && item.m_ExchangeSrvPackageNotifyDelegate.Equals((object)handler))
+                        if ((item.m_ExchangeSrvPackageNotifyDelegate != null) && item.m_ExchangeSrvPackageNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -342,14 +341,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_IncomingSrvConnectNotify(ISMLServerNotify_IncomingSrvConnectNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -364,13 +363,13 @@ namespace CalleTro
                         item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the connect delegate field is checked here. It removes the first
                         // match and releases the connection point when the list empties.
-                        if ((item.m_IncomingSrvConnectNotifyDelegate != null) && item.m_IncomingSrvConnectNotifyDelegate.Equals((object)handler))
+                        if ((item.m_IncomingSrvConnectNotifyDelegate != null) && item.m_IncomingSrvConnectNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -383,14 +382,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_PasswordSrvNotify(ISMLServerNotify_PasswordSrvNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -405,13 +404,13 @@ namespace CalleTro
                         item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the password delegate field is checked here. It removes the first
                         // match and releases the connection point when the list empties.
-                        if ((item.m_PasswordSrvNotifyDelegate != null) && item.m_PasswordSrvNotifyDelegate.Equals((object)handler))
+                        if ((item.m_PasswordSrvNotifyDelegate != null) && item.m_PasswordSrvNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -424,14 +423,14 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
 
         public void remove_StatusSrvNotify(ISMLServerNotify_StatusSrvNotifyEventHandler handler)
         {
-            Monitor.Enter((object)this);
+            Monitor.Enter(this);
             try
             {
                 int count;
@@ -446,13 +445,13 @@ namespace CalleTro
                         item = (ISMLServerNotify_SinkHelper)this.m_aEventSinkHelpers[i];
                         // Only the status delegate field is checked here. It removes the first
                         // match and releases the connection point when the list empties.
-                        if ((item.m_StatusSrvNotifyDelegate != null) && item.m_StatusSrvNotifyDelegate.Equals((object)handler))
+                        if ((item.m_StatusSrvNotifyDelegate != null) && item.m_StatusSrvNotifyDelegate.Equals(handler))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(item.m_dwCookie);
                             if (count <= 1)
                             {
-                                Marshal.ReleaseComObject((object)this.m_ConnectionPoint);
+                                Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
                             }
@@ -465,7 +464,7 @@ namespace CalleTro
             }
             finally
             {
-                Monitor.Exit((object)this);
+                Monitor.Exit(this);
             }
             return;
         }
