@@ -584,7 +584,7 @@ namespace DBNamespaceLib
             // This runs the finalizer's cleanup now, and SuppressFinalize then keeps that cleanup
             // from running a second time.
             Finalize();
-            System.GC.SuppressFinalize((object)this);
+            System.GC.SuppressFinalize(this);
         }
     }
 }
