@@ -35,7 +35,7 @@ namespace DDSLibrary
 			// little-endian order, so the array must keep this length and layout.
 			Guid tmp = new Guid(new byte[]{(byte) 95, (byte) 222, (byte) 54, (byte) 171, (byte) 244, (byte) 43, (byte) 206, (byte) 17, (byte) 171, (byte) 60, (byte) 0, (byte) 170, (byte) 0, (byte) 68, (byte) 4, (byte) 251});
 			this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pConnectionPoint);
-			this.m_ConnectionPoint = (UCOMIConnectionPoint) pConnectionPoint;
+			this.m_ConnectionPoint = pConnectionPoint;
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -326,7 +326,7 @@ namespace DDSLibrary
 			UCOMIConnectionPoint pConnectionPoint = null;
 			Guid tmp = new Guid(new byte[]{(byte) 101, (byte) 222, (byte) 54, (byte) 171, (byte) 244, (byte) 43, (byte) 206, (byte) 17, (byte) 171, (byte) 60, (byte) 0, (byte) 170, (byte) 0, (byte) 68, (byte) 4, (byte) 251});
 			this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pConnectionPoint);
-			this.m_ConnectionPoint = (UCOMIConnectionPoint) pConnectionPoint;
+			this.m_ConnectionPoint = pConnectionPoint;
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -572,7 +572,7 @@ namespace DDSLibrary
 			UCOMIConnectionPoint pConnectionPoint = null;
 			Guid tmp = new Guid(new byte[]{(byte) 239, (byte) 195, (byte) 44, (byte) 169, (byte) 196, (byte) 231, (byte) 206, (byte) 17, (byte) 164, (byte) 123, (byte) 0, (byte) 170, (byte) 0, (byte) 81, (byte) 25, (byte) 251});
 			this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pConnectionPoint);
-			this.m_ConnectionPoint = (UCOMIConnectionPoint) pConnectionPoint;
+			this.m_ConnectionPoint = pConnectionPoint;
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
@@ -666,7 +666,7 @@ namespace DDSLibrary
 			UCOMIConnectionPoint pConnectionPoint = null;
 			Guid tmp = new Guid(new byte[]{(byte) 71, (byte) 222, (byte) 54, (byte) 171, (byte) 244, (byte) 43, (byte) 206, (byte) 17, (byte) 171, (byte) 60, (byte) 0, (byte) 170, (byte) 0, (byte) 68, (byte) 4, (byte) 251});
 			this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pConnectionPoint);
-			this.m_ConnectionPoint = (UCOMIConnectionPoint) pConnectionPoint;
+			this.m_ConnectionPoint = pConnectionPoint;
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 
