@@ -36,7 +36,7 @@ namespace DeploymentLib
 				0x68, 0x71, 0x62, 0x93, 0xB0, 0x92);
 
 			m_ConnectionPointContainer.FindConnectionPoint(ref g_IID_IVsdDeployableBuildEvent, out tmp);
-			this.m_ConnectionPoint = (UCOMIConnectionPoint) tmp;
+			this.m_ConnectionPoint = tmp;
 			this.m_aEventSinkHelpers = new ArrayList();
 		}
 

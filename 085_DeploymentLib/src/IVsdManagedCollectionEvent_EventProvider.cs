@@ -37,7 +37,7 @@ namespace DeploymentLib
 				0x20, 0x5E, 0xAE, 0x9E, 0xF9, 0x0F);
 
 			m_ConnectionPointContainer.FindConnectionPoint(ref g_IID_IVsdManagedCollectionEvent, out tmp);
-			this.m_ConnectionPoint = (UCOMIConnectionPoint) tmp;
+			this.m_ConnectionPoint = tmp;
 			this.m_aEventSinkHelpers = new ArrayList();
 		}
 
