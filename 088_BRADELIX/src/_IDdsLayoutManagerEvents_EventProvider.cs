@@ -47,7 +47,7 @@ namespace BRADELIX {
             // A failing HRESULT comes back as an exception. That leaves m_ConnectionPoint null, so
             // the next add runs Init again.
             m_ConnectionPointContainer.FindConnectionPoint(ref g, out aPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(aPoint));
+            m_ConnectionPoint = aPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
