@@ -32,7 +32,7 @@ namespace BradeVio
 			// Looks up the connection point for the event interface with this GUID. The
 			// Guid(byte[]) constructor requires exactly 16 bytes.
 			m_ConnectionPointContainer.FindConnectionPoint(ref guid,out tmp);
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+			m_ConnectionPoint = tmp;
 
 			// A new list is created rather than cleared, because remove sets the field to null
 			// when the last helper leaves.
