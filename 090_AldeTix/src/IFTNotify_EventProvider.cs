@@ -24,7 +24,7 @@ namespace AldeTix
                 0x7b, 0x86, 0xc0, 0x9c, 0xc2, 0xe0, 0x58, 0x42, 0xa3, 0x5c, 0x85, 0x47, 0xe8, 0xd9, 0x4b, 200
              });
             this.m_ConnectionPointContainer.FindConnectionPoint(ref gguid, out point);
-            this.m_ConnectionPoint = (UCOMIConnectionPoint) point;
+            this.m_ConnectionPoint = point;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
