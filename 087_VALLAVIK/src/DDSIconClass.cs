@@ -25,7 +25,7 @@ namespace VALLAVIK
         /// </summary>
         [DispId(6)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        public virtual extern void PictureAdd ([In][MarshalAs(UnmanagedType.Interface)] stdole.StdPicture Picture, [In, Optional, DefaultParameterValue((int)-1)] int Index);
+        public virtual extern void PictureAdd ([In][MarshalAs(UnmanagedType.Interface)] stdole.StdPicture Picture, [In, Optional, DefaultParameterValue(-1)] int Index);
 
         [DispId(7)]
         [MethodImpl(MethodImplOptions.InternalCall)]
@@ -36,7 +36,7 @@ namespace VALLAVIK
         /// </summary>
         [DispId(8)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        public virtual extern void PictureRemove ([In] int Index, [In, Optional, DefaultParameterValue((int)1)] int Length);
+        public virtual extern void PictureRemove ([In] int Index, [In, Optional, DefaultParameterValue(1)] int Length);
 
         /// <summary>
         /// Returns the picture stored at Index.
