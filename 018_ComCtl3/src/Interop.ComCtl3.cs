@@ -268,7 +268,7 @@ namespace ComCtl3
 
 #if COMCTL3_OTHER_VERSION
     // Another version of _Band and _Bands under other Guids; the build takes the fuller copies in
-    // Ocular.Interop.ComCtl3.3.cs.
+    // BandTypes.cs.
     [ComImport]
     [TypeLibType((TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable))]
     [Guid("5522DAF7-06D6-11D2-8D70-00A0C98B28E2")]
