@@ -37,7 +37,7 @@ namespace TelvaVo
             // throws if the object exposes no such connection point.
             System.Guid g = new System.Guid(new byte[] {252, 168, 164, 247, 166, 58, 97, 69, 134, 189, 56, 104, 132, 154, 167, 65});
             this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
-            this.m_ConnectionPoint = ((UCOMIConnectionPoint)(pCP));
+            this.m_ConnectionPoint = pCP;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
