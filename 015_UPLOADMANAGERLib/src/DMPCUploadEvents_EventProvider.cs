@@ -50,7 +50,7 @@ namespace UPLOADMANAGERLib {
                             247});
             // The connection point is found by the interface IID built from the bytes above.
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tmpConnectionPoint));
+            m_ConnectionPoint = tmpConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
@@ -71,7 +71,7 @@ namespace UPLOADMANAGERLib {
                 // connection per handler.
                 DMPCUploadEvents_SinkHelper tmpSinkHelper = new DMPCUploadEvents_SinkHelper();
                 int tmpCookie = 0;
-                m_ConnectionPoint.Advise(((object)(tmpSinkHelper)), out tmpCookie);
+                m_ConnectionPoint.Advise(tmpSinkHelper, out tmpCookie);
                 // The cookie is kept on the sink so that the remove method can Unadvise exactly
                 // this registration.
                 tmpSinkHelper.m_dwCookie = tmpCookie;
@@ -129,7 +129,7 @@ namespace UPLOADMANAGERLib {
                 }
                 DMPCUploadEvents_SinkHelper tmpSinkHelper = new DMPCUploadEvents_SinkHelper();
                 int tmpCookie = 0;
-                m_ConnectionPoint.Advise(((object)(tmpSinkHelper)), out tmpCookie);
+                m_ConnectionPoint.Advise(tmpSinkHelper, out tmpCookie);
                 tmpSinkHelper.m_dwCookie = tmpCookie;
                 tmpSinkHelper.m_onStatusChangeDelegate = handler;
                 m_aEventSinkHelpers.Add(tmpSinkHelper);
