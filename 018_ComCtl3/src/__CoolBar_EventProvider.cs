@@ -34,7 +34,7 @@ namespace ComCtl3
 			// FindConnectionPoint throws, so m_ConnectionPoint and the list both stay null.
 			Guid                     riid = new Guid(new byte[] { 150, 29, 145, 56, 72, 228, 208, 17, 132, 163, 0, 221, 1, 16, 65, 89 });
 			m_ConnectionPointContainer.FindConnectionPoint(ref riid, out connectionPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint) connectionPoint;
+			m_ConnectionPoint = connectionPoint;
 
 			// Object supports multiple sinks so allocate a dynamic array.
 			m_aEventSinkHelpers = new ArrayList();
