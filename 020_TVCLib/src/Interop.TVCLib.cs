@@ -12,7 +12,7 @@ namespace TVCLib {
             System.Guid EventsGuid = new System.Guid(new byte[] {
                 0xa5, 0xd, 0xeb, 0xdf, 0x48, 0xd6, 0xd4, 0x11, 0x9c, 0x5f, 0xea, 0x48, 0xb7, 0xe9, 0x39, 0x3d});
             m_ConnectionPointContainer.FindConnectionPoint(ref EventsGuid, out pNewConnectionPoint);
-            m_ConnectionPoint = (UCOMIConnectionPoint) pNewConnectionPoint;
+            m_ConnectionPoint = pNewConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
