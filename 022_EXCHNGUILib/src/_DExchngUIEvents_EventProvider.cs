@@ -16,7 +16,7 @@ namespace EXCHNGUILib{
             // Looks up the connection point for the event interface these bytes identify; sinks
             // attach through it.
             m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
-            m_ConnectionPoint = (UCOMIConnectionPoint)pCP;
+            m_ConnectionPoint = pCP;
 
             // The sink list exists only after Init runs; the constructor does not call it.
             m_aEventSinkHelpers = new ArrayList();
