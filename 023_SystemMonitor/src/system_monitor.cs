@@ -112,7 +112,7 @@ namespace SystemMonitor
 			// If the control has no such connection point this throws, m_ConnectionPoint stays
 			// null, and the next add_* tries Init again.
 			m_ConnectionPointContainer.FindConnectionPoint( ref guid, out aPoint );
-			m_ConnectionPoint = ( System.Runtime.InteropServices.UCOMIConnectionPoint )aPoint;
+			m_ConnectionPoint = aPoint;
 			// A fresh list for each Init, since removing the last handler nulls the old one.
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
