@@ -24,7 +24,7 @@ namespace DraraTra
       // The fixed interface ID picks the outgoing interface. The point found here is kept until
       // the last subscriber leaves.
       m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out pCP);
-      m_ConnectionPoint = (UCOMIConnectionPoint)pCP;
+      m_ConnectionPoint = pCP;
       this.m_aEventSinkHelpers = new ArrayList();
     }
 

@@ -26,7 +26,7 @@ namespace DraraTra
       Guid tmp_guid = new Guid(new byte[] { 0xb1, 0x69, 0x82, 0xef, 0xb1, 0xcc, 0xff, 0x4a,
         0xba, 0xb7, 0x75, 0xfd, 0x0, 0x16, 0xe, 0x2d });
       m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out pCP);
-      m_ConnectionPoint = (UCOMIConnectionPoint)pCP;
+      m_ConnectionPoint = pCP;
       this.m_aEventSinkHelpers = new ArrayList();
     }
 

@@ -22,7 +22,7 @@ namespace DraraTra
       Guid tmp_guid = new Guid(new byte[] { 0xda, 0x83, 0x9f, 0xbe, 0x44, 0xa3, 0x8f, 0x4e,
         0x8f, 0x1f, 0xb3, 0x11, 0xb, 0x9, 0x4, 0xc5 });
       m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out pCP);
-      m_ConnectionPoint = (UCOMIConnectionPoint)pCP;
+      m_ConnectionPoint = pCP;
       this.m_aEventSinkHelpers = new ArrayList();
     }
 

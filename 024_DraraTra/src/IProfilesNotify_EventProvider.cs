@@ -22,7 +22,7 @@ namespace DraraTra
       Guid tmp_guid = new Guid(new byte[] { 0x5f, 0x85, 0xaf, 0xf2, 0x8d, 0x4d, 0xc, 0x42,
         0xb1, 0x55, 0x85, 0x5c, 0x5a, 0x26, 0x71, 0x88 });
       m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out pCP);
-      m_ConnectionPoint = (UCOMIConnectionPoint)pCP;
+      m_ConnectionPoint = pCP;
       this.m_aEventSinkHelpers = new ArrayList();
     }
 
