@@ -31,8 +31,7 @@ namespace HHCTRLLib {
                         59,
                         122,
                         17});
-            System.Guid toConnectionPoint = g;
-            m_ConnectionPointContainer.FindConnectionPoint(ref toConnectionPoint, out tempConnectionPoint);
+            m_ConnectionPointContainer.FindConnectionPoint(ref g, out tempConnectionPoint);
             m_ConnectionPoint = tempConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
