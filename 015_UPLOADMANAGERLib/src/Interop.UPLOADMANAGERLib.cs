@@ -2,10 +2,10 @@ namespace UPLOADMANAGERLib
 {
     /// <summary>
     /// Event sink that receives DMPCUploadEvents callbacks from the upload service and forwards
-    /// each one to the matching delegate field. ClassInterfaceType value 0 is None, so no class
+    /// each one to the matching delegate field. With ClassInterfaceType.None no class
     /// interface is generated and callers see only the event interface.
     /// </summary>
-    [global::System.Runtime.InteropServices.ClassInterfaceAttribute((global::System.Runtime.InteropServices.ClassInterfaceType)(0))]
+    [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     public sealed class DMPCUploadEvents_SinkHelper
         : UPLOADMANAGERLib.DMPCUploadEvents
     {
@@ -192,7 +192,7 @@ namespace UPLOADMANAGERLib
     /// so its member order and DISPIDs must match IMPCUpload.
     /// </summary>
     [global::System.Reflection.DefaultMemberAttribute("Item")]
-    [global::System.Runtime.InteropServices.ClassInterfaceAttribute((global::System.Runtime.InteropServices.ClassInterfaceType)(0))]
+    [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute((global::System.Int16)(global::System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate))]
     [global::System.Runtime.InteropServices.GuidAttribute("8E82AD02-D1A3-11D2-9374-00C04F72DAF7")]
     [global::System.Runtime.InteropServices.ComImport()]
@@ -220,7 +220,7 @@ namespace UPLOADMANAGERLib
     /// hook up events; it names DMPCUploadEvents as the only event interface this class raises.
     /// </summary>
     [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("UPLOADMANAGERLib.DMPCUploadEvents\0\0")]
-    [global::System.Runtime.InteropServices.ClassInterfaceAttribute((global::System.Runtime.InteropServices.ClassInterfaceType)(0))]
+    [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("8E82AD04-D1A3-11D2-9374-00C04F72DAF7")]
     [global::System.Runtime.InteropServices.ComImport()]
     public class MPCUploadJobClass
@@ -271,7 +271,7 @@ namespace UPLOADMANAGERLib
     /// A second creatable coclass exposing the same IMPCUpload members under its own CLSID.
     /// </summary>
     [global::System.Reflection.DefaultMemberAttribute("Item")]
-    [global::System.Runtime.InteropServices.ClassInterfaceAttribute((global::System.Runtime.InteropServices.ClassInterfaceType)(0))]
+    [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute((global::System.Int16)(global::System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate))]
     [global::System.Runtime.InteropServices.GuidAttribute("8E82AD05-D1A3-11D2-9374-00C04F72DAF7")]
     [global::System.Runtime.InteropServices.ComImport()]
