@@ -28,7 +28,7 @@ internal sealed partial class _ICommonEvents_EventProvider : _ICommonEvents_Even
         Guid g = new Guid(new byte[] { 180,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         // This is the only place the list is allocated, so it stays null until Init completes.
         // Calling Init again replaces it with an empty list.
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -67,7 +67,7 @@ internal sealed partial class _ITabEditorEvents_EventProvider : _ITabEditorEvent
         Guid g = new Guid(new byte[] { 51,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -93,7 +93,7 @@ internal sealed partial class _ICalEditorEvents_EventProvider : _ICalEditorEvent
         Guid g = new Guid(new byte[] { 63,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -119,7 +119,7 @@ internal sealed partial class _IMenuEdEvents_EventProvider : _IMenuEdEvents_Even
         Guid g = new Guid(new byte[] { 140,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -145,7 +145,7 @@ internal sealed partial class _ICTBEdEvents_EventProvider : _ICTBEdEvents_Event,
         Guid g = new Guid(new byte[] { 128,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -171,7 +171,7 @@ internal sealed partial class _IDlgEditorEvents_EventProvider : _IDlgEditorEvent
         Guid g = new Guid(new byte[] { 2,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -197,7 +197,7 @@ internal sealed partial class _IVersionBlkEvents_EventProvider : _IVersionBlkEve
         Guid g = new Guid(new byte[] { 124,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -223,7 +223,7 @@ internal sealed partial class _IBmpEdEvents_EventProvider : _IBmpEdEvents_Event,
         Guid g = new Guid(new byte[] { 136,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -249,7 +249,7 @@ internal sealed partial class _ILBEditorEvents_EventProvider : _ILBEditorEvents_
         Guid g = new Guid(new byte[] { 75,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -275,7 +275,7 @@ internal sealed partial class _IStatEditorEvents_EventProvider : _IStatEditorEve
         Guid g = new Guid(new byte[] { 9,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -301,7 +301,7 @@ internal sealed partial class _IAccelEdEvents_EventProvider : _IAccelEdEvents_Ev
         Guid g = new Guid(new byte[] { 138,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -328,7 +328,7 @@ internal sealed partial class _ICustomEditorEvents_EventProvider : _ICustomEdito
         Guid g = new Guid(new byte[] { 72,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -354,7 +354,7 @@ internal sealed partial class _ITBResEvents_EventProvider : _ITBResEvents_Event,
         Guid g = new Guid(new byte[] { 105,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -380,7 +380,7 @@ internal sealed partial class _IComboEditorEvents_EventProvider : _IComboEditorE
         Guid g = new Guid(new byte[] { 78,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -406,7 +406,7 @@ internal sealed partial class _ICustomResEvents_EventProvider : _ICustomResEvent
         Guid g = new Guid(new byte[] { 81,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -432,7 +432,7 @@ internal sealed partial class _IEdBoxEditorEvents_EventProvider : _IEdBoxEditorE
         Guid g = new Guid(new byte[] { 12,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     
@@ -459,7 +459,7 @@ internal sealed partial class _IListEditorEvents_EventProvider : _IListEditorEve
         Guid g = new Guid(new byte[] { 45,216,170,116,148,50,203,73,187,93,233,186,177,50,191,213 });
 
         this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
-        this.m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+        this.m_ConnectionPoint = tmpConnectionPoint;
         this.m_aEventSinkHelpers = new System.Collections.ArrayList();
     }
     

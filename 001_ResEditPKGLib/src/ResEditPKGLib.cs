@@ -59,7 +59,7 @@ namespace ResEditPKGLib
 			// exception. The lines below are then skipped and both fields keep their earlier
 			// values.
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			// Each call starts a new empty list, so running Init twice drops the helpers recorded
 			// before.
 			m_aEventSinkHelpers = new ArrayList();
@@ -121,7 +121,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -174,7 +174,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -227,7 +227,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -280,7 +280,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -333,7 +333,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -386,7 +386,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -439,7 +439,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -492,7 +492,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -545,7 +545,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -598,7 +598,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -651,7 +651,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -704,7 +704,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -757,7 +757,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -810,7 +810,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -862,7 +862,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
@@ -915,7 +915,7 @@ namespace ResEditPKGLib
 				213
 			});
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out cPoint);
-			m_ConnectionPoint = (UCOMIConnectionPoint)cPoint;
+			m_ConnectionPoint = cPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 
