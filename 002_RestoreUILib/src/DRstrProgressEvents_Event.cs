@@ -23,7 +23,7 @@ namespace RestoreUILib
                     {
                         m_ConnectionPoint.Unadvise( sinkHelper.m_dwCookie ) ;
                     }
-                    Marshal.ReleaseComObject( (System.Object) m_ConnectionPoint ) ;
+                    Marshal.ReleaseComObject( m_ConnectionPoint ) ;
                 }
             }
             catch ( System.Exception )

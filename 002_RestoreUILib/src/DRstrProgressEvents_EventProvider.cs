@@ -38,7 +38,7 @@ namespace RestoreUILib
 
             //Cache the references we'll need for Advise/UnAdvise
             //
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint) managedConnectionPoint ;
+            m_ConnectionPoint = managedConnectionPoint ;
             m_aEventSinkHelpers = new System.Collections.ArrayList() ;
         }
 
@@ -98,7 +98,7 @@ namespace RestoreUILib
                             if ( Count <= 1 ) 
                             {
                                 // Releases the cached connection point once no sinks are advised.
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject( (System.Object) m_ConnectionPoint ) ;
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject( m_ConnectionPoint ) ;
                                 m_ConnectionPoint = null ;
                                 m_aEventSinkHelpers = null ;
                             }
