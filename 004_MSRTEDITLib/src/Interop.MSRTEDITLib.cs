@@ -21,7 +21,7 @@ namespace MSRTEDITLib
             // and the add throws before any helper is stored.
             System.Guid eventGuid = new System.Guid(new byte[] { 144, 34, 16, 211, 37, 43, 210, 17, 167, 149, 225, 56, 202, 174, 199, 73 });
             m_ConnectionPointContainer.FindConnectionPoint(ref eventGuid, out tmp);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tmp));
+            m_ConnectionPoint = tmp;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
