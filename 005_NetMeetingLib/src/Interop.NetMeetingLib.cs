@@ -118,8 +118,8 @@ namespace NetMeetingLib
         internal _INetMeetingEvents_SinkHelper()
         {
             this.m_dwCookie = 0;
-            this.m_ConferenceEndedDelegate = (_INetMeetingEvents_ConferenceEndedEventHandler) null;
-            this.m_ConferenceStartedDelegate = (_INetMeetingEvents_ConferenceStartedEventHandler) null;
+            this.m_ConferenceEndedDelegate = null;
+            this.m_ConferenceStartedDelegate = null;
         }
     }
 [ComVisible(false)]
