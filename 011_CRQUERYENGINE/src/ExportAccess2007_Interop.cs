@@ -145,7 +145,7 @@ namespace CRQUERYENGINE
                 // Advise runs before the sink is stored, so if it throws, nothing is added to the
                 // list. Until the delegate is assigned below, an event that reaches this sink
                 // finds a null delegate and is not forwarded.
-                this.m_ConnectionPoint.Advise(((object)(tmp)), out tempCookie);
+                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
                 // remove_IndexChanged later passes this cookie to Unadvise. Without it, the sink
                 // cannot be detached.
                 tmp.m_dwCookie = tempCookie;
@@ -220,7 +220,7 @@ namespace CRQUERYENGINE
                 }
                 _IQETableEvents_SinkHelper tmp = new _IQETableEvents_SinkHelper();
                 int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(((object)(tmp)), out tempCookie);
+                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
                 tmp.m_dwCookie = tempCookie;
                 tmp.m_ParameterChangedDelegate = h;
                 this.m_aEventSinkHelpers.Add(tmp);
@@ -276,7 +276,7 @@ namespace CRQUERYENGINE
                 }
                 _IQETableEvents_SinkHelper tmp = new _IQETableEvents_SinkHelper();
                 int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(((object)(tmp)), out tempCookie);
+                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
                 tmp.m_dwCookie = tempCookie;
                 tmp.m_FieldChangedDelegate = h;
                 this.m_aEventSinkHelpers.Add(tmp);
@@ -332,7 +332,7 @@ namespace CRQUERYENGINE
                 }
                 _IQETableEvents_SinkHelper tmp = new _IQETableEvents_SinkHelper();
                 int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(((object)(tmp)), out tempCookie);
+                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
                 tmp.m_dwCookie = tempCookie;
                 tmp.m_TableChangedDelegate = h;
                 this.m_aEventSinkHelpers.Add(tmp);
@@ -524,7 +524,7 @@ namespace CRQUERYENGINE
                 }
                 _IQEConnectionEvents_SinkHelper tmp = new _IQEConnectionEvents_SinkHelper();
                 int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(((object)(tmp)), out tempCookie);
+                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
                 tmp.m_dwCookie = tempCookie;
                 tmp.m_DisconnectedDelegate = h;
                 this.m_aEventSinkHelpers.Add(tmp);
@@ -580,7 +580,7 @@ namespace CRQUERYENGINE
                 }
                 _IQEConnectionEvents_SinkHelper tmp = new _IQEConnectionEvents_SinkHelper();
                 int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(((object)(tmp)), out tempCookie);
+                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
                 tmp.m_dwCookie = tempCookie;
                 tmp.m_WillDisconnectDelegate = h;
                 this.m_aEventSinkHelpers.Add(tmp);
@@ -636,7 +636,7 @@ namespace CRQUERYENGINE
                 }
                 _IQEConnectionEvents_SinkHelper tmp = new _IQEConnectionEvents_SinkHelper();
                 int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(((object)(tmp)), out tempCookie);
+                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
                 tmp.m_dwCookie = tempCookie;
                 tmp.m_ConnectCompleteDelegate = h;
                 this.m_aEventSinkHelpers.Add(tmp);
@@ -692,7 +692,7 @@ namespace CRQUERYENGINE
                 }
                 _IQEConnectionEvents_SinkHelper tmp = new _IQEConnectionEvents_SinkHelper();
                 int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(((object)(tmp)), out tempCookie);
+                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
                 tmp.m_dwCookie = tempCookie;
                 tmp.m_WillConnectDelegate = h;
                 this.m_aEventSinkHelpers.Add(tmp);
