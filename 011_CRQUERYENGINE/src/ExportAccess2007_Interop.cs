@@ -95,10 +95,10 @@ namespace CRQUERYENGINE
         /// </summary>
         private void Init()
         {
-            System.Runtime.InteropServices.UCOMIConnectionPoint tp = null;
+            System.Runtime.InteropServices.UCOMIConnectionPoint connectionPoint = null;
             // Interface identifier of the outgoing event interface. These bytes must match what
             // the component exposes, or FindConnectionPoint fails.
-            System.Guid tmp = new System.Guid(new byte[] {
+            System.Guid eventsGuid = new System.Guid(new byte[] {
                         251,
                         55,
                         13,
@@ -117,8 +117,8 @@ namespace CRQUERYENGINE
                         252});
             // A failing lookup surfaces as an exception. m_ConnectionPoint then stays null, so the
             // next add_ call retries.
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out tp);
-            m_ConnectionPoint = tp;
+            m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out connectionPoint);
+            m_ConnectionPoint = connectionPoint;
             // Each add_ method appends one sink here, and the remove_ methods take sinks out again
             // by matching the handler.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -140,17 +140,17 @@ namespace CRQUERYENGINE
                 // Each handler gets its own sink and its own Advise call. The source then calls
                 // every sink for every event, and each sink forwards only the one delegate set on
                 // it.
-                _IQETableEvents_SinkHelper tmp = new _IQETableEvents_SinkHelper();
-                int tempCookie = 0;
+                _IQETableEvents_SinkHelper helper = new _IQETableEvents_SinkHelper();
+                int cookie = 0;
                 // Advise runs before the sink is stored, so if it throws, nothing is added to the
                 // list. Until the delegate is assigned below, an event that reaches this sink
                 // finds a null delegate and is not forwarded.
-                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
+                this.m_ConnectionPoint.Advise(helper, out cookie);
                 // remove_IndexChanged later passes this cookie to Unadvise. Without it, the sink
                 // cannot be detached.
-                tmp.m_dwCookie = tempCookie;
-                tmp.m_IndexChangedDelegate = h;
-                this.m_aEventSinkHelpers.Add(tmp);
+                helper.m_dwCookie = cookie;
+                helper.m_IndexChangedDelegate = h;
+                this.m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -167,29 +167,29 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
-                if ((0 < n))
+                if ((0 < count))
                 {
-                    for (i = 0; (i < n); i = (i + 1))
+                    for (i = 0; (i < count); i = (i + 1))
                     {
-                        _IQETableEvents_SinkHelper tmp = ((_IQETableEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        _IQETableEvents_SinkHelper helper = ((_IQETableEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         // Delegate equality compares target and method, so a new delegate built
                         // from the same method and instance matches the one that was added. Sinks
                         // that carry a different handler type have this field null and are
                         // skipped.
-                        if (((tmp.m_IndexChangedDelegate != null) 
-                                    && tmp.m_IndexChangedDelegate.Equals(h)))
+                        if (((helper.m_IndexChangedDelegate != null) 
+                                    && helper.m_IndexChangedDelegate.Equals(h)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             // Unadvise takes the cookie that Advise returned for this particular
                             // sink, so the other handlers on the same connection point stay
                             // attached.
-                            this.m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
-                            // n was read before RemoveAt, so n <= 1 means the list is now empty.
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            // count was read before RemoveAt, so count <= 1 means the list is now empty.
                             // Only then is the connection point released and the list dropped, and
                             // the next add_ call runs Init again to find a fresh connection point.
-                            if ((n <= 1))
+                            if ((count <= 1))
                             {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
@@ -197,7 +197,7 @@ namespace CRQUERYENGINE
                             }
                             // Only the first matching sink is removed, so a handler added twice
                             // needs two removes. The break also stops the loop before it indexes
-                            // past the shortened list, because n still holds the old count.
+                            // past the shortened list, because count still holds the old length.
                             break;
                         }
                     }
@@ -218,12 +218,12 @@ namespace CRQUERYENGINE
                 {
                     this.Init();
                 }
-                _IQETableEvents_SinkHelper tmp = new _IQETableEvents_SinkHelper();
-                int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
-                tmp.m_dwCookie = tempCookie;
-                tmp.m_ParameterChangedDelegate = h;
-                this.m_aEventSinkHelpers.Add(tmp);
+                _IQETableEvents_SinkHelper helper = new _IQETableEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_ParameterChangedDelegate = h;
+                this.m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -236,19 +236,19 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
-                if ((0 < n))
+                if ((0 < count))
                 {
-                    for (i = 0; (i < n); i = (i + 1))
+                    for (i = 0; (i < count); i = (i + 1))
                     {
-                        _IQETableEvents_SinkHelper tmp = ((_IQETableEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if (((tmp.m_ParameterChangedDelegate != null) 
-                                    && tmp.m_ParameterChangedDelegate.Equals(h)))
+                        _IQETableEvents_SinkHelper helper = ((_IQETableEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        if (((helper.m_ParameterChangedDelegate != null) 
+                                    && helper.m_ParameterChangedDelegate.Equals(h)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
-                            this.m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
-                            if ((n <= 1))
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            if ((count <= 1))
                             {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
@@ -274,12 +274,12 @@ namespace CRQUERYENGINE
                 {
                     this.Init();
                 }
-                _IQETableEvents_SinkHelper tmp = new _IQETableEvents_SinkHelper();
-                int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
-                tmp.m_dwCookie = tempCookie;
-                tmp.m_FieldChangedDelegate = h;
-                this.m_aEventSinkHelpers.Add(tmp);
+                _IQETableEvents_SinkHelper helper = new _IQETableEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_FieldChangedDelegate = h;
+                this.m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -292,19 +292,19 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
-                if ((0 < n))
+                if ((0 < count))
                 {
-                    for (i = 0; (i < n); i = (i + 1))
+                    for (i = 0; (i < count); i = (i + 1))
                     {
-                        _IQETableEvents_SinkHelper tmp = ((_IQETableEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if (((tmp.m_FieldChangedDelegate != null) 
-                                    && tmp.m_FieldChangedDelegate.Equals(h)))
+                        _IQETableEvents_SinkHelper helper = ((_IQETableEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        if (((helper.m_FieldChangedDelegate != null) 
+                                    && helper.m_FieldChangedDelegate.Equals(h)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
-                            this.m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
-                            if ((n <= 1))
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            if ((count <= 1))
                             {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
@@ -330,12 +330,12 @@ namespace CRQUERYENGINE
                 {
                     this.Init();
                 }
-                _IQETableEvents_SinkHelper tmp = new _IQETableEvents_SinkHelper();
-                int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
-                tmp.m_dwCookie = tempCookie;
-                tmp.m_TableChangedDelegate = h;
-                this.m_aEventSinkHelpers.Add(tmp);
+                _IQETableEvents_SinkHelper helper = new _IQETableEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_TableChangedDelegate = h;
+                this.m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -348,19 +348,19 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
-                if ((0 < n))
+                if ((0 < count))
                 {
-                    for (i = 0; (i < n); i = (i + 1))
+                    for (i = 0; (i < count); i = (i + 1))
                     {
-                        _IQETableEvents_SinkHelper tmp = ((_IQETableEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if (((tmp.m_TableChangedDelegate != null) 
-                                    && tmp.m_TableChangedDelegate.Equals(h)))
+                        _IQETableEvents_SinkHelper helper = ((_IQETableEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        if (((helper.m_TableChangedDelegate != null) 
+                                    && helper.m_TableChangedDelegate.Equals(h)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
-                            this.m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
-                            if ((n <= 1))
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            if ((count <= 1))
                             {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
@@ -488,10 +488,10 @@ namespace CRQUERYENGINE
         
         private void Init()
         {
-            System.Runtime.InteropServices.UCOMIConnectionPoint tp = null;
+            System.Runtime.InteropServices.UCOMIConnectionPoint connectionPoint = null;
             // Interface identifier of the connection event interface. It must match what the
             // component exposes.
-            System.Guid tmp = new System.Guid(new byte[] {
+            System.Guid eventsGuid = new System.Guid(new byte[] {
                         105,
                         96,
                         232,
@@ -508,8 +508,8 @@ namespace CRQUERYENGINE
                         65,
                         241,
                         252});
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out tp);
-            m_ConnectionPoint = tp;
+            m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out connectionPoint);
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -522,12 +522,12 @@ namespace CRQUERYENGINE
                 {
                     this.Init();
                 }
-                _IQEConnectionEvents_SinkHelper tmp = new _IQEConnectionEvents_SinkHelper();
-                int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
-                tmp.m_dwCookie = tempCookie;
-                tmp.m_DisconnectedDelegate = h;
-                this.m_aEventSinkHelpers.Add(tmp);
+                _IQEConnectionEvents_SinkHelper helper = new _IQEConnectionEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_DisconnectedDelegate = h;
+                this.m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -540,19 +540,19 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
-                if ((0 < n))
+                if ((0 < count))
                 {
-                    for (i = 0; (i < n); i = (i + 1))
+                    for (i = 0; (i < count); i = (i + 1))
                     {
-                        _IQEConnectionEvents_SinkHelper tmp = ((_IQEConnectionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if (((tmp.m_DisconnectedDelegate != null) 
-                                    && tmp.m_DisconnectedDelegate.Equals(h)))
+                        _IQEConnectionEvents_SinkHelper helper = ((_IQEConnectionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        if (((helper.m_DisconnectedDelegate != null) 
+                                    && helper.m_DisconnectedDelegate.Equals(h)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
-                            this.m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
-                            if ((n <= 1))
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            if ((count <= 1))
                             {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
@@ -578,12 +578,12 @@ namespace CRQUERYENGINE
                 {
                     this.Init();
                 }
-                _IQEConnectionEvents_SinkHelper tmp = new _IQEConnectionEvents_SinkHelper();
-                int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
-                tmp.m_dwCookie = tempCookie;
-                tmp.m_WillDisconnectDelegate = h;
-                this.m_aEventSinkHelpers.Add(tmp);
+                _IQEConnectionEvents_SinkHelper helper = new _IQEConnectionEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_WillDisconnectDelegate = h;
+                this.m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -596,19 +596,19 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
-                if ((0 < n))
+                if ((0 < count))
                 {
-                    for (i = 0; (i < n); i = (i + 1))
+                    for (i = 0; (i < count); i = (i + 1))
                     {
-                        _IQEConnectionEvents_SinkHelper tmp = ((_IQEConnectionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if (((tmp.m_WillDisconnectDelegate != null) 
-                                    && tmp.m_WillDisconnectDelegate.Equals(h)))
+                        _IQEConnectionEvents_SinkHelper helper = ((_IQEConnectionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        if (((helper.m_WillDisconnectDelegate != null) 
+                                    && helper.m_WillDisconnectDelegate.Equals(h)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
-                            this.m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
-                            if ((n <= 1))
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            if ((count <= 1))
                             {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
@@ -634,12 +634,12 @@ namespace CRQUERYENGINE
                 {
                     this.Init();
                 }
-                _IQEConnectionEvents_SinkHelper tmp = new _IQEConnectionEvents_SinkHelper();
-                int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
-                tmp.m_dwCookie = tempCookie;
-                tmp.m_ConnectCompleteDelegate = h;
-                this.m_aEventSinkHelpers.Add(tmp);
+                _IQEConnectionEvents_SinkHelper helper = new _IQEConnectionEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_ConnectCompleteDelegate = h;
+                this.m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -652,19 +652,19 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
-                if ((0 < n))
+                if ((0 < count))
                 {
-                    for (i = 0; (i < n); i = (i + 1))
+                    for (i = 0; (i < count); i = (i + 1))
                     {
-                        _IQEConnectionEvents_SinkHelper tmp = ((_IQEConnectionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if (((tmp.m_ConnectCompleteDelegate != null) 
-                                    && tmp.m_ConnectCompleteDelegate.Equals(h)))
+                        _IQEConnectionEvents_SinkHelper helper = ((_IQEConnectionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        if (((helper.m_ConnectCompleteDelegate != null) 
+                                    && helper.m_ConnectCompleteDelegate.Equals(h)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
-                            this.m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
-                            if ((n <= 1))
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            if ((count <= 1))
                             {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
@@ -690,12 +690,12 @@ namespace CRQUERYENGINE
                 {
                     this.Init();
                 }
-                _IQEConnectionEvents_SinkHelper tmp = new _IQEConnectionEvents_SinkHelper();
-                int tempCookie = 0;
-                this.m_ConnectionPoint.Advise(tmp, out tempCookie);
-                tmp.m_dwCookie = tempCookie;
-                tmp.m_WillConnectDelegate = h;
-                this.m_aEventSinkHelpers.Add(tmp);
+                _IQEConnectionEvents_SinkHelper helper = new _IQEConnectionEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_WillConnectDelegate = h;
+                this.m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -708,19 +708,19 @@ namespace CRQUERYENGINE
             System.Threading.Monitor.Enter(this);
             try
             {
-                int n = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
+                int count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 int i;
-                if ((0 < n))
+                if ((0 < count))
                 {
-                    for (i = 0; (i < n); i = (i + 1))
+                    for (i = 0; (i < count); i = (i + 1))
                     {
-                        _IQEConnectionEvents_SinkHelper tmp = ((_IQEConnectionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if (((tmp.m_WillConnectDelegate != null) 
-                                    && tmp.m_WillConnectDelegate.Equals(h)))
+                        _IQEConnectionEvents_SinkHelper helper = ((_IQEConnectionEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
+                        if (((helper.m_WillConnectDelegate != null) 
+                                    && helper.m_WillConnectDelegate.Equals(h)))
                         {
                             this.m_aEventSinkHelpers.RemoveAt(i);
-                            this.m_ConnectionPoint.Unadvise(tmp.m_dwCookie);
-                            if ((n <= 1))
+                            this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                            if ((count <= 1))
                             {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
