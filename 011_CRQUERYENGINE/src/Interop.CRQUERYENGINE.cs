@@ -3,12 +3,12 @@ namespace CRQUERYENGINE
     internal sealed partial class _IQERowsetEvents_EventProvider : _IQERowsetEvents_Event, System.IDisposable
     {
         // Methods
-        public _IQERowsetEvents_EventProvider(object ConnectionPointContainer_Renamed)
+        public _IQERowsetEvents_EventProvider(object objconn)
         {
             // The cast throws InvalidCastException when the object does not expose
             // IConnectionPointContainer. Nothing else is looked up until the first handler is
             // added.
-            m_ConnectionPointContainer = (System.Runtime.InteropServices.UCOMIConnectionPointContainer)ConnectionPointContainer_Renamed;
+            m_ConnectionPointContainer = (System.Runtime.InteropServices.UCOMIConnectionPointContainer)objconn;
         }
 
         /// <summary>
@@ -423,9 +423,9 @@ namespace CRQUERYENGINE
     internal sealed partial class _IQERowsetColumnEvents_EventProvider : _IQERowsetColumnEvents_Event, System.IDisposable
     {
         // Methods
-        public _IQERowsetColumnEvents_EventProvider(object ConnectionPointContainer_Renamed)
+        public _IQERowsetColumnEvents_EventProvider(object objconn)
         {
-            m_ConnectionPointContainer = (System.Runtime.InteropServices.UCOMIConnectionPointContainer)ConnectionPointContainer_Renamed;
+            m_ConnectionPointContainer = (System.Runtime.InteropServices.UCOMIConnectionPointContainer)objconn;
         }
 
         public void Dispose()
