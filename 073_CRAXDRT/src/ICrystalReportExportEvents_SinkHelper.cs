@@ -76,7 +76,7 @@ namespace CRAXDRT
             // Runs lazily on the first add, and again after the last remove has released the
             // connection point.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref ConnectionPoint_guid, out tmp);
-            this.m_ConnectionPoint = ((UCOMIConnectionPoint)(tmp));
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new ArrayList();
         }
         public event ICrystalReportExportEvents_ExportCompleteEventHandler ExportComplete {

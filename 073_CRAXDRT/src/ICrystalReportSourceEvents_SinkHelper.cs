@@ -95,7 +95,7 @@ namespace CRAXDRT
             // Reached on the first add, and again after the last remove has nulled
             // m_ConnectionPoint.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref ConnectionPoint_guid, out tmp);
-            this.m_ConnectionPoint = ((UCOMIConnectionPoint)(tmp));
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new ArrayList();
         }
         public event ICrystalReportSourceEvents_OnProgressEventHandler OnProgress {

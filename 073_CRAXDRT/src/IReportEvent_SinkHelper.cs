@@ -92,7 +92,7 @@ namespace CRAXDRT
             // Called only while m_ConnectionPoint is null, that is, on the first add or after the
             // last remove.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref ConnectionPoint_guid, out tmp);
-            this.m_ConnectionPoint = ((UCOMIConnectionPoint)(tmp));
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new ArrayList();
         }
         public event IReportEvent_FieldMappingEventHandler FieldMapping {

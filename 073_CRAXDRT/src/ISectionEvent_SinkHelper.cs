@@ -56,7 +56,7 @@ namespace CRAXDRT
                         0x7b,
                         0x7a});
             this.m_ConnectionPointContainer.FindConnectionPoint(ref ConnectionPoint_guid, out tmp);
-            this.m_ConnectionPoint = ((UCOMIConnectionPoint)(tmp));
+            this.m_ConnectionPoint = tmp;
             this.m_aEventSinkHelpers = new ArrayList();
         }
         public event ISectionEvent_formatEventHandler format {
