@@ -18,7 +18,7 @@ namespace COMPATUILib
 		0x98, 0x24, 0xa6, 0xba, 0x87, 0x55
             });
             m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out tmp);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)(tmp);
+            m_ConnectionPoint = tmp;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public event _IProgViewEvents_ProgramListReadyEventHandler ProgramListReady
@@ -55,7 +55,7 @@ namespace COMPATUILib
                         // Helpers created for the other event leave this field null and are
                         // skipped. Matching uses delegate equality, so an equal but separately
                         // created delegate also removes the handler.
-                        if (helper.m_ProgramListReadyDelegate != null && ((System.Delegate)helper.m_ProgramListReadyDelegate).Equals(value) == true)
+                        if (helper.m_ProgramListReadyDelegate != null && helper.m_ProgramListReadyDelegate.Equals(value) == true)
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -101,7 +101,7 @@ namespace COMPATUILib
                     for (int i = 0; i < aCount; i++)
                     {
                         _IProgViewEvents_SinkHelper helper = (_IProgViewEvents_SinkHelper)(m_aEventSinkHelpers[i]);
-                        if (helper.m_DblClkDelegate != null && ((System.Delegate)helper.m_DblClkDelegate).Equals(value) == true)
+                        if (helper.m_DblClkDelegate != null && helper.m_DblClkDelegate.Equals(value) == true)
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -150,7 +150,7 @@ namespace COMPATUILib
 		0x83, 0xd5, 0xfd, 0x9a, 0x9c, 0x54
             });
             m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out tmp);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)(tmp);
+            m_ConnectionPoint = tmp;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public event _ISelectFileEvents_StateChangedEventHandler StateChanged
@@ -177,7 +177,7 @@ namespace COMPATUILib
                     for (int i = 0; i < aCount; i++)
                     {
                         _ISelectFileEvents_SinkHelper helper = (_ISelectFileEvents_SinkHelper)(m_aEventSinkHelpers[i]);
-                        if (helper.m_StateChangedDelegate != null && ((System.Delegate)helper.m_StateChangedDelegate).Equals(value) == true)
+                        if (helper.m_StateChangedDelegate != null && helper.m_StateChangedDelegate.Equals(value) == true)
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -224,7 +224,7 @@ namespace COMPATUILib
                         _ISelectFileEvents_SinkHelper helper = (_ISelectFileEvents_SinkHelper)(m_aEventSinkHelpers[i]);
                         // A helper carrying only a StateChanged handler has a null
                         // SelectionComplete field and is skipped here.
-                        if (helper.m_SelectionCompleteDelegate != null && ((System.Delegate)helper.m_SelectionCompleteDelegate).Equals(value) == true)
+                        if (helper.m_SelectionCompleteDelegate != null && helper.m_SelectionCompleteDelegate.Equals(value) == true)
                         {
                             m_aEventSinkHelpers.RemoveAt(i);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
