@@ -15,11 +15,11 @@ namespace QuabeVo
 		{
 			UCOMIConnectionPoint pCP = null;
 
-			Guid g = new System.Guid(new byte[]{(byte)0x71, (byte)0x2D, 
-			                           (byte)0xF9, (byte)0xB8, (byte)0x66, (byte)0x3E, 
-			                           (byte)0x23, (byte)0x4C, (byte)0x85, (byte)0x85, 
-			                           (byte)0xFF, (byte)0x05, (byte)0x82, (byte)0xA0, 
-			                           (byte)0xF1, (byte)0x1A});
+			Guid g = new System.Guid(new byte[]{0x71, 0x2D, 
+			                           0xF9, 0xB8, 0x66, 0x3E, 
+			                           0x23, 0x4C, 0x85, 0x85, 
+			                           0xFF, 0x05, 0x82, 0xA0, 
+			                           0xF1, 0x1A});
 			m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
 			
 			m_ConnectionPoint = pCP;
