@@ -85,7 +85,7 @@ namespace CALL3ALib {
             // COMException. m_ConnectionPoint and the list then stay null, and the next add tries
             // Init again.
             m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCPoint);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)pCPoint;
+            m_ConnectionPoint = pCPoint;
             // The list is created only after the lookup succeeds. In this class a non-null list
             // therefore always comes with a non-null connection point, and both are cleared
             // together.
