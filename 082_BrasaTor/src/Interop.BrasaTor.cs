@@ -67,8 +67,8 @@ namespace BrasaTor
     }
 
     // Another version of these five interfaces, under other Guids than the ones that the part's
-    // event providers and sink helpers join (those stand in BrasaTor.2.cs and ISearchEngineEvents.cs):
-    // kept, and left out of the build.
+    // event providers and sink helpers join (those stand in ApplicationFolderAndCategoryTypes.cs
+    // and ISearchEngineEvents.cs): kept, and left out of the build.
 #if BRASATOR_OTHER_VERSION
     /// <summary>
     /// EventInterface declaration
