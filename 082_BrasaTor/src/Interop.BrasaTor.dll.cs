@@ -36,30 +36,29 @@ namespace BrasaTor
                 // the outgoing interface this provider listens on and must match what the
                 // container exposes.
                 byte[] _b = new byte[16];
-                _b[0] = ((byte)94);
-                _b[1] = ((byte)136);
-                _b[2] = ((byte)83);
-                _b[3] = ((byte)212);
-                _b[4] = ((byte)102);
-                _b[5] = ((byte)191);
-                _b[6] = ((byte)157);
-                _b[7] = ((byte)65);
-                _b[8] = ((byte)188);
-                _b[9] = ((byte)21);
-                _b[10] = ((byte)90);
-                _b[11] = ((byte)128);
-                _b[12] = ((byte)152);
-                _b[13] = ((byte)64);
-                _b[14] = ((byte)18);
-                _b[15] = ((byte)163);
+                _b[0] = 94;
+                _b[1] = 136;
+                _b[2] = 83;
+                _b[3] = 212;
+                _b[4] = 102;
+                _b[5] = 191;
+                _b[6] = 157;
+                _b[7] = 65;
+                _b[8] = 188;
+                _b[9] = 21;
+                _b[10] = 90;
+                _b[11] = 128;
+                _b[12] = 152;
+                _b[13] = 64;
+                _b[14] = 18;
+                _b[15] = 163;
                 tempGuid = new System.Guid(_b);
             };
             // A failing HRESULT from the container comes back as an exception. In that case
             // m_ConnectionPoint stays null and the next add tries again.
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid,
                         out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)
-                        (tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             // The list is created only after the lookup succeeds, so a failed lookup leaves the
             // list as it was.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -339,30 +338,29 @@ namespace BrasaTor
                 // These bytes are passed to the Guid(byte[]) constructor unchanged. They must name
                 // the outgoing interface the container exposes for these events.
                 byte[] _b = new byte[16];
-                _b[0] = ((byte)96);
-                _b[1] = ((byte)252);
-                _b[2] = ((byte)209);
-                _b[3] = ((byte)225);
-                _b[4] = ((byte)29);
-                _b[5] = ((byte)86);
-                _b[6] = ((byte)18);
-                _b[7] = ((byte)64);
-                _b[8] = ((byte)181);
-                _b[9] = ((byte)208);
-                _b[10] = ((byte)201);
-                _b[11] = ((byte)36);
-                _b[12] = ((byte)11);
-                _b[13] = ((byte)199);
-                _b[14] = ((byte)42);
-                _b[15] = ((byte)154);
+                _b[0] = 96;
+                _b[1] = 252;
+                _b[2] = 209;
+                _b[3] = 225;
+                _b[4] = 29;
+                _b[5] = 86;
+                _b[6] = 18;
+                _b[7] = 64;
+                _b[8] = 181;
+                _b[9] = 208;
+                _b[10] = 201;
+                _b[11] = 36;
+                _b[12] = 11;
+                _b[13] = 199;
+                _b[14] = 42;
+                _b[15] = 154;
                 tempGuid = new System.Guid(_b);
             };
             // A failure here throws and leaves m_ConnectionPoint null, so the next add retries the
             // lookup.
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid,
                         out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)
-                        (tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 
@@ -490,29 +488,28 @@ namespace BrasaTor
                 // These bytes go to the Guid(byte[]) constructor unchanged, and the resulting ID
                 // must match the interface the container exposes for these events.
                 byte[] _b = new byte[16];
-                _b[0] = ((byte)97);
-                _b[1] = ((byte)147);
-                _b[2] = ((byte)250);
-                _b[3] = ((byte)132);
-                _b[4] = ((byte)152);
-                _b[5] = ((byte)251);
-                _b[6] = ((byte)52);
-                _b[7] = ((byte)68);
-                _b[8] = ((byte)151);
-                _b[9] = ((byte)100);
-                _b[10] = ((byte)240);
-                _b[11] = ((byte)2);
-                _b[12] = ((byte)36);
-                _b[13] = ((byte)79);
-                _b[14] = ((byte)185);
-                _b[15] = ((byte)236);
+                _b[0] = 97;
+                _b[1] = 147;
+                _b[2] = 250;
+                _b[3] = 132;
+                _b[4] = 152;
+                _b[5] = 251;
+                _b[6] = 52;
+                _b[7] = 68;
+                _b[8] = 151;
+                _b[9] = 100;
+                _b[10] = 240;
+                _b[11] = 2;
+                _b[12] = 36;
+                _b[13] = 79;
+                _b[14] = 185;
+                _b[15] = 236;
                 tempGuid = new System.Guid(_b);
             };
             // A failure throws and leaves m_ConnectionPoint null, so a later add retries.
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid,
                         out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)
-                        (tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
 

@@ -21,7 +21,7 @@ namespace BrasaTor {
             // must match the interface the sink helper implements.
             System.Guid eventsGuid = new System.Guid(new byte[] { 251, 84, 201, 80, 58, 177, 36, 75, 150, 204, 141, 137, 144, 25, 23, 8 });
             m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out connectionPoint);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         /// <summary>
@@ -218,7 +218,7 @@ namespace BrasaTor {
             // DSearchEvents_EventProvider, so each provider advises on its own connection point.
             System.Guid eventsGuid = new System.Guid(new byte[] { 39, 5, 38, 63, 114, 121, 192, 77, 166, 167, 56, 238, 116, 145, 200, 16 });
             m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out connectionPoint);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)connectionPoint;
+            m_ConnectionPoint = connectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         /// <summary>
