@@ -25,27 +25,27 @@ namespace BrasaTor
 		/// </summary>
 		private void Init()
 		{
-			UCOMIConnectionPoint tmp0_0 = null;
-			byte[] array = new byte[16];
-			array[0] = 106;
-			array[1] = 206;
-			array[2] = 23;
-			array[3] = 1;
-			array[4] = 184;
-			array[5] = 8;
-			array[6] = 123;
-			array[7] = 72;
-			array[8] = 129;
-			array[9] = 174;
-			array[10] = 192;
-			array[11] = 247;
-			array[12] = 219;
-			array[13] = 148;
-			array[14] = 72;
-			array[15] = 195;
-			Guid riid = new Guid(array);
-			this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out tmp0_0);
-			this.m_ConnectionPoint = tmp0_0;
+			UCOMIConnectionPoint connectionPoint = null;
+			byte[] guidBytes = new byte[16];
+			guidBytes[0] = 106;
+			guidBytes[1] = 206;
+			guidBytes[2] = 23;
+			guidBytes[3] = 1;
+			guidBytes[4] = 184;
+			guidBytes[5] = 8;
+			guidBytes[6] = 123;
+			guidBytes[7] = 72;
+			guidBytes[8] = 129;
+			guidBytes[9] = 174;
+			guidBytes[10] = 192;
+			guidBytes[11] = 247;
+			guidBytes[12] = 219;
+			guidBytes[13] = 148;
+			guidBytes[14] = 72;
+			guidBytes[15] = 195;
+			Guid riid = new Guid(guidBytes);
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out connectionPoint);
+			this.m_ConnectionPoint = connectionPoint;
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 

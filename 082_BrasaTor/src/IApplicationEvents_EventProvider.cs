@@ -25,27 +25,27 @@ namespace BrasaTor
 		/// </summary>
 		private void Init()
 		{
-			UCOMIConnectionPoint tmp0_0 = null;
-			byte[] array = new byte[16];
-			array[0] = 122;
-			array[1] = 191;
-			array[2] = 143;
-			array[3] = 162;
-			array[4] = 177;
-			array[5] = 146;
-			array[6] = 179;
-			array[7] = 67;
-			array[8] = 160;
-			array[9] = 69;
-			array[10] = 32;
-			array[11] = 171;
-			array[12] = 231;
-			array[13] = 61;
-			array[14] = 241;
-			array[15] = 238;
-			Guid riid = new Guid(array);
-			this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out tmp0_0);
-			this.m_ConnectionPoint = tmp0_0;
+			UCOMIConnectionPoint connectionPoint = null;
+			byte[] guidBytes = new byte[16];
+			guidBytes[0] = 122;
+			guidBytes[1] = 191;
+			guidBytes[2] = 143;
+			guidBytes[3] = 162;
+			guidBytes[4] = 177;
+			guidBytes[5] = 146;
+			guidBytes[6] = 179;
+			guidBytes[7] = 67;
+			guidBytes[8] = 160;
+			guidBytes[9] = 69;
+			guidBytes[10] = 32;
+			guidBytes[11] = 171;
+			guidBytes[12] = 231;
+			guidBytes[13] = 61;
+			guidBytes[14] = 241;
+			guidBytes[15] = 238;
+			Guid riid = new Guid(guidBytes);
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out connectionPoint);
+			this.m_ConnectionPoint = connectionPoint;
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 

@@ -27,27 +27,27 @@ namespace BrasaTor
 		/// </summary>
 		private void Init()
 		{
-			UCOMIConnectionPoint tmp0_0 = null;
-			byte[] array = new byte[16];
-			array[0] = 198;
-			array[1] = 94;
-			array[2] = 81;
-			array[3] = 123;
-			array[4] = 164;
-			array[5] = 61;
-			array[6] = 222;
-			array[7] = 79;
-			array[8] = 182;
-			array[9] = 229;
-			array[10] = 109;
-			array[11] = 77;
-			array[12] = 166;
-			array[13] = 89;
-			array[14] = 236;
-			array[15] = 93;
-			Guid riid = new Guid(array);
-			this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out tmp0_0);
-			this.m_ConnectionPoint = tmp0_0;
+			UCOMIConnectionPoint connectionPoint = null;
+			byte[] guidBytes = new byte[16];
+			guidBytes[0] = 198;
+			guidBytes[1] = 94;
+			guidBytes[2] = 81;
+			guidBytes[3] = 123;
+			guidBytes[4] = 164;
+			guidBytes[5] = 61;
+			guidBytes[6] = 222;
+			guidBytes[7] = 79;
+			guidBytes[8] = 182;
+			guidBytes[9] = 229;
+			guidBytes[10] = 109;
+			guidBytes[11] = 77;
+			guidBytes[12] = 166;
+			guidBytes[13] = 89;
+			guidBytes[14] = 236;
+			guidBytes[15] = 93;
+			Guid riid = new Guid(guidBytes);
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out connectionPoint);
+			this.m_ConnectionPoint = connectionPoint;
 			// A new list goes with each new connection point, so no cookie issued by an earlier
 			// connection point is kept.
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();

@@ -35,24 +35,24 @@ namespace BrasaTor
                 // These 16 bytes go to the Guid(byte[]) constructor as they stand. They identify
                 // the outgoing interface this provider listens on and must match what the
                 // container exposes.
-                byte[] _b = new byte[16];
-                _b[0] = 94;
-                _b[1] = 136;
-                _b[2] = 83;
-                _b[3] = 212;
-                _b[4] = 102;
-                _b[5] = 191;
-                _b[6] = 157;
-                _b[7] = 65;
-                _b[8] = 188;
-                _b[9] = 21;
-                _b[10] = 90;
-                _b[11] = 128;
-                _b[12] = 152;
-                _b[13] = 64;
-                _b[14] = 18;
-                _b[15] = 163;
-                tempGuid = new System.Guid(_b);
+                byte[] guidBytes = new byte[16];
+                guidBytes[0] = 94;
+                guidBytes[1] = 136;
+                guidBytes[2] = 83;
+                guidBytes[3] = 212;
+                guidBytes[4] = 102;
+                guidBytes[5] = 191;
+                guidBytes[6] = 157;
+                guidBytes[7] = 65;
+                guidBytes[8] = 188;
+                guidBytes[9] = 21;
+                guidBytes[10] = 90;
+                guidBytes[11] = 128;
+                guidBytes[12] = 152;
+                guidBytes[13] = 64;
+                guidBytes[14] = 18;
+                guidBytes[15] = 163;
+                tempGuid = new System.Guid(guidBytes);
             };
             // A failing HRESULT from the container comes back as an exception. In that case
             // m_ConnectionPoint stays null and the next add tries again.
@@ -337,24 +337,24 @@ namespace BrasaTor
             {
                 // These bytes are passed to the Guid(byte[]) constructor unchanged. They must name
                 // the outgoing interface the container exposes for these events.
-                byte[] _b = new byte[16];
-                _b[0] = 96;
-                _b[1] = 252;
-                _b[2] = 209;
-                _b[3] = 225;
-                _b[4] = 29;
-                _b[5] = 86;
-                _b[6] = 18;
-                _b[7] = 64;
-                _b[8] = 181;
-                _b[9] = 208;
-                _b[10] = 201;
-                _b[11] = 36;
-                _b[12] = 11;
-                _b[13] = 199;
-                _b[14] = 42;
-                _b[15] = 154;
-                tempGuid = new System.Guid(_b);
+                byte[] guidBytes = new byte[16];
+                guidBytes[0] = 96;
+                guidBytes[1] = 252;
+                guidBytes[2] = 209;
+                guidBytes[3] = 225;
+                guidBytes[4] = 29;
+                guidBytes[5] = 86;
+                guidBytes[6] = 18;
+                guidBytes[7] = 64;
+                guidBytes[8] = 181;
+                guidBytes[9] = 208;
+                guidBytes[10] = 201;
+                guidBytes[11] = 36;
+                guidBytes[12] = 11;
+                guidBytes[13] = 199;
+                guidBytes[14] = 42;
+                guidBytes[15] = 154;
+                tempGuid = new System.Guid(guidBytes);
             };
             // A failure here throws and leaves m_ConnectionPoint null, so the next add retries the
             // lookup.
@@ -487,24 +487,24 @@ namespace BrasaTor
             {
                 // These bytes go to the Guid(byte[]) constructor unchanged, and the resulting ID
                 // must match the interface the container exposes for these events.
-                byte[] _b = new byte[16];
-                _b[0] = 97;
-                _b[1] = 147;
-                _b[2] = 250;
-                _b[3] = 132;
-                _b[4] = 152;
-                _b[5] = 251;
-                _b[6] = 52;
-                _b[7] = 68;
-                _b[8] = 151;
-                _b[9] = 100;
-                _b[10] = 240;
-                _b[11] = 2;
-                _b[12] = 36;
-                _b[13] = 79;
-                _b[14] = 185;
-                _b[15] = 236;
-                tempGuid = new System.Guid(_b);
+                byte[] guidBytes = new byte[16];
+                guidBytes[0] = 97;
+                guidBytes[1] = 147;
+                guidBytes[2] = 250;
+                guidBytes[3] = 132;
+                guidBytes[4] = 152;
+                guidBytes[5] = 251;
+                guidBytes[6] = 52;
+                guidBytes[7] = 68;
+                guidBytes[8] = 151;
+                guidBytes[9] = 100;
+                guidBytes[10] = 240;
+                guidBytes[11] = 2;
+                guidBytes[12] = 36;
+                guidBytes[13] = 79;
+                guidBytes[14] = 185;
+                guidBytes[15] = 236;
+                tempGuid = new System.Guid(guidBytes);
             };
             // A failure throws and leaves m_ConnectionPoint null, so a later add retries.
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid,
