@@ -64,14 +64,14 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IApplicationEvents_SinkHelper iApplicationEvents_SinkHelper = new IApplicationEvents_SinkHelper();
+				IApplicationEvents_SinkHelper sinkHelper = new IApplicationEvents_SinkHelper();
 				int dwCookie = 0;
 				// If Advise throws, the helper is not listed, so no remove will try to unadvise
 				// it.
-				this.m_ConnectionPoint.Advise(iApplicationEvents_SinkHelper, out dwCookie);
-				iApplicationEvents_SinkHelper.m_dwCookie = dwCookie;
-				iApplicationEvents_SinkHelper.m_OnApplicationCloseDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iApplicationEvents_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnApplicationCloseDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -97,11 +97,11 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IApplicationEvents_SinkHelper iApplicationEvents_SinkHelper = (IApplicationEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-						if (iApplicationEvents_SinkHelper.m_OnApplicationCloseDelegate != null && iApplicationEvents_SinkHelper.m_OnApplicationCloseDelegate.Equals(handler))
+						IApplicationEvents_SinkHelper sinkHelper = (IApplicationEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (sinkHelper.m_OnApplicationCloseDelegate != null && sinkHelper.m_OnApplicationCloseDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iApplicationEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								// Nulling the connection point sends the next add through Init
@@ -142,12 +142,12 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IApplicationEvents_SinkHelper iApplicationEvents_SinkHelper = new IApplicationEvents_SinkHelper();
+				IApplicationEvents_SinkHelper sinkHelper = new IApplicationEvents_SinkHelper();
 				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(iApplicationEvents_SinkHelper, out dwCookie);
-				iApplicationEvents_SinkHelper.m_dwCookie = dwCookie;
-				iApplicationEvents_SinkHelper.m_OnApplicationStatusChangeDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iApplicationEvents_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnApplicationStatusChangeDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -166,11 +166,11 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IApplicationEvents_SinkHelper iApplicationEvents_SinkHelper = (IApplicationEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-						if (iApplicationEvents_SinkHelper.m_OnApplicationStatusChangeDelegate != null && iApplicationEvents_SinkHelper.m_OnApplicationStatusChangeDelegate.Equals(handler))
+						IApplicationEvents_SinkHelper sinkHelper = (IApplicationEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (sinkHelper.m_OnApplicationStatusChangeDelegate != null && sinkHelper.m_OnApplicationStatusChangeDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iApplicationEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								Marshal.ReleaseComObject(this.m_ConnectionPoint);
@@ -208,12 +208,12 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IApplicationEvents_SinkHelper iApplicationEvents_SinkHelper = new IApplicationEvents_SinkHelper();
+				IApplicationEvents_SinkHelper sinkHelper = new IApplicationEvents_SinkHelper();
 				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(iApplicationEvents_SinkHelper, out dwCookie);
-				iApplicationEvents_SinkHelper.m_dwCookie = dwCookie;
-				iApplicationEvents_SinkHelper.m_OnApplicationProgressChangeDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iApplicationEvents_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnApplicationProgressChangeDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -232,11 +232,11 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IApplicationEvents_SinkHelper iApplicationEvents_SinkHelper = (IApplicationEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-						if (iApplicationEvents_SinkHelper.m_OnApplicationProgressChangeDelegate != null && iApplicationEvents_SinkHelper.m_OnApplicationProgressChangeDelegate.Equals(handler))
+						IApplicationEvents_SinkHelper sinkHelper = (IApplicationEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (sinkHelper.m_OnApplicationProgressChangeDelegate != null && sinkHelper.m_OnApplicationProgressChangeDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iApplicationEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								Marshal.ReleaseComObject(this.m_ConnectionPoint);

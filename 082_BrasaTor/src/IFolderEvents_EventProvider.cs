@@ -68,15 +68,15 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				IFolderEvents_SinkHelper sinkHelper = new IFolderEvents_SinkHelper();
 				int dwCookie = 0;
 				// If Advise throws, the helper never reaches the list, so no later remove tries to
 				// unadvise it.
-				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
 				// The cookie is kept so that remove can unadvise exactly this sink.
-				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
-				iFolderEvents_SinkHelper.m_OnSearchDeleteDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnSearchDeleteDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -103,12 +103,12 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						IFolderEvents_SinkHelper sinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
 						// Sinks for the other events have this delegate null and are skipped.
-						if (iFolderEvents_SinkHelper.m_OnSearchDeleteDelegate != null && iFolderEvents_SinkHelper.m_OnSearchDeleteDelegate.Equals(handler))
+						if (sinkHelper.m_OnSearchDeleteDelegate != null && sinkHelper.m_OnSearchDeleteDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								// Nulling the connection point makes the next add call Init again.
@@ -148,12 +148,12 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				IFolderEvents_SinkHelper sinkHelper = new IFolderEvents_SinkHelper();
 				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
-				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
-				iFolderEvents_SinkHelper.m_OnSearchUpdateDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnSearchUpdateDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -175,11 +175,11 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-						if (iFolderEvents_SinkHelper.m_OnSearchUpdateDelegate != null && iFolderEvents_SinkHelper.m_OnSearchUpdateDelegate.Equals(handler))
+						IFolderEvents_SinkHelper sinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (sinkHelper.m_OnSearchUpdateDelegate != null && sinkHelper.m_OnSearchUpdateDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								Marshal.ReleaseComObject(this.m_ConnectionPoint);
@@ -217,12 +217,12 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				IFolderEvents_SinkHelper sinkHelper = new IFolderEvents_SinkHelper();
 				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
-				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
-				iFolderEvents_SinkHelper.m_OnSearchAddDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnSearchAddDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -244,11 +244,11 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-						if (iFolderEvents_SinkHelper.m_OnSearchAddDelegate != null && iFolderEvents_SinkHelper.m_OnSearchAddDelegate.Equals(handler))
+						IFolderEvents_SinkHelper sinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (sinkHelper.m_OnSearchAddDelegate != null && sinkHelper.m_OnSearchAddDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								Marshal.ReleaseComObject(this.m_ConnectionPoint);
@@ -286,12 +286,12 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				IFolderEvents_SinkHelper sinkHelper = new IFolderEvents_SinkHelper();
 				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
-				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
-				iFolderEvents_SinkHelper.m_OnFolderDeleteDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnFolderDeleteDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -313,11 +313,11 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-						if (iFolderEvents_SinkHelper.m_OnFolderDeleteDelegate != null && iFolderEvents_SinkHelper.m_OnFolderDeleteDelegate.Equals(handler))
+						IFolderEvents_SinkHelper sinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (sinkHelper.m_OnFolderDeleteDelegate != null && sinkHelper.m_OnFolderDeleteDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								Marshal.ReleaseComObject(this.m_ConnectionPoint);
@@ -355,12 +355,12 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				IFolderEvents_SinkHelper sinkHelper = new IFolderEvents_SinkHelper();
 				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
-				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
-				iFolderEvents_SinkHelper.m_OnFolderUpdateDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnFolderUpdateDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -382,11 +382,11 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-						if (iFolderEvents_SinkHelper.m_OnFolderUpdateDelegate != null && iFolderEvents_SinkHelper.m_OnFolderUpdateDelegate.Equals(handler))
+						IFolderEvents_SinkHelper sinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (sinkHelper.m_OnFolderUpdateDelegate != null && sinkHelper.m_OnFolderUpdateDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								Marshal.ReleaseComObject(this.m_ConnectionPoint);
@@ -424,12 +424,12 @@ namespace BrasaTor
 				{
 					this.Init();
 				}
-				IFolderEvents_SinkHelper iFolderEvents_SinkHelper = new IFolderEvents_SinkHelper();
+				IFolderEvents_SinkHelper sinkHelper = new IFolderEvents_SinkHelper();
 				int dwCookie = 0;
-				this.m_ConnectionPoint.Advise(iFolderEvents_SinkHelper, out dwCookie);
-				iFolderEvents_SinkHelper.m_dwCookie = dwCookie;
-				iFolderEvents_SinkHelper.m_OnFolderAddDelegate = handler;
-				this.m_aEventSinkHelpers.Add(iFolderEvents_SinkHelper);
+				this.m_ConnectionPoint.Advise(sinkHelper, out dwCookie);
+				sinkHelper.m_dwCookie = dwCookie;
+				sinkHelper.m_OnFolderAddDelegate = handler;
+				this.m_aEventSinkHelpers.Add(sinkHelper);
 			}
 			finally
 			{
@@ -451,11 +451,11 @@ namespace BrasaTor
 				{
 					while (true)
 					{
-						IFolderEvents_SinkHelper iFolderEvents_SinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
-						if (iFolderEvents_SinkHelper.m_OnFolderAddDelegate != null && iFolderEvents_SinkHelper.m_OnFolderAddDelegate.Equals(handler))
+						IFolderEvents_SinkHelper sinkHelper = (IFolderEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+						if (sinkHelper.m_OnFolderAddDelegate != null && sinkHelper.m_OnFolderAddDelegate.Equals(handler))
 						{
 							this.m_aEventSinkHelpers.RemoveAt(i);
-							this.m_ConnectionPoint.Unadvise(iFolderEvents_SinkHelper.m_dwCookie);
+							this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
 							if (count <= 1)
 							{
 								Marshal.ReleaseComObject(this.m_ConnectionPoint);
