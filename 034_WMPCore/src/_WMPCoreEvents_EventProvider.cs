@@ -114,12 +114,11 @@ namespace WMPCore {
             // This is the count before any removal. The release check below relies on it being the
             // old value.
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            // iCookie is only an index into the list. The Advise cookie passed to Unadvise is
-            // pSink.m_dwCookie. The loop stops at the first match, so the count taken before the
-            // loop is never used to index past the shortened list.
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            // The loop stops at the first match, so the count taken before the loop is never used
+            // to index past the shortened list.
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               // Delegate equality compares the target object and the method, so a newly built
               // delegate for the same method on the same instance matches the one that was added.
               // Sinks made for other events have this field null and are skipped.
@@ -128,7 +127,7 @@ namespace WMPCore {
               {
                 // The entry leaves the list before Unadvise runs. pSink still holds the cookie, so
                 // removing the entry first loses nothing.
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 // nCount was read before RemoveAt, so a value of 1 here means the list is now
                 // empty. With one handler attached, nCount is 1, the only sink is removed and the
@@ -195,13 +194,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_OpenPlaylistSwitchDelegate) 
                           && (pSink.m_OpenPlaylistSwitchDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -257,13 +256,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaErrorDelegate) 
                           && (pSink.m_MediaErrorDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -319,13 +318,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_ModeChangeDelegate) 
                           && (pSink.m_ModeChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -382,13 +381,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_PlaylistCollectionPlaylistSetAsDeletedDelegate) 
                           && (pSink.m_PlaylistCollectionPlaylistSetAsDeletedDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -445,13 +444,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionSearchCompleteDelegate) 
                           && (pSink.m_MediaCollectionSearchCompleteDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -508,13 +507,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionSearchProgressDelegate) 
                           && (pSink.m_MediaCollectionSearchProgressDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -571,13 +570,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionSearchFoundItemDelegate) 
                           && (pSink.m_MediaCollectionSearchFoundItemDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -634,13 +633,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionContentScanProgressDelegate) 
                           && (pSink.m_MediaCollectionContentScanProgressDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -697,13 +696,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionContentScanAddedItemDelegate) 
                           && (pSink.m_MediaCollectionContentScanAddedItemDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -760,13 +759,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_PlaylistCollectionPlaylistRemovedDelegate) 
                           && (pSink.m_PlaylistCollectionPlaylistRemovedDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -823,13 +822,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_PlaylistCollectionPlaylistAddedDelegate) 
                           && (pSink.m_PlaylistCollectionPlaylistAddedDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -885,13 +884,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_PlaylistCollectionChangeDelegate) 
                           && (pSink.m_PlaylistCollectionChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -948,13 +947,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionAttributeStringChangedDelegate) 
                           && (pSink.m_MediaCollectionAttributeStringChangedDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1011,13 +1010,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionAttributeStringRemovedDelegate) 
                           && (pSink.m_MediaCollectionAttributeStringRemovedDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1074,13 +1073,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionAttributeStringAddedDelegate) 
                           && (pSink.m_MediaCollectionAttributeStringAddedDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1136,13 +1135,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaCollectionChangeDelegate) 
                           && (pSink.m_MediaCollectionChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1198,13 +1197,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_CurrentItemChangeDelegate) 
                           && (pSink.m_CurrentItemChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1260,13 +1259,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_CurrentMediaItemAvailableDelegate) 
                           && (pSink.m_CurrentMediaItemAvailableDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1322,13 +1321,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MediaChangeDelegate) 
                           && (pSink.m_MediaChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1384,13 +1383,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_CurrentPlaylistItemAvailableDelegate) 
                           && (pSink.m_CurrentPlaylistItemAvailableDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1446,13 +1445,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_CurrentPlaylistChangeDelegate) 
                           && (pSink.m_CurrentPlaylistChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1508,13 +1507,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_PlaylistChangeDelegate) 
                           && (pSink.m_PlaylistChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1570,13 +1569,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_CdromMediaChangeDelegate) 
                           && (pSink.m_CdromMediaChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1632,13 +1631,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_DurationUnitChangeDelegate) 
                           && (pSink.m_DurationUnitChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1694,13 +1693,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_MarkerHitDelegate) 
                           && (pSink.m_MarkerHitDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1756,13 +1755,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_PositionChangeDelegate) 
                           && (pSink.m_PositionChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1818,13 +1817,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_EndOfStreamDelegate) 
                           && (pSink.m_EndOfStreamDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1880,13 +1879,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_WarningDelegate) 
                           && (pSink.m_WarningDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -1942,13 +1941,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_ErrorDelegate) 
                           && (pSink.m_ErrorDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -2004,13 +2003,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_BufferingDelegate) 
                           && (pSink.m_BufferingDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -2066,13 +2065,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_DisconnectDelegate) 
                           && (pSink.m_DisconnectDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -2128,13 +2127,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_NewStreamDelegate) 
                           && (pSink.m_NewStreamDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -2190,13 +2189,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_ScriptCommandDelegate) 
                           && (pSink.m_ScriptCommandDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -2252,13 +2251,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_StatusChangeDelegate) 
                           && (pSink.m_StatusChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -2314,13 +2313,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_PlayStateChangeDelegate) 
                           && (pSink.m_PlayStateChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
@@ -2376,13 +2375,13 @@ namespace WMPCore {
           {
             System.Threading.Monitor.Enter(this);
             int nCount = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
-            for (int iCookie = 0; (iCookie < nCount); iCookie = (iCookie + 1))
+            for (int i = 0; (i < nCount); i = (i + 1))
             {
-              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[iCookie]));
+              WMPCore._WMPCoreEvents_SinkHelper pSink = ((WMPCore._WMPCoreEvents_SinkHelper)(m_aEventSinkHelpers[i]));
               if (((null != pSink.m_OpenStateChangeDelegate) 
                           && (pSink.m_OpenStateChangeDelegate.Equals(removeDelegate) == true)))
               {
-                m_aEventSinkHelpers.RemoveAt(iCookie);
+                m_aEventSinkHelpers.RemoveAt(i);
                 m_ConnectionPoint.Unadvise(pSink.m_dwCookie);
                 if ((nCount <= 1))
                 {
