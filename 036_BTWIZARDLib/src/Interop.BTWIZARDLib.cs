@@ -27,30 +27,30 @@ namespace BTWIZARDLib {
         private void Init() {
             System.Runtime.InteropServices.UCOMIConnectionPoint ConnectionPoint;
             ConnectionPoint = null;
-            System.Guid tmp0;
+            System.Guid iIDEventsGuid;
             {
-                byte[] tmp1 = new byte[16];
-                tmp1[0] = ((byte)203);
-                tmp1[1] = ((byte)157);
-                tmp1[2] = ((byte)190);
-                tmp1[3] = ((byte)110);
-                tmp1[4] = ((byte)239);
-                tmp1[5] = ((byte)245);
-                tmp1[6] = ((byte)159);
-                tmp1[7] = ((byte)65);
-                tmp1[8] = ((byte)181);
-                tmp1[9] = ((byte)136);
-                tmp1[10] = ((byte)39);
-                tmp1[11] = ((byte)123);
-                tmp1[12] = ((byte)80);
-                tmp1[13] = ((byte)244);
-                tmp1[14] = ((byte)120);
-                tmp1[15] = ((byte)128);
-                tmp0 = new System.Guid(tmp1);
+                byte[] guidBytes = new byte[16];
+                guidBytes[0] = ((byte)203);
+                guidBytes[1] = ((byte)157);
+                guidBytes[2] = ((byte)190);
+                guidBytes[3] = ((byte)110);
+                guidBytes[4] = ((byte)239);
+                guidBytes[5] = ((byte)245);
+                guidBytes[6] = ((byte)159);
+                guidBytes[7] = ((byte)65);
+                guidBytes[8] = ((byte)181);
+                guidBytes[9] = ((byte)136);
+                guidBytes[10] = ((byte)39);
+                guidBytes[11] = ((byte)123);
+                guidBytes[12] = ((byte)80);
+                guidBytes[13] = ((byte)244);
+                guidBytes[14] = ((byte)120);
+                guidBytes[15] = ((byte)128);
+                iIDEventsGuid = new System.Guid(guidBytes);
             }
             // The GUID names the event interface whose connection point is looked up in the
             // container.
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp0, out ConnectionPoint);
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref iIDEventsGuid, out ConnectionPoint);
             this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(ConnectionPoint));
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
