@@ -51,7 +51,7 @@ namespace BTWIZARDLib {
             // The GUID names the event interface whose connection point is looked up in the
             // container.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref iIDEventsGuid, out ConnectionPoint);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(ConnectionPoint));
+            this.m_ConnectionPoint = ConnectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
