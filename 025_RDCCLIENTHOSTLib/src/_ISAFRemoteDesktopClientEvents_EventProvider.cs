@@ -50,7 +50,7 @@ namespace RDCCLIENTHOSTLib
             // If the lookup fails, this call throws before m_ConnectionPoint or the list is set.
             // Both stay null, so the next add calls Init again.
             m_ConnectionPointContainer.FindConnectionPoint(ref uuidIID, out point);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)(point);
+            m_ConnectionPoint = point;
             // The list is created only here and set back to null together with m_ConnectionPoint.
             // So it exists exactly while m_ConnectionPoint is non-null.
             m_aEventSinkHelpers = new ArrayList();

@@ -51,7 +51,7 @@ namespace RDCCLIENTHOSTLib
             // If the lookup fails, this call throws and leaves m_ConnectionPoint null, so the next
             // add retries Init.
             m_ConnectionPointContainer.FindConnectionPoint(ref uuidIID, out point);
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)(point);
+            m_ConnectionPoint = point;
             m_aEventSinkHelpers = new ArrayList();
 		
         }
