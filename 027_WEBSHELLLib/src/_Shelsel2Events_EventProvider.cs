@@ -26,7 +26,7 @@ namespace WEBSHELLLib
             // interface's connection point the container returns.
             tmpGuid = new System.Guid(new byte[] {113, 64, 70, 43, 194, 168, 209, 17, 130, 208, 0, 160, 201, 116, 158, 239});
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpGuid, out pCP);
-            m_ConnectionPoint = (UCOMIConnectionPoint) pCP;
+            m_ConnectionPoint = pCP;
             m_aEventSinkHelpers = new ArrayList();
         } //Init
 
