@@ -21,7 +21,7 @@ namespace PDFILELib
             // Interface ID of the outgoing event interface, passed by ref to FindConnectionPoint.
             Guid tmpIID = new Guid(new byte[] { 3, 63, 184, 248, 215, 90, 209, 17, 159, 72, 0, 96, 151, 44, 228, 19 });
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+            m_ConnectionPoint = tmpConnectionPoint;
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
