@@ -102,6 +102,7 @@ namespace DirectAnimation
         [return: MarshalAs(UnmanagedType.Interface)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         IDAImage ApplyBitmapEffect([In][MarshalAs(UnmanagedType.IUnknown)] object effectToApply_0, [In][MarshalAs(UnmanagedType.Interface)] IDAEvent firesWhenChanged_1);
+        void _VtblGap1_1();
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Interface)]
         [DispId(0x60030004)]
