@@ -35,11 +35,15 @@ Partial Public Class Bibliotheque
         ' 1.bmp. Both add the list item "1".
         If Trim(ImageType) = "T" Then
             chemin_img = chemin.Text & "\" & "Texte" & 1 & ".bmp"
-            ImageList1.Images.Add(Image.FromFile(chemin_img))
+            Using img As Image = Image.FromFile(chemin_img)
+                ImageList1.Images.Add(New Bitmap(img))
+            End Using
             ListView1.Items.Add("1")
         Else
             chemin_img = chemin.Text & "\" & 1 & ".bmp"
-            ImageList1.Images.Add(Image.FromFile(chemin_img))
+            Using img As Image = Image.FromFile(chemin_img)
+                ImageList1.Images.Add(New Bitmap(img))
+            End Using
             ListView1.Items.Add("1")
         End If
 
@@ -75,7 +79,7 @@ Partial Public Class Bibliotheque
 
         'on verifie si on a des images
 
-        If System.IO.File.Exists(chemin_img) Then
+        If System.IO.File.Exists(chemin_img) AndAlso System.IO.File.Exists(chemin_img_haute) Then
             Form_menu_general.chemindossier.Text = chemin_dossier
             Form_menu_general.ImagePrincipale.Image = Nothing
             Form_menu_general.PictureBox1.Image = Nothing
