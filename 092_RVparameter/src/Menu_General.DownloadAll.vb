@@ -99,7 +99,11 @@ Partial Public Class Menu_General
                 If File.Exists(Moncheminimage) = True Then
                     ' Pixels are taken from PictureBox1.Image, so the bitmap shown on the form is
                     ' the one packed and sent for this k.
-                    PictureBox1.Image = Image.FromFile(Moncheminimage)
+                    Dim ancienneImage As Image = PictureBox1.Image
+                    Using fichierImage As Image = Image.FromFile(Moncheminimage)
+                        PictureBox1.Image = New Bitmap(fichierImage)
+                    End Using
+                    If ancienneImage IsNot Nothing Then ancienneImage.Dispose()
 
 
                     chemintableau1 = "C:\Program Files\MELBENOR\RVConfigurator\tableau1.bin"
@@ -132,7 +136,7 @@ Partial Public Class Menu_General
                     ' Append mode is set, but the file was deleted just above, so it ends up with
                     ' one line: this image's band 1. After the run, each band file holds the bands
                     ' of the last image found, not of all images.
-                    Dim Sr1 As StreamWriter = New StreamWriter(chemintableau1, True)
+                    Using Sr1 As StreamWriter = New StreamWriter(chemintableau1, True)
                     Imagetelecharger = PictureBox1.Image
                     ' Only a width of exactly 128 selects 128 columns; any other width is read as
                     ' 96 columns. The bitmap must be at least 96 pixels wide and 64 high. GetPixel
@@ -223,13 +227,14 @@ Partial Public Class Menu_General
 
                         Sr1.Close()
                     End If
+                    End Using
 
                     ' Band 2 covers rows 8 to 15. In general, band b covers rows 8(b-1) to 8b-1,
                     ' and row 8(b-1) is bit 0 of each byte.
                     Dim tab2(128, 64) As Integer
                     Dim tableau2(128) As String
 
-                    Dim Sr2 As StreamWriter = New StreamWriter(chemintableau2, True)
+                    Using Sr2 As StreamWriter = New StreamWriter(chemintableau2, True)
                     Imagetelecharger = PictureBox1.Image
                     If Imagetelecharger.Width = 128 Then
 
@@ -295,12 +300,13 @@ Partial Public Class Menu_General
 
                         Sr2.Close()
                     End If
+                    End Using
 
 
                     Dim tab3(128, 64) As Integer
                     Dim tableau3(128) As String
 
-                    Dim Sr3 As StreamWriter = New StreamWriter(chemintableau3, True)
+                    Using Sr3 As StreamWriter = New StreamWriter(chemintableau3, True)
                     Imagetelecharger = PictureBox1.Image
                     If Imagetelecharger.Width = 128 Then
 
@@ -366,11 +372,12 @@ Partial Public Class Menu_General
 
                         Sr3.Close()
                     End If
+                    End Using
 
                     Dim tab4(128, 64) As Integer
                     Dim tableau4(128) As String
 
-                    Dim Sr4 As StreamWriter = New StreamWriter(chemintableau4, True)
+                    Using Sr4 As StreamWriter = New StreamWriter(chemintableau4, True)
                     Imagetelecharger = PictureBox1.Image
 
                     If Imagetelecharger.Width = 128 Then
@@ -436,12 +443,13 @@ Partial Public Class Menu_General
 
                         Sr4.Close()
                     End If
+                    End Using
 
 
                     Dim tab5(128, 64) As Integer
                     Dim tableau5(128) As String
 
-                    Dim Sr5 As StreamWriter = New StreamWriter(chemintableau5, True)
+                    Using Sr5 As StreamWriter = New StreamWriter(chemintableau5, True)
                     Imagetelecharger = PictureBox1.Image
 
                     If Imagetelecharger.Width = 128 Then
@@ -506,12 +514,13 @@ Partial Public Class Menu_General
 
                         Sr5.Close()
                     End If
+                    End Using
 
 
                     Dim tab6(128, 64) As Integer
                     Dim tableau6(128) As String
 
-                    Dim Sr6 As StreamWriter = New StreamWriter(chemintableau6, True)
+                    Using Sr6 As StreamWriter = New StreamWriter(chemintableau6, True)
                     Imagetelecharger = PictureBox1.Image
 
                     If Imagetelecharger.Width = 128 Then
@@ -576,12 +585,13 @@ Partial Public Class Menu_General
 
                         Sr6.Close()
                     End If
+                    End Using
 
 
                     Dim tab7(128, 64) As Integer
                     Dim tableau7(128) As String
 
-                    Dim Sr7 As StreamWriter = New StreamWriter(chemintableau7, True)
+                    Using Sr7 As StreamWriter = New StreamWriter(chemintableau7, True)
                     Imagetelecharger = PictureBox1.Image
 
                     If Imagetelecharger.Width = 128 Then
@@ -646,6 +656,7 @@ Partial Public Class Menu_General
 
                         Sr7.Close()
                     End If
+                    End Using
 
 
                     ' Band 8 reads rows 56 to 63, the last rows in the layout. Rows beyond 63 are
@@ -653,7 +664,7 @@ Partial Public Class Menu_General
                     Dim tab8(128, 64) As Integer
                     Dim tableau8(128) As String
 
-                    Dim Sr8 As StreamWriter = New StreamWriter(chemintableau8, True)
+                    Using Sr8 As StreamWriter = New StreamWriter(chemintableau8, True)
                     Imagetelecharger = PictureBox1.Image
 
                     If Imagetelecharger.Width = 128 Then
@@ -718,6 +729,7 @@ Partial Public Class Menu_General
 
                         Sr8.Close()
                     End If
+                    End Using
                     'envoie des tableaux à la vitrine lcd
                     If port.Text = "COM1" Then
                         PortSelectionné = 1
@@ -838,6 +850,7 @@ Partial Public Class Menu_General
                                     Trame = Trame + MSComm1.Input
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             ' reponse2, tt and oldt are reset before each wait, so an earlier
@@ -896,6 +909,7 @@ Partial Public Class Menu_General
                                     Trame = Trame + MSComm1.Input
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             reponse2 = ""
@@ -949,6 +963,7 @@ Partial Public Class Menu_General
                                     Trame = Trame + MSComm1.Input
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             reponse2 = ""
@@ -1002,6 +1017,7 @@ Partial Public Class Menu_General
                                     Trame = Trame + MSComm1.Input
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             reponse2 = ""
@@ -1055,6 +1071,7 @@ Partial Public Class Menu_General
                                     Trame = Trame + MSComm1.Input
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             reponse2 = ""
@@ -1108,6 +1125,7 @@ Partial Public Class Menu_General
                                     Trame = Trame + MSComm1.Input
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             reponse2 = ""
@@ -1161,6 +1179,7 @@ Partial Public Class Menu_General
                                     Trame = Trame + MSComm1.Input
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             reponse2 = ""
@@ -1214,6 +1233,7 @@ Partial Public Class Menu_General
                                     Trame = Trame + MSComm1.Input
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             reponse2 = ""
@@ -1234,7 +1254,7 @@ Partial Public Class Menu_General
                                 Exit For
                             End If
                             ' The echo of the band 8 header ends the image, and disconn follows.
-                            ' There is no Else here, so a mismatching final echo shows no message.
+                            ' A mismatching final echo shows no message; the Else only closes the port.
                             If reponse2 = ("trame" & "_" & "_" & CStr(k) & "w" & "80" & vbCr) Or (reponse2 = ("trame" & "_" & "_" & "0" & CStr(k) & "w" & "80" & vbCr)) Then
                                 Attente(100)
                                 MSComm1.Output = "disconn"
@@ -1268,6 +1288,8 @@ Partial Public Class Menu_General
                                     MSComm1.PortOpen = False
                                 End If
 
+                            Else
+                                MSComm1.PortOpen = False
                             End If
 
 
