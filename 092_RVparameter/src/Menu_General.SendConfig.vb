@@ -39,6 +39,11 @@ Partial Public Class Menu_General
         MenuItem1.Enabled = False
         MenuItem8.Enabled = False
         MenuItem13.Enabled = False
+        MenuItem9.Enabled = False
+        MenuItem10.Enabled = False
+        MenuItem4.Enabled = False
+        MenuItem5.Enabled = False
+        MenuItem11.Enabled = False
         echange.Enabled = False
         ascenseur.Enabled = False
         ascensup.Enabled = False
@@ -134,6 +139,7 @@ Partial Public Class Menu_General
                 If File.Exists(file2) Then
 
                     PictureBox1.Image = System.Drawing.Image.FromFile(file2)
+                    If Im IsNot Nothing Then Im.Dispose()
 
                     ' Page N is written to tableauN.bin: pages 1 to 3 through File_name01 to
                     ' File_name03, pages 4 to 6 through File_name_backup1 to File_name_backup3,
@@ -999,6 +1005,7 @@ Partial Public Class Menu_General
                                 Loop
 
                                 MSComm1.PortOpen = False
+                                Continue For
 
                             End If
 
@@ -1088,6 +1095,7 @@ Partial Public Class Menu_General
                                 Loop
 
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             ' Idendification du profile pour le renvoi du binaire de la page3
@@ -1172,6 +1180,7 @@ Partial Public Class Menu_General
                                 Loop
 
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             ' Idendification du profile pour le renvoi du binaire ligne de la page4
@@ -1254,6 +1263,7 @@ Partial Public Class Menu_General
 
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             ' Idendification du profile pour le renvoi du binaire ligne de la page5
@@ -1337,6 +1347,7 @@ Partial Public Class Menu_General
 
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             ' Idendification du profile pour le renvoi du binaire ligne de la page6
@@ -1419,6 +1430,7 @@ Partial Public Class Menu_General
 
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
 
                             End If
 
@@ -1503,6 +1515,7 @@ Partial Public Class Menu_General
 
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
                             End If
 
                             ' Idendification du profile pour le renvoi du binaire ligne de la page8
@@ -1586,6 +1599,7 @@ Partial Public Class Menu_General
 
                                 Loop
                                 MSComm1.PortOpen = False
+                                Continue For
 
                             End If
 
@@ -1670,6 +1684,16 @@ Partial Public Class Menu_General
                                     MsgBox("Problème de déconnexion")
                                 End If
 
+                            Else
+                                MsgBox("problème de communication")
+
+                                Do While MSComm1.InBufferCount
+
+                                    reponse15 = reponse15 + MSComm1.Input
+
+                                Loop
+                                MSComm1.PortOpen = False
+
                             End If
 
                         Else
@@ -1725,6 +1749,14 @@ Partial Public Class Menu_General
             ' Any exception raised outside the inner Try ends all remaining images. This includes
             ' GetPixel on an image that is too small and a page file that cannot be deleted or
             ' opened.
+            If Com21 IsNot Nothing Then Com21.Close()
+            If Com22 IsNot Nothing Then Com22.Close()
+            If Com23 IsNot Nothing Then Com23.Close()
+            If Com24 IsNot Nothing Then Com24.Close()
+            If Com25 IsNot Nothing Then Com25.Close()
+            If Com26 IsNot Nothing Then Com26.Close()
+            If Com27 IsNot Nothing Then Com27.Close()
+            If Com28 IsNot Nothing Then Com28.Close()
             Do While MSComm1.InBufferCount
 
                 ecr_temp = ecr_temp + MSComm1.Input
