@@ -141,6 +141,8 @@ Partial Public Class Menu_General
                     If File.Exists(chemin & "\" & imageinit.Text & ".bmp") And File.Exists(chemin & "\" & imageinit.Text & "+.bmp") And File.Exists(chemin & "\" & imagedest.Text & ".bmp") And File.Exists(chemin & "\" & imagedest.Text & "+.bmp") Then
                         FileSystem.FileCopy(chemin & "\" & imageinit.Text & ".bmp", chemin & "\tmp" & imageinit.Text & ".bmp")
                         FileSystem.FileCopy(chemin & "\" & imageinit.Text & "+.bmp", chemin & "\tmp" & imageinit.Text & "+.bmp")
+                        If ImagePrincipale.Image IsNot Nothing Then ImagePrincipale.Image.Dispose()
+                        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                         ImagePrincipale.Image = Nothing
                         PictureBox1.Image = Nothing
                         GC.Collect()
