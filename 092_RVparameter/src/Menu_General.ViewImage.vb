@@ -152,6 +152,7 @@ Partial Public Class Menu_General
                 editbuton.Enabled = True
                 exitbuton.Enabled = True
                 settingsbuton.Enabled = True
+                policebutton.Enabled = True
                 MenuItem1.Enabled = True
                 MenuItem8.Enabled = True
                 MenuItem13.Enabled = True
@@ -479,9 +480,12 @@ Partial Public Class Menu_General
         Catch Ex As Exception
             ' Any exception during the exchange lands here, for example the port failing to open.
             ' After the message, decoding still runs on whichever page files exist.
-            Do While (MSComm1.InBufferCount)
-                Chemin = Chemin + MSComm1.Input
-            Loop
+            If MSComm1.PortOpen Then
+                Do While (MSComm1.InBufferCount)
+                    Chemin = Chemin + MSComm1.Input
+                Loop
+                MSComm1.PortOpen = False
+            End If
             MsgBox("Veuillez vérifier que le port sélectionné est disponible")
         End Try
         Dim ImageVide As Bitmap
@@ -527,7 +531,7 @@ Partial Public Class Menu_General
                     readerpart1.Close()
                 Next
             Next
-            PictureBox1.Image = ImageVide
+            PictureBox1.Image = Image99
 
         End If
 
