@@ -65,8 +65,8 @@ Partial Public Class Menu_General
             'CREATION DU REPERTOIRE
             Dim m As New Menu_General
             Dim F As New remplacerrepertoire2
-            ' Any exception from the check or the creation is ignored, and the image loop runs
-            ' regardless.
+            ' An exception from the check or the creation is reported, the controls are turned
+            ' back on and the handler ends.
             Try
                 ' If the folder already exists, nothing is read. remplacerrepertoire2 is shown
                 ' with that folder and the current one, this form hides, and the handler ends.
@@ -88,6 +88,27 @@ Partial Public Class Menu_General
                 End If
 
             Catch ex As Exception
+                MsgBox(ex.Message)
+                downloadbuton.Enabled = True
+                downloadbutontot.Enabled = True
+                uploadbuton.Enabled = True
+                uploadbutontot.Enabled = True
+                importimage.Enabled = True
+                openbuton.Enabled = True
+                newbuton.Enabled = True
+                editbuton.Enabled = True
+                exitbuton.Enabled = True
+                settingsbuton.Enabled = True
+                policebutton.Enabled = True
+                tablebutton.Enabled = True
+                MenuItem1.Enabled = True
+                MenuItem8.Enabled = True
+                MenuItem13.Enabled = True
+                echange.Enabled = True
+                ascenseur.Enabled = True
+                ascensup.Enabled = True
+                ascensdown.Enabled = True
+                Exit Sub
             End Try
 
             For j = 1 To 32
@@ -371,6 +392,7 @@ Partial Public Class Menu_General
                                 trameamplitude += MSComm1.Input
                             Loop
                             MSComm1.PortOpen = False
+                            Exit For
                         End If
                     End If
                     'lecture de la table des pression
@@ -651,6 +673,7 @@ Partial Public Class Menu_General
                     Do While MSComm1.InBufferCount() <> 0 ' Loop until all data is received.
                         reponse += MSComm1.Input
                     Loop
+                    If MSComm1.PortOpen Then MSComm1.PortOpen = False
                     MsgBox("Veuillez vérifier que le port sélectionné est disponible")
 
                 End Try
@@ -720,7 +743,7 @@ Partial Public Class Menu_General
                         Next
                         position = position + 2
                     Loop Until position > 255
-                    PictureBox1.Image = bmp1
+                    PictureBox1.Image = bmptest
                 End If
 
 
@@ -775,7 +798,7 @@ Partial Public Class Menu_General
 
                     ' PictureBox1 holds a reference to bmptest, not a copy. Rows drawn by later
                     ' tables, including table 8, which sets no image itself, are therefore in the
-                    ' file saved at the end of the pass. That save needs one of tables 2 to 7 to
+                    ' file saved at the end of the pass. That save needs one of tables 1 to 7 to
                     ' have set PictureBox1.Image in this pass.
                     PictureBox1.Image = bmptest
 
@@ -1130,8 +1153,8 @@ Partial Public Class Menu_General
 
 
 
-                ' These controls are turned back on at the end of every pass, not only after the
-                ' last image.
+                ' These controls are turned back on at the end of the last pass only.
+                If j = 32 Then
                 downloadbuton.Enabled = True
                 downloadbutontot.Enabled = True
                 uploadbuton.Enabled = True
@@ -1161,6 +1184,7 @@ Partial Public Class Menu_General
                 ascenseur.Enabled = True
                 ascensup.Enabled = True
                 ascensdown.Enabled = True
+                End If
 
 
             Next
