@@ -41,6 +41,7 @@ Partial Public Class Menu_General
             ' drawing is lost whenever the picture box repaints.
             grfx = ImagePrincipale.CreateGraphics()
             grfx.DrawLine(ThePen, PreviousPoint.X, PreviousPoint.Y, p2.X, p2.Y)
+            grfx.Dispose()
             ' The release point becomes the start point for the next shape.
             PreviousPoint = p2
             ' Restores the arrow cursor after a shape. The fill check at the end of the handler
@@ -69,10 +70,11 @@ Partial Public Class Menu_General
             p2 = New Point(e.X, e.Y)
             Dim grfx As Graphics
             grfx = ImagePrincipale.CreateGraphics()
-            ' Width and height are the drag offsets. For example, a press at (10,20) and a release
-            ' at (50,80) give a 40 by 60 box. The offsets are negative when the release is above
-            ' or left of the start point.
-            grfx.DrawRectangle(ThePen, PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            ' Width and height are the sizes of the drag offsets. For example, a press at (10,20) and a
+            ' release at (50,80) give a 40 by 60 box. The box starts at the smaller corner when the
+            ' release is above or left of the start point.
+            grfx.DrawRectangle(ThePen, Math.Min(PreviousPoint.X, p2.X), Math.Min(PreviousPoint.Y, p2.Y), Math.Abs(p2.X - PreviousPoint.X), Math.Abs(p2.Y - PreviousPoint.Y))
+            grfx.Dispose()
             PreviousPoint = p2
             ImagePrincipale.Cursor = Cursors.Default
         End If
@@ -98,9 +100,9 @@ Partial Public Class Menu_General
             p2 = New Point(e.X, e.Y)
             Dim grfx As Graphics
             grfx = ImagePrincipale.CreateGraphics()
-            ' A new solid brush is made for every fill, and its colour is fixed to black in this
-            ' branch.
-            grfx.FillRectangle(New SolidBrush(Color.Black), PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            ' The brush colour is fixed to black in this branch.
+            grfx.FillRectangle(Brushes.Black, PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.Dispose()
             PreviousPoint = p2
             ImagePrincipale.Cursor = Cursors.Default
         End If
@@ -126,7 +128,8 @@ Partial Public Class Menu_General
             p2 = New Point(e.X, e.Y)
             Dim grfx As Graphics
             grfx = ImagePrincipale.CreateGraphics()
-            grfx.FillRectangle(New SolidBrush(Color.White), PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.FillRectangle(Brushes.White, PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.Dispose()
             PreviousPoint = p2
             ImagePrincipale.Cursor = Cursors.Default
         End If
@@ -156,6 +159,7 @@ Partial Public Class Menu_General
             ' oval rather than a circle. For example, from (0,0) to (40,20) gives a 40 by 20
             ' ellipse.
             grfx.DrawEllipse(ThePen, PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.Dispose()
             PreviousPoint = p2
             ImagePrincipale.Cursor = Cursors.Default
         End If
@@ -181,7 +185,8 @@ Partial Public Class Menu_General
             p2 = New Point(e.X, e.Y)
             Dim grfx As Graphics
             grfx = ImagePrincipale.CreateGraphics()
-            grfx.FillEllipse(New SolidBrush(Color.Black), PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.FillEllipse(Brushes.Black, PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.Dispose()
             PreviousPoint = p2
             ImagePrincipale.Cursor = Cursors.Default
         End If
@@ -207,7 +212,8 @@ Partial Public Class Menu_General
             p2 = New Point(e.X, e.Y)
             Dim grfx As Graphics
             grfx = ImagePrincipale.CreateGraphics()
-            grfx.FillEllipse(New SolidBrush(Color.White), PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.FillEllipse(Brushes.White, PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.Dispose()
             PreviousPoint = p2
             ImagePrincipale.Cursor = Cursors.Default
         End If
