@@ -36,11 +36,14 @@ Partial Public Class Menu_General
         chemin1 = System.IO.Directory.GetCurrentDirectory()
         If (System.IO.File.Exists(chemin3) = False) Then
             widthAV = 128
-        Else : widthAV = Bitmap.FromFile(chemin3).Width
+        Else
+            Using imageAV As Image = Bitmap.FromFile(chemin3)
+                widthAV = imageAV.Width
+            End Using
         End If 'fin test si l'image existe deja
 
-        ' Neither file exists, so this is a first capture and nothing has to be deleted.
-        If (System.IO.File.Exists(chemin3) = False) And (System.IO.File.Exists(chemin4) = False) Then 'test si l'image n'existe pas et donc cree 1ere image cliconon
+        ' The shrunk file does not exist, so this is a first capture and nothing has to be deleted.
+        If (System.IO.File.Exists(chemin3) = False) Then 'test si l'image n'existe pas et donc cree 1ere image cliconon
 
             Dim NewTaille As Size
             g.CaptureWindowToFile(ImagePrincipale.Handle, chemin4, System.Drawing.Imaging.ImageFormat.Bmp)
@@ -51,6 +54,7 @@ Partial Public Class Menu_General
             PictureBox1.Image = RedimImage(ImagePrincipale.Image, NewTaille)
             PictureBox1.Image.Save(chemin3)
 
+            ImagePrincipale.Image.Dispose()
             ImagePrincipale.Image = Image.FromFile(chemin4)
         Else
             chemin1 = chemindossier.Text + "\" + "temp1.bmp" ' doit deja exister car lors du modele choisit on les charge
@@ -59,13 +63,14 @@ Partial Public Class Menu_General
             ' overwrite an existing file.
             System.IO.File.Delete(chemin1)
             System.IO.File.Delete(chemin2)
-            ' This branch needs chemin3 to exist. When only the "+" file is present, this copy
-            ' throws.
+            ' This branch needs chemin3 to exist, which the test above ensures.
             System.IO.File.Copy(chemin3, chemindossier.Text + "\" + "temp1.bmp")
             System.IO.File.Copy(chemin3, chemindossier.Text + "\" + "temp2.bmp")
             ' Both boxes are shown from the temp copies, not from the slot files. Image.FromFile
             ' keeps its file locked until the image is released, and the slot files are deleted
             ' below.
+            If ImagePrincipale.Image IsNot Nothing Then ImagePrincipale.Image.Dispose()
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             ImagePrincipale.Image = Image.FromFile(chemin1)
             PictureBox1.Image = Image.FromFile(chemin2)
 
@@ -599,6 +604,8 @@ Partial Public Class Menu_General
                 If (System.IO.File.Exists(chemin1) = True) Then
                     'on affiche l'imageprincipale
                     Textebox1.Image = Nothing
+                    If ImagePrincipale.Image IsNot Nothing Then ImagePrincipale.Image.Dispose()
+                    If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                     ImagePrincipale.Image = Bitmap.FromFile(chemin4)
                     PictureBox1.Image = Bitmap.FromFile(chemin1)
 
