@@ -55,6 +55,9 @@ Partial Public Class Menu_General
 
             text = Mid(Zeichenkette, 1, 1) & "-" & Str(Len(Zeichenkette))
 
+            ' The bitmaps shown until now are kept here so they can be released once replaced.
+            Dim anciennesImages() As Image = {Me.ImagePrincipale.Image, Me.PictureBox1.Image, Me.Textebox1.Image}
+
             ' Only an exact "B" after trimming selects bitmap mode. Every other value, including
             ' the default "T", takes the text branch.
             If Trim(Zeichenkette) = "B" Then
@@ -117,6 +120,10 @@ Partial Public Class Menu_General
                     Me.PictureBox1.Image = Image.FromFile(adresse)
                 End If
             End If
+
+            For Each ancienne As Image In anciennesImages
+                If ancienne IsNot Nothing Then ancienne.Dispose()
+            Next
         Else
             MsgBox("Vous n'irez pas plus bas")
         End If
