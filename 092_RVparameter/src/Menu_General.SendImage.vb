@@ -115,7 +115,7 @@ Partial Public Class Menu_General
 
         End If
 
-        If System.IO.File.Exists(nomcomplet) Then
+        If System.IO.File.Exists(nomcomplet) And System.IO.File.Exists(nomcompletTexte) Then
             ' The "+" variant goes to the main view, and the plain file goes to PictureBox1, which
             ' the encoding reads.
             ImagePrincipale.Image = Image.FromFile(nomcompletTexte)
@@ -921,6 +921,7 @@ Partial Public Class Menu_General
                             paramack = paramack + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
                     End If
 
@@ -1014,6 +1015,7 @@ Partial Public Class Menu_General
                             param3 = param3 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
                     End If
                     If (donnee1 = "trame__" & ascenseur.Value & "w" & "10" & Chr(13) Or donnee1 = "trame__0" & ascenseur.Value & "w" & "10" & Chr(13)) Then
@@ -1097,6 +1099,7 @@ Partial Public Class Menu_General
                             param7 = param7 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
                     End If
 
@@ -1180,6 +1183,7 @@ Partial Public Class Menu_General
                             param11 = param11 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
                     End If
 
@@ -1264,6 +1268,7 @@ Partial Public Class Menu_General
                             param15 = param15 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
                     End If
 
@@ -1348,6 +1353,7 @@ Partial Public Class Menu_General
                             param19 = param19 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
                     End If
 
@@ -1428,6 +1434,7 @@ Partial Public Class Menu_General
                             param23 = param23 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
                     End If
 
@@ -1511,6 +1518,7 @@ Partial Public Class Menu_General
                             param26 = param26 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
                     End If
 
@@ -1647,6 +1655,8 @@ Partial Public Class Menu_General
 
                         End If
 
+                    Else
+                        If MSComm1.PortOpen Then MSComm1.PortOpen = False
                     End If
 
                 Else
@@ -1670,6 +1680,7 @@ deconnect:
                 While MSComm1.InBufferCount <> 0
                     param37 = param37 + MSComm1.Input
                 End While
+                If MSComm1.PortOpen Then MSComm1.PortOpen = False
 
                 MsgBox("Veuillez vérifier que le port sélectionné est disponible")
 
