@@ -73,9 +73,11 @@ Partial Public Class Menu_General
         Else
             Etage.Text = "Image " + CStr(ascenseur.Value())
         End If
-        ' Only the existence of cheminImage is tested here; the same test plus the "+" file gates
-        ' the transfer below.
-        If System.IO.File.Exists(cheminImage) = True Then
+        ' Both cheminImage and its "+" file must exist to be shown; the same test gates the
+        ' transfer below.
+        Dim ancienneImage As System.Drawing.Image = Me.ImagePrincipale.Image
+        Dim anciennePetite As System.Drawing.Image = Me.PictureBox1.Image
+        If System.IO.File.Exists(cheminImage) = True And System.IO.File.Exists(cheminImagemere) = True Then
             Me.ImagePrincipale.Image = System.Drawing.Bitmap.FromFile(cheminImagemere)
             Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(cheminImage)
 
@@ -84,9 +86,12 @@ Partial Public Class Menu_General
             Me.ImagePrincipale.Image = System.Drawing.Bitmap.FromFile(cheminfichierbin)
             Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(cheminfichierbin)
         End If
-        ' The encoding and transfer run only when both the picture and its "+" companion exist;
-        ' otherwise only the "Pas d'image à transférer" message is shown.
-        If System.IO.File.Exists(cheminImage) = True And System.IO.File.Exists(cheminImagemere) = True Then
+        If ancienneImage IsNot Nothing Then ancienneImage.Dispose()
+        If anciennePetite IsNot Nothing Then anciennePetite.Dispose()
+        ' The encoding and transfer run only when both the picture and its "+" companion exist
+        ' and the picture holds at least 96 columns and 64 rows; otherwise only the "Pas d'image
+        ' à transférer" message is shown.
+        If System.IO.File.Exists(cheminImage) = True And System.IO.File.Exists(cheminImagemere) = True And PictureBox1.Image.Width >= 96 And PictureBox1.Image.Height >= 64 Then
             Dim cheminTab1, cheminTab2, cheminTab3, cheminTab4, cheminTab5, cheminTab6, cheminTab7, cheminTab8 As String
 
             cheminTab1 = "C:\Program Files\MELBENOR\RVConfigurator\tableau1.bin"
@@ -780,6 +785,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo is accepted with or without the zero padding of the picture number.
@@ -830,6 +836,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
 
                 End If
 
@@ -853,6 +860,7 @@ Partial Public Class Menu_General
                         output1 = output1 + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo "w10" confirms frame 1, and it triggers frame 2 with the band 2 bytes.
@@ -895,6 +903,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
 
                 End If
                 Dim repli3 As String
@@ -917,6 +926,7 @@ Partial Public Class Menu_General
                         output1 = output1 + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo "w20" confirms frame 2, and it triggers frame 3 with the band 3 bytes.
@@ -959,6 +969,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
 
                 End If
 
@@ -982,6 +993,7 @@ Partial Public Class Menu_General
                         output1 = output1 + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo "w30" confirms frame 3, and it triggers frame 4 with the band 4 bytes.
@@ -1024,6 +1036,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
 
                 End If
 
@@ -1047,6 +1060,7 @@ Partial Public Class Menu_General
                         output1 = output1 + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo "w40" confirms frame 4, and it triggers frame 5 with the band 5 bytes.
@@ -1089,6 +1103,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
 
                 End If
 
@@ -1112,6 +1127,7 @@ Partial Public Class Menu_General
                         output1 = output1 + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo "w50" confirms frame 5, and it triggers frame 6 with the band 6 bytes.
@@ -1154,6 +1170,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
 
                 End If
 
@@ -1177,6 +1194,7 @@ Partial Public Class Menu_General
                         output1 = output1 + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo "w60" confirms frame 6, and it triggers frame 7 with the band 7 bytes.
@@ -1219,6 +1237,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
 
                 End If
 
@@ -1242,6 +1261,7 @@ Partial Public Class Menu_General
                         output1 = output1 + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo "w70" confirms frame 7, and it triggers frame 8, the last one, with the
@@ -1286,6 +1306,7 @@ Partial Public Class Menu_General
                         output = output + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
 
                 End If
                 ' This box blocks until it is closed. The echo of frame 8 waits in the input
@@ -1311,6 +1332,7 @@ Partial Public Class Menu_General
                         output1 = output1 + MSComm1.Input()
                     Loop
                     MSComm1.PortOpen() = False
+                    GoTo Traitementterminer
                 End If
 
                 ' The echo "w80" confirms the last frame; only then is the session closed with
@@ -1341,6 +1363,7 @@ Partial Public Class Menu_General
                             output = output + MSComm1.Input()
                         Loop
                         MSComm1.PortOpen() = False
+                        GoTo Traitementterminer
                     End If
 
 
