@@ -181,6 +181,8 @@ Partial Public Class Menu_General
                 editbuton.Enabled = True
                 exitbuton.Enabled = True
                 settingsbuton.Enabled = True
+                policebutton.Enabled = True
+                tablebutton.Enabled = True
                 MenuItem1.Enabled = True
                 MenuItem8.Enabled = True
                 MenuItem13.Enabled = True
@@ -229,6 +231,7 @@ Partial Public Class Menu_General
                         End While
 
                         MSComm1.PortOpen = False
+                        Exit Try
 
                     End If
 
@@ -261,6 +264,7 @@ Partial Public Class Menu_General
                             End While
 
                             MSComm1.PortOpen = False
+                            Exit Try
 
                         End If
 
@@ -285,12 +289,17 @@ Partial Public Class Menu_General
                         End While
 
                         MSComm1.PortOpen = False
+                        Exit Try
 
                     End If
 
 
 
 
+                Else
+                    MsgBox("problème de communication", 0)
+                    MSComm1.PortOpen = False
+                    Exit Try
                 End If
 
                 ' Bands 2 to 8 follow the same pattern: send the code, wait for a carriage return,
@@ -322,6 +331,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
 
                 End If
 
@@ -358,6 +368,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
 
                 End If
 
@@ -397,6 +408,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
 
                 End If
 
@@ -435,6 +447,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
 
                 End If
 
@@ -472,6 +485,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
 
                 End If
 
@@ -509,6 +523,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
 
                 End If
 
@@ -547,6 +562,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
 
                 End If
 
@@ -602,6 +618,9 @@ Partial Public Class Menu_General
         Catch exp As Exception
             ' Any exception from opening or using the port ends the exchange here. The method then
             ' goes on to rebuild the picture from whatever band files exist.
+            If MSComm1.PortOpen Then
+                MSComm1.PortOpen = False
+            End If
             MsgBox("Veuillez vérifier que le port sélectionné est disponible", 0)
 
         End Try
@@ -653,7 +672,7 @@ Partial Public Class Menu_General
 
 
             Next
-            PictureBox1.Image = SelectedImage
+            PictureBox1.Image = Monochrome
 
         End If
 
