@@ -17,6 +17,7 @@ Partial Public Class Menu_General
         Dim imagechemin As String
         Dim imageselect0 As String = chemindossier.Text & "\0.bmp" 'import de l'image 0 
         Dim imagetexte As String
+        LibererImages()
         If CheckBox1.Checked Then
             ImagePrincipale.Visible = False
             Textebox1.Visible = True
@@ -25,7 +26,7 @@ Partial Public Class Menu_General
             ' mode drops the "Texte" prefix.
             imagechemin = chemindossier.Text & "\" & "Texte" & ascenseur.Value & ".bmp"
             imagetexte = chemindossier.Text & "\" & "Texte" & ascenseur.Value & "+.bmp"
-            If System.IO.File.Exists(imagechemin) Then
+            If System.IO.File.Exists(imagechemin) AndAlso System.IO.File.Exists(imagetexte) Then
                 Textebox1.Image = Image.FromFile(imagetexte)
                 ImagePrincipale.Image = Nothing
                 PictureBox1.Image = Image.FromFile(imagechemin)
@@ -49,7 +50,7 @@ Partial Public Class Menu_General
             Textebox1.Text = Nothing
             imagechemin = chemindossier.Text & "\" & ascenseur.Value & ".bmp"
             imagetexte = chemindossier.Text & "\" & ascenseur.Value & "+.bmp"
-            If System.IO.File.Exists(imagechemin) Then
+            If System.IO.File.Exists(imagechemin) AndAlso System.IO.File.Exists(imagetexte) Then
                 Textebox1.Image = Nothing
                 ImagePrincipale.Image = Image.FromFile(imagetexte)
                 PictureBox1.Image = Image.FromFile(imagechemin)
@@ -64,6 +65,11 @@ Partial Public Class Menu_General
             ' B marks picture mode.
             Put_Private_Profile_String("Image" & Trim(Str(ascenseur.Value)), "ImageType", "B", chemindossier.Text & ("\RVConfigurator.ini"))
         End If
+    End Sub
+    Private Sub LibererImages()
+        If Textebox1.Image IsNot Nothing Then Textebox1.Image.Dispose() : Textebox1.Image = Nothing
+        If ImagePrincipale.Image IsNot Nothing Then ImagePrincipale.Image.Dispose() : ImagePrincipale.Image = Nothing
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose() : PictureBox1.Image = Nothing
     End Sub
     Private Sub envoitext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles envoitext.Click
         Textebox1.Image = Nothing
@@ -112,6 +118,8 @@ Partial Public Class Menu_General
             End If
         ElseIf Texte.Text.Length = 0 Then
             MsgBox("Veuillez saisir du Texte SVP")
+            editsave.Enabled = False
+            Exit Sub
         End If
 
         editsave.Enabled = True
