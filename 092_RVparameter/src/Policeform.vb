@@ -92,7 +92,7 @@ Public Class Policeform
         menu.MenuItem10.Enabled = True
         menu.MenuItem5.Enabled = True
         menu.MenuItem11.Enabled = True
-        If File.Exists(fichier) Then
+        If File.Exists(fichier) AndAlso File.Exists(fichier1) Then
             menu.ImagePrincipale.Image = Nothing
             menu.PictureBox1.Image = Nothing
             menu.ImagePrincipale.Image = Image.FromFile(fichier1)
@@ -167,7 +167,7 @@ Public Class Policeform
         menu.MenuItem10.Enabled = True
         menu.MenuItem5.Enabled = True
         menu.MenuItem11.Enabled = True
-        If File.Exists(fichier) Then
+        If File.Exists(fichier) AndAlso File.Exists(fichier1) Then
             menu.ImagePrincipale.Image = Nothing
             menu.PictureBox1.Image = Nothing
             menu.ImagePrincipale.Image = Image.FromFile(fichier1)
