@@ -23,7 +23,7 @@ Module RVProc
     '--------------------------------------------------------------------------------
 
     ' Declare les apis externes.
-    Declare Function WritePrivateProfileString& Lib "Kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName$, ByVal lpKeyName$, ByVal lpString$, ByVal lplFileName$)
+    Declare Function WritePrivateProfileString% Lib "Kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName$, ByVal lpKeyName$, ByVal lpString$, ByVal lplFileName$)
 
     Public Function Put_Private_Profile_String(ByVal cAppName As String, _
                         ByVal cKeyName As String, _
