@@ -84,14 +84,14 @@ Partial Public Class configuration
 
             If System.IO.File.Exists(chemin_img) Then
                 Menu_General.chemindossier.Text = chemin_dossier
-                Menu_General.ImagePrincipale.Image = Nothing
-                Menu_General.PictureBox1.Image = Nothing
+                LibererImage(Menu_General.ImagePrincipale)
+                LibererImage(Menu_General.PictureBox1)
                 Menu_General.ImagePrincipale.Image = Image.FromFile(chemin_img_env)
                 Menu_General.PictureBox1.Image = Image.FromFile(chemin_img)
             Else
                 Menu_General.chemindossier.Text = chemin_dossier
-                Menu_General.ImagePrincipale.Image = Nothing
-                Menu_General.PictureBox1.Image = Nothing
+                LibererImage(Menu_General.ImagePrincipale)
+                LibererImage(Menu_General.PictureBox1)
                 Menu_General.ImagePrincipale.Image = Image.FromFile(chemin_img_haute)
                 Menu_General.PictureBox1.Image = Image.FromFile(chemin_img_haute)
                 Menu_General.Etage.Text = "Image 01"
@@ -124,7 +124,7 @@ Partial Public Class configuration
             If Trim(ImageType) = "B" Then
                 Menu_General.CheckBox1.Checked = False
                 Menu_General.ImagePrincipale.Visible = True
-                Menu_General.Textebox1.Image = Nothing
+                LibererImage(Menu_General.Textebox1)
                 Menu_General.Textebox1.Text = Nothing
                 Menu_General.Textebox1.Visible = False
                 Menu_General.Texte.Enabled = False
@@ -134,17 +134,21 @@ Partial Public Class configuration
                 ' is missing.
                 If System.IO.File.Exists(chemin_img) Then
                     Menu_General.Textebox1.Image = Nothing
+                    LibererImage(Menu_General.ImagePrincipale)
+                    LibererImage(Menu_General.PictureBox1)
                     Menu_General.ImagePrincipale.Image = Image.FromFile(chemin_img_env)
                     Menu_General.PictureBox1.Image = Image.FromFile(chemin_img)
                 Else
                     Menu_General.Textebox1.Image = Nothing
+                    LibererImage(Menu_General.ImagePrincipale)
+                    LibererImage(Menu_General.PictureBox1)
                     Menu_General.ImagePrincipale.Image = Image.FromFile(chemin_img_haute)
                     Menu_General.PictureBox1.Image = Image.FromFile(chemin_img_haute)
                 End If
             Else
                 Menu_General.CheckBox1.Checked = True
                 Menu_General.ImagePrincipale.Visible = False
-                Menu_General.ImagePrincipale.Image = Nothing
+                LibererImage(Menu_General.ImagePrincipale)
                 Menu_General.Textebox1.Text = Nothing
                 Menu_General.Textebox1.Visible = True
                 Menu_General.Texte.Enabled = True
@@ -154,10 +158,14 @@ Partial Public Class configuration
                 ' is missing.
                 If System.IO.File.Exists(chemin_texte) Then
                     Menu_General.ImagePrincipale.Image = Nothing
+                    LibererImage(Menu_General.Textebox1)
+                    LibererImage(Menu_General.PictureBox1)
                     Menu_General.Textebox1.Image = Image.FromFile(chemin_textepere)
                     Menu_General.PictureBox1.Image = Image.FromFile(chemin_texte)
                 Else
                     Menu_General.ImagePrincipale.Image = Nothing
+                    LibererImage(Menu_General.Textebox1)
+                    LibererImage(Menu_General.PictureBox1)
                     Menu_General.Textebox1.Image = Image.FromFile(chemin_img_haute)
                     Menu_General.PictureBox1.Image = Image.FromFile(chemin_img_haute)
                 End If
@@ -169,10 +177,16 @@ Partial Public Class configuration
             Menu_General.Etage.Text = "Image 01"
         Else
             MsgBox("Veuillez renseigner le chemin du dossier SVP")
-            Menu_General.Textebox1.Image = Nothing
+            LibererImage(Menu_General.Textebox1)
             Me.Visible = False
             Menu_General.Visible = True
             Menu_General.Etage.Text = "Veuillez choisir une config SVP"
         End If
+    End Sub
+
+    Private Sub LibererImage(ByVal boite As Object)
+        Dim ancienne As Image = boite.Image
+        boite.Image = Nothing
+        If Not ancienne Is Nothing Then ancienne.Dispose()
     End Sub
 End Class
