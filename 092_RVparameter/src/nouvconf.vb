@@ -25,6 +25,7 @@ Public Class nouvconf
         Dim path1 As String
         Dim path2 As String
         Dim path As String
+        Dim created As Boolean = False
 
         nconfig = nomconfig.Text
         path1 = "C:\Program Files\MELBENOR\RVConfigurator\"
@@ -47,12 +48,12 @@ Public Class nouvconf
             Else
                 ' création répertoire se RVConfig
                 System.IO.Directory.CreateDirectory(path)
+                created = True
 
                 'recopie images
                 FileCopy(path2 & "0.bmp", path & "\0.bmp")
-                ' If any copy fails, the error is dropped silently. The folder stays partly
-                ' filled, this dialog stays open, and retrying the same name then goes to the
-                ' replace branch.
+                ' If any copy fails, the error is shown, the new folder is removed, and this
+                ' dialog stays open so the same name can be tried again.
                 FileCopy(path2 & "1.bmp", path & "\1.bmp")
                 FileCopy(path2 & "1+.bmp", path & "\1+.bmp")
                 FileCopy(path2 & "2.bmp", path & "\2.bmp")
@@ -109,7 +110,13 @@ Public Class nouvconf
                 fmg.Visible = True
             End If
         Catch excpt As Exception
-
+            MsgBox(excpt.Message)
+            If created Then
+                Try
+                    System.IO.Directory.Delete(path, True)
+                Catch
+                End Try
+            End If
         End Try
 
 
