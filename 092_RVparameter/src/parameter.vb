@@ -78,12 +78,14 @@ Public Class paramètres
 
             Else
                 .chemindossier.Text = gu
+                If .ImagePrincipale.Image IsNot Nothing Then .ImagePrincipale.Image.Dispose()
+                If .PictureBox1.Image IsNot Nothing Then .PictureBox1.Image.Dispose()
                 .ImagePrincipale.Image = Nothing
                 .PictureBox1.Image = Nothing
                 ' FromFile throws if 0.bmp is absent. This happens before the Try, so the port and
                 ' settings are then neither saved nor sent.
-                .ImagePrincipale.Image = System.Drawing.Image.FromFile(chemin_image_exemple)
-                .PictureBox1.Image = System.Drawing.Image.FromFile(chemin_image_exemple)
+                .ImagePrincipale.Image = ChargerImage(chemin_image_exemple)
+                .PictureBox1.Image = ChargerImage(chemin_image_exemple)
                 .Etage.Text = "Image 01"
             End If
 
@@ -273,7 +275,7 @@ Public Class paramètres
         Dim VALOPT11 As String
         Dim VALOPT12 As String
         ' Options accept 0, unlike the timing fields, and fall back to "000".
-        If CDbl(opt1.Text) >= 0 And CDbl(opt1.Text) < 256 Then
+        If IsNumeric(opt1.Text) AndAlso (CDbl(opt1.Text) >= 0 And CDbl(opt1.Text) < 256) Then
             If opt1.Text.Length = 3 Then
                 VALOPT1 = opt1.Text
             ElseIf opt1.Text.Length = 2 Then
@@ -285,7 +287,7 @@ Public Class paramètres
             VALOPT1 = "000"
             MsgBox("Veuillez corriger l'option 1 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt2.Text) >= 0 And CDbl(opt2.Text) < 256 Then
+        If IsNumeric(opt2.Text) AndAlso (CDbl(opt2.Text) >= 0 And CDbl(opt2.Text) < 256) Then
             If opt2.Text.Length = 3 Then
                 VALOPT2 = opt2.Text
             ElseIf opt2.Text.Length = 2 Then
@@ -297,7 +299,7 @@ Public Class paramètres
             VALOPT2 = "000"
             MsgBox("Veuillez corriger l'option 2 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt3.Text) >= 0 And CDbl(opt3.Text) < 256 Then
+        If IsNumeric(opt3.Text) AndAlso (CDbl(opt3.Text) >= 0 And CDbl(opt3.Text) < 256) Then
             If opt3.Text.Length = 3 Then
                 VALOPT3 = opt3.Text
             ElseIf opt3.Text.Length = 2 Then
@@ -309,7 +311,7 @@ Public Class paramètres
             VALOPT3 = "000"
             MsgBox("Veuillez corriger l'option 3 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt4.Text) >= 0 And CDbl(opt4.Text) < 256 Then
+        If IsNumeric(opt4.Text) AndAlso (CDbl(opt4.Text) >= 0 And CDbl(opt4.Text) < 256) Then
             If opt4.Text.Length = 3 Then
                 VALOPT4 = opt4.Text
             ElseIf opt4.Text.Length = 2 Then
@@ -321,7 +323,7 @@ Public Class paramètres
             VALOPT4 = "000"
             MsgBox("Veuillez corriger l'option 4 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt5.Text) >= 0 And CDbl(opt5.Text) < 256 Then
+        If IsNumeric(opt5.Text) AndAlso (CDbl(opt5.Text) >= 0 And CDbl(opt5.Text) < 256) Then
             If opt5.Text.Length = 3 Then
                 VALOPT5 = opt5.Text
             ElseIf opt5.Text.Length = 2 Then
@@ -333,7 +335,7 @@ Public Class paramètres
             VALOPT5 = "000"
             MsgBox("Veuillez corriger l'option 5 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt6.Text) >= 0 And CDbl(opt6.Text) < 256 Then
+        If IsNumeric(opt6.Text) AndAlso (CDbl(opt6.Text) >= 0 And CDbl(opt6.Text) < 256) Then
             If opt6.Text.Length = 3 Then
                 VALOPT6 = opt6.Text
             ElseIf opt6.Text.Length = 2 Then
@@ -345,7 +347,7 @@ Public Class paramètres
             VALOPT6 = "000"
             MsgBox("Veuillez corriger l'option 6 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt7.Text) >= 0 And CDbl(opt7.Text) < 256 Then
+        If IsNumeric(opt7.Text) AndAlso (CDbl(opt7.Text) >= 0 And CDbl(opt7.Text) < 256) Then
             If opt7.Text.Length = 3 Then
                 VALOPT7 = opt7.Text
             ElseIf opt7.Text.Length = 2 Then
@@ -357,7 +359,7 @@ Public Class paramètres
             VALOPT7 = "000"
             MsgBox("Veuillez corriger l'option 7 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt8.Text) >= 0 And CDbl(opt8.Text) < 256 Then
+        If IsNumeric(opt8.Text) AndAlso (CDbl(opt8.Text) >= 0 And CDbl(opt8.Text) < 256) Then
             If opt8.Text.Length = 3 Then
                 VALOPT8 = opt8.Text
             ElseIf opt8.Text.Length = 2 Then
@@ -369,7 +371,7 @@ Public Class paramètres
             VALOPT8 = "000"
             MsgBox("Veuillez corriger l'option 8 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt9.Text) >= 0 And CDbl(opt9.Text) < 256 Then
+        If IsNumeric(opt9.Text) AndAlso (CDbl(opt9.Text) >= 0 And CDbl(opt9.Text) < 256) Then
             If opt9.Text.Length = 3 Then
                 VALOPT9 = opt9.Text
             ElseIf opt9.Text.Length = 2 Then
@@ -381,7 +383,7 @@ Public Class paramètres
             VALOPT9 = "000"
             MsgBox("Veuillez corriger l'option 9 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt10.Text) >= 0 And CDbl(opt10.Text) < 256 Then
+        If IsNumeric(opt10.Text) AndAlso (CDbl(opt10.Text) >= 0 And CDbl(opt10.Text) < 256) Then
             If opt10.Text.Length = 3 Then
                 VALOPT10 = opt10.Text
             ElseIf opt10.Text.Length = 2 Then
@@ -393,7 +395,7 @@ Public Class paramètres
             VALOPT10 = "000"
             MsgBox("Veuillez corriger l'option 10 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt11.Text) >= 0 And CDbl(opt11.Text) < 256 Then
+        If IsNumeric(opt11.Text) AndAlso (CDbl(opt11.Text) >= 0 And CDbl(opt11.Text) < 256) Then
             If opt11.Text.Length = 3 Then
                 VALOPT11 = opt11.Text
             ElseIf opt11.Text.Length = 2 Then
@@ -405,7 +407,7 @@ Public Class paramètres
             VALOPT11 = "000"
             MsgBox("Veuillez corriger l'option 11 SVP (0-255), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(opt12.Text) >= 0 And CDbl(opt12.Text) < 256 Then
+        If IsNumeric(opt12.Text) AndAlso (CDbl(opt12.Text) >= 0 And CDbl(opt12.Text) < 256) Then
             If opt12.Text.Length = 3 Then
                 VALOPT12 = opt12.Text
             ElseIf opt12.Text.Length = 2 Then
@@ -450,6 +452,7 @@ Public Class paramètres
                 While (Menu_General.MSComm1.InBufferCount <> 0)
                     addresse1 = addresse1 + Menu_General.MSComm1.Input 'Input "recoit" dans le buffer, ce qu'il y a dans le buffer, mets dans la "pile", chaine de caractère
                 End While
+                Menu_General.MSComm1.PortOpen = False
                 Me.OKPORT.Enabled = True
                 Exit Sub
             ElseIf chainecon = "connect" + Chr(13) Then
@@ -478,8 +481,7 @@ Public Class paramètres
                     chaine1 = chaine1 + Menu_General.MSComm1.Input
                 Loop Until InStr(chaine1, Chr(13)) Or ((timer_cur > 10))
 
-                ' Unlike the connect timeout, this branch does not leave the method. The check
-                ' below still runs and, since chaine1 holds no CR, it takes the failure branch.
+                ' Like the connect timeout, this branch closes the port and leaves the method.
                 If timer_cur > 10 Then
                     MsgBox("problème de timeout : vérifiez que l'afficheur LCD est bien branché")
                     While (Menu_General.MSComm1.InBufferCount <> 0)
@@ -487,6 +489,7 @@ Public Class paramètres
                     End While
                     Menu_General.MSComm1.PortOpen = False
                     Me.OKPORT.Enabled = True
+                    Exit Sub
                 End If
                 ' Success needs the display to echo exactly "control00w00" followed by CR, with
                 ' nothing before or after. Only then does the form hide and Menu_General show.
@@ -549,9 +552,9 @@ Public Class paramètres
             RVProc.Put_Private_Profile_String("communication", "contraste", Me.contraste.Text, gu + "\" + "RVConfigurator.ini")
             RVProc.Put_Private_Profile_String("communication", "blacklight", Me.backlight.Text, gu + "\" + "RVConfigurator.ini")
             If Me.checkreverse.Checked = False Then
-                RVProc.Put_Private_Profile_String("communication", "reverse", "false", gu + "\" + "RVConfigurator.ini")
+                RVProc.Put_Private_Profile_String("communication", "reverse", "000", gu + "\" + "RVConfigurator.ini")
             Else
-                RVProc.Put_Private_Profile_String("communication", "reverse", "true", gu + "\" + "RVConfigurator.ini")
+                RVProc.Put_Private_Profile_String("communication", "reverse", "001", gu + "\" + "RVConfigurator.ini")
             End If
             RVProc.Put_Private_Profile_String("communication", "tempoenc", Me.tempoenc.Text, gu + "\" + "RVConfigurator.ini")
             RVProc.Put_Private_Profile_String("communication", "tempoalt", Me.tempoalt.Text, gu + "\" + "RVConfigurator.ini")
@@ -570,9 +573,11 @@ Public Class paramètres
             RVProc.Put_Private_Profile_String("communication", "option10", Me.opt10.Text, gu + "\" + "RVConfigurator.ini")
             RVProc.Put_Private_Profile_String("communication", "option11", Me.opt11.Text, gu + "\" + "RVConfigurator.ini")
             RVProc.Put_Private_Profile_String("communication", "option12", Me.opt12.Text, gu + "\" + "RVConfigurator.ini")
-            While (Menu_General.MSComm1.InBufferCount <> 0)
-                gd = gd + Menu_General.MSComm1.Input
-            End While
+            If Menu_General.MSComm1.PortOpen Then
+                While (Menu_General.MSComm1.InBufferCount <> 0)
+                    gd = gd + Menu_General.MSComm1.Input
+                End While
+            End If
             MsgBox("Veuillez vérifier que le port sélectionné est disponible")
         End Try
 
@@ -703,7 +708,7 @@ Public Class paramètres
         RVProc.Get_Private_Profile_String("communication", "tempoaffpass", "010", tempoaffpass.Text, Label1.Text + "\" + "RVConfigurator.ini")
         RVProc.Get_Private_Profile_String("communication", "tempovitdef", "005", tempovitdef.Text, Label1.Text + "\" + "RVConfigurator.ini")
         ' Option keys fall back to an empty string, unlike the other keys. An empty option box
-        ' makes CDbl throw when OKPORT is pressed.
+        ' is sent as "000" when OKPORT is pressed.
         RVProc.Get_Private_Profile_String("communication", "option1", "", opt1.Text, Label1.Text + "\" + "RVConfigurator.ini")
         RVProc.Get_Private_Profile_String("communication", "option2", "", opt2.Text, Label1.Text + "\" + "RVConfigurator.ini")
         RVProc.Get_Private_Profile_String("communication", "option3", "", opt3.Text, Label1.Text + "\" + "RVConfigurator.ini")
@@ -764,4 +769,10 @@ Public Class paramètres
             RVProc.Put_Private_Profile_String("communication", "port", "COM4", gu + "\" + "RVConfigurator.ini")
         End If
     End Sub
+
+    Private Function ChargerImage(ByVal chemin As String) As System.Drawing.Image
+        Using source As System.Drawing.Image = System.Drawing.Image.FromFile(chemin)
+            Return New System.Drawing.Bitmap(source)
+        End Using
+    End Function
 End Class
