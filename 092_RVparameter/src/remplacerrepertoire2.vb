@@ -299,6 +299,7 @@ Public Class remplacerrepertoire2
                     Else
                         MsgBox("problème de communication")
                         MenuGeneralpartie2.MSComm1.PortOpen = False
+                        Exit For
                     End If
 
                 End If
@@ -591,9 +592,9 @@ Public Class remplacerrepertoire2
 
             Catch ex As Exception
                 ' Any exception from opening the port or from the exchange lands here. The screen
-                ' is then still decoded from whatever temp files this pass wrote, and the loop
-                ' goes on to the next screen.
+                ' loop is then left, so the remaining screens are not read.
                 MsgBox("Veuillez vérifier que le mg.port sélectionné est disponible")
+                Exit For
 
 
             End Try
@@ -661,9 +662,8 @@ Public Class remplacerrepertoire2
                         fichierrecover1.Close()
                     Next
                 Next
-                ' imagenulle is never assigned, so this clears PictureBox1. PictureBox1 shows
-                ' imagepixel again only once one of blocks 2 to 7 is decoded.
-                MenuGeneralpartie2.PictureBox1.Image = imagenulle
+                ' PictureBox1 shows imagepixel once block 1 is decoded.
+                MenuGeneralpartie2.PictureBox1.Image = imagepixel
             End If
 
             '====================================================bloc2
@@ -961,10 +961,8 @@ Public Class remplacerrepertoire2
             Next
             MenuGeneralpartie2.ImagePrincipale.Image = newimage
 
-            ' N.bmp is saved from PictureBox1.Image, which is the 128x64 imagepixel, and N+.bmp
-            ' from the 384x192 enlargement. PictureBox1.Image is Nothing at this point unless a
-            ' file for one of blocks 2 to 7 existed.
-            MenuGeneralpartie2.PictureBox1.Image.Save(chemin)
+            ' N.bmp is saved from the 128x64 imagepixel, and N+.bmp from the 384x192 enlargement.
+            imagepixel.Save(chemin)
             MenuGeneralpartie2.ImagePrincipale.Image.Save(chemin1)
         Next
         '********************************************************************************
