@@ -23,6 +23,7 @@ Partial Public Class replacefile
             chemin = (Me.ComboBox1.Text)
         Else
             MsgBox("Veuillez saisir un chemin valide SVP")
+            Exit Sub
         End If
 
         dir = chemin
@@ -51,7 +52,9 @@ Partial Public Class replacefile
             ' height ratio.
             dimension.Height = 192
             dimension.Width = 384
-            Menu_General.ImagePrincipale.Image = Menu_General.RedimImage(Bitmap.FromFile(dir), dimension)
+            Using source As Image = Bitmap.FromFile(dir)
+                Menu_General.ImagePrincipale.Image = Menu_General.RedimImage(source, dimension)
+            End Using
             Menu_General.ImagePrincipale.Image.Save(fichierdest)
             GC.Collect()
             RVProc.Attente(100)
@@ -69,7 +72,9 @@ Partial Public Class replacefile
             dimension.Width = 128
             ' The source bitmap is opened again for the thumbnail rather than reusing the large
             ' copy.
-            Menu_General.PictureBox1.Image = Menu_General.RedimImage(Bitmap.FromFile(dir), dimension)
+            Using source As Image = Bitmap.FromFile(dir)
+                Menu_General.PictureBox1.Image = Menu_General.RedimImage(source, dimension)
+            End Using
             Menu_General.PictureBox1.Image.Save(fichierorigine)
             GC.Collect()
 
@@ -206,8 +211,8 @@ Partial Public Class replacefile
             img.ImagePrincipale.Image = Nothing
             img.PictureBox1.Image = Nothing
 
-            img.ImagePrincipale.Image = Image.FromFile(fichorigine)
-            img.PictureBox1.Image = Image.FromFile(fichdefault)
+            img.ImagePrincipale.Image = Image.FromFile(fichdefault)
+            img.PictureBox1.Image = Image.FromFile(fichorigine)
 
             img.etage.Text = "Image 01"
         Else
