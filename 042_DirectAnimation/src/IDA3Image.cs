@@ -114,6 +114,7 @@ namespace DirectAnimation
         [return: MarshalAs(UnmanagedType.Interface)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         DirectAnimation.IDAImage ApplyBitmapEffect([In()] [MarshalAs(UnmanagedType.IUnknown)] object effectToApply_0, [In()] [MarshalAs(UnmanagedType.Interface)] DirectAnimation.IDAEvent firesWhenChanged_1);
+        void _VtblGap1_1();
         
         [DispId(1610809348)]
         [return: MarshalAs(UnmanagedType.Interface)]

@@ -276,10 +276,12 @@ namespace DirectAnimation {
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
         [System.Runtime.InteropServices.DispIdAttribute(1610809346)]
         DirectAnimation.IDAImage ApplyBitmapEffect([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IUnknown)] object effectToApply_0, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] DirectAnimation.IDAEvent firesWhenChanged_1);
+        void _VtblGap1_1();
         
         /// <summary>
-        /// The dispatch id jumps by two from ApplyBitmapEffect to Crop, leaving one value unused.
-        /// Keep every id as written.
+        /// The dispatch id jumps by two from ApplyBitmapEffect to Crop. The vtable slot between
+        /// them is held by _VtblGap1_1, so Crop and every later member keep their slots. Keep
+        /// every id as written.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
