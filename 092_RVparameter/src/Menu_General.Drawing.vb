@@ -101,7 +101,7 @@ Partial Public Class Menu_General
             Dim grfx As Graphics
             grfx = ImagePrincipale.CreateGraphics()
             ' The brush colour is fixed to black in this branch.
-            grfx.FillRectangle(Brushes.Black, PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.FillRectangle(Brushes.Black, Math.Min(PreviousPoint.X, p2.X), Math.Min(PreviousPoint.Y, p2.Y), Math.Abs(p2.X - PreviousPoint.X), Math.Abs(p2.Y - PreviousPoint.Y))
             grfx.Dispose()
             PreviousPoint = p2
             ImagePrincipale.Cursor = Cursors.Default
@@ -128,7 +128,7 @@ Partial Public Class Menu_General
             p2 = New Point(e.X, e.Y)
             Dim grfx As Graphics
             grfx = ImagePrincipale.CreateGraphics()
-            grfx.FillRectangle(Brushes.White, PreviousPoint.X, PreviousPoint.Y, p2.X - PreviousPoint.X, p2.Y - PreviousPoint.Y)
+            grfx.FillRectangle(Brushes.White, Math.Min(PreviousPoint.X, p2.X), Math.Min(PreviousPoint.Y, p2.Y), Math.Abs(p2.X - PreviousPoint.X), Math.Abs(p2.Y - PreviousPoint.Y))
             grfx.Dispose()
             PreviousPoint = p2
             ImagePrincipale.Cursor = Cursors.Default
