@@ -155,10 +155,8 @@ Public Class paramètres
         '------------------------------------------------------------------------------------
         Dim CONTR As String
         Dim blacklight As String
-        ' CDbl throws on empty or non-numeric text, and no Try covers these checks. The handler
-        ' then stops with OKPORT still disabled and the ini already holding the typed values. Only
-        ' a change of port radio button re-enables OKPORT.
-        If CDbl(contraste.Text) > 23 And CDbl(contraste.Text) < 49 Then
+        ' Empty or non-numeric text counts as out of range, so that field's minimum is sent.
+        If IsNumeric(contraste.Text) AndAlso (CDbl(contraste.Text) > 23 And CDbl(contraste.Text) < 49) Then
             If contraste.Text.Length = 2 Then
                 CONTR = "0" & contraste.Text
             Else
@@ -171,7 +169,7 @@ Public Class paramètres
         ' Range 1-255. Text length picks the padding, for example "7" becomes "007" and "42"
         ' becomes "042". The same pattern follows for every field: an out-of-range value sends
         ' that field's minimum and shows a message, and processing continues.
-        If CDbl(backlight.Text) > 0 And CDbl(backlight.Text) < 256 Then
+        If IsNumeric(backlight.Text) AndAlso (CDbl(backlight.Text) > 0 And CDbl(backlight.Text) < 256) Then
             If backlight.Text.Length = 3 Then
                 blacklight = backlight.Text
             ElseIf backlight.Text.Length = 2 Then
@@ -192,7 +190,7 @@ Public Class paramètres
         Dim TENC As String
         Dim TALT As String
         ' Range 1-999 seconds. Three-digit text is sent unchanged.
-        If CDbl(tempoenc.Text) > 0 And CDbl(tempoenc.Text) < 1000 Then
+        If IsNumeric(tempoenc.Text) AndAlso (CDbl(tempoenc.Text) > 0 And CDbl(tempoenc.Text) < 1000) Then
             If tempoenc.Text.Length = 3 Then
                 TENC = tempoenc.Text
             ElseIf tempoenc.Text.Length = 2 Then
@@ -204,7 +202,7 @@ Public Class paramètres
             TENC = "001"
             MsgBox("Veuillez corriger la tempo enclenchement publicite (1-999), en attendant la Valeur Minimale est envoyée")
         End If
-        If CDbl(tempoalt.Text) > 0 And CDbl(tempoalt.Text) < 1000 Then
+        If IsNumeric(tempoalt.Text) AndAlso (CDbl(tempoalt.Text) > 0 And CDbl(tempoalt.Text) < 1000) Then
             If tempoalt.Text.Length = 3 Then
                 TALT = tempoalt.Text
             ElseIf tempoalt.Text.Length = 2 Then
@@ -220,7 +218,7 @@ Public Class paramètres
         Dim TPASSETAGE As String
         Dim TPASSAFFETAGE As String
         ' The lower bound here is 10, not 1, so the fallback is "010".
-        If CDbl(tempopass.Text) > 9 And CDbl(tempopass.Text) < 256 Then
+        If IsNumeric(tempopass.Text) AndAlso (CDbl(tempopass.Text) > 9 And CDbl(tempopass.Text) < 256) Then
             If tempopass.Text.Length = 3 Then
                 TPASSETAGE = tempopass.Text
             ElseIf tempopass.Text.Length = 2 Then
@@ -235,7 +233,7 @@ Public Class paramètres
         ' The upper bound is 20. The "00" branch covers 1-9 and the "0" branch covers 10-20.
         ' Three-character text only passes when already padded, as with the "010" default read in
         ' paramètres_Load, and is then sent unchanged.
-        If CDbl(tempoaffpass.Text) > 0 And CDbl(tempoaffpass.Text) < 21 Then
+        If IsNumeric(tempoaffpass.Text) AndAlso (CDbl(tempoaffpass.Text) > 0 And CDbl(tempoaffpass.Text) < 21) Then
             If tempoaffpass.Text.Length = 3 Then
                 TPASSAFFETAGE = tempoaffpass.Text
             ElseIf tempoaffpass.Text.Length = 2 Then
@@ -249,7 +247,7 @@ Public Class paramètres
         End If
         '----------------------TEMPOS DEFIL FLECHE
         Dim VITDEF As String
-        If CDbl(tempovitdef.Text) > 0 And CDbl(tempovitdef.Text) < 256 Then
+        If IsNumeric(tempovitdef.Text) AndAlso (CDbl(tempovitdef.Text) > 0 And CDbl(tempovitdef.Text) < 256) Then
             If tempovitdef.Text.Length = 3 Then
                 VITDEF = tempovitdef.Text
             ElseIf tempovitdef.Text.Length = 2 Then
