@@ -990,6 +990,7 @@ Partial Public Class Menu_General
                             param1 = param1 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
 
                     End If
@@ -1077,6 +1078,7 @@ Partial Public Class Menu_General
                             param5 = param5 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
 
                     End If
@@ -1161,6 +1163,7 @@ Partial Public Class Menu_General
                             param9 = param9 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
 
                     End If
@@ -1246,6 +1249,7 @@ Partial Public Class Menu_General
                             param13 = param13 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
 
                     End If
@@ -1331,6 +1335,7 @@ Partial Public Class Menu_General
                             param17 = param17 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
 
                     End If
@@ -1412,6 +1417,7 @@ Partial Public Class Menu_General
                             param21 = param21 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
 
                     End If
@@ -1496,6 +1502,7 @@ Partial Public Class Menu_General
                             param24 = param24 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
 
                     End If
@@ -1580,6 +1587,7 @@ Partial Public Class Menu_General
                             param27 = param27 + MSComm1.Input
                         End While
                         MSComm1.PortOpen = False
+                        GoTo deconnect
 
 
                     End If

@@ -192,6 +192,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
                 End If
                 ' Both the padded and the unpadded slot forms of the echo are accepted, so slot 7
                 ' passes with "trame__07r00" or "trame__7r00".
@@ -219,6 +220,7 @@ Partial Public Class Menu_General
                         End While
 
                         MSComm1.PortOpen = False
+                        Exit Try
                     End If
                     ' The reply is read from character 13 on, skipping the first 12 characters,
                     ' which is the length of the command just sent ("trame__07r10" is 7 + 2 + 3 =
@@ -236,6 +238,7 @@ Partial Public Class Menu_General
                     End While
 
                     MSComm1.PortOpen = False
+                    Exit Try
                 End If
             End If
             If ascenseur.Value < 10 Then
@@ -261,6 +264,7 @@ Partial Public Class Menu_General
                 End While
 
                 MSComm1.PortOpen = False
+                Exit Try
             End If
             valeur = Mid(chaine, 13, 255 + 1)
             Dim writer1 As New System.IO.StreamWriter(FichierTableauCompletp2, True)
@@ -290,6 +294,7 @@ Partial Public Class Menu_General
                 End While
 
                 MSComm1.PortOpen = False
+                Exit Try
             End If
             valeur = Mid(chaine, 13, 255 + 1)
             Dim writer3 As New System.IO.StreamWriter(FichierTableauCompletp3, True)
@@ -319,6 +324,7 @@ Partial Public Class Menu_General
                 End While
 
                 MSComm1.PortOpen = False
+                Exit Try
             End If
             valeur = Mid(chaine, 13, 255 + 1)
             Dim writer4 As New System.IO.StreamWriter(FichierTableauCompletp4, True)
@@ -348,6 +354,7 @@ Partial Public Class Menu_General
                 End While
 
                 MSComm1.PortOpen = False
+                Exit Try
             End If
             valeur = Mid(chaine, 13, 255 + 1)
             Dim writer5 As New System.IO.StreamWriter(FichierTableauCompletp5, True)
@@ -377,6 +384,7 @@ Partial Public Class Menu_General
                 End While
 
                 MSComm1.PortOpen = False
+                Exit Try
             End If
             valeur = Mid(chaine, 13, 255 + 1)
             Dim writer6 As New System.IO.StreamWriter(FichierTableauCompletp6, True)
@@ -406,6 +414,7 @@ Partial Public Class Menu_General
                 End While
 
                 MSComm1.PortOpen = False
+                Exit Try
             End If
             valeur = Mid(chaine, 13, 255 + 1)
             Dim writer7 As New System.IO.StreamWriter(FichierTableauCompletp7, True)
@@ -435,6 +444,7 @@ Partial Public Class Menu_General
                 End While
 
                 MSComm1.PortOpen = False
+                Exit Try
             End If
             valeur = Mid(chaine, 13, 255 + 1)
             Dim writer8 As New System.IO.StreamWriter(FichierTableauCompletp8, True)
@@ -462,6 +472,7 @@ Partial Public Class Menu_General
                 End While
 
                 MSComm1.PortOpen = False
+                Exit Try
             End If
             ' Any other reply is reported, but the page files already written are still decoded
             ' below.
