@@ -178,6 +178,13 @@ Public Class MainWindowEventsTests
                   Assert.Equal(Color.Black.ToArgb(), ScreenPixel(image, 50, 25).ToArgb())
                   Assert.Equal(Color.White.ToArgb(), ScreenPixel(image, 200, 100).ToArgb())
 
+                  ' A drag up and to the left fills the box between its two corners as well.
+                  fenetre.editwhite1.PerformClick()
+                  Release(fenetre, 40, 20, True)
+                  Assert.Equal(Color.White.ToArgb(), ScreenPixel(image, 70, 35).ToArgb())
+                  Assert.Equal(Color.Black.ToArgb(), ScreenPixel(image, 30, 15).ToArgb())
+                  fenetre.editblack1.PerformClick()
+
                   ' Annuler shows the slot's pictures again from its files.
                   fenetre.annuler.PerformClick()
                   Settle()

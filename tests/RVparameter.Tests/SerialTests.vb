@@ -215,8 +215,11 @@ Public Class SerialTests
                   fenetre.MenuItem11.PerformClick()
                   Dim reglages = Shown(Of paramètres)()
                   Messages.Clear()
+                  ' An emptied box is sent as its minimum, and the reverse box is stored as its code.
+                  reglages.contraste.Text = ""
                   reglages.OKPORT.PerformClick()
-                  Assert.Equal({PortIndisponible}, Messages)
+                  Assert.Equal({"Veuillez corriger le contraste SVP (24-48, en attendant la Valeur Minimale est envoyée", PortIndisponible}, Messages)
+                  Assert.Equal("000", Ini(Essai, "communication", "reverse"))
                   Assert.True(reglages.Visible)
                   Environment.SetEnvironmentVariable("RV_COM1", Nothing)
               End Sub)
