@@ -599,9 +599,8 @@ Partial Public Class Menu_General
                 TypeDest.Text = "B"
                 editsave.Enabled = True
 
-                ' An existing N.bmp is taken to mean N+.bmp exists too. Bitmap.FromFile throws if
-                ' chemin4 is missing.
-                If (System.IO.File.Exists(chemin1) = True) Then
+                ' N.bmp and N+.bmp must both exist, or 0.bmp is shown.
+                If (System.IO.File.Exists(chemin1) = True) AndAlso (System.IO.File.Exists(chemin4) = True) Then
                     'on affiche l'imageprincipale
                     Textebox1.Image = Nothing
                     If ImagePrincipale.Image IsNot Nothing Then ImagePrincipale.Image.Dispose()
@@ -635,9 +634,8 @@ Partial Public Class Menu_General
                 editsave.Enabled = False
 
 
-                ' Only the shrunk text file is tested. The "+" file is expected to exist alongside
-                ' it.
-                If (System.IO.File.Exists(chemin5) = True) Then
+                ' The shrunk text file and its "+" file must both exist.
+                If (System.IO.File.Exists(chemin5) = True) AndAlso (System.IO.File.Exists(chemin6) = True) Then
                     ImagePrincipale.Image = Nothing
 
                     Textebox1.Image = Bitmap.FromFile(chemin6)

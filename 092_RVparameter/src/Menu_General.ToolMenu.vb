@@ -80,9 +80,9 @@ Partial Public Class Menu_General
                 ' for text slots.
                 Me.editsave.Enabled = True
 
-                ' Only the plain slot file's presence decides the branch. When it exists, the main
-                ' picture gets the "+" variant and the preview gets the plain file.
-                If File.Exists(NomFichier) = True Then
+                ' When both slot files exist, the main picture gets the "+" variant and the preview
+                ' gets the plain file.
+                If File.Exists(NomFichier) = True AndAlso File.Exists(NomFichier2) = True Then
 
                     Me.Textebox1.Image = Nothing
                     Me.ImagePrincipale.Image = Image.FromFile(NomFichier2)
@@ -107,9 +107,9 @@ Partial Public Class Menu_General
                 Me.TypeDest.Text = "T"
                 Me.editsave.Enabled = False
 
-                ' Only "TexteN.bmp" is tested here. The text label then gets the "TexteN+.bmp"
+                ' When "TexteN.bmp" and "TexteN+.bmp" both exist, the text label gets the "+"
                 ' variant and the preview gets the plain one.
-                If File.Exists(NomFichierT) = True Then
+                If File.Exists(NomFichierT) = True AndAlso File.Exists(adresse2) = True Then
 
                     Me.ImagePrincipale.Image = Nothing
                     Me.Textebox1.Image = Image.FromFile(adresse2)

@@ -1237,12 +1237,12 @@ Partial Public Class Menu_General
             m.settingsbuton.Enabled = True
 
 
-            If System.IO.File.Exists(fpossageima1) = True Then
+            If System.IO.File.Exists(fpossageima1) = True AndAlso System.IO.File.Exists(fpossageima2) = True Then
                 m.chemindossier.Text = chemindossier.Text
                 m.ImagePrincipale.Image = Nothing
                 m.PictureBox1.Image = Nothing
                 ' Bitmap.FromFile keeps the file open until the image is disposed, so these files
-                ' stay locked while m shows them. 1+.bmp must exist whenever 1.bmp does.
+                ' stay locked while m shows them.
                 m.ImagePrincipale.Image = System.Drawing.Bitmap.FromFile(fpossageima2)
                 m.PictureBox1.Image = System.Drawing.Bitmap.FromFile(fpossageima1)
                 m.CheckBox1.Checked = False

@@ -82,7 +82,7 @@ Partial Public Class configuration
 
             'on verifie si on a des images
 
-            If System.IO.File.Exists(chemin_img) Then
+            If System.IO.File.Exists(chemin_img) AndAlso System.IO.File.Exists(chemin_img_env) Then
                 Menu_General.chemindossier.Text = chemin_dossier
                 LibererImage(Menu_General.ImagePrincipale)
                 LibererImage(Menu_General.PictureBox1)
@@ -130,9 +130,9 @@ Partial Public Class configuration
                 Menu_General.Texte.Enabled = False
                 Menu_General.Texte.Text = ""
 
-                ' A bitmap frame shows n+.bmp large and n.bmp small, or 0.bmp in both when n.bmp
+                ' A bitmap frame shows n+.bmp large and n.bmp small, or 0.bmp in both when either
                 ' is missing.
-                If System.IO.File.Exists(chemin_img) Then
+                If System.IO.File.Exists(chemin_img) AndAlso System.IO.File.Exists(chemin_img_env) Then
                     Menu_General.Textebox1.Image = Nothing
                     LibererImage(Menu_General.ImagePrincipale)
                     LibererImage(Menu_General.PictureBox1)
@@ -154,9 +154,9 @@ Partial Public Class configuration
                 Menu_General.Texte.Enabled = True
                 Menu_General.Texte.Text = ""
 
-                ' A text frame shows Texten+.bmp and Texten.bmp, or 0.bmp in both when Texten.bmp
-                ' is missing.
-                If System.IO.File.Exists(chemin_texte) Then
+                ' A text frame shows Texten+.bmp and Texten.bmp, or 0.bmp in both when either is
+                ' missing.
+                If System.IO.File.Exists(chemin_texte) AndAlso System.IO.File.Exists(chemin_textepere) Then
                     Menu_General.ImagePrincipale.Image = Nothing
                     LibererImage(Menu_General.Textebox1)
                     LibererImage(Menu_General.PictureBox1)

@@ -36,9 +36,9 @@ Public Class remplacerrepertoire2
         MenuGeneralpartie2.importimage.Enabled = True
         MenuGeneralpartie2.settingsbuton.Enabled = True
 
-        ' The test is on 1.bmp only. If 1.bmp exists while 1+.bmp does not, the load below throws
-        ' FileNotFoundException; the same happens in the other branch when 0.bmp is absent.
-        If File.Exists(chemin2) Then
+        ' 1.bmp and 1+.bmp must both exist, or 0.bmp is shown; the load throws
+        ' FileNotFoundException when 0.bmp is absent.
+        If File.Exists(chemin2) AndAlso File.Exists(chemin2pixel) Then
             MenuGeneralpartie2.chemindossier.Text = nomconfig2.Text
             MenuGeneralpartie2.ImagePrincipale.Image = Nothing
             MenuGeneralpartie2.PictureBox1.Image = Nothing
