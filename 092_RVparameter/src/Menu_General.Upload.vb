@@ -11,7 +11,6 @@ Partial Public Class Menu_General
     ''' </summary>
     Private Sub uploadbuton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uploadbuton.Click
 
-        Dim SelectedImage As Bitmap
         Dim Monochrome, Etalonned As Bitmap
 
         Dim Fichiertampon1 As String = "C:\Program Files\MELBENOR\RVConfigurator\tableaurecup1.bin"

@@ -693,7 +693,6 @@ Partial Public Class Menu_General
 
 
                     Dim position As Integer
-                    Dim bmp1 As Bitmap
 
 
                     Dim b As Integer

@@ -499,7 +499,6 @@ Partial Public Class Menu_General
             End If
             MsgBox("Veuillez vérifier que le port sélectionné est disponible")
         End Try
-        Dim ImageVide As Bitmap
         ' This working picture is at the display's native 128 × 64 size. Each page below fills an
         ' 8-row band of it.
         Dim Image99 As New Bitmap(128, 64, Imaging.PixelFormat.Format32bppArgb) 'image retraitée

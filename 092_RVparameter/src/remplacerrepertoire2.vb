@@ -120,7 +120,6 @@ Public Class remplacerrepertoire2
         Next
 
         Dim str As String
-        Dim imagenulle As Bitmap
         For motif As Integer = 1 To 32
             ' Screen 20 is never read. On that pass the counter is raised to 21 before use, and
             ' Next then goes on from 22. The loop therefore handles 31 screens and leaves no
