@@ -218,11 +218,10 @@ namespace CRVIEWER9Lib
         {
             if (m_SelectionFormulaButtonClickedDelegate != null)
             {
-                // The delegate takes selectionFormula as out, so the handler must assign it, and
-                // whatever it assigns replaces the caller's formula even when the handler means to
-                // keep the old one. When there is no handler, the ref value goes back unchanged.
-                // The return only ends the method early and does not change the result.
-                m_SelectionFormulaButtonClickedDelegate(out selectionFormula, ref useDefault);
+                // The delegate takes selectionFormula by ref, so the handler reads the control's
+                // formula and may replace it. When there is no handler, the value goes back
+                // unchanged. The return only ends the method early and does not change the result.
+                m_SelectionFormulaButtonClickedDelegate(ref selectionFormula, ref useDefault);
                 return;
             }
         }

@@ -107,7 +107,7 @@ namespace CRVIEWER9Lib
 
     public delegate void _ICRViewerEvents_SelectionFormulaBuiltEventHandler(string selectionFormula, ref bool useDefault);
 
-    public delegate void _ICRViewerEvents_SelectionFormulaButtonClickedEventHandler(out string selectionFormula, ref bool useDefault);
+    public delegate void _ICRViewerEvents_SelectionFormulaButtonClickedEventHandler(ref string selectionFormula, ref bool useDefault);
 
     public delegate void _ICRViewerEvents_ShowGroupEventHandler(ref object groupNames, ref bool useDefault);
 
