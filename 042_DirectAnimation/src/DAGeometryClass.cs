@@ -169,12 +169,15 @@ namespace DirectAnimation
 
     /// <summary>
     /// The DispId after this one is skipped, so Render is one higher than the sequence would
-    /// suggest. Keep it as is to match the type library.
+    /// suggest. Keep it as is to match the type library. _VtblGap1_1 holds the skipped slot.
     /// </summary>
     [DispId(1610809356)]
     [return: MarshalAs(UnmanagedType.Interface)]
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern IDAGeometry Transform([In()] [MarshalAs(UnmanagedType.Interface)] DATransform3 xf_0);
+
+    [MethodImpl(MethodImplOptions.InternalCall)]
+    public virtual extern void _VtblGap1_1();
 
     [DispId(1610809358)]
     [return: MarshalAs(UnmanagedType.Interface)]

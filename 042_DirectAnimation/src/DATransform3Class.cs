@@ -78,6 +78,8 @@ namespace DirectAnimation
         [return: MarshalAs(UnmanagedType.Interface)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern DATransform3 Inverse();
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void _VtblGap1_1();
         /// <summary>
         /// DispId 0x60030002 follows 0x60030000 with no 0x60030001 declared here, so numbering must
         /// not be closed up when members are added or moved.

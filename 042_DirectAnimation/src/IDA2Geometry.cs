@@ -113,9 +113,10 @@ namespace DirectAnimation
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x6003000c)]
         [return: MarshalAs(UnmanagedType.Interface)]
         IDAGeometry Transform([In, MarshalAs(UnmanagedType.Interface)] DATransform3 xf_0);
+        void _VtblGap1_1();
         /// <summary>
-        /// DispId 0x6003000d is skipped; do not reuse it for a new member here, since that would
-        /// shift no slot but would make the dispatch identifiers disagree with the type library.
+        /// The vtable slot of DispId 0x6003000d is held by _VtblGap1_1, so Render and every later
+        /// member keep their slots. Keep every id as written.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x6003000e)]
         [return: MarshalAs(UnmanagedType.Interface)]

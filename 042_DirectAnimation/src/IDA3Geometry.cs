@@ -150,11 +150,11 @@ namespace DirectAnimation {
         [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Interface)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         IDAGeometry Transform([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Interface)] DATransform3 xf);
+        void _VtblGap1_1();
         
         /// <summary>
-        /// DispId 0x6003000d is not used anywhere in this group, so the list jumps from 0x6003000c
-        /// to 0x6003000e. Assigning that number to a new member would not restore a missing vtable
-        /// slot, because slots follow declaration order, not DispId values.
+        /// The list jumps from 0x6003000c to 0x6003000e. The vtable slot of 0x6003000d is held by
+        /// _VtblGap1_1, because slots follow declaration order, not DispId values.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(0x6003000e)]
         [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Interface)]

@@ -156,11 +156,12 @@ namespace DirectAnimation {
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
         [System.Runtime.InteropServices.DispIdAttribute(1610809356)]
         DirectAnimation.IDAGeometry Transform([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] DirectAnimation.DATransform3 xf_0);
+        void _VtblGap1_1();
         
         /// <summary>
-        /// The dispatch id jumps by two from Transform to Render, leaving one value unused. The ids
-        /// are not derived from position, so each one must stay exactly as written and must not be
-        /// renumbered to close the gap.
+        /// The dispatch id jumps by two from Transform to Render. The vtable slot between them is
+        /// held by _VtblGap1_1, so Render and every later member keep their slots. Keep every id
+        /// as written.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]

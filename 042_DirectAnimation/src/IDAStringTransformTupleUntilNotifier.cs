@@ -222,9 +222,10 @@ namespace DirectAnimation {
         [DispId(0x60030000)]
         [return: MarshalAs(UnmanagedType.Interface)]
         DATransform3 Inverse();
+        void _VtblGap1_1();
         /// <summary>
-        /// This member's vtable slot comes from its position right after Inverse, not from its
-        /// DispId.
+        /// The vtable slot of DispId 0x60030001, between Inverse and this member, is held by
+        /// _VtblGap1_1, so this member keeps its slot.
         /// </summary>
         [DispId(0x60030002)]
         [return: MarshalAs(UnmanagedType.Interface)]
