@@ -14,10 +14,5 @@ using System.Runtime.InteropServices;
 public interface ISequentialStream
 {
     void Read([Out] IntPtr pv, [In] uint cb, out uint pcbRead);
-    /// <summary>
-    /// The Remote variants marshal one byte by ref, so only cb of 1 is usable through them.
-    /// </summary>
-    void RemoteRead(out byte pv, [In] uint cb, out uint pcbRead);
     void Write([In] IntPtr pv, [In] uint cb, out uint pcbWritten);
-    void RemoteWrite([In] ref byte pv, [In] uint cb, out uint pcbWritten);
 }

@@ -11,9 +11,7 @@ using System.Runtime.InteropServices;
 public interface IStream : ISequentialStream
 {
     new void Read([Out] IntPtr pv, [In] uint cb, out uint pcbRead);
-    new void RemoteRead(out byte pv, [In] uint cb, out uint pcbRead);
     new void Write([In] IntPtr pv, [In] uint cb, out uint pcbWritten);
-    new void RemoteWrite([In] ref byte pv, [In] uint cb, out uint pcbWritten);
     void RemoteSeek([In] _LARGE_INTEGER dlibMove, [In] uint dwOrigin, out _ULARGE_INTEGER plibNewPosition);
     void SetSize([In] _ULARGE_INTEGER libNewSize);
     void RemoteCopyTo([In][MarshalAs(UnmanagedType.Interface)] IStream pstm, [In] _ULARGE_INTEGER cb, out _ULARGE_INTEGER pcbRead, out _ULARGE_INTEGER pcbWritten);
