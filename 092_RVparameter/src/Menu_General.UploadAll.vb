@@ -310,8 +310,7 @@ Partial Public Class Menu_General
 
 
                     ' The connect echo must match exactly: "connect" plus a carriage return.
-                    ' Otherwise table 1 is not requested and no message is shown, while the
-                    ' requests for tables 2 to 8 below still go out.
+                    ' Otherwise no table is requested and the loop ends, as on a wrong r00 echo.
                     If reponse1 = "connect" & Chr(13) Then
                         'lecture de la table des pression
 
@@ -394,6 +393,13 @@ Partial Public Class Menu_General
                             MSComm1.PortOpen = False
                             Exit For
                         End If
+                    Else
+                        MsgBox("problème de communication")
+                        Do While MSComm1.InBufferCount() <> 0 ' Loop until all data is received.
+                            trameamplitude += MSComm1.Input
+                        Loop
+                        MSComm1.PortOpen = False
+                        Exit For
                     End If
                     'lecture de la table des pression
 

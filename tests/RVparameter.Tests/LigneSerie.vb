@@ -39,6 +39,23 @@ Class LigneSerie
         End SyncLock
     End Function
 
+    ''' <summary>Answers each piece the program writes with the text given, in place of the display.</summary>
+    Sub RepondreToujours(ByVal reponse As String)
+        Dim bout As New FileStream(dossier & "/afficheur", FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+        Dim octets() As Byte = Text.Encoding.ASCII.GetBytes(reponse & vbCr)
+        Dim t As New Thread(Sub()
+                                Dim tampon(4095) As Byte
+                                Try
+                                    Do While bout.Read(tampon, 0, tampon.Length) > 0
+                                        bout.Write(octets, 0, octets.Length)
+                                        bout.Flush()
+                                    Loop
+                                Catch ex As IOException
+                                End Try
+                            End Sub) With {.IsBackground = True}
+        t.Start()
+    End Sub
+
     Private Shared Sub Attendre(ByVal condition As Func(Of Boolean))
         Dim limite As Date = Now.AddSeconds(10)
         Do Until condition()

@@ -202,6 +202,20 @@ Public Class SerialTests
     End Sub
 
     <Fact>
+    Sub ReadingAllFromADisplayThatAnswersConnectWronglyStopsWithTheCommunicationMessage()
+        RunUi(Sub()
+                  Using ligne As New LigneSerie(avecAfficheur:=False)
+                      ligne.RepondreToujours("erreur")
+                      Dim fenetre As Menu_General = OpenEssai()
+                      Repondre("copie")
+                      fenetre.uploadbutontot.PerformClick()
+                      Assert.Equal({"Veuillez patienter pendant la création du dossier SVP", "problème de communication", "Dossier de configuration créé", "Traitement terminé"}, Messages)
+                      Assert.False(fenetre.MSComm1.PortOpen)
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
     Sub SerialJobsOnAPortThatCannotOpenShowThePortMessage()
         RunUi(Sub()
                   Environment.SetEnvironmentVariable("RV_COM1", Path.Combine(Path.GetTempPath(), "rv-no-such-port"))
