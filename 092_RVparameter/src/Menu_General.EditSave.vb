@@ -187,13 +187,12 @@ Partial Public Class Menu_General
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
 
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
-            ' Hex adds no leading zero: 9 is written as "9" and 165 as "A5". Entries on a line
-            ' therefore vary in length and have no separator, and each call ends with exactly one
-            ' line break.
+            ' Each entry is two hex digits, as in the other table files: 9 is written as "09" and
+            ' 165 as "A5". Each call ends with exactly one line break.
             SW.WriteLine()
             SW.Close()
 
@@ -214,7 +213,7 @@ Partial Public Class Menu_General
             For x = 0 To 95
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -255,7 +254,7 @@ Partial Public Class Menu_General
             For x = 0 To 127
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -278,7 +277,7 @@ Partial Public Class Menu_General
             For x = 0 To 95
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -319,7 +318,7 @@ Partial Public Class Menu_General
             For x = 0 To 127
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -342,7 +341,7 @@ Partial Public Class Menu_General
             For x = 0 To 95
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -383,7 +382,7 @@ Partial Public Class Menu_General
             For x = 0 To 127
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -406,7 +405,7 @@ Partial Public Class Menu_General
             For x = 0 To 95
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -447,7 +446,7 @@ Partial Public Class Menu_General
             For x = 0 To 127
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -470,7 +469,7 @@ Partial Public Class Menu_General
             For x = 0 To 95
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -511,7 +510,7 @@ Partial Public Class Menu_General
             For x = 0 To 127
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next
@@ -534,7 +533,7 @@ Partial Public Class Menu_General
             For x = 0 To 95
                 t = TabPix(x, line1) + TabPix(x, line1 + 1) * 2 + TabPix(x, line1 + 2) * 4 + TabPix(x, line1 + 3) * 8 + TabPix(x, line1 + 4) * 16 + TabPix(x, line1 + 5) * 32 + TabPix(x, line1 + 6) * 64 + TabPix(x, line1 + 7) * 128
                 'Conversion de l 'integer a hexa
-                H = Hex(t)
+                H = Hex(t).PadLeft(2, "0"c)
                 'Et on ecrit ca dans un fichier
                 SW.Write(H)
             Next

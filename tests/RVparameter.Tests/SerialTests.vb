@@ -101,6 +101,21 @@ Public Class SerialTests
     End Sub
 
     <Fact>
+    Sub ABandPackedIntoItsTableFileGivesTwoHexDigitsForEachColumn()
+        RunUi(Sub()
+                  Dim image As New Bitmap(128, 64)
+                  Using g As Graphics = Graphics.FromImage(image)
+                      g.Clear(Color.White)
+                  End Using
+                  image.SetPixel(1, 19, Color.Black)
+
+                  Menu_General.TestColor3(image, 16, 23)
+
+                  Assert.Equal("0008" & New String("0"c, 252), File.ReadAllLines(Local(Racine & "tableau3.bin")).Single())
+              End Sub)
+    End Sub
+
+    <Fact>
     Sub ASlotSentAndReadBackFromTheMenuShowsTheSamePicture()
         RunUi(Sub()
                   Using ligne As New LigneSerie
